@@ -1,0 +1,418 @@
+Partial Public Class Form2
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This runs on the form's own KeyDown. While a child control has focus, keys arrive here only
+    ''' if KeyPreview is set on the form. Each key is tested separately, but KeyCode holds one key,
+    ''' so at most one branch acts per press. Shift, Ctrl and Alt are ignored, so Shift+F1 behaves
+    ''' like F1.
+    ''' </summary>
+    Private Sub HandleFunctionKeys(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F1 Then
+            ' The same caption key, -351156700, titles every message box on this form. Changing
+            ' that one entry retitles all of them.
+            MsgBox(StringLookup.GetString(-351157958), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+
+        End If
+        If e.KeyCode = Keys.F2 Then
+            ' Process.Start hands the string to the shell, which opens it with its default
+            ' handler. If no handler is found it throws Win32Exception, and nothing here catches
+            ' it.
+            System.Diagnostics.Process.Start(StringLookup.GetString(-351156732))
+        End If
+        If e.KeyCode = Keys.F3 Then
+            ' Form3 is shown before this form closes so that a form stays open. Closing a form
+            ' shown without ShowDialog disposes it, so this instance must not be used after this
+            ' line.
+            Form3.Show()
+            Me.Close()
+        End If
+        If e.KeyCode = Keys.F4 Then
+            System.Diagnostics.Process.Start(StringLookup.GetString(-351156639))
+        End If
+        If e.KeyCode = Keys.F5 Then
+            ' The handler is passed the form as sender and a plain EventArgs rather than
+            ' LinkLabelLinkClickedEventArgs, so it must not rely on a clicked link or link data
+            ' from its arguments.
+            LinkLabel1_LinkClicked(sender, New System.EventArgs)
+
+        End If
+        If e.KeyCode = Keys.F6 Then
+            MsgBox(StringLookup.GetString(-351156661), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+
+        End If
+        If e.KeyCode = Keys.F7 Then
+            MsgBox(StringLookup.GetString(-351156239), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+
+        End If
+        ' F8 to F12 move focus to TextBox1, 5, 2, 4 and 3 in that order, not in box number order.
+        ' Keep this mapping in step with any help text that lists the keys.
+        If e.KeyCode = Keys.F8 Then
+            TextBox1.Focus()
+
+        End If
+        If e.KeyCode = Keys.F9 Then
+            TextBox5.Focus()
+
+        End If
+        If e.KeyCode = Keys.F10 Then
+            TextBox2.Focus()
+
+        End If
+        If e.KeyCode = Keys.F11 Then
+            TextBox4.Focus()
+
+        End If
+        If e.KeyCode = Keys.F12 Then
+            TextBox3.Focus()
+
+        End If
+    End Sub
+
+    Private Sub HandlePlaceholderEvent(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub HandleNoOpEventOne(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub HandleNoOpEventTwo(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    Private Sub HandleNoOpEventThree(ByVal sender As Object, ByVal e As System.EventArgs)
+
+    End Sub
+
+    ''' <summary>
+    ''' This and the ShowReportMessage handlers have no Handles clause, so a click reaches them only
+    ''' if they are attached with AddHandler. The message is built as a prefix, the typed word in
+    ''' TextBox1, then stored pieces. Joining a String field that is still Nothing with &amp; adds
+    ''' nothing rather than throwing.
+    ''' </summary>
+    Private Sub ShowTitleMessage(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' MsgBox is modal, so the form takes no further keys or clicks until OK is pressed.
+        MsgBox(StringLookup.GetString(-351156425) & TextBox1.Text & _label & _text1, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage01(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' _detail is a single field shared by every handler. Each one overwrites it before
+        ' building its message, so the field keeps whatever the last clicked link set. The
+        ' assignment must come before MsgBox or the previous link's text would appear.
+        _detail = StringLookup.GetString(-351156368)
+        MsgBox(StringLookup.GetString(-351156360) & TextBox1.Text & _label & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage02(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351157069)
+        ' Unlike its neighbours, this one adds _caption after the typed word where the others add
+        ' _label.
+        MsgBox(StringLookup.GetString(-351157061) & TextBox1.Text & _caption & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage03(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351157023)
+        MsgBox(StringLookup.GetString(-351157013) & TextBox1.Text & _label & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage04(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351157213)
+        MsgBox(StringLookup.GetString(-351157203) & TextBox1.Text & _label & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage05(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351157146)
+        MsgBox(StringLookup.GetString(-351157137) & TextBox1.Text & _label & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage06(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351156823)
+        ' ShowReportMessage06 to 11 leave out TextBox1.Text and join _ownerValue and _codeValue
+        ' instead, so the typed word has no effect on these forms.
+        MsgBox(StringLookup.GetString(-351156845) & _ownerValue & _codeValue & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage07(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351156782)
+        MsgBox(StringLookup.GetString(-351156772) & _ownerValue & _codeValue & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage08(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351156962)
+        MsgBox(StringLookup.GetString(-351156984) & _ownerValue & _codeValue & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage09(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155532)
+        MsgBox(StringLookup.GetString(-351155552) & _ownerValue & _codeValue & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage10(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155457)
+        MsgBox(StringLookup.GetString(-351155477) & _ownerValue & _codeValue & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage11(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155669)
+        MsgBox(StringLookup.GetString(-351155690) & _ownerValue & _codeValue & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage12(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155625)
+        MsgBox(StringLookup.GetString(-351155648) & TextBox1.Text & _label & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage13(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155299)
+        MsgBox(StringLookup.GetString(-351155321) & TextBox1.Text & _label & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage14(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155258)
+        MsgBox(StringLookup.GetString(-351155408) & TextBox1.Text & _label & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage15(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155334)
+        MsgBox(StringLookup.GetString(-351155354) & TextBox1.Text & _label & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage16(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351156062)
+        MsgBox(StringLookup.GetString(-351156050) & TextBox1.Text & _label & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage17(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155989)
+        MsgBox(StringLookup.GetString(-351156010) & TextBox1.Text & _label & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage18(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351156204)
+        ' ShowReportMessage18 to 35 follow one pattern: prefix, _ownerValue, _folder, _path, then
+        ' _detail. Only the two keys differ from one handler to the next.
+        MsgBox(StringLookup.GetString(-351156196) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage19(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351156134)
+        MsgBox(StringLookup.GetString(-351156155) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage20(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155835)
+        MsgBox(StringLookup.GetString(-351155826) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage21(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155912)
+        MsgBox(StringLookup.GetString(-351155933) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage22(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155872)
+        MsgBox(StringLookup.GetString(-351155860) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage23(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351154518)
+        MsgBox(StringLookup.GetString(-351154538) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage24(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351154475)
+        MsgBox(StringLookup.GetString(-351154496) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage25(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351154688)
+        MsgBox(StringLookup.GetString(-351154677) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage26(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351154611)
+        MsgBox(StringLookup.GetString(-351154248) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage27(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351154203)
+        MsgBox(StringLookup.GetString(-351154222) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage28(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351154415)
+        MsgBox(StringLookup.GetString(-351154402) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage29(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351154338)
+        MsgBox(StringLookup.GetString(-351154358) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage30(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155061)
+        MsgBox(StringLookup.GetString(-351154955) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage31(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155137)
+        MsgBox(StringLookup.GetString(-351155158) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage32(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351155114)
+        MsgBox(StringLookup.GetString(-351155135) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage33(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351154696)
+        MsgBox(StringLookup.GetString(-351154715) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage34(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351154898)
+        MsgBox(StringLookup.GetString(-351154917) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage35(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351154875)
+        MsgBox(StringLookup.GetString(-351153487) & _ownerValue & _folder & _path & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage36(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351153412)
+        ' This one uses _text1 where ShowReportMessage18 to 35 use _path.
+        MsgBox(StringLookup.GetString(-351153436) & _ownerValue & _folder & _text1 & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage37(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351153625)
+        ' ShowReportMessage37 to 53 use _closing in the slot where ShowReportMessage18 to 35 use
+        ' _path.
+        MsgBox(StringLookup.GetString(-351153647) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage38(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351153577)
+        MsgBox(StringLookup.GetString(-351153599) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage39(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351153167)
+        MsgBox(StringLookup.GetString(-351153157) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage40(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351153346)
+        MsgBox(StringLookup.GetString(-351153367) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage41(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351153299)
+        MsgBox(StringLookup.GetString(-351153320) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage42(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351154019)
+        MsgBox(StringLookup.GetString(-351154041) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage43(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351153971)
+        MsgBox(StringLookup.GetString(-351154119) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage44(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351154078)
+        MsgBox(StringLookup.GetString(-351154066) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage45(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351153791)
+        MsgBox(StringLookup.GetString(-351153779) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage46(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351153869)
+        MsgBox(StringLookup.GetString(-351153888) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage47(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351153817)
+        MsgBox(StringLookup.GetString(-351153836) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage48(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351152484)
+        MsgBox(StringLookup.GetString(-351152506) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage49(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351152441)
+        MsgBox(StringLookup.GetString(-351152589) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage50(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351152522)
+        MsgBox(StringLookup.GetString(-351152542) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage51(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351152240)
+        MsgBox(StringLookup.GetString(-351152228) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage52(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351152164)
+        MsgBox(StringLookup.GetString(-351152183) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage53(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351152374)
+        MsgBox(StringLookup.GetString(-351152265) & _ownerValue & _folder & _closing & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage54(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351152967)
+        ' ShowReportMessage54 to 56 all use this key for _note, while 57 to 59 use another, so the
+        ' group splits three and three.
+        _note = StringLookup.GetString(-351152988)
+        ' ShowReportMessage54 to 59 add _dateValue and then _note before _detail, so the order of
+        ' these pieces in the message is fixed here.
+        MsgBox(StringLookup.GetString(-351152979) & _ownerValue & _folder & _dateValue & _note & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage55(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351152943)
+        _note = StringLookup.GetString(-351152988)
+        MsgBox(StringLookup.GetString(-351152933) & _ownerValue & _folder & _dateValue & _note & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage56(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351153151)
+        _note = StringLookup.GetString(-351152988)
+        MsgBox(StringLookup.GetString(-351153140) & _ownerValue & _folder & _dateValue & _note & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage57(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351152708)
+        ' This key is the same one ShowReportMessage18 reads for its _detail, so editing that
+        ' entry changes both messages; 58 and 59 share it as well.
+        _note = StringLookup.GetString(-351156204)
+        MsgBox(StringLookup.GetString(-351152727) & _ownerValue & _folder & _dateValue & _note & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage58(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351152660)
+        _note = StringLookup.GetString(-351156204)
+        MsgBox(StringLookup.GetString(-351152679) & _ownerValue & _folder & _dateValue & _note & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowReportMessage59(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = StringLookup.GetString(-351152867)
+        _note = StringLookup.GetString(-351156204)
+        MsgBox(StringLookup.GetString(-351152887) & _ownerValue & _folder & _dateValue & _note & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+End Class

@@ -1,0 +1,64 @@
+Partial Class Form2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents Button113 As System.Windows.Forms.Button
+    Friend WithEvents Button115 As System.Windows.Forms.Button
+    Friend WithEvents Button117 As System.Windows.Forms.Button
+    Friend WithEvents Button121 As System.Windows.Forms.Button
+    Friend WithEvents Button123 As System.Windows.Forms.Button
+    Friend WithEvents Button124 As System.Windows.Forms.Button
+    Friend WithEvents Button125 As System.Windows.Forms.Button
+    Friend WithEvents Button127 As System.Windows.Forms.Button
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents Button129 As System.Windows.Forms.Button
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents Button130 As System.Windows.Forms.Button
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Button131 As System.Windows.Forms.Button
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents Button134 As System.Windows.Forms.Button
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Button136 As System.Windows.Forms.Button
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents Button138 As System.Windows.Forms.Button
+    Friend WithEvents Button139 As System.Windows.Forms.Button
+    Friend WithEvents Button140 As System.Windows.Forms.Button
+    Friend WithEvents Button141 As System.Windows.Forms.Button
+    Friend WithEvents Button143 As System.Windows.Forms.Button
+    Friend WithEvents Button145 As System.Windows.Forms.Button
+    Friend WithEvents Label150 As System.Windows.Forms.Label
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents Label153 As System.Windows.Forms.Label
+    Friend WithEvents Label154 As System.Windows.Forms.Label
+    Friend WithEvents Label155 As System.Windows.Forms.Label
+    Friend WithEvents Label156 As System.Windows.Forms.Label
+    Friend WithEvents Label157 As System.Windows.Forms.Label
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents Button146 As System.Windows.Forms.Button
+    Friend WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents Label160 As System.Windows.Forms.Label
+    Friend WithEvents Button147 As System.Windows.Forms.Button
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents Label164 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents Button148 As System.Windows.Forms.Button
+    Friend WithEvents Button149 As System.Windows.Forms.Button
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Button150 As System.Windows.Forms.Button
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents Button151 As System.Windows.Forms.Button
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Button153 As System.Windows.Forms.Button
+
+End Class

@@ -1,0 +1,82 @@
+Partial Public Class Form2
+    Inherits System.Windows.Forms.Form
+
+
+
+#Region "Button Clicks"
+
+
+    Private Sub ShowMainMenu(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        ContentPanel().Show()
+        GetPanel3().Hide()
+        GetPanel2().Hide()
+        GetMainPanel().Hide()
+        GetPanel02().Hide()
+        LinkLabel01().Hide()
+        LinkLabel03().Show()
+        GetComboBox5().Show()
+    End Sub
+
+
+
+    ''' <summary>
+    ''' Each click builds the form from "puto" plus stored parts; a field never assigned is Nothing
+    ''' and adds no text.
+    ''' </summary>
+    Private Sub ShowSummaryDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = "o"
+        _note = "um"
+        MsgBox("puto" + _ownerValue + _folder + _dateValue + _detail + _note, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowDetailsDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = "o"
+        _note = "itur"
+        MsgBox("puto" + _ownerValue + _folder + _dateValue + _detail + _note, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+
+
+
+    ''' <summary>
+    ''' Omits _note, so an ending left there by another cell is not appended; _codeValue replaces
+    ''' _folder.
+    ''' </summary>
+    Private Sub ShowReportDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = "um"
+        MsgBox("puto" + _ownerValue + _codeValue + _dateValue + _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+
+    ''' <summary>
+    ''' Uses _closing in place of _dateValue.
+    ''' </summary>
+    Private Sub ShowConfirmDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _detail = "um"
+        MsgBox("puto" + _ownerValue + _folder + _closing + _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+
+
+
+    ''' <summary>
+    ''' This and NavigateToFirstPanel keep exactly one of the two page links visible and record the
+    ''' page as "w" or "v".
+    ''' </summary>
+    Private Sub NavigateToSecondPanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        _currentPage = "w"
+        GetLinkLabel6().Hide()
+        StatusLink().Show()
+    End Sub
+
+    Private Sub NavigateToFirstPanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        _currentPage = "v"
+        StatusLink().Hide()
+        GetLinkLabel6().Show()
+    End Sub
+
+
+#End Region
+
+
+End Class

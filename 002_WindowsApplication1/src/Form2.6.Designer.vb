@@ -1,0 +1,54 @@
+Partial Class Form2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ActionButton012 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton022 As System.Windows.Forms.Button
+    Friend WithEvents InfoLabel012 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel022 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel032 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel042 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel052 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel062 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel072 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel082 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel092 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel102 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel112 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel122 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel132 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel142 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel152 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel162 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel172 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel182 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel192 As System.Windows.Forms.Label
+    Friend WithEvents ActionButton062 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton072 As System.Windows.Forms.Button
+    Friend WithEvents InfoLabel202 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel212 As System.Windows.Forms.Label
+    Friend WithEvents ActionButton082 As System.Windows.Forms.Button
+    Friend WithEvents InfoLabel222 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel232 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel242 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel252 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel262 As System.Windows.Forms.Label
+    Friend WithEvents ActionButton162 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton182 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton202 As System.Windows.Forms.Button
+    Friend WithEvents ActionButton212 As System.Windows.Forms.Button
+    Friend WithEvents InfoLabel272 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel282 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel292 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel30 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel31 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel32 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel33 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel34 As System.Windows.Forms.Label
+    Friend WithEvents ActionButton222 As System.Windows.Forms.Button
+    Friend WithEvents InfoLabel35 As System.Windows.Forms.Label
+    Friend WithEvents ActionButton232 As System.Windows.Forms.Button
+    Friend WithEvents InfoLabel36 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel37 As System.Windows.Forms.Label
+    Friend WithEvents InfoLabel38 As System.Windows.Forms.Label
+    Friend WithEvents StatusLink As System.Windows.Forms.LinkLabel
+End Class

@@ -1,0 +1,118 @@
+Partial Public Class Form3
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' All fields start as Nothing, and VB string + treats Nothing as empty text, so an unset piece
+    ''' adds nothing to a message instead of failing.
+    ''' </summary>
+    Dim CategoryText As String
+
+    ''' <summary>
+    ''' Until a mode link has set Mode, neither branch matches and this button shows no message at
+    ''' all.
+    ''' </summary>
+    Private Sub ShowPriceMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        ' Result and ExtraSuffix are shared by all handlers, so each handler assigns them just
+        ' before concatenating rather than relying on a value left by an earlier click.
+        If Mode = "translated" Then Result = "root"
+        ' Example: with box text "am", PriceText "o" and ItemName still Nothing, the box reads
+        ' "Conjugation: amoroot".
+        If Mode = "translated" Then MsgBox("Conjugation: " + GetTextBox01().Text + PriceText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = "parsed" Then Result = "tense"
+        If Mode = "parsed" Then ExtraSuffix = "person"
+        If Mode = "parsed" Then MsgBox("Conjugation: " + GetTextBox01().Text + PriceText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+    End Sub
+
+    Private Sub ShowCodeMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        If Mode = "translated" Then Result = "stem"
+        If Mode = "translated" Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = "parsed" Then Result = "ending"
+        If Mode = "parsed" Then ExtraSuffix = "mood"
+        If Mode = "parsed" Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+    End Sub
+
+    Private Sub ShowNameMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        If Mode = "translated" Then Result = "stem"
+        If Mode = "translated" Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = "parsed" Then Result = "ending"
+        If Mode = "parsed" Then ExtraSuffix = "mood"
+        If Mode = "parsed" Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+    End Sub
+
+    Private Sub ShowOrderMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        If Mode = "translated" Then Result = "root"
+        If Mode = "translated" Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = "parsed" Then Result = "ending"
+        If Mode = "parsed" Then ExtraSuffix = "mood"
+        If Mode = "parsed" Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+    End Sub
+
+    Private Sub ShowSizeMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        If Mode = "translated" Then Result = ""
+        If Mode = "translated" Then MsgBox("" + Branch + CodeText + Selection + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = "parsed" Then Result = ""
+        If Mode = "parsed" Then ExtraSuffix = ""
+        If Mode = "parsed" Then MsgBox("" + Branch + CodeText + ExtraSuffix + Selection + Result, , Title:="Brivelia Latin Conjugator")
+    End Sub
+
+    Private Sub ShowSizeTotalMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        If Mode = "translated" Then Result = ""
+        If Mode = "translated" Then MsgBox("" + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = "parsed" Then Result = ""
+        If Mode = "parsed" Then ExtraSuffix = ""
+        If Mode = "parsed" Then MsgBox("" + Branch + CodeText + ExtraSuffix + Selection + Result, , Title:="Brivelia Latin Conjugator")
+    End Sub
+
+    ''' <summary>
+    ''' Mode is left unchanged, so the mode chosen earlier still applies after switching to the main
+    ''' panel.
+    ''' </summary>
+    Private Sub OpenMainPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        GetPanel1().Show()
+        Button3().Hide()
+        GetPanel02().Hide()
+        GetPanel12().Hide()
+        GetPanel2().Hide()
+        GetLinkLabel1().Hide()
+        GetLinkLabel3().Show()
+        GetLinkLabel2().Show()
+    End Sub
+
+    Private Sub ShowQuantityMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        ' Mode is not checked here, so this message appears even before either mode link has been
+        ' clicked.
+        Result = "ending"
+        ExtraSuffix = "stem"
+        MsgBox("Conjugation: " + Branch + DetailText + Quantity + Result + ExtraSuffix, , Title:="Brivelia Latin Conjugator")
+    End Sub
+
+    Private Sub ShowDetailMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        Result = "root"
+        ExtraSuffix = "stem"
+        MsgBox("Conjugation: " + Branch + DetailText + Quantity + Result + ExtraSuffix, , Title:="Brivelia Latin Conjugator")
+    End Sub
+
+    Private Sub ShowCategoryMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        Result = "ending"
+        MsgBox("Conjugation: " + Branch + CategoryText + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+    End Sub
+
+    Private Sub ShowSizeDetailMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+        Result = "stem"
+        MsgBox("Conjugation: " + Branch + DetailText + Selection + Result, , Title:="Brivelia Latin Conjugator")
+    End Sub
+
+    Private Sub ShowModeAPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        ' This hides the second link label and shows the status one, and ShowModeBPanel does the
+        ' reverse, so after either click only one of the two is visible.
+        Mode = "translated"
+        GetSecondLinkLabel().Hide()
+        GetStatusLinkLabel64().Show()
+    End Sub
+
+    Private Sub ShowModeBPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Mode = "parsed"
+        GetStatusLinkLabel64().Hide()
+        GetSecondLinkLabel().Show()
+    End Sub
+End Class

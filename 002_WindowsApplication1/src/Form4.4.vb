@@ -1,0 +1,391 @@
+Partial Public Class Form4
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The sender arrives in e and the event data in [as]. The brackets are required because As is
+    ''' a reserved word in Visual Basic. Every handler here has this signature, so any of them can
+    ''' be wired to a standard event.
+    ''' </summary>
+    Private Sub ShowHeaderMessage(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        ' CurrentValue and SecondaryValue are scratch fields. Each handler assigns them right
+        ' before building its message, so one click never shows text left over from a previous
+        ' click. A new handler that reads them must assign them first.
+        CurrentValue = StringLookup.GetString(-351181623)
+        ' All messages use the same caption key and an OK-only box. The parts are joined with no
+        ' separators, so any spacing has to live in the stored strings.
+        MsgBox(StringLookup.GetString(-351163139) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowHeaderNotice(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351163360)
+        MsgBox(StringLookup.GetString(-351163350) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowHeaderAlert(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351163302)
+        MsgBox(StringLookup.GetString(-351163322) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowHeaderWarning(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351162887)
+        MsgBox(StringLookup.GetString(-351162907) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowHeaderInfo(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351163134)
+        MsgBox(StringLookup.GetString(-351163122) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowHeaderStatus(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351161666)
+        MsgBox(StringLookup.GetString(-351161685) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowHeaderReport(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351161636)
+        MsgBox(StringLookup.GetString(-351161655) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowExtendedHeaderMessage(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351161733)
+        SecondaryValue = StringLookup.GetString(-351152988)
+        ' In this group, SecondaryValue sits between Detail and CurrentValue. Moving it changes
+        ' the wording of the message.
+        MsgBox(StringLookup.GetString(-351161754) & HeaderText & Code & Detail & SecondaryValue & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowExtendedNotice(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351161446)
+        SecondaryValue = StringLookup.GetString(-351152988)
+        MsgBox(StringLookup.GetString(-351161467) & HeaderText & Code & Detail & SecondaryValue & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowExtendedAlert(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351161541)
+        SecondaryValue = StringLookup.GetString(-351152988)
+        MsgBox(StringLookup.GetString(-351161562) & HeaderText & Code & Detail & SecondaryValue & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowExtendedWarning(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351161530)
+        ' From here on, handlers alternate between two keys for SecondaryValue. Copying a
+        ' neighbouring handler can pick up the wrong one.
+        SecondaryValue = StringLookup.GetString(-351156204)
+        MsgBox(StringLookup.GetString(-351162189) & HeaderText & Code & Detail & SecondaryValue & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowExtendedInfo(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351162138)
+        SecondaryValue = StringLookup.GetString(-351156204)
+        MsgBox(StringLookup.GetString(-351162157) & HeaderText & Code & Detail & SecondaryValue & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowExtendedStatus(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351162361)
+        SecondaryValue = StringLookup.GetString(-351156204)
+        MsgBox(StringLookup.GetString(-351162253) & HeaderText & Code & Detail & SecondaryValue & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowExtendedReport(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351161944)
+        SecondaryValue = StringLookup.GetString(-351152988)
+        MsgBox(StringLookup.GetString(-351161963) & HeaderText & Code & Detail & SecondaryValue & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowExtendedSummary(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351161909)
+        SecondaryValue = StringLookup.GetString(-351152988)
+        MsgBox(StringLookup.GetString(-351162056) & HeaderText & Code & Detail & SecondaryValue & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowExtendedDetails(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351162032)
+        SecondaryValue = StringLookup.GetString(-351152988)
+        MsgBox(StringLookup.GetString(-351162019) & HeaderText & Code & Detail & SecondaryValue & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowAlternateExtended(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351160608)
+        SecondaryValue = StringLookup.GetString(-351156204)
+        MsgBox(StringLookup.GetString(-351160593) & HeaderText & Code & Detail & SecondaryValue & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowAlternateNotice(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351160828)
+        SecondaryValue = StringLookup.GetString(-351156204)
+        MsgBox(StringLookup.GetString(-351160717) & HeaderText & Code & Detail & SecondaryValue & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowAlternateInfo(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351160407)
+        SecondaryValue = StringLookup.GetString(-351156204)
+        MsgBox(StringLookup.GetString(-351160425) & HeaderText & Code & Detail & SecondaryValue & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    ''' <summary>
+    ''' This method and OpenSecondPanel mirror each other. Panel01 and Panel022 form one set,
+    ''' Panel04 and Panel012 the other. A panel added to either set must be shown in one method and
+    ''' hidden in the other.
+    ''' </summary>
+    Private Sub OpenFirstPanel(ByVal e As System.Object, ByVal [as] As LinkLabelLinkClickedEventArgs)
+        GetPanel01().Show()
+        GetPanel022().Show()
+        GetPanel04().Hide()
+        GetPanel012().Hide()
+        ' Panel03 is hidden by both links, so once either link is used it stays hidden.
+        GetPanel03().Hide()
+        ' LinkLabel01 is shown in both views. LinkLabel02 and LinkLabel03 swap, so only the link
+        ' to the view not on screen is visible.
+        LinkLabel01().Show()
+        LinkLabel03().Hide()
+        LinkLabel02().Show()
+    End Sub
+
+    Private Sub OpenSecondPanel(ByVal e As System.Object, ByVal [as] As LinkLabelLinkClickedEventArgs)
+        GetPanel04().Show()
+        GetPanel012().Show()
+        GetPanel01().Hide()
+        GetPanel022().Hide()
+        GetPanel03().Hide()
+        LinkLabel01().Show()
+        LinkLabel03().Show()
+        LinkLabel02().Hide()
+    End Sub
+
+    Private Sub ShowNameMessage(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351160370)
+        ' This reads the text box at click time, so the message reflects whatever the learner has
+        ' typed so far. An empty box simply drops that part.
+        MsgBox(StringLookup.GetString(-351160521) & GetTextBox01().Text & BaseValue & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowNameExtendedMessage(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351160548)
+        SecondaryValue = StringLookup.GetString(-351160568)
+        ' Here SecondaryValue comes after CurrentValue, unlike the Extended handlers. The same
+        ' order holds in ShowPrefixExtended and ShowPrefixWarning.
+        MsgBox(StringLookup.GetString(-351160460) & GetTextBox01().Text & BaseValue & Category & CurrentValue & SecondaryValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowPrefixMessage(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351160482)
+        ' Unlike its siblings, this handler joins FieldLabelA where the others use Category.
+        MsgBox(StringLookup.GetString(-351160503) & HeaderText & Title & FieldLabelA & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowPrefixAlert(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351161197)
+        MsgBox(StringLookup.GetString(-351161188) & HeaderText & Title & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowPrefixExtended(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351161115)
+        SecondaryValue = StringLookup.GetString(-351161105)
+        MsgBox(StringLookup.GetString(-351161126) & HeaderText & Title & Category & CurrentValue & SecondaryValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowPrefixWarning(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351161304)
+        SecondaryValue = StringLookup.GetString(-351160568)
+        MsgBox(StringLookup.GetString(-351161326) & HeaderText & Title & Category & CurrentValue & SecondaryValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowPrefixInfo(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351181379)
+        MsgBox(StringLookup.GetString(-351161237) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowPrefixNotice(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351160548)
+        MsgBox(StringLookup.GetString(-351161267) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowPrefixSummary(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351181709)
+        MsgBox(StringLookup.GetString(-351160955) & HeaderText & Title & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowPrefixConcatenated(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        ' CurrentValue and SecondaryValue are neither set nor read here. The message ends with
+        ' whatever is in the third text box.
+        MsgBox(StringLookup.GetString(-351160877) & HeaderText & Title & GetTextBox03().Text, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowSuffixMessage(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351181401)
+        MsgBox(StringLookup.GetString(-351161044) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowSuffixAlert(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351181422)
+        MsgBox(StringLookup.GetString(-351160975) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowSuffixNotice(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351181411)
+        MsgBox(StringLookup.GetString(-351160996) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowSuffixInfo(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351181422)
+        MsgBox(StringLookup.GetString(-351159646) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowSuffixWarning(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351161115)
+        MsgBox(StringLookup.GetString(-351159668) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowSuffixStatus(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        CurrentValue = StringLookup.GetString(-351159615)
+        MsgBox(StringLookup.GetString(-351159606) & HeaderText & Code & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+    End Sub
+
+    Private Sub ShowModeMessage(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        ' The two page checks are separate If blocks, not If/Else. When CurrentPage matches
+        ' neither key, including while it is still Nothing, the click shows nothing at all.
+        If CurrentPage = StringLookup.GetString(-351159805) Then
+            ' CurrentValue is cleared so the message ends at Category. Skipping this assignment
+            ' would not carry over old text, because the field is not used anywhere else in this
+            ' branch.
+            CurrentValue = ""
+            ' The typed text from the first box goes before _codeText, so the learner's own word
+            ' forms the stem of the explanation.
+            MsgBox(StringLookup.GetString(-351159795) & GetTextBox01().Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+        If CurrentPage = StringLookup.GetString(-351159730) Then
+            CurrentValue = ""
+            SecondaryValue = StringLookup.GetString(-351159368)
+            ' On the second page, the text from the second box replaces Category and follows
+            ' SecondaryValue. The message therefore depends on both boxes.
+            MsgBox(StringLookup.GetString(-351159388) & GetTextBox01().Text & _codeText & SecondaryValue & GetTextBox02().Text & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowModeNotice(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        If CurrentPage = StringLookup.GetString(-351159805) Then
+            CurrentValue = StringLookup.GetString(-351159317)
+            MsgBox(StringLookup.GetString(-351159340) & GetTextBox01().Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+        If CurrentPage = StringLookup.GetString(-351159730) Then
+            CurrentValue = ""
+            SecondaryValue = StringLookup.GetString(-351159529)
+            MsgBox(StringLookup.GetString(-351159547) & GetTextBox01().Text & _codeText & SecondaryValue & GetTextBox02().Text & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowModeAlert(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        If CurrentPage = StringLookup.GetString(-351159805) Then
+            CurrentValue = StringLookup.GetString(-351159474)
+            MsgBox(StringLookup.GetString(-351160137) & GetTextBox01().Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+        If CurrentPage = StringLookup.GetString(-351159730) Then
+            CurrentValue = StringLookup.GetString(-351160068)
+            SecondaryValue = StringLookup.GetString(-351160084)
+            ' From this handler on, the second-page branch uses Detail rather than the second text
+            ' box, so it no longer depends on what was typed there.
+            MsgBox(StringLookup.GetString(-351160102) & GetTextBox01().Text & _codeText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowModeWarning(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        If CurrentPage = StringLookup.GetString(-351159805) Then
+            CurrentValue = StringLookup.GetString(-351160317)
+            MsgBox(StringLookup.GetString(-351160306) & GetTextBox01().Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+        If CurrentPage = StringLookup.GetString(-351159730) Then
+            CurrentValue = StringLookup.GetString(-351160068)
+            SecondaryValue = StringLookup.GetString(-351159883)
+            MsgBox(StringLookup.GetString(-351159899) & GetTextBox01().Text & _codeText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowModeInfo(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        If CurrentPage = StringLookup.GetString(-351159805) Then
+            CurrentValue = StringLookup.GetString(-351159474)
+            MsgBox(StringLookup.GetString(-351159856) & GetTextBox01().Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+        If CurrentPage = StringLookup.GetString(-351159730) Then
+            CurrentValue = StringLookup.GetString(-351160068)
+            SecondaryValue = StringLookup.GetString(-351160084)
+            MsgBox(StringLookup.GetString(-351160064) & GetTextBox01().Text & _codeText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowModeStatus(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        If CurrentPage = StringLookup.GetString(-351159805) Then
+            CurrentValue = StringLookup.GetString(-351181763)
+            MsgBox(StringLookup.GetString(-351158594) & GetTextBox01().Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+        If CurrentPage = StringLookup.GetString(-351159730) Then
+            CurrentValue = StringLookup.GetString(-351160068)
+            SecondaryValue = StringLookup.GetString(-351158558)
+            MsgBox(StringLookup.GetString(-351158575) & GetTextBox01().Text & _codeText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowAltModeMessage(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        If CurrentPage = StringLookup.GetString(-351159805) Then
+            ' The AltMode handlers start from HeaderText and _suffixText instead of the first text
+            ' box. Their messages do not depend on what the learner typed.
+            CurrentValue = StringLookup.GetString(-351158759)
+            MsgBox(StringLookup.GetString(-351158781) & HeaderText & _suffixText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+        If CurrentPage = StringLookup.GetString(-351159730) Then
+            CurrentValue = StringLookup.GetString(-351158708)
+            SecondaryValue = StringLookup.GetString(-351158343)
+            MsgBox(StringLookup.GetString(-351158360) & HeaderText & _suffixText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowAltModeNotice(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        If CurrentPage = StringLookup.GetString(-351159805) Then
+            CurrentValue = StringLookup.GetString(-351158759)
+            MsgBox(StringLookup.GetString(-351158315) & HeaderText & _suffixText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+        If CurrentPage = StringLookup.GetString(-351159730) Then
+            CurrentValue = StringLookup.GetString(-351158708)
+            SecondaryValue = StringLookup.GetString(-351158343)
+            MsgBox(StringLookup.GetString(-351158519) & HeaderText & _suffixText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowAltModeAlert(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        If CurrentPage = StringLookup.GetString(-351159805) Then
+            CurrentValue = StringLookup.GetString(-351181805)
+            MsgBox(StringLookup.GetString(-351159124) & HeaderText & _suffixText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+        If CurrentPage = StringLookup.GetString(-351159730) Then
+            CurrentValue = StringLookup.GetString(-351158708)
+            SecondaryValue = StringLookup.GetString(-351159084)
+            MsgBox(StringLookup.GetString(-351159100) & HeaderText & _suffixText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowAltModeWarning(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        If CurrentPage = StringLookup.GetString(-351159805) Then
+            CurrentValue = StringLookup.GetString(-351160370)
+            MsgBox(StringLookup.GetString(-351159184) & HeaderText & _suffixText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+        If CurrentPage = StringLookup.GetString(-351159730) Then
+            CurrentValue = StringLookup.GetString(-351161197)
+            SecondaryValue = StringLookup.GetString(-351159368)
+            ' This second-page branch joins Category where the other AltMode handlers use Detail.
+            ' ShowAltModeInfo does the same.
+            MsgBox(StringLookup.GetString(-351158852) & HeaderText & _suffixText & SecondaryValue & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowAltModeInfo(ByVal e As System.Object, ByVal [as] As System.EventArgs)
+        If CurrentPage = StringLookup.GetString(-351159805) Then
+            CurrentValue = StringLookup.GetString(-351153346)
+            MsgBox(StringLookup.GetString(-351158804) & HeaderText & _suffixText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+        If CurrentPage = StringLookup.GetString(-351159730) Then
+            CurrentValue = StringLookup.GetString(-351161197)
+            SecondaryValue = StringLookup.GetString(-351159529)
+            MsgBox(StringLookup.GetString(-351159014) & HeaderText & _suffixText & SecondaryValue & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,67 @@
+Partial Class Form4
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents _label247 As System.Windows.Forms.Label
+    Friend WithEvents _label248 As System.Windows.Forms.Label
+    Friend WithEvents _label249 As System.Windows.Forms.Label
+    Friend WithEvents _label250 As System.Windows.Forms.Label
+    Friend WithEvents _label245 As System.Windows.Forms.Label
+    Friend WithEvents _label246 As System.Windows.Forms.Label
+    Friend WithEvents _button217 As System.Windows.Forms.Button
+    Friend WithEvents _button204 As System.Windows.Forms.Button
+    Friend WithEvents _label244 As System.Windows.Forms.Label
+    Friend WithEvents _label243 As System.Windows.Forms.Label
+    Friend WithEvents _label242 As System.Windows.Forms.Label
+    Friend WithEvents _label241 As System.Windows.Forms.Label
+    Friend WithEvents _label233 As System.Windows.Forms.Label
+    Friend WithEvents _label235 As System.Windows.Forms.Label
+    Friend WithEvents _label229 As System.Windows.Forms.Label
+    Friend WithEvents _label231 As System.Windows.Forms.Label
+    Friend WithEvents _label227 As System.Windows.Forms.Label
+    Friend WithEvents _label223 As System.Windows.Forms.Label
+    Friend WithEvents _label220 As System.Windows.Forms.Label
+    Friend WithEvents _label217 As System.Windows.Forms.Label
+    Friend WithEvents _label214 As System.Windows.Forms.Label
+    Friend WithEvents _button200 As System.Windows.Forms.Button
+    Friend WithEvents _button203 As System.Windows.Forms.Button
+    Friend WithEvents _label212 As System.Windows.Forms.Label
+    Friend WithEvents _label208 As System.Windows.Forms.Label
+    Friend WithEvents _button184 As System.Windows.Forms.Button
+    Friend WithEvents _button190 As System.Windows.Forms.Button
+    Friend WithEvents _button191 As System.Windows.Forms.Button
+    Friend WithEvents _button193 As System.Windows.Forms.Button
+    Friend WithEvents _button133 As System.Windows.Forms.Button
+    Friend WithEvents _button135 As System.Windows.Forms.Button
+    Friend WithEvents _button137 As System.Windows.Forms.Button
+    Friend WithEvents _button144 As System.Windows.Forms.Button
+    Friend WithEvents _label148 As System.Windows.Forms.Label
+    Friend WithEvents _label149 As System.Windows.Forms.Label
+    Friend WithEvents _label162 As System.Windows.Forms.Label
+    Friend WithEvents _label165 As System.Windows.Forms.Label
+    Friend WithEvents _label205 As System.Windows.Forms.Label
+    Friend WithEvents _button120 As System.Windows.Forms.Button
+    Friend WithEvents _button119 As System.Windows.Forms.Button
+    Friend WithEvents _button118 As System.Windows.Forms.Button
+    Friend WithEvents _button116 As System.Windows.Forms.Button
+    Friend WithEvents _button114 As System.Windows.Forms.Button
+    Friend WithEvents _button112 As System.Windows.Forms.Button
+    Friend WithEvents _label147 As System.Windows.Forms.Label
+    Friend WithEvents _label146 As System.Windows.Forms.Label
+    Friend WithEvents _label145 As System.Windows.Forms.Label
+    Friend WithEvents _label134 As System.Windows.Forms.Label
+    Friend WithEvents _label133 As System.Windows.Forms.Label
+    Friend WithEvents _label132 As System.Windows.Forms.Label
+    Friend WithEvents _label131 As System.Windows.Forms.Label
+    Friend WithEvents _label130 As System.Windows.Forms.Label
+    Friend WithEvents _button188 As System.Windows.Forms.Button
+    Friend WithEvents _label262 As System.Windows.Forms.Label
+    Friend WithEvents _button186 As System.Windows.Forms.Button
+    Friend WithEvents _label261 As System.Windows.Forms.Label
+    Friend WithEvents _label260 As System.Windows.Forms.Label
+    Friend WithEvents _button128 As System.Windows.Forms.Button
+    Friend WithEvents _button126 As System.Windows.Forms.Button
+    Friend WithEvents _label259 As System.Windows.Forms.Label
+    Friend WithEvents _linkLabel7 As System.Windows.Forms.LinkLabel
+    Friend WithEvents _linkLabel6 As System.Windows.Forms.LinkLabel
+
+End Class

@@ -1,0 +1,419 @@
+Partial Public Class Form6
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Builds the form from HeaderText and ValueText, set by LoadInputText, and NameText, set by
+    ''' ValidateAndRoute. A field never set counts as an empty string in these + joins.
+    ''' </summary>
+    Private Sub ShowNoticeA01(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' StatusText and NoteText are shared by all result handlers, so each handler sets its own
+        ' pair before building its message.
+        StatusText = "다현"
+        NoteText = "다"
+        MsgBox("Present: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowNoticeA02(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다윤"
+        NoteText = "다"
+        MsgBox("Imperfect: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowNoticeA03(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다온"
+        NoteText = "다"
+        MsgBox("Perfect: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowNoticeA04(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "얀"
+        NoteText = "엘"
+        MsgBox("Future: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowNoticeA05(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "얀"
+        NoteText = "엘"
+        MsgBox("Future Perfect: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowNoticeA06(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "얀"
+        NoteText = "엘"
+        MsgBox("Past Perfect: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowNoticeA07(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다현"
+        NoteText = "다"
+        MsgBox("Better Be Present: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowNoticeA08(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다현"
+        NoteText = "다"
+        MsgBox("Better Be Past: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowNoticeA09(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다현"
+        NoteText = "다"
+        MsgBox("Hopeless Past: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowNoticeA10(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "안"
+        NoteText = "엘"
+        MsgBox("Decided Future: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowNoticeA11(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "안"
+        NoteText = "엘"
+        MsgBox("Before The Decision: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowNoticeA12(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "안"
+        NoteText = "엘"
+        MsgBox("After The Decision: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowWarningNotice(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        MsgBox("Here's the Manual! Scroll down to view the table of contents and the supported conjugations!", MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub OpenHelpLink(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        ' Process.Start with a URL hands it to the default browser.
+        System.Diagnostics.Process.Start("https://files.example/conjugator-manual")
+    End Sub
+
+    Private Sub ShowInfoNotice(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        MsgBox("Do what you want! I'm an empty box...", MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub LoadInputText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _lastCharacter = Microsoft.VisualBasic.Right(Me.TextBox01.Text, 1)
+        _inputLength = Len(Me.TextBox01.Text)
+        ' A trailing "ω" is stripped from the paradigm code, so a four-character code ending in
+        ' "ω" keeps its first three. An empty box gives an empty HeaderText.
+        If _lastCharacter = "ω" Then
+            HeaderText = Microsoft.VisualBasic.Left(Me.TextBox01.Text, _inputLength - 1)
+        Else
+            HeaderText = Me.TextBox01.Text
+        End If
+        ' These fixed pieces are joined into the displayed forms. They are set only here, so the
+        ' result buttons include them only after this handler has run.
+        RecordText = "Λ"
+        ValueText = "参"
+        _sourceName = "Η"
+        _codeAlpha = "Ρ"
+        _codeBeta = "Φ"
+        SubjectText = "Ζ"
+    End Sub
+
+    Private Sub ValidateAndRoute(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Every runtime error below is skipped and the next line runs. A failing Left call leaves
+        ' its target field holding whatever it held before, and the routing checks still run after
+        ' a missing-input message.
+        On Error Resume Next
+
+        If Me.TextBox05.Text = String.Empty Then
+            MsgBox("Insert your verb's nominatīvus cāsus (Nom. Sg.)!", MsgBoxStyle.Critical, "Imperator")
+        Else
+            _firstInput = Me.TextBox05.Text
+        End If
+
+        If Me.TextBox02.Text = String.Empty Then
+            MsgBox("Insert your verb's īnfīnītīvus (Pres. Act. Inf.)!", MsgBoxStyle.Critical, "Imperator")
+        Else
+            _numberValue2 = Len(Me.TextBox02.Text)
+            ' Drops the last three characters of the infinitive: "amāre" (5) keeps 2 characters,
+            ' "am". Text of one or two characters gives a negative length, Left throws, and
+            ' FooterText keeps its previous value.
+            FooterText = Microsoft.VisualBasic.Left(Me.TextBox02.Text, _numberValue2 - 3)
+        End If
+        If Me.TextBox04.Text = String.Empty Then
+            MsgBox("Insert your verb's sīgmātic stem (Aor. Stem)!", MsgBoxStyle.Critical, "Imperator")
+        Else
+            _numberValue3 = Len(Me.TextBox04.Text)
+            ' Drops the final character of the stem, so a five-character stem keeps its first
+            ' four. A one-character stem leaves an empty string.
+            _headerText = Microsoft.VisualBasic.Left(Me.TextBox04.Text, _numberValue3 - 1)
+        End If
+        If Me.TextBox03.Text = String.Empty Then
+            MsgBox("Insert your verb's perfect īnfīnītīvus (Perf. Act. Inf.)!", MsgBoxStyle.Critical, "Imperator")
+        Else
+            _fourthLength = Len(Me.TextBox03.Text)
+            ' Drops the last two characters of the perfect infinitive: "amāvisse" (8) keeps
+            ' "amāvis" (6).
+            NameText = Microsoft.VisualBasic.Left(Me.TextBox03.Text, _fourthLength - 2)
+        End If
+        If Me.TextBox01.Text = String.Empty Then
+            MsgBox("Insert your verb's paradigm (e.g. frʋ*1)!", MsgBoxStyle.Critical, "Imperator")
+        End If
+
+        ' Compares the whole nominative against a fixed list of spellings. Any match sends the
+        ' verb to the irregular screen.
+        If Me.TextBox05.Text = "esse" Or Me.TextBox05.Text = "εσμι" Or Me.TextBox05.Text = "поէμи" Or Me.TextBox05.Text = "εсmе" Or Me.TextBox05.Text = "εimΙ" Or Me.TextBox05.Text = "єiмi" Or Me.TextBox05.Text = "εειμι" Or Me.TextBox05.Text = "eesse" Or Me.TextBox05.Text = "εсse" Or Me.TextBox05.Text = "ԑssе" Then
+            MsgBox("Sum = IRR Verb! Soon...", MsgBoxStyle.OkOnly, Nothing)
+            FormLocator.Forms.IrregularVerbForm.Show()
+            ' Close does not leave this method, so every later check still runs on the same input
+            ' and can open further screens.
+            Me.Close()
+        End If
+
+        ' Both the nominative and the infinitive must match exactly. One of them alone does not
+        ' route.
+        If Me.TextBox05.Text = "edo" And Me.TextBox02.Text = "edere" Then
+            MsgBox("Edo ~ IRR Verb! Soon...", MsgBoxStyle.OkOnly, Nothing)
+            FormLocator.Forms.IrregularVerbForm.Show()
+            Me.Close()
+        End If
+
+        If Me.TextBox05.Text = "fero" And Me.TextBox02.Text = "ferre" Then
+            MsgBox("Fero ~ IRR Verb! Soon...", MsgBoxStyle.OkOnly, Nothing)
+            FormLocator.Forms.IrregularVerbForm.Show()
+            Me.Close()
+        End If
+
+        If Me.TextBox05.Text = "eo" And Me.TextBox02.Text = "εre" Then
+            MsgBox("Eo ~ IRR Verb! Soon...", MsgBoxStyle.OkOnly, Nothing)
+            FormLocator.Forms.IrregularVerbForm.Show()
+            Me.Close()
+        End If
+
+        Dim Paradigms4() As String = {"frt*2", "frv*2", "frw*2", "frs*2", "frp", "frq", "f*2"}
+
+        ' The infinitive box, not the paradigm box, is compared here, and only a whole-text match
+        ' against an entry in the list counts.
+        If Paradigms4.Contains(Me.TextBox02.Text) Then
+            MsgBox("Please use ""Imperator"" for fr*2 instead!", MsgBoxStyle.OkOnly, "Imperator")
+            FormLocator.Forms.ParadigmTwoForm.Show()
+            Me.Close()
+        End If
+
+        ' Only the macron spelling "īre" at the end of the infinitive matches.
+        If Microsoft.VisualBasic.Right(Me.TextBox02.Text, 3) = "īre" Then
+            MsgBox("All perfect īnfīnītīvus (Perf. Act. Inf.) in ""īre"" are irregular perfect actives (eg. fugiō, fugere, fūgī, perfectum)! Please use ""Imperator"" instead.", MsgBoxStyle.OkOnly, "Imperator")
+            FormLocator.Forms.FourthConjugationForm.Show()
+            Me.Close()
+        End If
+
+        ' Only a nominative ending in the macron spelling "ēo" is sent to the second-conjugation
+        ' screen.
+        If Microsoft.VisualBasic.Right(Me.TextBox05.Text, 2) = "ēo" Then
+            MsgBox("Second Conjugation Verbs tend to have IRR perfect stems or just correspond with the 4th Conjugation (e.g. doceō to docui (doc-uisti) or audeō to ἀvsus sum)! Please check them out on ""Imperator"".", MsgBoxStyle.OkOnly, "Imperator")
+            FormLocator.Forms.SecondConjugationForm.Show()
+            Me.Close()
+        End If
+
+        ' This is a warning only and nothing is routed. It fires when "^" is the last character,
+        ' and the next check fires when "^" is second to last, so at most one of the two shows.
+        If Microsoft.VisualBasic.Right(Me.TextBox03.Text, 1) = "^" Then
+            MsgBox("Be careful with deponents + stem perfect! Make sure the ""^"" is before the final frame number (e.g. frs^*1, not frs*^1)! For frr^*3 verbs, stem perfecters will have the same perfect forms if the entered verbal stem ends in vowel or ""r""! Take fruor as an example: the Perf. 2nd Sg. is ""fruī"" not ""fruistī ("".", MsgBoxStyle.OkOnly, "Imperator")
+        End If
+
+        If Microsoft.VisualBasic.Right(Me.TextBox03.Text, 2) = "^*" Then
+            MsgBox("Please use suppleted perfects for verbs like ""ferō"" (I bring (Pres. Act. Ind.) to I brought (Perf. Act. Ind.)), ""eō"" ("".", MsgBoxStyle.OkOnly, "Imperator")
+        End If
+
+        ' This is the same cut as FooterText, but _numberValue2 is refreshed only when the
+        ' infinitive box is filled. With that box empty, the old length is applied to an empty
+        ' string, so DetailText becomes empty, or stays unchanged when the stored length is below
+        ' 3.
+        DetailText = Microsoft.VisualBasic.Left(Me.TextBox02.Text, _numberValue2 - 3)
+
+        ' Result panels and links appear only when all five boxes hold text. The messages above do
+        ' not stop this check from running.
+        If Not Me.TextBox05.Text = String.Empty And Not Me.TextBox02.Text = String.Empty And Not Me.TextBox04.Text = String.Empty And Not Me.TextBox03.Text = String.Empty And Not Me.TextBox01.Text = String.Empty Then
+            MsgBox("Verb editing is done inside the parentheses (e.g. (Ability)). Type in the form you'd like to change. Press enter, and if you would like to revert to the previous size, delete the spaces of the previous style in the parentheses. If you need further help, contact me via LINE or through the provided email.", MsgBoxStyle.OkOnly, "Imperator")
+            Me.Panel01.Show()
+            Me.Panel02.Show()
+            Me.LinkLabel03.Show()
+            Me.LinkLabel02.Show()
+            Me.LinkLabel012.Show()
+        End If
+
+    End Sub
+
+    Private Sub OpenNextFormAndClose(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        FormLocator.Forms.NextForm.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub OpenSupportLink(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        ' Opens the same address as the help link.
+        System.Diagnostics.Process.Start("https://files.example/conjugator-manual")
+    End Sub
+
+    Private Sub OpenWebsiteLink(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        System.Diagnostics.Process.Start("https://files.example/conjugator-site")
+    End Sub
+
+    ''' <summary>
+    ''' Runs on load. It hides every result panel and link so they appear only through
+    ''' ValidateAndRoute, and it puts the cursor in the nominative box first.
+    ''' </summary>
+    Private Sub ResetFormViews(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.TextBox05.Focus()
+        Panel01.Hide()
+        Panel02.Hide()
+        Panel03.Hide()
+        GetPanel02.Hide()
+        ContentPanel.Hide()
+        LinkLabel03.Hide()
+        LinkLabel02.Hide()
+        LinkLabel012.Hide()
+    End Sub
+
+    ''' <summary>
+    ''' Unlike the other groups, this uses the paradigm box text as typed, without the "ω" cut done
+    ''' in LoadInputText.
+    ''' </summary>
+    Private Sub ShowSummaryB01(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다현"
+        MsgBox("Present: " + Me.TextBox01.Text + _sourceName + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowSummaryB02(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다윤"
+        MsgBox("Imperfect: " + Me.TextBox01.Text + _sourceName + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowSummaryB03(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "엘"
+        MsgBox("Past: " + Me.TextBox01.Text + _sourceName + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowSummaryB04(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "엘"
+        MsgBox("Later Past: " + Me.TextBox01.Text + _sourceName + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowSummaryB05(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다온"
+        MsgBox("Aorist: " + Me.TextBox01.Text + _sourceName + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowSummaryB06(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "아"
+        MsgBox("Perfect: " + Me.TextBox01.Text + _sourceName + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    ''' <summary>
+    ''' This group uses FooterText, the infinitive without its last three characters.
+    ''' </summary>
+    Private Sub ShowDetailC01(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다현"
+        MsgBox("Present: " + HeaderText + RecordText + FooterText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailC02(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다윤"
+        MsgBox("Imperfect: " + HeaderText + RecordText + FooterText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailC03(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다온"
+        MsgBox("Aorist: " + HeaderText + RecordText + FooterText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailC04(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "아"
+        MsgBox("Perfect: " + HeaderText + RecordText + FooterText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailC05(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "엘"
+        MsgBox("Past: " + HeaderText + RecordText + FooterText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailC06(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "엘"
+        MsgBox("Later Past: " + HeaderText + RecordText + FooterText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    ''' <summary>
+    ''' This group uses _headerText, the stem without its last character.
+    ''' </summary>
+    Private Sub ShowDetailD01(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다윤"
+        MsgBox("Present: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailD02(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다현"
+        MsgBox("Imperfect: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailD03(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다온"
+        MsgBox("Aorist: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailD04(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다*3"
+        MsgBox("Perfect: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailD05(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다온"
+        MsgBox("Past: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailD06(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다윤"
+        MsgBox("Later Past: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailD07(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다윤"
+        MsgBox("Future: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailD08(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다"
+        MsgBox("Future Perfect: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailD09(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다"
+        MsgBox("Past Perfect: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailD10(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다온"
+        MsgBox("Past Better Be: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailD11(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다현"
+        MsgBox("Present Better Be: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailD12(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다"
+        MsgBox("Hopeless Past: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    ''' <summary>
+    ''' This group uses DetailText, which is computed at the end of ValidateAndRoute from the
+    ''' infinitive.
+    ''' </summary>
+    Private Sub ShowDetailE01(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다현"
+        MsgBox("Present: " + HeaderText + RecordText + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailE02(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다윤"
+        MsgBox("Imperfect: " + HeaderText + RecordText + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+    Private Sub ShowDetailE03(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = "다온"
+        MsgBox("Past: " + HeaderText + RecordText + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+    End Sub
+
+End Class

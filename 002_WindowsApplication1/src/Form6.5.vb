@@ -1,0 +1,399 @@
+Partial Public Class Form6
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Each Summary and Details handler follows the same pattern. It sets the trailing piece, then
+    ''' shows one modal box whose parts appear in the order they are joined. All boxes share one
+    ''' caption lookup.
+    ''' </summary>
+    Private Sub ShowCustomerSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Set before the MsgBox call because the message reads the shared field, not a local
+        ' value.
+        StatusText = StringLookup.ac(-351176707)
+        MsgBox(StringLookup.ac(-351162622) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowOrderSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351176727)
+        MsgBox(StringLookup.ac(-351162545) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowInvoiceSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351176746)
+        MsgBox(StringLookup.ac(-351163139) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowShippingSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351163360)
+        ' From here to ShowExchangeSummary the message ends with FooterText where the earlier
+        ' summaries use DetailText.
+        MsgBox(StringLookup.ac(-351163350) & HeaderText & RecordText & FooterText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowBillingSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351163302)
+        MsgBox(StringLookup.ac(-351163322) & HeaderText & RecordText & FooterText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowReturnsSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351162887)
+        MsgBox(StringLookup.ac(-351162907) & HeaderText & RecordText & FooterText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowWarrantySummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351163134)
+        MsgBox(StringLookup.ac(-351163122) & HeaderText & RecordText & FooterText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowRefundSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351161666)
+        MsgBox(StringLookup.ac(-351161685) & HeaderText & RecordText & FooterText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowExchangeSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351161636)
+        MsgBox(StringLookup.ac(-351161655) & HeaderText & RecordText & FooterText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    ''' <summary>
+    ''' Details handlers also set NoteText, which sits between NameText and StatusText in the
+    ''' message.
+    ''' </summary>
+    Private Sub ShowCustomerDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351161733)
+        NoteText = StringLookup.ac(-351152988)
+        MsgBox(StringLookup.ac(-351161754) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowOrderDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351161446)
+        NoteText = StringLookup.ac(-351152988)
+        MsgBox(StringLookup.ac(-351161467) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowInvoiceDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351161541)
+        NoteText = StringLookup.ac(-351152988)
+        MsgBox(StringLookup.ac(-351161562) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowShippingDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351161530)
+        NoteText = StringLookup.ac(-351156204)
+        MsgBox(StringLookup.ac(-351162189) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowBillingDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351162138)
+        NoteText = StringLookup.ac(-351156204)
+        MsgBox(StringLookup.ac(-351162157) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowReturnDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351162361)
+        NoteText = StringLookup.ac(-351156204)
+        MsgBox(StringLookup.ac(-351162253) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowWarrantyDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351161944)
+        NoteText = StringLookup.ac(-351152988)
+        MsgBox(StringLookup.ac(-351161963) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowRefundDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351161909)
+        NoteText = StringLookup.ac(-351152988)
+        MsgBox(StringLookup.ac(-351162056) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowExchangeDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351162032)
+        NoteText = StringLookup.ac(-351152988)
+        MsgBox(StringLookup.ac(-351162019) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowAccountNotes(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351160608)
+        NoteText = StringLookup.ac(-351156204)
+        MsgBox(StringLookup.ac(-351160593) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowAccountHistory(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351160828)
+        NoteText = StringLookup.ac(-351156204)
+        MsgBox(StringLookup.ac(-351160717) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowAccountAlerts(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351160407)
+        NoteText = StringLookup.ac(-351156204)
+        MsgBox(StringLookup.ac(-351160425) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    ''' <summary>
+    ''' Switches to the main set, with MainPanel and Panel02 visible and their alternate
+    ''' counterparts hidden. ContentPanel is hidden by both switches, and LinkLabel012 stays visible
+    ''' in both.
+    ''' </summary>
+    Private Sub ShowMainPanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        MainPanel.Show()
+        Panel02.Show()
+        AlternatePanel.Hide()
+        GetPanel02.Hide()
+        ContentPanel.Hide()
+        LinkLabel012.Show()
+        ' LinkLabel03 and LinkLabel02 are toggled opposite each other, so each view shows one and
+        ' hides the other. ShowAlternatePanel must keep this pairing mirrored.
+        LinkLabel03.Hide()
+        LinkLabel02.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Mirror of ShowMainPanel. Keep the two in step when adding panels, or a panel can stay
+    ''' visible in both views.
+    ''' </summary>
+    Private Sub ShowAlternatePanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        AlternatePanel.Show()
+        GetPanel02.Show()
+        MainPanel.Hide()
+        Panel02.Hide()
+        ContentPanel.Hide()
+        LinkLabel012.Show()
+        LinkLabel03.Show()
+        LinkLabel02.Hide()
+    End Sub
+
+    ''' <summary>
+    ''' TextBox01.Text is read at click time, so the message reflects what is typed now. An empty
+    ''' box just drops that part.
+    ''' </summary>
+    Private Sub ShowSelectedCustomer(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351160370)
+        MsgBox(StringLookup.ac(-351160521) & TextBox01.Text & _sourceName & FooterText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowSelectedCustomerTotals(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351160548)
+        NoteText = StringLookup.ac(-351160568)
+        ' NoteText comes after StatusText here, unlike in the details handlers. The same two
+        ' pieces therefore appear in a different order between messages.
+        MsgBox(StringLookup.ac(-351160460) & TextBox01.Text & _sourceName & DetailText & StatusText & NoteText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowFollowUpSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351160482)
+        MsgBox(StringLookup.ac(-351160503) & HeaderText & ValueText & _headerText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowFollowUpDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351161197)
+        MsgBox(StringLookup.ac(-351161188) & HeaderText & ValueText & FooterText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowFollowUpNotes(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351164740)
+        NoteText = StringLookup.ac(-351161105)
+        ' Uses the same order as ShowSelectedCustomerTotals, with StatusText before NoteText.
+        MsgBox(StringLookup.ac(-351161126) & HeaderText & ValueText & NameText & StatusText & NoteText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowFollowUpAlerts(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' StatusText takes the lookup that several details handlers use as NoteText. Only its
+        ' position in the message differs.
+        StatusText = StringLookup.ac(-351152988)
+        NoteText = StringLookup.ac(-351160568)
+        MsgBox(StringLookup.ac(-351161326) & HeaderText & ValueText & NameText & StatusText & NoteText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowPaymentSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351167063)
+        MsgBox(StringLookup.ac(-351161237) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowPaymentDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351158964)
+        MsgBox(StringLookup.ac(-351161267) & HeaderText & RecordText & NameText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowPaymentNotes(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351181431)
+        MsgBox(StringLookup.ac(-351160955) & HeaderText & ValueText & DetailText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    ''' <summary>
+    ''' Sets neither StatusText nor NoteText. The message ends with the entered text as typed.
+    ''' </summary>
+    Private Sub ShowEnteredText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        MsgBox(StringLookup.ac(-351160877) & HeaderText & ValueText & InputTextBox.Text, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowContactSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351176765)
+        MsgBox(StringLookup.ac(-351161044) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowContactDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351176753)
+        MsgBox(StringLookup.ac(-351160975) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowContactNotes(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351176901)
+        MsgBox(StringLookup.ac(-351160996) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowContactHistory(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351176753)
+        MsgBox(StringLookup.ac(-351159646) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowAddressSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351164740)
+        MsgBox(StringLookup.ac(-351159668) & HeaderText & RecordText & NameText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    Private Sub ShowAddressDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        StatusText = StringLookup.ac(-351181771)
+        MsgBox(StringLookup.ac(-351159606) & HeaderText & RecordText & NameText & StatusText, , StringLookup.ac(-351156700))
+    End Sub
+
+    ''' <summary>
+    ''' Each page key has its own independent If, and a click shows at most the boxes whose key
+    ''' matches ActivePage. Adding a page means adding a branch to every ShowChoice handler.
+    ''' </summary>
+    Private Sub ShowChoiceOneMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ActivePage = StringLookup.ac(-351159805) Then
+            StatusText = StringLookup.ac(-351151015)
+            MsgBox(StringLookup.ac(-351159795) & TextBox01.Text & _codeBeta & DetailText & StatusText, , StringLookup.ac(-351156700))
+        End If
+        If ActivePage = StringLookup.ac(-351159730) Then
+            ' Cleared so a status piece left by an earlier click is not appended after TextBox02's
+            ' text at the end of this message.
+            StatusText = String.Empty
+            NoteText = StringLookup.ac(-351159368)
+            ' This branch adds the user's second entry, TextBox02.Text, after NoteText.
+            MsgBox(StringLookup.ac(-351159388) & TextBox01.Text & _codeBeta & NoteText & TextBox02.Text & StatusText, , StringLookup.ac(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowChoiceTwoMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ActivePage = StringLookup.ac(-351159805) Then
+            StatusText = StringLookup.ac(-351182201)
+            MsgBox(StringLookup.ac(-351159340) & TextBox01.Text & _codeBeta & DetailText & StatusText, , StringLookup.ac(-351156700))
+        End If
+        If ActivePage = StringLookup.ac(-351159730) Then
+            ' Cleared for the same reason as in ShowChoiceOneMessage, because StatusText is the
+            ' last piece of the message.
+            StatusText = String.Empty
+            NoteText = StringLookup.ac(-351159529)
+            MsgBox(StringLookup.ac(-351159547) & TextBox01.Text & _codeBeta & NoteText & TextBox02.Text & StatusText, , StringLookup.ac(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowChoiceThreeMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ActivePage = StringLookup.ac(-351159805) Then
+            StatusText = StringLookup.ac(-351182316)
+            MsgBox(StringLookup.ac(-351160137) & TextBox01.Text & _codeBeta & DetailText & StatusText, , StringLookup.ac(-351156700))
+        End If
+        If ActivePage = StringLookup.ac(-351159730) Then
+            ' From ShowChoiceThreeMessage onward, the second branch uses NameText instead of
+            ' TextBox02.Text and sets a status piece instead of clearing it.
+            StatusText = StringLookup.ac(-351160068)
+            NoteText = StringLookup.ac(-351160084)
+            MsgBox(StringLookup.ac(-351160102) & TextBox01.Text & _codeBeta & NoteText & NameText & StatusText, , StringLookup.ac(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowChoiceFourMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ActivePage = StringLookup.ac(-351159805) Then
+            StatusText = StringLookup.ac(-351181913)
+            MsgBox(StringLookup.ac(-351160306) & TextBox01.Text & _codeBeta & DetailText & StatusText, , StringLookup.ac(-351156700))
+        End If
+        If ActivePage = StringLookup.ac(-351159730) Then
+            StatusText = StringLookup.ac(-351160068)
+            NoteText = StringLookup.ac(-351159883)
+            MsgBox(StringLookup.ac(-351159899) & TextBox01.Text & _codeBeta & NoteText & NameText & StatusText, , StringLookup.ac(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowChoiceFiveMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ActivePage = StringLookup.ac(-351159805) Then
+            StatusText = StringLookup.ac(-351182316)
+            MsgBox(StringLookup.ac(-351159856) & TextBox01.Text & _codeBeta & DetailText & StatusText, , StringLookup.ac(-351156700))
+        End If
+        If ActivePage = StringLookup.ac(-351159730) Then
+            StatusText = StringLookup.ac(-351160068)
+            NoteText = StringLookup.ac(-351160084)
+            MsgBox(StringLookup.ac(-351160064) & TextBox01.Text & _codeBeta & NoteText & NameText & StatusText, , StringLookup.ac(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowChoiceSixMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ActivePage = StringLookup.ac(-351159805) Then
+            StatusText = StringLookup.ac(-351176920)
+            MsgBox(StringLookup.ac(-351158594) & TextBox01.Text & _codeBeta & DetailText & StatusText, , StringLookup.ac(-351156700))
+        End If
+        If ActivePage = StringLookup.ac(-351159730) Then
+            StatusText = StringLookup.ac(-351160068)
+            NoteText = StringLookup.ac(-351158558)
+            MsgBox(StringLookup.ac(-351158575) & TextBox01.Text & _codeBeta & NoteText & NameText & StatusText, , StringLookup.ac(-351156700))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Choices seven to ten build from HeaderText and SubjectText rather than from TextBox01 and
+    ''' _codeBeta, so these messages do not depend on typed input.
+    ''' </summary>
+    Private Sub ShowChoiceSevenMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ActivePage = StringLookup.ac(-351159805) Then
+            StatusText = StringLookup.ac(-351181784)
+            MsgBox(StringLookup.ac(-351158781) & HeaderText & SubjectText & DetailText & StatusText, , StringLookup.ac(-351156700))
+        End If
+        If ActivePage = StringLookup.ac(-351159730) Then
+            StatusText = StringLookup.ac(-351158708)
+            NoteText = StringLookup.ac(-351158343)
+            MsgBox(StringLookup.ac(-351158360) & HeaderText & SubjectText & NoteText & NameText & StatusText, , StringLookup.ac(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowChoiceEightMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ActivePage = StringLookup.ac(-351159805) Then
+            StatusText = StringLookup.ac(-351181784)
+            MsgBox(StringLookup.ac(-351158315) & HeaderText & SubjectText & DetailText & StatusText, , StringLookup.ac(-351156700))
+        End If
+        If ActivePage = StringLookup.ac(-351159730) Then
+            StatusText = StringLookup.ac(-351158708)
+            NoteText = StringLookup.ac(-351158343)
+            MsgBox(StringLookup.ac(-351158519) & HeaderText & SubjectText & NoteText & NameText & StatusText, , StringLookup.ac(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowChoiceNineMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ActivePage = StringLookup.ac(-351159805) Then
+            StatusText = StringLookup.ac(-351176940)
+            MsgBox(StringLookup.ac(-351159124) & HeaderText & SubjectText & DetailText & StatusText, , StringLookup.ac(-351156700))
+        End If
+        If ActivePage = StringLookup.ac(-351159730) Then
+            StatusText = StringLookup.ac(-351158708)
+            NoteText = StringLookup.ac(-351159084)
+            MsgBox(StringLookup.ac(-351159100) & HeaderText & SubjectText & NoteText & NameText & StatusText, , StringLookup.ac(-351156700))
+        End If
+    End Sub
+
+    Private Sub ShowChoiceTenMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ActivePage = StringLookup.ac(-351159805) Then
+            StatusText = StringLookup.ac(-351181793)
+            ' Choice ten ends with FooterText in both branches, where the other choices use
+            ' DetailText or NameText.
+            MsgBox(StringLookup.ac(-351159184) & HeaderText & SubjectText & FooterText & StatusText, , StringLookup.ac(-351156700))
+        End If
+        If ActivePage = StringLookup.ac(-351159730) Then
+            StatusText = StringLookup.ac(-351176959)
+            NoteText = StringLookup.ac(-351159368)
+            ' NoteText here comes from the same lookup as in the second branch of
+            ' ShowChoiceOneMessage.
+            MsgBox(StringLookup.ac(-351158852) & HeaderText & SubjectText & NoteText & FooterText & StatusText, , StringLookup.ac(-351156700))
+        End If
+    End Sub
+End Class
