@@ -50,12 +50,12 @@ Public Class Form5
             Me.Close()
         End If
         If e.KeyCode = Keys.F11 Then
-            Form10.Show()
+            Form2.Show()
             Me.Close()
         End If
 
         If e.KeyCode = Keys.F12 Then
-            Form8.Show()
+            Form11.Show()
             Me.Close()
         End If
     End Sub
@@ -77,7 +77,7 @@ Public Class Form5
     End Sub
 
     Private Sub FourthButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourthButton.Click
-        Form8.Show()
+        Form11.Show()
         Me.Close()
 
     End Sub
@@ -137,7 +137,7 @@ Public Class Form5
         ElseIf Microsoft.VisualBasic.Right(SecondTextBox.Text, 3) = "ire" Then
             firstages = firstage2
             MsgBox("Automatically Loaded 4th Conjugation", , "Information")
-            Form8.Show()
+            Form11.Show()
             Me.Close()
         ElseIf Microsoft.VisualBasic.Right(FirstTextBox.Text, 2) = "eo" Then
             firstages = firstage4
@@ -147,7 +147,7 @@ Public Class Form5
         Else
             firstages = firstage5
             MsgBox("Automatically loaded 3rd Conjugation", , "Information")
-            Form10.Show()
+            Form2.Show()
             Form6.Show()
             Me.Close()
         End If
@@ -190,7 +190,7 @@ Public Class Form5
     End Sub
 
     Private Sub EighthButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EighthButton.Click
-        Form10.Show()
+        Form2.Show()
         Me.Close()
     End Sub
 
@@ -198,7 +198,7 @@ Public Class Form5
         Process.Start("http://www.latindude.com/latin-verbs/")
     End Sub
 
-    Private Sub Form5_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Form5_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseClick
         Me.Show()
     End Sub
 
