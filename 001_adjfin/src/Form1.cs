@@ -2066,6 +2066,12 @@ namespace adjfin
 			}
 		}
 
+		private void Form1_Load(object sender, EventArgs e)
+		{
+			// Starts in the first group, so one set of boxes and captions shows.
+			this.RadioButton1.Checked = true;
+		}
+
 		private void RadioButton1_CheckedChanged(object sender, EventArgs e)
 		{
 			// CheckedChanged fires when a button is unchecked as well as when it is checked, and
@@ -2174,6 +2180,24 @@ namespace adjfin
 			this.Label6.Hide();
 			this.Label7.Hide();
 			this.Label8.Hide();
+		}
+
+		private void PictureBox1_Click(object sender, EventArgs e)
+		{
+			// The stem is TextBox2 less its ending: one letter for the first group and for two
+			// terminations, two otherwise. An entry too short to cut leaves the grid covered.
+			this.form = this.TextBox2.Text;
+			this.count = Strings.Len(this.form);
+			int cut = 2;
+			if (Operators.CompareString(this.declension, g.ac(302670405), false) == 0 || Operators.CompareString(this.terminations, g.ac(302670394), false) == 0)
+			{
+				cut = 1;
+			}
+			if (this.count >= cut)
+			{
+				this.stem = Strings.Left(this.form, this.count - cut);
+				this.Panel2.Hide();
+			}
 		}
 
 		private void Button1_Click(object sender, EventArgs e)
