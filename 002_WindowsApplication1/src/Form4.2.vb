@@ -21,7 +21,7 @@ Partial Public Class Form4
         If e.KeyCode = Keys.F3 Then
             ' The other form is shown before this one closes, so a window stays visible through
             ' the switch.
-            Call FormLocator.gif().gio().Show()
+            Call Form5.Show()
             Call Me.Close()
         End If
         If e.KeyCode = Keys.F4 Then

@@ -142,44 +142,44 @@ Partial Public Class Form4
         ' another screen.
         If FirstList.Contains(GetTextBox04().Text) Then
             MsgBox(StringLookup.ac(-351165641))
-            FormLocator.gif().gik().Show()
+            Form7.Show()
             Close()
         End If
         ' These three checks route only when the fourth and second entries match as a pair;
         ' neither entry alone triggers them.
         If GetTextBox04().Text = StringLookup.ac(-351165571) And GetTextBox02().Text = StringLookup.ac(-351165592) Then
             MsgBox(StringLookup.ac(-351165641))
-            FormLocator.gif().gik().Show()
+            Form7.Show()
             Close()
         End If
         If GetTextBox04().Text = StringLookup.ac(-351165612) And GetTextBox02().Text = StringLookup.ac(-351165601) Then
             MsgBox(StringLookup.ac(-351165641))
-            FormLocator.gif().gik().Show()
+            Form7.Show()
             Close()
         End If
         If GetTextBox04().Text = StringLookup.ac(-351165621) And GetTextBox02().Text = StringLookup.ac(-351166282) Then
             MsgBox(StringLookup.ac(-351165641))
-            FormLocator.gif().gik().Show()
+            Form7.Show()
             Close()
         End If
         Dim SecondList() As String = {StringLookup.ac(-351166256), StringLookup.ac(-351166244), StringLookup.ac(-351166261), StringLookup.ac(-351166407), StringLookup.ac(-351166425), StringLookup.ac(-351166441), StringLookup.ac(-351166459)}
         ' Compares the whole second entry, not a suffix of it.
         If SecondList.Contains(GetTextBox02().Text) Then
             MsgBox(StringLookup.ac(-351166346), , StringLookup.ac(-351156700))
-            FormLocator.gif().gim().Show()
+            Form6.Show()
             Close()
         End If
         ' Only the last three characters of the second entry are compared. An entry shorter than
         ' three characters is compared whole.
         If Strings.Right(GetTextBox02().Text, 3) = StringLookup.ac(-351182551) Then
             MsgBox(StringLookup.ac(-351182573), , StringLookup.ac(-351156700))
-            FormLocator.gif().ap().Show()
+            Form11.Show()
             Close()
         End If
         ' The two-character suffix compared here is also one of the values in FirstList.
         If Strings.Right(GetTextBox04().Text, 2) = StringLookup.ac(-351165923) Then
             MsgBox(StringLookup.ac(-351166044), , StringLookup.ac(-351156700))
-            FormLocator.gif().gil().Show()
+            Form3.Show()
             Close()
         End If
         ' These two checks only show a message. They neither route nor close, so the panels can
@@ -205,7 +205,7 @@ Partial Public Class Form4
         End If
     End Sub
     Private Sub OpenMainMenu(ByVal sender As Object, ByVal e As EventArgs)
-        FormLocator.gif().gio().Show()
+        Form5.Show()
         Close()
     End Sub
     Private Sub OpenWebsiteLink(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
@@ -217,7 +217,7 @@ Partial Public Class Form4
     ''' <summary>
     ''' Load handler. It focuses the fourth entry and hides every panel and link, so results stay
     ''' hidden until ValidateAndProceed finds all five entries filled. Panel04, Panel012 and Panel03
-    ''' are hidden here and are not shown anywhere in this class.
+    ''' are shown only by the view links.
     ''' </summary>
     Private Sub ResetFormView(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         GetTextBox04().Focus()

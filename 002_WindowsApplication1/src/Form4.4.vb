@@ -132,7 +132,7 @@ Partial Public Class Form4
         GetPanel022().Show()
         GetPanel04().Hide()
         GetPanel012().Hide()
-        ' Panel03 is hidden by both links, so once either link is used it stays hidden.
+        ' Panel03 is hidden by both links, and only the home link shows it again.
         GetPanel03().Hide()
         ' LinkLabel01 is shown in both views. LinkLabel02 and LinkLabel03 swap, so only the link
         ' to the view not on screen is visible.

@@ -6,7 +6,7 @@ Partial Public Class Form4
     ''' whatever state the last toggle gave it.
     ''' </summary>
     Private Sub ShowHomeScreen(ByVal e As Object, ByVal [as] As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        GetHomePanel().Show()
+        GetPanel03().Show()
         GetPanel01().Hide()
         GetPanel022().Hide()
         GetPanel04().Hide()
