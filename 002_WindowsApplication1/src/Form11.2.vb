@@ -541,9 +541,9 @@ Partial Public Class Form11
 
     End Sub
     Private Sub OpenNextFormAndClose(ByVal sender As Object, ByVal e As System.EventArgs)
-        ' Shows Form10 before this form closes, so a window stays on screen in between. Form10 is
+        ' Shows Form2 before this form closes, so a window stays on screen in between. Form2 is
         ' the default instance, so any state it held earlier is still there.
-        Form10.Show()
+        Form2.Show()
         Me.Close()
     End Sub
     Private Sub OpenWebsiteLink(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)

@@ -5,15 +5,15 @@ Partial Public Class Form11
         ' Later matches overwrite Detail and Heading from earlier ones, so the order of these
         ' checks decides the result. For example, with BaseValue "" and Description "I", this line
         ' gives the message "you you were Ibam".
-        If Category = "IMPERFECTUM" Then Detail = BaseValue & "bam" : Heading = "you were "
+        If Category = StringLookup.ac(-351173416) Then Detail = BaseValue & "bam" : Heading = "you were "
         ' This check runs after the Category checks, so it overrides them. With Category
-        ' "IMPERFECTUM" and this subcategory, Detail becomes "ero" instead of "bam".
-        If SelectedSubcategory = "FUTURUM SIMPLEX" Then Detail = "ero" : Heading = "you were "
-        If Category = "FUTURUM EXACTUM" Then Detail = BaseValue & "fu" : Heading = "you will have been "
-        If Category = "PLUSQUAMPERFECTUM" Then Detail = BaseValue & "fueram" : Heading = "you had been "
-        If Category = "PERFECTUM" Then Detail = BaseValue & "fu" : Heading = "you will have been "
-        If Category = "CATEGORY D" Then Detail = BaseValue & "[form]" : Heading = "[translation] "
-        If Category = "CATEGORY E" Then Detail = BaseValue & "fu" : Heading = "you will have been "
+        ' key -351173416 and this subcategory, Detail becomes "ero" instead of "bam".
+        If SelectedSubcategory = StringLookup.ac(-351173437) Then Detail = "ero" : Heading = "you were "
+        If Category = StringLookup.ac(-351173579) Then Detail = BaseValue & "fu" : Heading = "you will have been "
+        If Category = StringLookup.ac(-351166302) Then Detail = BaseValue & "fueram" : Heading = "you had been "
+        If Category = StringLookup.ac(-351165601) Then Detail = BaseValue & "fu" : Heading = "you will have been "
+        If Category = StringLookup.ac(-351166282) Then Detail = BaseValue & "[form]" : Heading = "[translation] "
+        If Category = StringLookup.ac(-351165592) Then Detail = BaseValue & "fu" : Heading = "you will have been "
         ' If no option handler has run yet, every field is Nothing. Visual Basic's & treats
         ' Nothing as an empty string, so the message is just "you ".
         MsgBox("you " & Heading & Description & Detail, MsgBoxStyle.OkOnly, "Result")
@@ -29,8 +29,8 @@ Partial Public Class Form11
         ContentPanel02.Hide()
     End Sub
     Private Sub ShowOptionsForCategoryA(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Category = "IMPERFECTUM"
-        ' Every tense handler resets SelectedSubcategory to "fui", so the "FUTURUM SIMPLEX"
+        Category = StringLookup.ac(-351173416)
+        ' Every tense handler resets SelectedSubcategory to "fui", so the subcategory
         ' override in ComputeResult stops applying once another tense is picked.
         SelectedSubcategory = "fui"
         OptionRadio10.Show()
@@ -63,7 +63,7 @@ Partial Public Class Form11
         HelpLink.Hide()
     End Sub
     Private Sub ResetOptionsForCategoryA(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Category = "FUTURUM EXACTUM"
+        Category = StringLookup.ac(-351173579)
         SelectedSubcategory = "fui"
         OptionRadio10.Hide()
         OptionRadio12.Hide()
@@ -91,7 +91,7 @@ Partial Public Class Form11
         HelpLink.Hide()
     End Sub
     Private Sub ShowOptionsForCategoryB(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Category = "PLUSQUAMPERFECTUM"
+        Category = StringLookup.ac(-351166302)
         SelectedSubcategory = "fui"
         OptionRadio10.Show()
         OptionRadio12.Show()
@@ -121,7 +121,7 @@ Partial Public Class Form11
         HelpLink.Show()
     End Sub
     Private Sub ResetOptionsForCategoryC(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Category = "PERFECTUM"
+        Category = StringLookup.ac(-351165601)
         SelectedSubcategory = "fui"
         OptionRadio10.Hide()
         OptionRadio12.Hide()
@@ -149,7 +149,7 @@ Partial Public Class Form11
         HelpLink.Hide()
     End Sub
     Private Sub ResetOptionsForCategoryD(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Category = "CATEGORY D"
+        Category = StringLookup.ac(-351166282)
         SelectedSubcategory = "fui"
         OptionRadio10.Hide()
         OptionRadio12.Hide()
@@ -177,7 +177,7 @@ Partial Public Class Form11
         HelpLink.Hide()
     End Sub
     Private Sub ResetOptionsForCategoryE(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Category = "CATEGORY E"
+        Category = StringLookup.ac(-351165592)
         SelectedSubcategory = "fui"
         OptionRadio10.Hide()
         OptionRadio12.Hide()
@@ -211,10 +211,10 @@ Partial Public Class Form11
         Me.Close()
     End Sub
     Private Sub ResetOptionsForSubcategoryA(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' Category stays "IMPERFECTUM" here, so only the subcategory check in ComputeResult
+        ' Category stays key -351173416 here, so only the subcategory check in ComputeResult
         ' distinguishes this choice from ShowOptionsForCategoryA.
-        Category = "IMPERFECTUM"
-        SelectedSubcategory = "FUTURUM SIMPLEX"
+        Category = StringLookup.ac(-351173416)
+        SelectedSubcategory = StringLookup.ac(-351173437)
         OptionRadio10.Hide()
         OptionRadio12.Hide()
         OptionRadio11.Hide()

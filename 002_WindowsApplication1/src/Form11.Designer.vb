@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form11
     Inherits System.Windows.Forms.Form
 
@@ -2519,6 +2520,108 @@ Partial Class Form11
         Me.ShippingGroup.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
+        AddHandler Me.LargeSizeRadio.Click, AddressOf Me.ShowOptionsForCategoryA
+        AddHandler Me.OptionRadio24.Click, AddressOf Me.ResetOptionsForSubcategoryA
+        AddHandler Me.MediumSizeRadio.Click, AddressOf Me.ResetOptionsForCategoryA
+        AddHandler Me.SmallSizeRadio.Click, AddressOf Me.ShowOptionsForCategoryB
+        AddHandler Me.PickupRadio.Click, AddressOf Me.ResetOptionsForCategoryC
+        AddHandler Me.StandardRadio.Click, AddressOf Me.ResetOptionsForCategoryC
+        AddHandler Me.OptionRadio26.Click, AddressOf Me.ResetOptionsForCategoryD
+        AddHandler Me.ExpressRadio.Click, AddressOf Me.ResetOptionsForCategoryE
+        AddHandler Me.OptionRadio25.Click, AddressOf Me.ResetOptionsForCategoryE
+        AddHandler Me.OptionRadio10.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio12.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio11.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio9.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio8.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio7.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio6.Click, AddressOf Me.ApplySelection
+        AddHandler Me.ExtraLargeSizeRadio.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio13.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio14.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio15.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio16.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio17.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio22.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio21.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio20.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio19.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio18.Click, AddressOf Me.ApplySelection
+        AddHandler Me.OptionRadio23.Click, AddressOf Me.ApplySelection
+        AddHandler Me.GetLinkLabel01.LinkClicked, AddressOf Me.ShowMainPanelLink
+        AddHandler Me.LinkLabel3.LinkClicked, AddressOf Me.ShowAlternatePanelLink
+        AddHandler Me.LinkLabel4.LinkClicked, AddressOf Me.NavigateToMainMenu
+        AddHandler Me.HelpLink.LinkClicked, AddressOf Me.OpenHelpLink
+        AddHandler Me.LinkLabel1.LinkClicked, AddressOf Me.OpenWebsiteLink
+        AddHandler Me.LinkLabel2.LinkClicked, AddressOf Me.OpenSupportLink
+        AddHandler Me.Button21.Click, AddressOf Me.ShowInfo
+        AddHandler Me.Button22.Click, AddressOf Me.ShowNotice
+        AddHandler Me.PictureBox1.Click, AddressOf Me.OpenNextFormAndClose
+        AddHandler Me.Button20.Click, AddressOf Me.ShowSelectionSummary1
+        AddHandler Me.Button9.Click, AddressOf Me.ShowSelectionSummary2
+        AddHandler Me.Button15.Click, AddressOf Me.ShowSelectionSummary3
+        AddHandler Me.Button18.Click, AddressOf Me.ShowSelectionSummary4
+        AddHandler Me.Button3.Click, AddressOf Me.ShowSelectionSummary5
+        AddHandler Me.Button13.Click, AddressOf Me.ShowSelectionSummary6
+        AddHandler Me.Button19.Click, AddressOf Me.ShowSelectionSummary7
+        AddHandler Me.Button7.Click, AddressOf Me.ShowSelectionSummary8
+        AddHandler Me.Button14.Click, AddressOf Me.ShowSelectionSummary9
+        AddHandler Me.Button16.Click, AddressOf Me.ShowSelectionSummary10
+        AddHandler Me.GetButton26.Click, AddressOf Me.ShowSelectionSummary11
+        AddHandler Me.Button12.Click, AddressOf Me.ShowSelectionSummary12
+        AddHandler Me.Button17.Click, AddressOf Me.ShowSelectionSummary13
+        AddHandler Me.GetButton30.Click, AddressOf Me.ShowSelectionSummary14
+        AddHandler Me.Button8.Click, AddressOf Me.ShowSelectionSummary15
+        AddHandler Me.Button10.Click, AddressOf Me.ShowSelectionSummary16
+        AddHandler Me.ActionButton19.Click, AddressOf Me.ShowSelectionSummary17
+        AddHandler Me.Button6.Click, AddressOf Me.ShowSummaryOne
+        AddHandler Me.Button11.Click, AddressOf Me.ShowSummaryTwo
+        AddHandler Me.GetButton24.Click, AddressOf Me.ShowSummaryThree
+        AddHandler Me.Button2.Click, AddressOf Me.ShowSummaryFour
+        AddHandler Me.Button4.Click, AddressOf Me.ShowSummaryFive
+        AddHandler Me.ActionButton15.Click, AddressOf Me.ShowSummarySix
+        AddHandler Me.GetButton29.Click, AddressOf Me.ShowSummarySeven
+        AddHandler Me.Button5.Click, AddressOf Me.ShowPriceA
+        AddHandler Me.ActionButton17.Click, AddressOf Me.ShowPriceB
+        AddHandler Me.GetButton25.Click, AddressOf Me.ShowPriceC
+        AddHandler Me.GetButton27.Click, AddressOf Me.ShowPriceD
+        AddHandler Me.ActionButton13.Click, AddressOf Me.ShowPriceE
+        AddHandler Me.GetButton23.Click, AddressOf Me.ShowPriceF
+        AddHandler Me.GetButton28.Click, AddressOf Me.ShowPriceG
+        AddHandler Me.ActionButton14.Click, AddressOf Me.ShowPriceH
+        AddHandler Me.ActionButton18.Click, AddressOf Me.ShowPriceI
+        AddHandler Me.Button1.Click, AddressOf Me.ShowPriceJ
+        AddHandler Me.ActionButton12.Click, AddressOf Me.ShowPriceK
+        AddHandler Me.ActionButton16.Click, AddressOf Me.ShowPriceL
+        AddHandler Me.ActionButton11.Click, AddressOf Me.ShowSummaryEight
+        AddHandler Me.ActionButton10.Click, AddressOf Me.ShowSummaryNine
+        AddHandler Me.ActionButton09.Click, AddressOf Me.ShowSummaryTen
+        AddHandler Me.ActionButton08.Click, AddressOf Me.ShowSummaryEleven
+        AddHandler Me.ActionButton07.Click, AddressOf Me.ShowSummaryTwelve
+        AddHandler Me.ActionButton06.Click, AddressOf Me.ShowSummaryThirteen
+        AddHandler Me.ActionButton05.Click, AddressOf Me.ShowSummaryFourteen
+        AddHandler Me.ActionButton04.Click, AddressOf Me.ShowSummaryFifteen
+        AddHandler Me.ActionButton03.Click, AddressOf Me.ShowSummarySixteen
+        AddHandler Me.ActionButton02.Click, AddressOf Me.ShowSummarySeventeen
+        AddHandler Me.ActionButton01.Click, AddressOf Me.ComputeResult
+        AddHandler Me.GetButton22.Click, AddressOf Me.ShowSummary01
+        AddHandler Me.GetButton13.Click, AddressOf Me.ShowSummary02
+        AddHandler Me.GetButton18.Click, AddressOf Me.ShowSummary03
+        AddHandler Me.GetButton20.Click, AddressOf Me.ShowSummary04
+        AddHandler Me.GetButton09.Click, AddressOf Me.ShowSummary05
+        AddHandler Me.GetButton16.Click, AddressOf Me.ShowSummary06
+        AddHandler Me.GetButton21.Click, AddressOf Me.ShowSummary07
+        AddHandler Me.GetButton12.Click, AddressOf Me.ShowSummary08
+        AddHandler Me.GetButton17.Click, AddressOf Me.ShowSummary09
+        AddHandler Me.GetButton19.Click, AddressOf Me.ShowSummary10
+        AddHandler Me.GetButton05.Click, AddressOf Me.ShowSummary11
+        AddHandler Me.GetButton15.Click, AddressOf Me.ShowSummary12
+        AddHandler Me.GetButton14.Click, AddressOf Me.ShowSummary13
+        AddHandler Me.GetButton03.Click, AddressOf Me.ShowSummary14
+        AddHandler Me.GetButton08.Click, AddressOf Me.ShowSummary15
+        AddHandler Me.GetButton10.Click, AddressOf Me.ShowSummary16
+        AddHandler Me.ActionButton21.Click, AddressOf Me.ShowSummary17
+        AddHandler Me.GetButton07.Click, AddressOf Me.ShowSummary18
 
     End Sub
 
