@@ -4,6 +4,44 @@ Partial Public Class Form1
     '' GLOBAL VARIABLES
 
     ''' <summary>
+    ''' The form's F-keys, as on the other conjugation forms; KeyPreview brings them here while a
+    ''' box has focus. Each key reaches one of this form's own handlers: F1 help, F2 the link of
+    ''' OpenLinkLabelB, F3 the next form, F5 validate, F6 about, F8 to F12 the boxes.
+    ''' </summary>
+    Private Sub HandleFunctionKeys(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F1 Then
+            ShowHelpMessage(sender, New System.EventArgs)
+        End If
+        If e.KeyCode = Keys.F2 Then
+            OpenLinkLabelB(sender, Nothing)
+        End If
+        If e.KeyCode = Keys.F3 Then
+            OpenGioForm(sender, New System.EventArgs)
+        End If
+        If e.KeyCode = Keys.F5 Then
+            ValidateAndOpenForm(sender, New System.EventArgs)
+        End If
+        If e.KeyCode = Keys.F6 Then
+            ShowAboutMessage(sender, New System.EventArgs)
+        End If
+        If e.KeyCode = Keys.F8 Then
+            TextBox5.Focus()
+        End If
+        If e.KeyCode = Keys.F9 Then
+            TextBox1.Focus()
+        End If
+        If e.KeyCode = Keys.F10 Then
+            TextBox2.Focus()
+        End If
+        If e.KeyCode = Keys.F11 Then
+            TextBox3.Focus()
+        End If
+        If e.KeyCode = Keys.F12 Then
+            TextBox4.Focus()
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Needs ParseMainText (for BaseText and Prefix) and ValidateAndOpenForm (for FourthValueStem)
     ''' to have run first.
     ''' </summary>
@@ -122,43 +160,43 @@ Partial Public Class Form1
         Dim SpecialVerbs() As String = {StringLookup.GetString(-351165766), StringLookup.GetString(-351165788), StringLookup.GetString(-351165808), StringLookup.GetString(-351165796), StringLookup.GetString(-351165816), StringLookup.GetString(-351165708), StringLookup.GetString(-351165725), StringLookup.GetString(-351165713), StringLookup.GetString(-351165732), StringLookup.GetString(-351165750), StringLookup.GetString(-351165897), StringLookup.GetString(-351165916), StringLookup.GetString(-351165933), StringLookup.GetString(-351165923), StringLookup.GetString(-351165946), StringLookup.GetString(-351165839), StringLookup.GetString(-351165828), StringLookup.GetString(-351165848), StringLookup.GetString(-351165865), StringLookup.GetString(-351165886), StringLookup.GetString(-351165520), StringLookup.GetString(-351165509), StringLookup.GetString(-351165530), StringLookup.GetString(-351165548), StringLookup.GetString(-351165537), StringLookup.GetString(-351165557), StringLookup.GetString(-351165448), StringLookup.GetString(-351165467), StringLookup.GetString(-351165487), StringLookup.GetString(-351165475), StringLookup.GetString(-351165493)}
         If SpecialVerbs.Contains(TextBox1.Text) Then
             MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly)
-            FormLocator.Forms.SpecialVerbsForm.Show()
+            Form7.Show()
             ' Close does not end this method. The checks below still run, so one entry can raise
             ' several messages and open several forms.
             Close()
         End If
         If TextBox1.Text = StringLookup.GetString(-351165571) And TextBox2.Text = StringLookup.GetString(-351165592) Then
             MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly)
-            FormLocator.Forms.SpecialVerbsForm.Show()
+            Form7.Show()
             Close()
         End If
         If TextBox1.Text = StringLookup.GetString(-351165612) And TextBox2.Text = StringLookup.GetString(-351165601) Then
             MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly)
-            FormLocator.Forms.SpecialVerbsForm.Show()
+            Form7.Show()
             Close()
         End If
         If TextBox1.Text = StringLookup.GetString(-351165621) And TextBox2.Text = StringLookup.GetString(-351166282) Then
             MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly)
-            FormLocator.Forms.SpecialVerbsForm.Show()
+            Form7.Show()
             Close()
         End If
         ' Only the last three characters of the second part are compared.
         If Strings.Right(TextBox2.Text, 3) = StringLookup.GetString(-351166302) Then
             MsgBox(StringLookup.GetString(-351166292), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
-            FormLocator.Forms.EndingForm.Show()
+            My.Forms.Form1.Show()
             Close()
         End If
         Dim SecondVerbs() As String = {StringLookup.GetString(-351166256), StringLookup.GetString(-351166244), StringLookup.GetString(-351166261), StringLookup.GetString(-351166407), StringLookup.GetString(-351166425), StringLookup.GetString(-351166441), StringLookup.GetString(-351166459)}
         If SecondVerbs.Contains(TextBox2.Text) Then
             MsgBox(StringLookup.GetString(-351166346), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
-            FormLocator.Forms.SecondListForm.Show()
+            Form6.Show()
             Close()
         End If
         ' Uses the same lookup key as one of the SpecialVerbs entries, compared here against the
         ' last two characters of the first part.
         If Strings.Right(TextBox1.Text, 2) = StringLookup.GetString(-351165923) Then
             MsgBox(StringLookup.GetString(-351166044), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
-            FormLocator.Forms.StemEndingForm.Show()
+            Form3.Show()
             Close()
         End If
         ' These two checks only warn. No form is opened and processing continues.
@@ -185,7 +223,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub OpenGioForm(ByVal sender As Object, ByVal e As EventArgs)
-        FormLocator.Forms.GioForm.Show()
+        Form5.Show()
         Close()
     End Sub
 
