@@ -1,8 +1,6 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    '' GLOBAL VARIABLES
-
     ''' <summary>
     ''' The form's F-keys, as on the other conjugation forms; KeyPreview brings them here while a
     ''' box has focus. Each key reaches one of this form's own handlers: F1 help, F2 the link of
@@ -40,6 +38,8 @@ Partial Public Class Form1
             TextBox4.Focus()
         End If
     End Sub
+
+    '' GLOBAL VARIABLES
 
     ''' <summary>
     ''' Needs ParseMainText (for BaseText and Prefix) and ValidateAndOpenForm (for FourthValueStem)
