@@ -91,14 +91,14 @@ Partial Public Class Form3
     End Sub
 
     Private Sub ShowModeMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' Category must equal one of the two exact strings; any other value, including Nothing,
+        ' Category must equal one of the two lookup values; any other value, including Nothing,
         ' shows no message at all. Both branches here build the same text, so the category has no
         ' effect on what this method shows.
-        If Category = "active perfect" Then
+        If Category = StringLookup.GetString(-351181205) Then
             ' GetTextBox01.Text is read when the message is built, so it reflects the box as it is
             ' now rather than a copy taken during validation.
             MsgBox(StringLookup.GetString(-351156425) & GetTextBox01.Text & Customer & FirstInputText, , "Brivelia")
-        ElseIf Category = "passive perfect" Then
+        ElseIf Category = StringLookup.GetString(-351151023) Then
             MsgBox(StringLookup.GetString(-351156425) & GetTextBox01.Text & Customer & FirstInputText, , "Brivelia")
         End If
     End Sub
@@ -109,34 +109,34 @@ Partial Public Class Form3
     ''' nothing is shown.
     ''' </summary>
     Private Sub ShowChoiceMessageOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Category = "active perfect" Then
+        If Category = StringLookup.GetString(-351181205) Then
             Result = StringLookup.GetString(-351173187)
             ' Only the active branch stores its ending in Result. The passive branch passes its
             ' ending inline, so after a passive call Result still holds whatever an earlier
             ' message left there.
             MsgBox(StringLookup.GetString(-351156360) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
-        ElseIf Category = "passive perfect" Then
+        ElseIf Category = StringLookup.GetString(-351151023) Then
             MsgBox(StringLookup.GetString(-351156360) & GetTextBox01.Text & Customer & Selection & StringLookup.GetString(-351156368), , "Brivelia")
         End If
     End Sub
 
     Private Sub ShowChoiceMessageTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Category = "active perfect" Then
+        If Category = StringLookup.GetString(-351181205) Then
             Result = StringLookup.GetString(-351155835)
             ' This active branch joins Kind, where the passive branch and the other choice
             ' messages join Customer. A change to either field therefore affects only one category
             ' here.
             MsgBox(StringLookup.GetString(-351157061) & GetTextBox01.Text & Kind & Selection & Result, , "Brivelia")
-        ElseIf Category = "passive perfect" Then
+        ElseIf Category = StringLookup.GetString(-351151023) Then
             MsgBox(StringLookup.GetString(-351157061) & GetTextBox01.Text & Customer & Selection & StringLookup.GetString(-351157069), , "Brivelia")
         End If
     End Sub
 
     Private Sub ShowChoiceMessageThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Category = "active perfect" Then
+        If Category = StringLookup.GetString(-351181205) Then
             Result = StringLookup.GetString(-351155912)
             MsgBox(StringLookup.GetString(-351157013) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
-        ElseIf Category = "passive perfect" Then
+        ElseIf Category = StringLookup.GetString(-351151023) Then
             ' Both categories use the same lookup id for the ending, so active and passive show
             ' the same closing text. The active branch also leaves it in Result.
             MsgBox(StringLookup.GetString(-351157013) & GetTextBox01.Text & Customer & Selection & StringLookup.GetString(-351155912), , "Brivelia")
@@ -144,61 +144,61 @@ Partial Public Class Form3
     End Sub
 
     Private Sub ShowChoiceMessageFour(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Category = "active perfect" Then
+        If Category = StringLookup.GetString(-351181205) Then
             Result = StringLookup.GetString(-351171841)
             MsgBox(StringLookup.GetString(-351157203) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
-        ElseIf Category = "passive perfect" Then
+        ElseIf Category = StringLookup.GetString(-351151023) Then
             MsgBox(StringLookup.GetString(-351157203) & GetTextBox01.Text & Customer & Selection & StringLookup.GetString(-351157213), , "Brivelia")
         End If
     End Sub
 
     Private Sub ShowChoiceMessageFive(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If Category = "active perfect" Then
+        If Category = StringLookup.GetString(-351181205) Then
             Result = StringLookup.GetString(-351181229)
             MsgBox(StringLookup.GetString(-351157137) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
-        ElseIf Category = "passive perfect" Then
+        ElseIf Category = StringLookup.GetString(-351151023) Then
             ' As in ShowChoiceMessageThree, one lookup id serves both categories here.
             MsgBox(StringLookup.GetString(-351157137) & GetTextBox01.Text & Customer & Selection & StringLookup.GetString(-351181229), , "Brivelia")
         End If
     End Sub
 
     ''' <summary>
-    ''' Each status message joins Branch, Suffix and Selection between its own lead text and ending.
+    ''' Each status message joins Branch, Stem and Selection between its own lead text and ending.
     ''' It also overwrites Result, so the last message shown decides what Result holds afterwards.
     ''' </summary>
     Private Sub ShowStatusMessageOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351181219)
-        MsgBox(StringLookup.GetString(-351156845) & Branch & Suffix & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351156845) & Branch & Stem & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowStatusMessageTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351181240)
-        MsgBox(StringLookup.GetString(-351156772) & Branch & Suffix & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351156772) & Branch & Stem & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowStatusMessageThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351180877)
-        MsgBox(StringLookup.GetString(-351156984) & Branch & Suffix & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351156984) & Branch & Stem & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowStatusMessageFour(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351180866)
-        MsgBox(StringLookup.GetString(-351155552) & Branch & Suffix & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155552) & Branch & Stem & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowStatusMessageFive(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351180885)
-        MsgBox(StringLookup.GetString(-351155477) & Branch & Suffix & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155477) & Branch & Stem & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowStatusMessageSix(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351180904)
-        MsgBox(StringLookup.GetString(-351155690) & Branch & Suffix & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155690) & Branch & Stem & Selection & Result, , "Brivelia")
     End Sub
 
     ''' <summary>
     ''' The text messages take the live GetTextBox01 contents plus Customer and Selection, unlike
-    ''' the status messages, which use Branch and Suffix. These run regardless of Category.
+    ''' the status messages, which use Branch and Stem. These run regardless of Category.
     ''' </summary>
     Private Sub ShowTextMessageOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351180924)

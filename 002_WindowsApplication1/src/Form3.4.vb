@@ -132,7 +132,7 @@ Partial Public Class Form3
             Branch = Strings.Left(GetTextBox01().Text, InputLength - 1)
         Else : Branch = GetTextBox01().Text
         End If
-        LeadText = StringLookup.ac(-351151030)
+        Stem = StringLookup.ac(-351151030)
         DetailText = StringLookup.ac(-351150667)
         Customer = StringLookup.ac(-351150657)
         Kind = StringLookup.ac(-351150681)
@@ -149,11 +149,11 @@ Partial Public Class Form3
             MsgBox(StringLookup.ac(-351150716), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else : FirstInputText = GetTextBox04().Text
         End If
-        ItemName = Strings.Left(GetTextBox02().Text, NameLength - 3)
         If GetTextBox02().Text = String.Empty Then
             MsgBox(StringLookup.ac(-351150639), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
             NameLength = Len(GetTextBox02().Text)
+            ItemName = Strings.Left(GetTextBox02().Text, NameLength - 3)
             ' Selection drops the last three characters, so a 7-character entry gives its first 4.
             ' A shorter entry makes Strings.Left raise an error, which is skipped, so Selection
             ' keeps its earlier value.
@@ -227,42 +227,42 @@ Partial Public Class Form3
         ' does not leave the handler, so the checks below still run on the same entries.
         If blockedEntries.Contains(GetTextBox04().Text) Then
             MsgBox(StringLookup.ac(-351165641), MsgBoxStyle.OkOnly, Nothing)
-            FormLocator.gif().gik().Show()
+            Form7.Show()
             Me.Close()
         End If
         ' These three checks turn an entry away only as a pair: box 04 and box 02 must both match.
         If GetTextBox04().Text = StringLookup.ac(-351165571) And GetTextBox02().Text = StringLookup.ac(-351165592) Then
             MsgBox(StringLookup.ac(-351165641), MsgBoxStyle.OkOnly, Nothing)
-            FormLocator.gif().gik().Show()
+            Form7.Show()
             Me.Close()
         End If
         If GetTextBox04().Text = StringLookup.ac(-351165612) And GetTextBox02().Text = StringLookup.ac(-351165601) Then
             MsgBox(StringLookup.ac(-351165641), MsgBoxStyle.OkOnly, Nothing)
-            FormLocator.gif().gik().Show()
+            Form7.Show()
             Me.Close()
         End If
         If GetTextBox04().Text = StringLookup.ac(-351165621) And GetTextBox02().Text = StringLookup.ac(-351166282) Then
             MsgBox(StringLookup.ac(-351165641), MsgBoxStyle.OkOnly, Nothing)
-            FormLocator.gif().gik().Show()
+            Form7.Show()
             Me.Close()
         End If
         ' Only the last three characters of box 02 are tested. If the text is shorter,
         ' Strings.Right returns the whole text.
         If Strings.Right(GetTextBox02().Text, 3) = StringLookup.ac(-351166302) Then
             MsgBox(StringLookup.ac(-351166292), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
-            FormLocator.gif().gin().Show()
+            Form1.Show()
             Me.Close()
         End If
         If Strings.Right(GetTextBox02().Text, 3) = StringLookup.ac(-351182551) Then
             MsgBox(StringLookup.ac(-351182573), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
-            FormLocator.gif().ap().Show()
+            Form11.Show()
             Me.Close()
         End If
         ' The lookup value tested against the last two characters of box 04 is the same one that
         ' appears in blockedEntries.
         If Strings.Right(GetTextBox04().Text, 2) = StringLookup.ac(-351165923) Then
             MsgBox(StringLookup.ac(-351166044), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
-            FormLocator.gif().gil().Show()
+            Me.Show()
             Me.Close()
         End If
         ' This check and the next only show a message; unlike the checks above, they neither
@@ -287,7 +287,7 @@ Partial Public Class Form3
     Private Sub OpenNextFormAndClose(ByVal e As Object, ByVal [as] As System.EventArgs)
         ' Shows the next form before closing this one. Reversing the order would leave no form
         ' visible between the two steps.
-        FormLocator.gif().gio().Show()
+        Form5.Show()
         Me.Close()
     End Sub
     Private Sub OpenHomepageLink(ByVal e As Object, ByVal [as] As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
@@ -340,38 +340,38 @@ Partial Public Class Form3
     End Sub
     Private Sub ShowNoteMessage01(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351165317)
-        ' These handlers join Branch and LeadText from ReadInputFields; 01 to 06 add Selection,
+        ' These handlers join Branch and Stem from ReadInputFields; 01 to 06 add Selection,
         ' while 07 and 08 add Amount instead.
-        MsgBox(StringLookup.ac(-351165339) & Branch & LeadText & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165339) & Branch & Stem & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteMessage02(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351165012)
-        MsgBox(StringLookup.ac(-351165034) & Branch & LeadText & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165034) & Branch & Stem & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteMessage03(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351164961)
-        MsgBox(StringLookup.ac(-351164983) & Branch & LeadText & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164983) & Branch & Stem & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteMessage04(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351165059)
-        MsgBox(StringLookup.ac(-351165079) & Branch & LeadText & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165079) & Branch & Stem & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteMessage05(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351163729)
-        MsgBox(StringLookup.ac(-351163749) & Branch & LeadText & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163749) & Branch & Stem & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteMessage06(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351163710)
-        MsgBox(StringLookup.ac(-351163699) & Branch & LeadText & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163699) & Branch & Stem & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteMessage07(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351163787)
         ' Amount is only set when box 05 held text at validation time; otherwise the earlier
         ' value, or Nothing, is joined.
-        MsgBox(StringLookup.ac(-351163808) & Branch & LeadText & Amount & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163808) & Branch & Stem & Amount & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteMessage08(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351155137)
-        MsgBox(StringLookup.ac(-351163478) & Branch & LeadText & Amount & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163478) & Branch & Stem & Amount & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
 End Class

@@ -14,53 +14,53 @@ Partial Public Class Form3
     Private Sub ShowPriceMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         ' Result and ExtraSuffix are shared by all handlers, so each handler assigns them just
         ' before concatenating rather than relying on a value left by an earlier click.
-        If Mode = "translated" Then Result = "root"
+        If Mode = StringLookup.ac(-351159805) Then Result = "root"
         ' Example: with box text "am", PriceText "o" and ItemName still Nothing, the box reads
         ' "Conjugation: amoroot".
-        If Mode = "translated" Then MsgBox("Conjugation: " + GetTextBox01().Text + PriceText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
-        If Mode = "parsed" Then Result = "tense"
-        If Mode = "parsed" Then ExtraSuffix = "person"
-        If Mode = "parsed" Then MsgBox("Conjugation: " + GetTextBox01().Text + PriceText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + GetTextBox01().Text + PriceText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159730) Then Result = "tense"
+        If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = "person"
+        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + GetTextBox01().Text + PriceText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub ShowCodeMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
-        If Mode = "translated" Then Result = "stem"
-        If Mode = "translated" Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
-        If Mode = "parsed" Then Result = "ending"
-        If Mode = "parsed" Then ExtraSuffix = "mood"
-        If Mode = "parsed" Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then Result = "stem"
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159730) Then Result = "ending"
+        If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = "mood"
+        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub ShowNameMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
-        If Mode = "translated" Then Result = "stem"
-        If Mode = "translated" Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
-        If Mode = "parsed" Then Result = "ending"
-        If Mode = "parsed" Then ExtraSuffix = "mood"
-        If Mode = "parsed" Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then Result = "stem"
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159730) Then Result = "ending"
+        If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = "mood"
+        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub ShowOrderMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
-        If Mode = "translated" Then Result = "root"
-        If Mode = "translated" Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
-        If Mode = "parsed" Then Result = "ending"
-        If Mode = "parsed" Then ExtraSuffix = "mood"
-        If Mode = "parsed" Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then Result = "root"
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159730) Then Result = "ending"
+        If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = "mood"
+        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub ShowSizeMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
-        If Mode = "translated" Then Result = ""
-        If Mode = "translated" Then MsgBox("" + Branch + CodeText + Selection + Result, , Title:="Brivelia Latin Conjugator")
-        If Mode = "parsed" Then Result = ""
-        If Mode = "parsed" Then ExtraSuffix = ""
-        If Mode = "parsed" Then MsgBox("" + Branch + CodeText + ExtraSuffix + Selection + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then Result = ""
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("" + Branch + CodeText + Selection + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159730) Then Result = ""
+        If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = ""
+        If Mode = StringLookup.ac(-351159730) Then MsgBox("" + Branch + CodeText + ExtraSuffix + Selection + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub ShowSizeTotalMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
-        If Mode = "translated" Then Result = ""
-        If Mode = "translated" Then MsgBox("" + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
-        If Mode = "parsed" Then Result = ""
-        If Mode = "parsed" Then ExtraSuffix = ""
-        If Mode = "parsed" Then MsgBox("" + Branch + CodeText + ExtraSuffix + Selection + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then Result = ""
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("" + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159730) Then Result = ""
+        If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = ""
+        If Mode = StringLookup.ac(-351159730) Then MsgBox("" + Branch + CodeText + ExtraSuffix + Selection + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     ''' <summary>
@@ -69,7 +69,7 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub OpenMainPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         GetPanel1().Show()
-        Button3().Hide()
+        GetPanel01().Hide()
         GetPanel02().Hide()
         GetPanel12().Hide()
         GetPanel2().Hide()
@@ -94,7 +94,7 @@ Partial Public Class Form3
 
     Private Sub ShowCategoryMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         Result = "ending"
-        MsgBox("Conjugation: " + Branch + CategoryText + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+        MsgBox("Conjugation: " + Branch + Stem + Quantity + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub ShowSizeDetailMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
@@ -105,13 +105,13 @@ Partial Public Class Form3
     Private Sub ShowModeAPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         ' This hides the second link label and shows the status one, and ShowModeBPanel does the
         ' reverse, so after either click only one of the two is visible.
-        Mode = "translated"
+        Mode = StringLookup.ac(-351159805)
         GetSecondLinkLabel().Hide()
         GetStatusLinkLabel64().Show()
     End Sub
 
     Private Sub ShowModeBPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Mode = "parsed"
+        Mode = StringLookup.ac(-351159730)
         GetStatusLinkLabel64().Hide()
         GetSecondLinkLabel().Show()
     End Sub
