@@ -1,0 +1,224 @@
+' Form3, the conjugation form that the menu's Second button opens, driven as the program joins it.
+Public Class Form3Tests
+
+    Private Shared Function S(ByVal id As Integer) As String
+        Return StringLookup.GetString(id)
+    End Function
+
+    Private Shared Function OpenForm3() As Form3
+        Dim menu = CType(StartProgram(), Form5)
+        menu.SecondButton.PerformClick()
+        Return Program.Forms.Form3
+    End Function
+
+    ' The five entries in the order the validate step checks them.
+    Private Shared Sub Fill(ByVal f As Form3, ByVal box04 As String, ByVal box02 As String, ByVal box05 As String, ByVal box03 As String, ByVal box01 As String)
+        f.GetTextBox04.Text = box04
+        f.GetTextBox02.Text = box02
+        f.GetTextBox05.Text = box05
+        f.GetTextBox03.Text = box03
+        f.GetTextBox01.Text = box01
+    End Sub
+
+    Private Shared Function OpenFilledAndValidated() As Form3
+        Dim f = OpenForm3()
+        Fill(f, "amo", "amare", "amavi", "amatum", "ama")
+        Messages(Sub() f.Button1.PerformClick())
+        Return f
+    End Function
+
+    Private Shared Function Click(ByVal b As Button) As List(Of String)
+        Return Messages(Sub() b.PerformClick())
+    End Function
+
+    Private Shared Sub ClickLink(ByVal link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
+    ' A key pressed in an entry box; it reaches the form's KeyDown only through KeyPreview.
+    Private Shared Function Press(ByVal f As Form3, ByVal key As Keys) As List(Of String)
+        Dim box = f.GetTextBox04
+        Dim m = Message.Create(box.Handle, &H100, New IntPtr(CInt(key)), IntPtr.Zero)
+        Dim preview = GetType(Control).GetMethod("ProcessKeyPreview", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Return Messages(Sub() preview.Invoke(box, New Object() {m}))
+    End Function
+
+    Private Shared Function IsOpen(ByVal f As Form) As Boolean
+        Return Application.OpenForms.Cast(Of Form).Contains(f)
+    End Function
+
+    Private Shared Sub AssertFirstViewShown(ByVal f As Form3)
+        Assert.True(f.GetPanel01.Visible And f.GetPanel02.Visible)
+        Assert.False(f.GetPanel12.Visible Or f.GetPanel2.Visible Or f.GetPanel1.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub MenuOpensItWithTheResultsHidden()
+        Dim f = OpenForm3()
+        Assert.True(f.Visible)
+        Assert.False(IsOpen(Program.Forms.Form5))
+        For Each c As Control In New Control() {f.GetPanel01, f.GetPanel02, f.GetPanel12, f.GetPanel2, f.GetPanel1, f.GetLinkLabel1, f.GetLinkLabel2, f.GetLinkLabel3}
+            Assert.False(c.Visible, c.Name)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ValidateWithAllEntriesShowsTheFirstViewAndTheViewLinks()
+        Dim f = OpenForm3()
+        Fill(f, "amo", "amare", "amavi", "amatum", "ama")
+        Assert.Equal({S(-351164816)}, Click(f.Button1))
+        AssertFirstViewShown(f)
+        Assert.True(f.GetLinkLabel1.Visible And f.GetLinkLabel2.Visible And f.GetLinkLabel3.Visible)
+    End Sub
+
+    <Theory>
+    <InlineData(0, -351150716)>
+    <InlineData(1, -351150639)>
+    <InlineData(2, -351150786)>
+    <InlineData(3, -351150837)>
+    <InlineData(4, -351150760)>
+    Public Sub AnEmptyEntryIsNamedAndNoResultsShow(ByVal empty As Integer, ByVal message As Integer)
+        Dim f = OpenForm3()
+        Dim entries = New String() {"amo", "amare", "amavi", "amatum", "ama"}
+        entries(empty) = ""
+        Fill(f, entries(0), entries(1), entries(2), entries(3), entries(4))
+        Assert.Equal({S(message)}, Click(f.Button1))
+        Assert.False(f.GetPanel01.Visible Or f.GetLinkLabel1.Visible)
+    End Sub
+
+    ' Special first parts, alone or paired with a second part, are hidden ids: the stand-in's token
+    ' is what the user would type. A pair's first half alone is no route.
+    <Theory>
+    <InlineData(-351165766, 0, True)>
+    <InlineData(-351165571, -351165592, True)>
+    <InlineData(-351165612, -351165601, True)>
+    <InlineData(-351165621, -351166282, True)>
+    <InlineData(-351165571, 0, False)>
+    Public Sub SpecialEntriesRouteToTheSpecialVerbsForm(ByVal first As Integer, ByVal second As Integer, ByVal routes As Boolean)
+        Dim f = OpenForm3()
+        Fill(f, S(first), If(second = 0, "amare", S(second)), "amavi", "amatum", "ama")
+        Dim shown = Click(f.Button1)
+        Assert.Equal(routes, shown.Contains(S(-351165641)))
+        Assert.Equal(routes, IsOpen(Program.Forms.Form7))
+        Assert.Equal(Not routes, IsOpen(f))
+    End Sub
+
+    ' Cells in each of the four handler files join their prefix, box 1 as the validate step leaves
+    ' it, the shared stem piece and their ending.
+    <Fact>
+    Public Sub CellsJoinPrefixEntryStemPieceAndEnding()
+        Dim f = OpenFilledAndValidated()
+        Dim piece = S(-351151030)
+        Assert.Equal({S(-351165339) & "ama" & piece & "am" & S(-351165317)}, Click(f.Button31))
+        ClickLink(f.GetLinkLabel2)
+        Assert.Equal({S(-351156845) & "ama" & piece & "am" & S(-351181219)}, Click(f.Button148))
+        Assert.Equal({S(-351163434) & "ama" & piece & "amav" & S(-351155114)}, Click(f.Button72))
+        ClickLink(f.GetLinkLabel1)
+        Assert.Equal({"Conjugation: ama" & piece & "amat" & "ending"}, Click(f.button189))
+    End Sub
+
+    ' Box 2 loses three letters, box 5 one, box 3 two; box 4 is kept whole. ItemName is right on
+    ' the first validation.
+    <Fact>
+    Public Sub EachEntryIsCutToItsStem()
+        Dim f = OpenFilledAndValidated()
+        Dim detail = S(-351150667)
+        Assert.Equal({S(-351152979) & "ama" & detail & "amat" & S(-351152988) & S(-351152967)}, Click(f.Button7))
+        Assert.Equal({S(-351163808) & "ama" & S(-351151030) & "amav" & S(-351163787)}, Click(f.Button37))
+        Assert.Equal({S(-351153436) & "ama" & detail & "amo" & S(-351153412)}, Click(f.Button57))
+        ClickLink(f.GetLinkLabel2)
+        Assert.Equal({S(-351162761) & "ama" & S(-351151030) & "am" & S(-351181047)}, Click(f.Button118))
+    End Sub
+
+    <Fact>
+    Public Sub ModeCellsFollowTheModeLinks()
+        Dim f = OpenFilledAndValidated()
+        Dim price = S(-351150704)
+        ClickLink(f.GetLinkLabel1)
+        Assert.Empty(Click(f.button176))
+        ClickLink(f.GetSecondLinkLabel)
+        Assert.False(f.GetSecondLinkLabel.Visible)
+        Assert.Equal({S(-351159795) & "ama" & price & "am" & S(-351151015)}, Click(f.button176))
+        Assert.Equal({"Conjugation: ama" & price & "am" & "root"}, Click(f.button181))
+        ClickLink(f.GetStatusLinkLabel64)
+        Assert.True(f.GetSecondLinkLabel.Visible And Not f.GetStatusLinkLabel64.Visible)
+        Assert.Equal({S(-351159388) & "ama" & price & S(-351159368) & "amare"}, Click(f.button176))
+        Assert.Equal({"Conjugation: ama" & price & "person" & "amat" & "tense"}, Click(f.button181))
+    End Sub
+
+    ' A second part in the seven-entry list gives the passive category and its own stem.
+    <Theory>
+    <InlineData("amare", "am", -351173187)>
+    <InlineData("-351166256", "-351180942", -351156368)>
+    Public Sub CategoryCellsFollowTheSecondEntry(ByVal second As String, ByVal stem As String, ByVal ending As Integer)
+        Dim f = OpenForm3()
+        Fill(f, "amo", second, "amavi", "amatum", "ama")
+        Click(f.Button1)
+        ClickLink(f.GetLinkLabel2)
+        Assert.Equal({S(-351156360) & "ama" & S(-351150657) & stem & S(ending)}, Click(f.Button143))
+    End Sub
+
+    <Fact>
+    Public Sub ViewLinksSwitchTheResultPanels()
+        Dim f = OpenFilledAndValidated()
+        ClickLink(f.GetLinkLabel1)
+        Assert.True(f.GetPanel1.Visible)
+        Assert.False(f.GetPanel01.Visible Or f.GetPanel02.Visible Or f.GetPanel12.Visible Or f.GetPanel2.Visible Or f.GetLinkLabel1.Visible)
+        ClickLink(f.GetLinkLabel2)
+        Assert.True(f.GetPanel12.Visible And f.GetPanel2.Visible And f.GetLinkLabel1.Visible And f.GetLinkLabel3.Visible)
+        Assert.False(f.GetPanel01.Visible Or f.GetPanel02.Visible Or f.GetPanel1.Visible Or f.GetLinkLabel2.Visible)
+        ClickLink(f.GetLinkLabel3)
+        AssertFirstViewShown(f)
+        Assert.False(f.GetLinkLabel3.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub HelpAndAboutButtonsShowTheirMessages()
+        Dim f = OpenForm3()
+        Assert.Equal({S(-351150455)}, Click(f.Button2))
+        Assert.Equal({S(-351150223)}, Click(f.Button3))
+    End Sub
+
+    <Fact>
+    Public Sub MenuButtonGoesBackToTheMenu()
+        Dim f = OpenForm3()
+        f.Button4.PerformClick()
+        Assert.True(Program.Forms.Form5.Visible)
+        Assert.False(IsOpen(f))
+    End Sub
+
+    <Fact>
+    Public Sub InformationKeysShowTheirMessages()
+        Dim f = OpenForm3()
+        Assert.StartsWith("This is a conjugator", Assert.Single(Press(f, Keys.F1)))
+        Assert.StartsWith("made by", Assert.Single(Press(f, Keys.F6)))
+        Assert.StartsWith("This program", Assert.Single(Press(f, Keys.F7)))
+    End Sub
+
+    <Fact>
+    Public Sub F5Validates()
+        Dim f = OpenForm3()
+        Fill(f, "amo", "amare", "amavi", "amatum", "ama")
+        Assert.Equal({S(-351164816)}, Press(f, Keys.F5))
+        AssertFirstViewShown(f)
+    End Sub
+
+    <Fact>
+    Public Sub F8ToF12FocusTheEntries()
+        Dim f = OpenForm3()
+        Dim fkeys = New Keys() {Keys.F8, Keys.F9, Keys.F10, Keys.F11, Keys.F12}
+        Dim boxes = New TextBox() {f.GetTextBox01, f.GetTextBox04, f.GetTextBox02, f.GetTextBox05, f.GetTextBox03}
+        For i = 0 To 4
+            Press(f, fkeys(i))
+            Assert.Same(boxes(i), f.ActiveControl)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub F3OpensForm4()
+        Dim f = OpenForm3()
+        Press(f, Keys.F3)
+        Assert.True(IsOpen(Program.Forms.Form4))
+        Assert.False(IsOpen(f))
+    End Sub
+End Class
