@@ -415,4 +415,109 @@ Partial Public Class Form2
         MsgBox(StringLookup.GetString(-351152887) & _ownerValue & _folder & _dateValue & _note & _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
     End Sub
 
+    ''' <summary>
+    ''' The validate step (F5). It cuts the stems the cells read from the five boxes, names each
+    ''' empty box, sends listed entries to other forms and shows the panels and links once all five
+    ''' boxes hold text. F5 passes a plain EventArgs, so e is taken as EventArgs.
+    ''' </summary>
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.EventArgs)
+        On Error Resume Next
+        _number1 = Len(TextBox1.Text)
+        If Strings.Right(TextBox1.Text, 1) = StringLookup.GetString(-351151015) Then
+            _ownerValue = Strings.Left(TextBox1.Text, _number1 - 1)
+        Else : _ownerValue = TextBox1.Text
+        End If
+        _codeValue = StringLookup.GetString(-351151030)
+        _folder = StringLookup.GetString(-351150667)
+        _label = StringLookup.GetString(-351150657)
+        _caption = StringLookup.GetString(-351150681)
+        If TextBox5.Text = String.Empty Then
+            MsgBox(StringLookup.GetString(-351150716), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))
+        Else : _text1 = TextBox5.Text
+        End If
+        If TextBox2.Text = String.Empty Then
+            MsgBox(StringLookup.GetString(-351150639), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))
+        Else
+            _number2 = Len(TextBox2.Text)
+            _closing = Strings.Left(TextBox2.Text, _number2 - 3)
+        End If
+        If TextBox4.Text = String.Empty Then
+            MsgBox(StringLookup.GetString(-351150786), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))
+        Else
+            _number3 = Len(TextBox4.Text)
+            _path = Strings.Left(TextBox4.Text, _number3 - 1)
+        End If
+        If TextBox3.Text = String.Empty Then
+            MsgBox(StringLookup.GetString(-351150837), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))
+        Else
+            _number4 = Len(TextBox3.Text)
+            _dateValue = Strings.Left(TextBox3.Text, _number4 - 2)
+        End If
+        If TextBox1.Text = String.Empty Then
+            MsgBox(StringLookup.GetString(-351150760), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))
+        End If
+        Dim firstList() As String = {StringLookup.GetString(-351165766), StringLookup.GetString(-351165788), StringLookup.GetString(-351165808),
+                                     StringLookup.GetString(-351165796), StringLookup.GetString(-351165816), StringLookup.GetString(-351165708),
+                                     StringLookup.GetString(-351165725), StringLookup.GetString(-351165713), StringLookup.GetString(-351165732),
+                                     StringLookup.GetString(-351165750), StringLookup.GetString(-351165897), StringLookup.GetString(-351165916),
+                                     StringLookup.GetString(-351165933), StringLookup.GetString(-351165923), StringLookup.GetString(-351165946),
+                                     StringLookup.GetString(-351165839), StringLookup.GetString(-351165828), StringLookup.GetString(-351165848),
+                                     StringLookup.GetString(-351165865), StringLookup.GetString(-351165886), StringLookup.GetString(-351165520),
+                                     StringLookup.GetString(-351165509), StringLookup.GetString(-351165530), StringLookup.GetString(-351165548),
+                                     StringLookup.GetString(-351165537), StringLookup.GetString(-351165557), StringLookup.GetString(-351165448),
+                                     StringLookup.GetString(-351165467), StringLookup.GetString(-351165487), StringLookup.GetString(-351165475),
+                                     StringLookup.GetString(-351165493)}
+        If firstList.Contains(TextBox5.Text) Then
+            MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly, Nothing)
+            Form7.Show()
+            Me.Close()
+        End If
+        If TextBox5.Text = StringLookup.GetString(-351165571) And TextBox2.Text = StringLookup.GetString(-351165592) Then
+            MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly, Nothing)
+            Form7.Show()
+            Me.Close()
+        End If
+        If TextBox5.Text = StringLookup.GetString(-351165612) And TextBox2.Text = StringLookup.GetString(-351165601) Then
+            MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly, Nothing)
+            Form7.Show()
+            Me.Close()
+        End If
+        If TextBox5.Text = StringLookup.GetString(-351165621) And TextBox2.Text = StringLookup.GetString(-351166282) Then
+            MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly, Nothing)
+            Form7.Show()
+            Me.Close()
+        End If
+        Dim secondList() As String = {StringLookup.GetString(-351166256), StringLookup.GetString(-351166244), StringLookup.GetString(-351166261),
+                                      StringLookup.GetString(-351166407), StringLookup.GetString(-351166425), StringLookup.GetString(-351166441),
+                                      StringLookup.GetString(-351166459)}
+        If secondList.Contains(TextBox2.Text) Then
+            MsgBox(StringLookup.GetString(-351166346), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            Form6.Show()
+            Me.Close()
+        End If
+        If Strings.Right(TextBox2.Text, 3) = StringLookup.GetString(-351166302) Then
+            MsgBox(StringLookup.GetString(-351166292), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            Form1.Show()
+            Me.Close()
+        End If
+        If Strings.Right(TextBox2.Text, 3) = StringLookup.GetString(-351182551) Then
+            MsgBox(StringLookup.GetString(-351182573), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            Form11.Show()
+            Me.Close()
+        End If
+        If Strings.Right(TextBox5.Text, 2) = StringLookup.GetString(-351165923) Then
+            MsgBox(StringLookup.GetString(-351166044), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            Form3.Show()
+            Me.Close()
+        End If
+        If TextBox5.Text <> String.Empty And TextBox2.Text <> String.Empty And TextBox4.Text <> String.Empty And TextBox3.Text <> String.Empty And TextBox1.Text <> String.Empty Then
+            MsgBox(StringLookup.GetString(-351164816), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            GetPanel3.Show()
+            GetPanel2.Show()
+            LinkLabel03.Show()
+            LinkLabel02.Show()
+            LinkLabel01.Show()
+        End If
+    End Sub
+
 End Class

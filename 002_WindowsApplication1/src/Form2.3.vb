@@ -14,7 +14,7 @@ Partial Public Class Form2
         GetPanel02().Hide()
         LinkLabel01().Hide()
         LinkLabel03().Show()
-        GetComboBox5().Show()
+        LinkLabel02().Show()
     End Sub
 
 
