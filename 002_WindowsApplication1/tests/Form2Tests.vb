@@ -1,0 +1,205 @@
+Public Class Form2Tests
+
+    ' The menu's "Challenge Mode ->" button opens Form2, as the program joins it.
+    Private Function OpenForm2() As Form2
+        Dim menu = CType(StartProgram(), Form5)
+        menu.EighthButton.PerformClick()
+        Return Program.Forms.Form2
+    End Function
+
+    Private Sub Press(ByVal f As Form, ByVal key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)})
+    End Sub
+
+    Private Sub ClickLink(ByVal link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(Nothing)})
+    End Sub
+
+    ' Boxes in the order F8 to F12 reach them: TextBox1, 5, 2, 4, 3.
+    Private Sub Fill(ByVal f As Form2, ByVal b1 As String, ByVal b5 As String, ByVal b2 As String, ByVal b4 As String, ByVal b3 As String)
+        f.TextBox1.Text = b1
+        f.TextBox5.Text = b5
+        f.TextBox2.Text = b2
+        f.TextBox4.Text = b4
+        f.TextBox3.Text = b3
+    End Sub
+
+    Private Function Id(ByVal n As Integer) As String
+        Return StringLookup.GetString(n)
+    End Function
+
+    <Fact>
+    Public Sub MenuOpensForm2WithItsResultsHidden()
+        Dim f = OpenForm2()
+        Assert.True(f.Visible)
+        Assert.False(Program.Forms.Form5.Visible)
+        Assert.True(f.KeyPreview)
+        For Each c As Control In New Control() {f.GetPanel3, f.GetPanel2, f.ContentPanel, f.LinkLabel01, f.LinkLabel02, f.LinkLabel03}
+            Assert.False(c.Visible, c.Name)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ValidateLinkShowsPanelsAndLinksWhenAllFilled()
+        Dim f = OpenForm2()
+        Fill(f, "amo", "amare", "amavisse", "amatus", "amabam")
+        Dim shown = Messages(Sub() ClickLink(f.LinkLabel1))
+        Assert.Equal({Id(-351164816)}, shown)
+        For Each c As Control In New Control() {f.GetPanel3, f.GetPanel2, f.LinkLabel01, f.LinkLabel02, f.LinkLabel03}
+            Assert.True(c.Visible, c.Name)
+        Next
+        Assert.False(f.ContentPanel.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub F5NamesEachEmptyBoxAndKeepsPanelsHidden()
+        Dim f = OpenForm2()
+        Assert.Equal({Id(-351150716), Id(-351150639), Id(-351150786), Id(-351150837), Id(-351150760)}, Messages(Sub() Press(f, Keys.F5)))
+        Dim boxes = {f.TextBox5, f.TextBox2, f.TextBox4, f.TextBox3, f.TextBox1}
+        Dim named = {-351150716, -351150639, -351150786, -351150837, -351150760}
+        For i = 0 To 4
+            Fill(f, "amo", "amare", "amavisse", "amatus", "amabam")
+            boxes(i).Text = ""
+            Assert.Equal({Id(named(i))}, Messages(Sub() Press(f, Keys.F5)))
+            Assert.False(f.GetPanel3.Visible, boxes(i).Name)
+        Next
+    End Sub
+
+    ' Each cell's message is its prefix (the button's text), the stems the validate step cut and
+    ' its ending: box 2 loses 3 characters, box 4 one, box 3 two; box 5 and box 1 stay whole.
+    <Fact>
+    Public Sub CellsShowPrefixStemsAndEnding()
+        Dim f = OpenForm2()
+        Fill(f, "amo", "amare", "amavisse", "amatus", "amabam")
+        Messages(Sub() Press(f, Keys.F5))
+        Dim said = Function(b As Button) Messages(Sub() b.PerformClick()).Single()
+        Dim label = Id(-351150657), code = Id(-351151030), folder = Id(-351150667)
+        Assert.Equal(Id(-351156425) & "amo" & label & "amare", said(f.Button1))
+        Assert.Equal(Id(-351156360) & "amo" & label & "amavi" & Id(-351156368), said(f.Button2))
+        Assert.Equal(Id(-351157061) & "amo" & Id(-351150681) & "amavi" & Id(-351157069), said(f.Button3))
+        Assert.Equal(Id(-351156845) & "amo" & code & "amavi" & Id(-351156823), said(f.Button7))
+        Assert.Equal(Id(-351156196) & "amo" & folder & "amatu" & Id(-351156204), said(f.Button19))
+        Assert.Equal(Id(-351153436) & "amo" & folder & "amare" & Id(-351153412), said(f.Button37))
+        Assert.Equal(Id(-351153647) & "amo" & folder & "amavi" & Id(-351153625), said(f.Button38))
+        Assert.Equal(Id(-351152979) & "amo" & folder & "amab" & Id(-351152988) & Id(-351152967), said(f.Button55))
+        Assert.Equal(Id(-351152727) & "amo" & folder & "amab" & Id(-351156204) & Id(-351152708), said(f.Button58))
+        ClickLink(f.LinkLabel01)
+        Assert.Equal("puto" & "amo" & folder & "amab" & "o" & "um", said(f.Button61))
+        Assert.Equal("puto" & "amo" & folder & "amab" & "o" & "itur", said(f.Button62))
+        Assert.Equal("puto" & "amo" & code & "amab" & "um", said(f.Button63))
+        Assert.Equal("puto" & "amo" & folder & "amavi" & "um", said(f.Button64))
+    End Sub
+
+    ' Every cell button is attached to the handler whose message starts with its text.
+    <Fact>
+    Public Sub EveryCellButtonShowsTheMessageItsTextStarts()
+        Dim f = OpenForm2()
+        Fill(f, "amo", "amare", "amavisse", "amatus", "amabam")
+        Messages(Sub() Press(f, Keys.F5))
+        Dim cells = f.GetPanel3.Controls.OfType(Of Button)().Concat(f.GetPanel2.Controls.OfType(Of Button)()).ToList()
+        Assert.Equal(60, cells.Count)
+        ClickLink(f.LinkLabel01)
+        cells.AddRange(f.ContentPanel.Controls.OfType(Of Button)())
+        Assert.Equal(64, cells.Count)
+        For Each b In cells
+            b.Parent.Show()
+            Dim shown = Messages(Sub() b.PerformClick())
+            Assert.Single(shown)
+            Assert.StartsWith(b.Text & "amo", shown(0))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub PanelLinksSwitchViewsAndPages()
+        Dim f = OpenForm2()
+        Fill(f, "amo", "amare", "amavisse", "amatus", "amabam")
+        Messages(Sub() Press(f, Keys.F5))
+        ClickLink(f.LinkLabel01)
+        Assert.True(f.ContentPanel.Visible)
+        Assert.False(f.GetPanel3.Visible)
+        Assert.False(f.GetPanel2.Visible)
+        Assert.False(f.LinkLabel01.Visible)
+        Assert.True(f.LinkLabel02.Visible)
+        Assert.True(f.LinkLabel03.Visible)
+        Assert.True(f.GetLinkLabel6.Visible)
+        Assert.False(f.StatusLink.Visible)
+        ClickLink(f.GetLinkLabel6)
+        Assert.False(f.GetLinkLabel6.Visible)
+        Assert.True(f.StatusLink.Visible)
+        ClickLink(f.StatusLink)
+        Assert.True(f.GetLinkLabel6.Visible)
+        Assert.False(f.StatusLink.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub HelpAndAboutKeysShowTheirMessages()
+        Dim f = OpenForm2()
+        Assert.Equal({Id(-351157958)}, Messages(Sub() Press(f, Keys.F1)))
+        Assert.Equal({Id(-351156661)}, Messages(Sub() Press(f, Keys.F6)))
+        Assert.Equal({Id(-351156239)}, Messages(Sub() Press(f, Keys.F7)))
+    End Sub
+
+    <Fact>
+    Public Sub FocusKeysReachTheBoxes()
+        Dim f = OpenForm2()
+        f.Activate()
+        Dim pairs = {Keys.F8, Keys.F9, Keys.F10, Keys.F11, Keys.F12}
+        Dim boxes = {f.TextBox1, f.TextBox5, f.TextBox2, f.TextBox4, f.TextBox3}
+        For i = 4 To 0 Step -1
+            Press(f, pairs(i))
+            Assert.Same(boxes(i), f.ActiveControl)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub F3LeavesForForm3()
+        Dim f = OpenForm2()
+        Press(f, Keys.F3)
+        Assert.True(f.IsDisposed)
+        Assert.True(Program.Forms.Form3.Visible)
+    End Sub
+
+    ' Entries listed by the validate step send the verb to another form and close Form2. With the
+    ' stand-in, such an entry is the id's token.
+    <Fact>
+    Public Sub ListedEntriesRouteToTheirForms()
+        Dim cases = {
+            ({Id(-351165766), "amavisse"}, -351165641, GetType(Form7)),
+            ({Id(-351165493), "amavisse"}, -351165641, GetType(Form7)),
+            ({Id(-351165571), Id(-351165592)}, -351165641, GetType(Form7)),
+            ({Id(-351165612), Id(-351165601)}, -351165641, GetType(Form7)),
+            ({Id(-351165621), Id(-351166282)}, -351165641, GetType(Form7)),
+            ({"amare", Id(-351166256)}, -351166346, GetType(Form6)),
+            ({"amare", Id(-351166459)}, -351166346, GetType(Form6))}
+        For Each c In cases
+            Dim f = OpenForm2()
+            Fill(f, "", c.Item1(0), c.Item1(1), "", "")
+            Dim shown = Messages(Sub() Press(f, Keys.F5))
+            Assert.Contains(Id(c.Item2), shown)
+            Assert.True(f.IsDisposed, c.Item1(0))
+            Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(o) o.GetType() Is c.Item3 AndAlso o.Visible)
+        Next
+    End Sub
+
+    ' A pair routes only as a pair; one half alone is an ordinary entry.
+    <Fact>
+    Public Sub HalfAPairDoesNotRoute()
+        Dim f = OpenForm2()
+        Fill(f, "amo", Id(-351165571), "amavisse", "amatus", "amabam")
+        Assert.Equal({Id(-351164816)}, Messages(Sub() Press(f, Keys.F5)))
+        Assert.False(f.IsDisposed)
+    End Sub
+
+    ' A box too short for its cut keeps the stem of the previous validate step.
+    <Fact>
+    Public Sub ShortEntryKeepsThePreviousStem()
+        Dim f = OpenForm2()
+        Fill(f, "amo", "amare", "amavisse", "amatus", "amabam")
+        Messages(Sub() Press(f, Keys.F5))
+        f.TextBox2.Text = "am"
+        f.TextBox3.Text = "a"
+        Messages(Sub() Press(f, Keys.F5))
+        Assert.Equal(Id(-351156360) & "amo" & Id(-351150657) & "amavi" & Id(-351156368), Messages(Sub() f.Button2.PerformClick()).Single())
+        Assert.Equal(Id(-351152979) & "amo" & Id(-351150667) & "amab" & Id(-351152988) & Id(-351152967), Messages(Sub() f.Button55.PerformClick()).Single())
+    End Sub
+End Class
