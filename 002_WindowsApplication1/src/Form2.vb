@@ -967,7 +967,6 @@ Partial Public Class Form2
         AddHandler Me.Button64.Click, AddressOf Me.ShowConfirmDialog
     End Sub
 
-
     Friend WithEvents Button43 As Button
     Friend WithEvents Label77 As Label
     Friend WithEvents Label76 As Label
