@@ -138,27 +138,30 @@ Partial Class Form1
         Me.LinkLabel49.AutoSize = True
         Me.LinkLabel49.Location = New System.Drawing.Point(12, 270)
         Me.LinkLabel49.Name = "LinkLabel49"
-        Me.LinkLabel49.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel49.Size = New System.Drawing.Size(66, 13)
         Me.LinkLabel49.TabIndex = 9
         Me.LinkLabel49.TabStop = True
+        Me.LinkLabel49.Text = "LinkLabel49"
         '
         'LinkLabel50
         '
         Me.LinkLabel50.AutoSize = True
         Me.LinkLabel50.Location = New System.Drawing.Point(12, 288)
         Me.LinkLabel50.Name = "LinkLabel50"
-        Me.LinkLabel50.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel50.Size = New System.Drawing.Size(66, 13)
         Me.LinkLabel50.TabIndex = 10
         Me.LinkLabel50.TabStop = True
+        Me.LinkLabel50.Text = "LinkLabel50"
         '
         'LinkLabel51
         '
         Me.LinkLabel51.AutoSize = True
         Me.LinkLabel51.Location = New System.Drawing.Point(12, 306)
         Me.LinkLabel51.Name = "LinkLabel51"
-        Me.LinkLabel51.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel51.Size = New System.Drawing.Size(66, 13)
         Me.LinkLabel51.TabIndex = 11
         Me.LinkLabel51.TabStop = True
+        Me.LinkLabel51.Text = "LinkLabel51"
         '
         'Panel2
         '

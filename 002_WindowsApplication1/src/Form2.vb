@@ -135,38 +135,42 @@ Partial Public Class Form2
         Me.LinkLabel1.AutoSize = True
         Me.LinkLabel1.Location = New System.Drawing.Point(12, 40)
         Me.LinkLabel1.Name = "LinkLabel1"
-        Me.LinkLabel1.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel1.Size = New System.Drawing.Size(60, 13)
         Me.LinkLabel1.TabIndex = 5
         Me.LinkLabel1.TabStop = True
+        Me.LinkLabel1.Text = "LinkLabel1"
         '
         'LinkLabel01
         '
         Me.LinkLabel01.AutoSize = True
         Me.LinkLabel01.Location = New System.Drawing.Point(140, 40)
         Me.LinkLabel01.Name = "LinkLabel01"
-        Me.LinkLabel01.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel01.Size = New System.Drawing.Size(66, 13)
         Me.LinkLabel01.TabIndex = 6
         Me.LinkLabel01.TabStop = True
+        Me.LinkLabel01.Text = "LinkLabel01"
         Me.LinkLabel01.Visible = False
         '
         'LinkLabel03
         '
         Me.LinkLabel03.AutoSize = True
-        Me.LinkLabel03.Location = New System.Drawing.Point(200, 40)
+        Me.LinkLabel03.Location = New System.Drawing.Point(212, 40)
         Me.LinkLabel03.Name = "LinkLabel03"
-        Me.LinkLabel03.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel03.Size = New System.Drawing.Size(66, 13)
         Me.LinkLabel03.TabIndex = 7
         Me.LinkLabel03.TabStop = True
+        Me.LinkLabel03.Text = "LinkLabel03"
         Me.LinkLabel03.Visible = False
         '
         'LinkLabel02
         '
         Me.LinkLabel02.AutoSize = True
-        Me.LinkLabel02.Location = New System.Drawing.Point(260, 40)
+        Me.LinkLabel02.Location = New System.Drawing.Point(284, 40)
         Me.LinkLabel02.Name = "LinkLabel02"
-        Me.LinkLabel02.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel02.Size = New System.Drawing.Size(66, 13)
         Me.LinkLabel02.TabIndex = 8
         Me.LinkLabel02.TabStop = True
+        Me.LinkLabel02.Text = "LinkLabel02"
         Me.LinkLabel02.Visible = False
         '
         'GetLinkLabel6
@@ -174,18 +178,20 @@ Partial Public Class Form2
         Me.GetLinkLabel6.AutoSize = True
         Me.GetLinkLabel6.Location = New System.Drawing.Point(396, 40)
         Me.GetLinkLabel6.Name = "GetLinkLabel6"
-        Me.GetLinkLabel6.Size = New System.Drawing.Size(0, 13)
+        Me.GetLinkLabel6.Size = New System.Drawing.Size(78, 13)
         Me.GetLinkLabel6.TabIndex = 9
         Me.GetLinkLabel6.TabStop = True
+        Me.GetLinkLabel6.Text = "GetLinkLabel6"
         '
         'StatusLink
         '
         Me.StatusLink.AutoSize = True
-        Me.StatusLink.Location = New System.Drawing.Point(456, 40)
+        Me.StatusLink.Location = New System.Drawing.Point(480, 40)
         Me.StatusLink.Name = "StatusLink"
-        Me.StatusLink.Size = New System.Drawing.Size(0, 13)
+        Me.StatusLink.Size = New System.Drawing.Size(60, 13)
         Me.StatusLink.TabIndex = 10
         Me.StatusLink.TabStop = True
+        Me.StatusLink.Text = "StatusLink"
         Me.StatusLink.Visible = False
         '
         'GetPanel3

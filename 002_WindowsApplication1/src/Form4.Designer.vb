@@ -253,45 +253,50 @@ Partial Class Form4
         Me.LinkLabel01.AutoSize = True
         Me.LinkLabel01.Location = New System.Drawing.Point(140, 9)
         Me.LinkLabel01.Name = "LinkLabel01"
-        Me.LinkLabel01.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel01.Size = New System.Drawing.Size(66, 13)
         Me.LinkLabel01.TabIndex = 9
         Me.LinkLabel01.TabStop = True
+        Me.LinkLabel01.Text = "LinkLabel01"
         '
         'LinkLabel02
         '
         Me.LinkLabel02.AutoSize = True
-        Me.LinkLabel02.Location = New System.Drawing.Point(200, 9)
+        Me.LinkLabel02.Location = New System.Drawing.Point(212, 9)
         Me.LinkLabel02.Name = "LinkLabel02"
-        Me.LinkLabel02.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel02.Size = New System.Drawing.Size(66, 13)
         Me.LinkLabel02.TabIndex = 10
         Me.LinkLabel02.TabStop = True
+        Me.LinkLabel02.Text = "LinkLabel02"
         '
         'LinkLabel03
         '
         Me.LinkLabel03.AutoSize = True
-        Me.LinkLabel03.Location = New System.Drawing.Point(260, 9)
+        Me.LinkLabel03.Location = New System.Drawing.Point(284, 9)
         Me.LinkLabel03.Name = "LinkLabel03"
-        Me.LinkLabel03.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel03.Size = New System.Drawing.Size(66, 13)
         Me.LinkLabel03.TabIndex = 11
         Me.LinkLabel03.TabStop = True
+        Me.LinkLabel03.Text = "LinkLabel03"
         '
         'LinkLabel1
         '
         Me.LinkLabel1.AutoSize = True
         Me.LinkLabel1.Location = New System.Drawing.Point(12, 306)
         Me.LinkLabel1.Name = "LinkLabel1"
-        Me.LinkLabel1.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel1.Size = New System.Drawing.Size(60, 13)
         Me.LinkLabel1.TabIndex = 12
         Me.LinkLabel1.TabStop = True
+        Me.LinkLabel1.Text = "LinkLabel1"
         '
         'LinkLabel2
         '
         Me.LinkLabel2.AutoSize = True
-        Me.LinkLabel2.Location = New System.Drawing.Point(72, 306)
+        Me.LinkLabel2.Location = New System.Drawing.Point(78, 306)
         Me.LinkLabel2.Name = "LinkLabel2"
-        Me.LinkLabel2.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel2.Size = New System.Drawing.Size(60, 13)
         Me.LinkLabel2.TabIndex = 13
         Me.LinkLabel2.TabStop = True
+        Me.LinkLabel2.Text = "LinkLabel2"
         '
         'GetPanel01
         '
@@ -1710,18 +1715,20 @@ Partial Class Form4
         Me.GetLinkLabel02.AutoSize = True
         Me.GetLinkLabel02.Location = New System.Drawing.Point(3, 3)
         Me.GetLinkLabel02.Name = "GetLinkLabel02"
-        Me.GetLinkLabel02.Size = New System.Drawing.Size(0, 13)
+        Me.GetLinkLabel02.Size = New System.Drawing.Size(84, 13)
         Me.GetLinkLabel02.TabIndex = 0
         Me.GetLinkLabel02.TabStop = True
+        Me.GetLinkLabel02.Text = "GetLinkLabel02"
         '
         'GetLinkLabel012
         '
         Me.GetLinkLabel012.AutoSize = True
-        Me.GetLinkLabel012.Location = New System.Drawing.Point(63, 3)
+        Me.GetLinkLabel012.Location = New System.Drawing.Point(93, 3)
         Me.GetLinkLabel012.Name = "GetLinkLabel012"
-        Me.GetLinkLabel012.Size = New System.Drawing.Size(0, 13)
+        Me.GetLinkLabel012.Size = New System.Drawing.Size(90, 13)
         Me.GetLinkLabel012.TabIndex = 1
         Me.GetLinkLabel012.TabStop = True
+        Me.GetLinkLabel012.Text = "GetLinkLabel012"
         '
         'Button177
         '
