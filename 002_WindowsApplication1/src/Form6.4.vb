@@ -95,9 +95,9 @@ Partial Public Class Form6
     Private Sub LoadInputText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         _lastCharacter = Microsoft.VisualBasic.Right(Me.TextBox01.Text, 1)
         _inputLength = Len(Me.TextBox01.Text)
-        ' A trailing "ω" is stripped from the paradigm code, so a four-character code ending in
-        ' "ω" keeps its first three. An empty box gives an empty HeaderText.
-        If _lastCharacter = "ω" Then
+        ' A trailing marker (id -351151015) is stripped from the paradigm code, so a four-character
+        ' code ending in it keeps its first three. An empty box gives an empty HeaderText.
+        If _lastCharacter = StringLookup.ac(-351151015) Then
             HeaderText = Microsoft.VisualBasic.Left(Me.TextBox01.Text, _inputLength - 1)
         Else
             HeaderText = Me.TextBox01.Text
@@ -157,7 +157,7 @@ Partial Public Class Form6
         ' verb to the irregular screen.
         If Me.TextBox05.Text = "esse" Or Me.TextBox05.Text = "εσμι" Or Me.TextBox05.Text = "поէμи" Or Me.TextBox05.Text = "εсmе" Or Me.TextBox05.Text = "εimΙ" Or Me.TextBox05.Text = "єiмi" Or Me.TextBox05.Text = "εειμι" Or Me.TextBox05.Text = "eesse" Or Me.TextBox05.Text = "εсse" Or Me.TextBox05.Text = "ԑssе" Then
             MsgBox("Sum = IRR Verb! Soon...", MsgBoxStyle.OkOnly, Nothing)
-            FormLocator.Forms.IrregularVerbForm.Show()
+            Form7.Show()
             ' Close does not leave this method, so every later check still runs on the same input
             ' and can open further screens.
             Me.Close()
@@ -167,19 +167,19 @@ Partial Public Class Form6
         ' route.
         If Me.TextBox05.Text = "edo" And Me.TextBox02.Text = "edere" Then
             MsgBox("Edo ~ IRR Verb! Soon...", MsgBoxStyle.OkOnly, Nothing)
-            FormLocator.Forms.IrregularVerbForm.Show()
+            Form7.Show()
             Me.Close()
         End If
 
         If Me.TextBox05.Text = "fero" And Me.TextBox02.Text = "ferre" Then
             MsgBox("Fero ~ IRR Verb! Soon...", MsgBoxStyle.OkOnly, Nothing)
-            FormLocator.Forms.IrregularVerbForm.Show()
+            Form7.Show()
             Me.Close()
         End If
 
-        If Me.TextBox05.Text = "eo" And Me.TextBox02.Text = "εre" Then
+        If Me.TextBox05.Text = "eo" And Me.TextBox02.Text = StringLookup.ac(-351166282) Then
             MsgBox("Eo ~ IRR Verb! Soon...", MsgBoxStyle.OkOnly, Nothing)
-            FormLocator.Forms.IrregularVerbForm.Show()
+            Form7.Show()
             Me.Close()
         End If
 
@@ -189,14 +189,14 @@ Partial Public Class Form6
         ' against an entry in the list counts.
         If Paradigms4.Contains(Me.TextBox02.Text) Then
             MsgBox("Please use ""Imperator"" for fr*2 instead!", MsgBoxStyle.OkOnly, "Imperator")
-            FormLocator.Forms.ParadigmTwoForm.Show()
+            My.Forms.Form6.Show()
             Me.Close()
         End If
 
         ' Only the macron spelling "īre" at the end of the infinitive matches.
         If Microsoft.VisualBasic.Right(Me.TextBox02.Text, 3) = "īre" Then
             MsgBox("All perfect īnfīnītīvus (Perf. Act. Inf.) in ""īre"" are irregular perfect actives (eg. fugiō, fugere, fūgī, perfectum)! Please use ""Imperator"" instead.", MsgBoxStyle.OkOnly, "Imperator")
-            FormLocator.Forms.FourthConjugationForm.Show()
+            Form11.Show()
             Me.Close()
         End If
 
@@ -204,7 +204,7 @@ Partial Public Class Form6
         ' screen.
         If Microsoft.VisualBasic.Right(Me.TextBox05.Text, 2) = "ēo" Then
             MsgBox("Second Conjugation Verbs tend to have IRR perfect stems or just correspond with the 4th Conjugation (e.g. doceō to docui (doc-uisti) or audeō to ἀvsus sum)! Please check them out on ""Imperator"".", MsgBoxStyle.OkOnly, "Imperator")
-            FormLocator.Forms.SecondConjugationForm.Show()
+            Form3.Show()
             Me.Close()
         End If
 
@@ -238,7 +238,7 @@ Partial Public Class Form6
     End Sub
 
     Private Sub OpenNextFormAndClose(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        FormLocator.Forms.NextForm.Show()
+        Form5.Show()
         Me.Close()
     End Sub
 
@@ -268,7 +268,7 @@ Partial Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Unlike the other groups, this uses the paradigm box text as typed, without the "ω" cut done
+    ''' Unlike the other groups, this uses the paradigm box text as typed, without the marker cut done
     ''' in LoadInputText.
     ''' </summary>
     Private Sub ShowSummaryB01(ByVal sender As System.Object, ByVal e As System.EventArgs)

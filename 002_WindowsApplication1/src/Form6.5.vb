@@ -132,14 +132,14 @@ Partial Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Switches to the main set, with MainPanel and Panel02 visible and their alternate
+    ''' Switches to the main set, with Panel01 and Panel02 visible and their alternate
     ''' counterparts hidden. ContentPanel is hidden by both switches, and LinkLabel012 stays visible
     ''' in both.
     ''' </summary>
     Private Sub ShowMainPanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        MainPanel.Show()
+        Panel01.Show()
         Panel02.Show()
-        AlternatePanel.Hide()
+        Panel03.Hide()
         GetPanel02.Hide()
         ContentPanel.Hide()
         LinkLabel012.Show()
@@ -154,9 +154,9 @@ Partial Public Class Form6
     ''' visible in both views.
     ''' </summary>
     Private Sub ShowAlternatePanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        AlternatePanel.Show()
+        Panel03.Show()
         GetPanel02.Show()
-        MainPanel.Hide()
+        Panel01.Hide()
         Panel02.Hide()
         ContentPanel.Hide()
         LinkLabel012.Show()
@@ -225,7 +225,7 @@ Partial Public Class Form6
     ''' Sets neither StatusText nor NoteText. The message ends with the entered text as typed.
     ''' </summary>
     Private Sub ShowEnteredText(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        MsgBox(StringLookup.ac(-351160877) & HeaderText & ValueText & InputTextBox.Text, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351160877) & HeaderText & ValueText & TextBox03.Text, , StringLookup.ac(-351156700))
     End Sub
 
     Private Sub ShowContactSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -3,13 +3,13 @@ Partial Public Class Form6
 
     Private Sub ShowCurrentResult(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
-        If ActivePage = "habeo" Then
+        If ActivePage = StringLookup.ac(-351159805) Then
             ' Each message handler assigns the suffix fields it uses right before building its
             ' text, so a value left over from an earlier message never leaks in.
             Me.StatusText = "-t"
             MsgBox("Οἴς" & Me.HeaderText & Me.SubjectText & Me.DetailText & Me.StatusText, MsgBoxStyle.OkOnly, "Imperative singular active present system")
         End If
-        If ActivePage = "habeor" Then
+        If ActivePage = StringLookup.ac(-351159730) Then
             ' NoteText keeps this value after the call, but every other handler that reads
             ' NoteText assigns it first.
             Me.StatusText = "-ō"
@@ -58,13 +58,13 @@ Partial Public Class Form6
     Private Sub ShowPageTwo(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         ' The active sample verb decides which combo box is visible, and only one of the two is
         ' shown at a time.
-        Me.ActivePage = "habeo"
+        Me.ActivePage = StringLookup.ac(-351159805)
         ComboBox5().Hide()
         ComboBox6().Show()
     End Sub
 
     Private Sub ShowPageOne(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Me.ActivePage = "habeor"
+        Me.ActivePage = StringLookup.ac(-351159730)
         ComboBox6().Hide()
         ComboBox5().Show()
     End Sub

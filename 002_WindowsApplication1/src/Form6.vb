@@ -22,10 +22,10 @@ Partial Public Class Form6
     ''' length of 0 therefore covers the blank answer, while stray spaces still count toward the
     ''' length.
     ''' </summary>
-    Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox05 As System.Windows.Forms.TextBox
     Friend WithEvents Label88 As System.Windows.Forms.Label
     Friend WithEvents Button89 As System.Windows.Forms.Button
-    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox02 As System.Windows.Forms.TextBox
     Friend WithEvents Label83 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     ''' <summary>
@@ -33,10 +33,10 @@ Partial Public Class Form6
     ''' own Visible was set True. Each child keeps its own setting and shows again when the panel
     ''' does, so a child's Visible cannot be used to tell whether it was switched on.
     ''' </summary>
-    Friend WithEvents Panel1 As System.Windows.Forms.Panel
-    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel01 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox04 As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox03 As System.Windows.Forms.TextBox
     ''' <summary>
     ''' A GroupBox hides and disables its child controls together with itself, in the same way as
     ''' the panels.
@@ -50,10 +50,10 @@ Partial Public Class Form6
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents Label82 As System.Windows.Forms.Label
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox01 As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel03 As System.Windows.Forms.Panel
     Friend WithEvents Label54 As System.Windows.Forms.Label
     Friend WithEvents Button65 As System.Windows.Forms.Button
     Friend WithEvents Button57 As System.Windows.Forms.Button
@@ -80,7 +80,7 @@ Partial Public Class Form6
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label13 As System.Windows.Forms.Label
-    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel02 As System.Windows.Forms.Panel
     Friend WithEvents Label14 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Button91 As System.Windows.Forms.Button
@@ -90,7 +90,7 @@ Partial Public Class Form6
     ''' </summary>
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
-    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents GetPanel02 As System.Windows.Forms.Panel
     Friend WithEvents Button113 As System.Windows.Forms.Button
     Friend WithEvents Button115 As System.Windows.Forms.Button
     Friend WithEvents Button117 As System.Windows.Forms.Button
@@ -192,8 +192,8 @@ Partial Public Class Form6
     Friend WithEvents Label239 As System.Windows.Forms.Label
     Friend WithEvents Label240 As System.Windows.Forms.Label
     Friend WithEvents Button219 As System.Windows.Forms.Button
-    Friend WithEvents LinkLabel5 As System.Windows.Forms.LinkLabel
-    Friend WithEvents LinkLabel4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ComboBox6 As System.Windows.Forms.LinkLabel
+    Friend WithEvents ComboBox5 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel3 As System.Windows.Forms.LinkLabel
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
     Friend WithEvents Button228 As System.Windows.Forms.Button
