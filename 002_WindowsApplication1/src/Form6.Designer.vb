@@ -1871,18 +1871,20 @@ Partial Class Form6
         Me.ComboBox5.AutoSize = True
         Me.ComboBox5.Location = New System.Drawing.Point(3, 151)
         Me.ComboBox5.Name = "ComboBox5"
-        Me.ComboBox5.Size = New System.Drawing.Size(0, 13)
+        Me.ComboBox5.Size = New System.Drawing.Size(63, 13)
         Me.ComboBox5.TabIndex = 27
         Me.ComboBox5.TabStop = True
+        Me.ComboBox5.Text = StringLookup.GetString(-351159805)
         '
         'ComboBox6
         '
         Me.ComboBox6.AutoSize = True
         Me.ComboBox6.Location = New System.Drawing.Point(129, 151)
         Me.ComboBox6.Name = "ComboBox6"
-        Me.ComboBox6.Size = New System.Drawing.Size(0, 13)
+        Me.ComboBox6.Size = New System.Drawing.Size(63, 13)
         Me.ComboBox6.TabIndex = 28
         Me.ComboBox6.TabStop = True
+        Me.ComboBox6.Text = StringLookup.GetString(-351159730)
         '
         'ContentPanel
         '
