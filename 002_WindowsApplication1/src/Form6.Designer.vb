@@ -315,54 +315,60 @@ Partial Class Form6
         Me.LinkLabel03.AutoSize = True
         Me.LinkLabel03.Location = New System.Drawing.Point(12, 270)
         Me.LinkLabel03.Name = "LinkLabel03"
-        Me.LinkLabel03.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel03.Size = New System.Drawing.Size(66, 13)
         Me.LinkLabel03.TabIndex = 9
         Me.LinkLabel03.TabStop = True
+        Me.LinkLabel03.Text = "LinkLabel03"
         '
         'LinkLabel02
         '
         Me.LinkLabel02.AutoSize = True
         Me.LinkLabel02.Location = New System.Drawing.Point(12, 290)
         Me.LinkLabel02.Name = "LinkLabel02"
-        Me.LinkLabel02.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel02.Size = New System.Drawing.Size(66, 13)
         Me.LinkLabel02.TabIndex = 10
         Me.LinkLabel02.TabStop = True
+        Me.LinkLabel02.Text = "LinkLabel02"
         '
         'LinkLabel012
         '
         Me.LinkLabel012.AutoSize = True
         Me.LinkLabel012.Location = New System.Drawing.Point(12, 310)
         Me.LinkLabel012.Name = "LinkLabel012"
-        Me.LinkLabel012.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel012.Size = New System.Drawing.Size(72, 13)
         Me.LinkLabel012.TabIndex = 11
         Me.LinkLabel012.TabStop = True
+        Me.LinkLabel012.Text = "LinkLabel012"
         '
         'LinkLabel1
         '
         Me.LinkLabel1.AutoSize = True
         Me.LinkLabel1.Location = New System.Drawing.Point(12, 330)
         Me.LinkLabel1.Name = "LinkLabel1"
-        Me.LinkLabel1.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel1.Size = New System.Drawing.Size(60, 13)
         Me.LinkLabel1.TabIndex = 12
         Me.LinkLabel1.TabStop = True
+        Me.LinkLabel1.Text = "LinkLabel1"
         '
         'LinkLabel2
         '
         Me.LinkLabel2.AutoSize = True
         Me.LinkLabel2.Location = New System.Drawing.Point(12, 350)
         Me.LinkLabel2.Name = "LinkLabel2"
-        Me.LinkLabel2.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel2.Size = New System.Drawing.Size(60, 13)
         Me.LinkLabel2.TabIndex = 13
         Me.LinkLabel2.TabStop = True
+        Me.LinkLabel2.Text = "LinkLabel2"
         '
         'LinkLabel3
         '
         Me.LinkLabel3.AutoSize = True
         Me.LinkLabel3.Location = New System.Drawing.Point(12, 370)
         Me.LinkLabel3.Name = "LinkLabel3"
-        Me.LinkLabel3.Size = New System.Drawing.Size(0, 13)
+        Me.LinkLabel3.Size = New System.Drawing.Size(60, 13)
         Me.LinkLabel3.TabIndex = 14
         Me.LinkLabel3.TabStop = True
+        Me.LinkLabel3.Text = "LinkLabel3"
         '
         'Panel01
         '

@@ -341,7 +341,7 @@ Partial Class Form2
         '
         'LogoPictureBox
         '
-        Me.LogoPictureBox.Image = CType(Global.ImageResources.Haikudo_Cut_The_Rope_Om_nom, System.Drawing.Image)
+        Me.LogoPictureBox.Image = CType(Global.WindowsApplication1.ImageResources.Haikudo_Cut_The_Rope_Om_nom, System.Drawing.Image)
         Me.LogoPictureBox.Location = New System.Drawing.Point(64, 14)
         Me.LogoPictureBox.Name = "LogoPictureBox"
         Me.LogoPictureBox.Size = New System.Drawing.Size(85, 45)

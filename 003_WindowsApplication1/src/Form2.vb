@@ -37,8 +37,8 @@ Public Class Form2
             Process.Start("http://decliner-blog.example")
         End If
         If e.KeyCode = Keys.F3 Then
-            ' This matches OpenMainMenuButton_Click. Form1 is shown before this form closes.
-            Form1.Show()
+            ' This matches OpenMainMenuButton_Click. Form6 is shown before this form closes.
+            Form6.Show()
             Me.Close()
         End If
         If e.KeyCode = Keys.F4 Then
@@ -80,7 +80,7 @@ Public Class Form2
         ' These suffix tests are separate Ifs, not ElseIf, so a later match overwrites what an
         ' earlier one set. If none match, the fields keep their values from the previous run, or
         ' Nothing on the first run.
-        If Microsoft.VisualBasic.Right(NameInput.Text, 2) = "-ossa/i/o" Then
+        If Microsoft.VisualBasic.Right(NameInput.Text, 9) = "-ossa/i/o" Then
             ml = Len(CodeInput2.Text)
             If Microsoft.VisualBasic.Right(AnswerInput2.Text, 1) = "a" Then
                 fb1 = AnswerInput2.Text
@@ -102,7 +102,7 @@ Public Class Form2
             typeend2 = "F"
             fct = "f"
         End If
-        If Microsoft.VisualBasic.Right(NameInput.Text, 2) = "i/o" Then
+        If Microsoft.VisualBasic.Right(NameInput.Text, 3) = "i/o" Then
             ml = Len(CodeInput2.Text)
             If Microsoft.VisualBasic.Right(AnswerInput2.Text, 1) = "a" Then
                 fb1 = AnswerInput2.Text
@@ -119,7 +119,7 @@ Public Class Form2
             fct = "f"
         End If
         'M
-        If Microsoft.VisualBasic.Right(NameInput.Text, 2) = "os/ei/e" Then
+        If Microsoft.VisualBasic.Right(NameInput.Text, 7) = "os/ei/e" Then
             ml = Len(NameInput.Text)
             If Microsoft.VisualBasic.Right(AnswerInput2.Text, 1) = "a" Then
                 fb1 = AnswerInput2.Text
@@ -138,7 +138,7 @@ Public Class Form2
             fct = "f"
         End If
         'M1
-        If Microsoft.VisualBasic.Right(NameInput.Text, 2) = "is/ni" Then
+        If Microsoft.VisualBasic.Right(NameInput.Text, 5) = "is/ni" Then
             ml = Len(NameInput.Text)
             If Microsoft.VisualBasic.Right(AnswerInput2.Text, 1) = "a" Then
                 fb1 = AnswerInput2.Text
@@ -171,19 +171,19 @@ Public Class Form2
         ' Only one of these redirects can run, because they form one ElseIf chain. Each one shows
         ' the target form before closing this one. Close does not leave this handler, so the check
         ' below still runs afterwards.
-        If Microsoft.VisualBasic.Right(CodeInput2.Text, 2) = "bb/u" Then
+        If Microsoft.VisualBasic.Right(CodeInput2.Text, 4) = "bb/u" Then
             MsgBox("Programatical Error not reaching out to... in this case form 1 i and form 2 u." & vbCrLf & vbCrLf & "In further enhancements customized codes will be created for accomedating these points.", MsgBoxStyle.Critical, "ALD")
             Form5.Show()
             Me.Close()
-        ElseIf Microsoft.VisualBasic.Right(CodeInput2.Text, 2) = "e/u" Then
+        ElseIf Microsoft.VisualBasic.Right(CodeInput2.Text, 3) = "e/u" Then
             MsgBox("Programatical Error not putting together 1 + 2 at the place of i and u. In this case form 1 e and form 2 a.", MsgBoxStyle.Critical, "ALD")
             Form3.Show()
             Me.Close()
-        ElseIf Microsoft.VisualBasic.Right(CodeInput2.Text, 2) = "T3/o" Then
+        ElseIf Microsoft.VisualBasic.Right(CodeInput2.Text, 4) = "T3/o" Then
             MsgBox("Programatical Error in that there is no ending phrase accomplished by itself in programaticalism. In this case a + o.", MsgBoxStyle.Critical, "ALD")
-            PhotoEditor.Show()
+            Form8.Show()
             Me.Close()
-        ElseIf Microsoft.VisualBasic.Right(CodeInput2.Text, 2) = "os/ei/e" Then
+        ElseIf Microsoft.VisualBasic.Right(CodeInput2.Text, 7) = "os/ei/e" Then
             MsgBox("Programatical Error in idea that E + U = anything." & vbCrLf & "If they as is mentioned in the CLI meet themselves they will create a toknan hyre (and? And Hi/Hy?) The life half of the illusion the toknan and then they will create another toknan and at least in the code that is the sign the sign um. Inversion idea of clarification (S) is only when the halves are going down hill after meeting. This is the computer is the man and the machine meet halfway but it is anything but hyre. Hyre is coming home together though at the end (in reference to maleism and femaleism). . inversions in the user code 1 to the -un -e declension and user code 6 (retard) -ignis -ig nominal singular ends. Examples follow 'egunDEP.exe /-un/-ig.     ", MsgBoxStyle.Critical, "ALD")
             Form4.Show()
             Me.Close()
@@ -399,8 +399,8 @@ Public Class Form2
     End Sub
 
     Private Sub OpenMainMenuButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenMainMenuButton.Click
-        ' This is the same path as the F3 key. Form1 is shown before this form closes.
-        Form1.Show()
+        ' This is the same path as the F3 key. Form6 is shown before this form closes.
+        Form6.Show()
         Me.Close()
     End Sub
 

@@ -341,7 +341,7 @@ Partial Class Form4
         '
         'PictureBox1
         '
-        Me.PictureBox1.Image = CType(AppResources.Deco_GladiusNew, System.Drawing.Image)
+        Me.PictureBox1.Image = CType(ImageResources.Deco_GladiusNew, System.Drawing.Image)
         Me.PictureBox1.Location = New System.Drawing.Point(64, 14)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(85, 45)

@@ -40,7 +40,7 @@ Public Class Form4
         If e.KeyCode = Keys.F3 Then
             ' The main form is shown before this one closes, so the user is never left with no
             ' window from this pair.
-            FormNavigator.Forms.MainForm.Show()
+            My.Forms.Form6.Show()
             Me.Close()
         End If
         If e.KeyCode = Keys.F4 Then
@@ -147,23 +147,23 @@ Public Class Form4
         ' check at the end still runs after another form is shown.
         If Microsoft.VisualBasic.Right(TextBox2.Text, 2) = "us" Then
             MsgBox("You have created a Masculine Noun, that you can't use here.", MsgBoxStyle.Critical, "Album The Noun (3rd Declension)")
-            FormNavigator.Forms.MasculineNounForm.Show()
+            My.Forms.MasculineNounForm.Show()
             Me.Close()
-        ElseIf Microsoft.VisualBasic.Right(TextBox2.Text, 2) = "ен" Then
+        ElseIf Microsoft.VisualBasic.Right(TextBox2.Text, 2) = "en" Then
             MsgBox("You have created a Feminine Noun, that you can't use here.", MsgBoxStyle.Critical, "Album The Noun (3rd Declension)")
-            FormNavigator.Forms.FeminineNounForm.Show()
+            My.Forms.FeminineNounForm.Show()
             Me.Close()
         ElseIf Microsoft.VisualBasic.Right(TextBox2.Text, 1) = "a" Then
             MsgBox("You have created a 1st Declension Noun, that you can't use here.", MsgBoxStyle.Critical, "Album The Noun (3rd Declension)")
-            FormNavigator.Forms.FirstDeclensionForm.Show()
+            My.Forms.Form3.Show()
             Me.Close()
-        ElseIf Microsoft.VisualBasic.Right(TextBox2.Text, 1) = "ae" Then
+        ElseIf Microsoft.VisualBasic.Right(TextBox2.Text, 2) = "ae" Then
             MsgBox("You have created a 1st Declension Noun, that you can't use here.", MsgBoxStyle.Critical, "Album The Noun (3rd Declension)")
-            FormNavigator.Forms.FirstDeclensionForm.Show()
+            My.Forms.Form3.Show()
             Me.Close()
         ElseIf Microsoft.VisualBasic.Right(TextBox2.Text, 2) = "um" Then
             MsgBox("You have created a N. Neuter Noun, that you can't use here.", MsgBoxStyle.Critical, "Album The Noun (3rd Declension)")
-            FormNavigator.Forms.NeuterNounForm.Show()
+            My.Forms.NeuterNounForm.Show()
             Me.Close()
         End If
 
@@ -418,7 +418,7 @@ Public Class Form4
     ''' The "Declined" button returns to the main form, the same as F3.
     ''' </summary>
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
-        FormNavigator.Forms.MainForm.Show()
+        My.Forms.Form6.Show()
         Me.Close()
     End Sub
 

@@ -341,7 +341,7 @@ Partial Class Form5
         '
         'logoPictureBox
         '
-        Me.logoPictureBox.Image = CType(AppResources.Logo, System.Drawing.Image)
+        Me.logoPictureBox.Image = CType(ImageResources.Logo, System.Drawing.Image)
         Me.logoPictureBox.Location = New System.Drawing.Point(64, 14)
         Me.logoPictureBox.Name = "logoPictureBox"
         Me.logoPictureBox.Size = New System.Drawing.Size(85, 45)

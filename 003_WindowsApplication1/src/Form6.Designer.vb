@@ -165,7 +165,7 @@ Partial Class Form6
         '
         'LogoPictureBox
         '
-        Me.LogoPictureBox.Image = Global.WindowsApplication1.AppResources.LatinEnding_medium
+        Me.LogoPictureBox.Image = Global.WindowsApplication1.ImageResources.LatinEnding_medium
         Me.LogoPictureBox.Location = New System.Drawing.Point(478, 6)
         Me.LogoPictureBox.Name = "LogoPictureBox"
         Me.LogoPictureBox.Size = New System.Drawing.Size(185, 110)
