@@ -16,7 +16,7 @@ for t in */tests/*.csproj */tests/*.vbproj; do
   [ -e "$t" ] || continue
   name=$(basename "${t%.*}")
   echo "== test $name"
-  out=$(xvfb-run -a mono "$runner" "$(dirname "$t")/bin/Debug/net48/$name.dll" -parallel none -noshadow 2>&1)
+  out=$(timeout 1200 xvfb-run -a mono "$runner" "$(dirname "$t")/bin/Debug/net48/$name.dll" -parallel none -noshadow 2>&1)
   code=$?
   echo "$out"
   summary=$(echo "$out" | grep -Eo 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+' | tail -1)
