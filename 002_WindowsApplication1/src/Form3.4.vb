@@ -262,7 +262,7 @@ Partial Public Class Form3
         ' appears in blockedEntries.
         If Strings.Right(GetTextBox04().Text, 2) = StringLookup.ac(-351165923) Then
             MsgBox(StringLookup.ac(-351166044), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
-            Me.Show()
+            My.Forms.Form3.Show()
             Me.Close()
         End If
         ' This check and the next only show a message; unlike the checks above, they neither
