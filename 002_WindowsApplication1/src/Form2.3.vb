@@ -17,6 +17,28 @@ Partial Public Class Form2
         LinkLabel02().Show()
     End Sub
 
+    Private Sub OpenFirstPanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        GetPanel3().Show()
+        GetPanel2().Show()
+        GetMainPanel().Hide()
+        GetPanel02().Hide()
+        ContentPanel().Hide()
+        LinkLabel01().Show()
+        LinkLabel03().Hide()
+        LinkLabel02().Show()
+    End Sub
+
+    Private Sub OpenSecondPanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        GetMainPanel().Show()
+        GetPanel02().Show()
+        GetPanel3().Hide()
+        GetPanel2().Hide()
+        ContentPanel().Hide()
+        LinkLabel01().Show()
+        LinkLabel03().Show()
+        LinkLabel02().Hide()
+    End Sub
+
 
 
     ''' <summary>

@@ -905,6 +905,8 @@ Partial Public Class Form2
         Me.PerformLayout()
         AddHandler Me.LinkLabel1.LinkClicked, AddressOf Me.LinkLabel1_LinkClicked
         AddHandler Me.LinkLabel01.LinkClicked, AddressOf Me.ShowMainMenu
+        AddHandler Me.LinkLabel03.LinkClicked, AddressOf Me.OpenFirstPanel
+        AddHandler Me.LinkLabel02.LinkClicked, AddressOf Me.OpenSecondPanel
         AddHandler Me.GetLinkLabel6.LinkClicked, AddressOf Me.NavigateToSecondPanel
         AddHandler Me.StatusLink.LinkClicked, AddressOf Me.NavigateToFirstPanel
         AddHandler Me.Button1.Click, AddressOf Me.ShowTitleMessage

@@ -131,6 +131,22 @@ Public Class Form2Tests
         Assert.False(f.StatusLink.Visible)
     End Sub
 
+    ' After the home link, LinkLabel03 brings back the first view's cells and LinkLabel02 the second view.
+    <Fact>
+    Public Sub ViewLinksBringBackEachView()
+        Dim f = OpenForm2()
+        Fill(f, "amo", "amare", "amavisse", "amatus", "amabam")
+        Messages(Sub() Press(f, Keys.F5))
+        ClickLink(f.LinkLabel01)
+        ClickLink(f.LinkLabel03)
+        Assert.True(f.GetPanel3.Visible AndAlso f.GetPanel2.Visible AndAlso f.LinkLabel01.Visible AndAlso f.LinkLabel02.Visible)
+        Assert.False(f.ContentPanel.Visible OrElse f.GetMainPanel.Visible OrElse f.LinkLabel03.Visible)
+        Assert.Equal(Id(-351156425) & "amo" & Id(-351150657) & "amare", Messages(Sub() f.Button1.PerformClick()).Single())
+        ClickLink(f.LinkLabel02)
+        Assert.True(f.GetMainPanel.Visible AndAlso f.GetPanel02.Visible AndAlso f.LinkLabel03.Visible)
+        Assert.False(f.GetPanel3.Visible OrElse f.GetPanel2.Visible OrElse f.ContentPanel.Visible OrElse f.LinkLabel02.Visible)
+    End Sub
+
     <Fact>
     Public Sub HelpAndAboutKeysShowTheirMessages()
         Dim f = OpenForm2()
