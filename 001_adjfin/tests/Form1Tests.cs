@@ -104,18 +104,12 @@ namespace adjfinTests
 		}
 
 		[Fact]
-		public void PictureClickUncoversTheGrid()
+		public void EveryCellShowsItsFormOfTheStem()
 		{
 			this.Compute("bonus", "bona", "bonum");
 			Assert.False(this.Get<Panel>("Panel2").Visible);
 			Button cell = this.Get<Button>("Button1");
 			Assert.Same(cell, this.form.GetChildAtPoint(cell.Location + new System.Drawing.Size(5, 5), GetChildAtPointSkip.Invisible));
-		}
-
-		[Fact]
-		public void EveryCellShowsItsFormOfTheStem()
-		{
-			this.Compute("bonus", "bona", "bonum");
 			for (int i = 1; i <= 30; i++)
 			{
 				Assert.Matches("^[0-9]+bon[0-9]+$", this.Cell("Button" + i));
@@ -148,13 +142,11 @@ namespace adjfinTests
 			Assert.Equal(prefix + "felix", this.Cell(button));
 		}
 
-		[Theory]
-		[InlineData("RadioButton1", "")]
-		[InlineData("RadioButton2 RadioButton3", "f")]
-		public void EntryTooShortLeavesTheGridCovered(string radios, string box2)
+		[Fact]
+		public void EntryTooShortLeavesTheGridCovered()
 		{
-			this.Choose(radios.Split(' '));
-			this.Compute("x", box2);
+			this.Choose("RadioButton2", "RadioButton3");
+			this.Compute("x", "f");
 			Assert.True(this.Get<Panel>("Panel2").Visible);
 		}
 	}

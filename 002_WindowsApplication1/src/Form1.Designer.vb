@@ -165,7 +165,6 @@ Partial Class Form1
         '
         'Panel2
         '
-        Me.Panel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Panel2.Controls.Add(Me.Button19)
         Me.Panel2.Controls.Add(Me.Button20)
         Me.Panel2.Controls.Add(Me.Button21)
@@ -333,7 +332,6 @@ Partial Class Form1
         '
         'ContentPanel01
         '
-        Me.ContentPanel01.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ContentPanel01.Controls.Add(Me.ActionButton012)
         Me.ContentPanel01.Controls.Add(Me.ActionButton022)
         Me.ContentPanel01.Controls.Add(Me.ActionButton032)
@@ -601,7 +599,6 @@ Partial Class Form1
         '
         'Panel1
         '
-        Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.Panel1.Location = New System.Drawing.Point(140, 12)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(316, 390)
@@ -609,7 +606,6 @@ Partial Class Form1
         '
         'ContentPanel02
         '
-        Me.ContentPanel02.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ContentPanel02.Location = New System.Drawing.Point(462, 12)
         Me.ContentPanel02.Name = "ContentPanel02"
         Me.ContentPanel02.Size = New System.Drawing.Size(316, 390)
@@ -617,7 +613,6 @@ Partial Class Form1
         '
         'ContentPanel2
         '
-        Me.ContentPanel2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.ContentPanel2.Location = New System.Drawing.Point(140, 12)
         Me.ContentPanel2.Name = "ContentPanel2"
         Me.ContentPanel2.Size = New System.Drawing.Size(316, 390)
@@ -652,56 +647,56 @@ Partial Class Form1
         Me.ContentPanel01.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
-        AddHandler Me.TextBox5.TextChanged, AddressOf ParseMainText
-        AddHandler Me.Button1.Click, AddressOf ValidateAndOpenForm
-        AddHandler Me.Button2.Click, AddressOf ShowAboutMessage
-        AddHandler Me.Button3.Click, AddressOf ShowHelpMessage
-        AddHandler Me.Button4.Click, AddressOf OpenGioForm
-        AddHandler Me.LinkLabel49.LinkClicked, AddressOf OpenLinkFromLabel
-        AddHandler Me.LinkLabel50.LinkClicked, AddressOf OpenLinkLabelA
-        AddHandler Me.LinkLabel51.LinkClicked, AddressOf OpenLinkLabelB
-        AddHandler Me.Button19.Click, AddressOf ShowSummaryOne
-        AddHandler Me.Button20.Click, AddressOf ShowSummaryTwo
-        AddHandler Me.Button21.Click, AddressOf ShowSummaryThree
-        AddHandler Me.Button22.Click, AddressOf ShowSummaryFour
-        AddHandler Me.Button23.Click, AddressOf ShowReportPart01
-        AddHandler Me.Button24.Click, AddressOf ShowReportPart02
-        AddHandler Me.Button25.Click, AddressOf ShowReportPart03
-        AddHandler Me.Button26.Click, AddressOf ShowReportPart04
-        AddHandler Me.Button27.Click, AddressOf ShowReportPart05
-        AddHandler Me.Button28.Click, AddressOf ShowReportPart06
-        AddHandler Me.Button29.Click, AddressOf ShowReportPart07
-        AddHandler Me.Button30.Click, AddressOf ShowReportPart08
-        AddHandler Me.Button31.Click, AddressOf ShowReportPart09
-        AddHandler Me.Button32.Click, AddressOf ShowReportPart10
-        AddHandler Me.Button33.Click, AddressOf ShowReportPart11
-        AddHandler Me.Button34.Click, AddressOf ShowReportPart12
-        AddHandler Me.ActionButton012.Click, AddressOf ShowReportPart13
-        AddHandler Me.ActionButton022.Click, AddressOf ShowReportPart14
-        AddHandler Me.ActionButton032.Click, AddressOf ShowReportPart15
-        AddHandler Me.ActionButton042.Click, AddressOf ShowReportPart16
-        AddHandler Me.ActionButton052.Click, AddressOf ShowReportPart17
-        AddHandler Me.ActionButton062.Click, AddressOf ShowReportPart18
-        AddHandler Me.ActionButton072.Click, AddressOf ShowReportPart19
-        AddHandler Me.ActionButton082.Click, AddressOf ShowReportPart20
-        AddHandler Me.ActionButton092.Click, AddressOf ShowReportPart21
-        AddHandler Me.ActionButton102.Click, AddressOf ShowReportPart22
-        AddHandler Me.ActionButton112.Click, AddressOf ShowReportPart23
-        AddHandler Me.ActionButton122.Click, AddressOf ShowReportPart24
-        AddHandler Me.ActionButton132.Click, AddressOf ShowReportPart25
-        AddHandler Me.ActionButton142.Click, AddressOf ShowReportPart26
-        AddHandler Me.ActionButton152.Click, AddressOf ShowReportPart27
-        AddHandler Me.ActionButton162.Click, AddressOf ShowReportPart28
-        AddHandler Me.ActionButton172.Click, AddressOf ShowReportPart29
-        AddHandler Me.ActionButton182.Click, AddressOf ShowReportPart30
-        AddHandler Me.ActionButton192.Click, AddressOf ShowReportPart31
-        AddHandler Me.ActionButton202.Click, AddressOf ShowReportPart32
-        AddHandler Me.ActionButton212.Click, AddressOf ShowReportPart33
-        AddHandler Me.ActionButton222.Click, AddressOf ShowReportPart34
-        AddHandler Me.ActionButton23.Click, AddressOf ShowReportPart35
-        AddHandler Me.ActionButton24.Click, AddressOf ShowReportPart36
-        AddHandler Me.ActionButton25.Click, AddressOf ShowReportPart37
-        AddHandler Me.ActionButton26.Click, AddressOf ShowReportPart38
+        AddHandler Me.TextBox5.TextChanged, AddressOf Me.ParseMainText
+        AddHandler Me.Button1.Click, AddressOf Me.ValidateAndOpenForm
+        AddHandler Me.Button2.Click, AddressOf Me.ShowAboutMessage
+        AddHandler Me.Button3.Click, AddressOf Me.ShowHelpMessage
+        AddHandler Me.Button4.Click, AddressOf Me.OpenGioForm
+        AddHandler Me.LinkLabel49.LinkClicked, AddressOf Me.OpenLinkFromLabel
+        AddHandler Me.LinkLabel50.LinkClicked, AddressOf Me.OpenLinkLabelA
+        AddHandler Me.LinkLabel51.LinkClicked, AddressOf Me.OpenLinkLabelB
+        AddHandler Me.Button19.Click, AddressOf Me.ShowSummaryOne
+        AddHandler Me.Button20.Click, AddressOf Me.ShowSummaryTwo
+        AddHandler Me.Button21.Click, AddressOf Me.ShowSummaryThree
+        AddHandler Me.Button22.Click, AddressOf Me.ShowSummaryFour
+        AddHandler Me.Button23.Click, AddressOf Me.ShowReportPart01
+        AddHandler Me.Button24.Click, AddressOf Me.ShowReportPart02
+        AddHandler Me.Button25.Click, AddressOf Me.ShowReportPart03
+        AddHandler Me.Button26.Click, AddressOf Me.ShowReportPart04
+        AddHandler Me.Button27.Click, AddressOf Me.ShowReportPart05
+        AddHandler Me.Button28.Click, AddressOf Me.ShowReportPart06
+        AddHandler Me.Button29.Click, AddressOf Me.ShowReportPart07
+        AddHandler Me.Button30.Click, AddressOf Me.ShowReportPart08
+        AddHandler Me.Button31.Click, AddressOf Me.ShowReportPart09
+        AddHandler Me.Button32.Click, AddressOf Me.ShowReportPart10
+        AddHandler Me.Button33.Click, AddressOf Me.ShowReportPart11
+        AddHandler Me.Button34.Click, AddressOf Me.ShowReportPart12
+        AddHandler Me.ActionButton012.Click, AddressOf Me.ShowReportPart13
+        AddHandler Me.ActionButton022.Click, AddressOf Me.ShowReportPart14
+        AddHandler Me.ActionButton032.Click, AddressOf Me.ShowReportPart15
+        AddHandler Me.ActionButton042.Click, AddressOf Me.ShowReportPart16
+        AddHandler Me.ActionButton052.Click, AddressOf Me.ShowReportPart17
+        AddHandler Me.ActionButton062.Click, AddressOf Me.ShowReportPart18
+        AddHandler Me.ActionButton072.Click, AddressOf Me.ShowReportPart19
+        AddHandler Me.ActionButton082.Click, AddressOf Me.ShowReportPart20
+        AddHandler Me.ActionButton092.Click, AddressOf Me.ShowReportPart21
+        AddHandler Me.ActionButton102.Click, AddressOf Me.ShowReportPart22
+        AddHandler Me.ActionButton112.Click, AddressOf Me.ShowReportPart23
+        AddHandler Me.ActionButton122.Click, AddressOf Me.ShowReportPart24
+        AddHandler Me.ActionButton132.Click, AddressOf Me.ShowReportPart25
+        AddHandler Me.ActionButton142.Click, AddressOf Me.ShowReportPart26
+        AddHandler Me.ActionButton152.Click, AddressOf Me.ShowReportPart27
+        AddHandler Me.ActionButton162.Click, AddressOf Me.ShowReportPart28
+        AddHandler Me.ActionButton172.Click, AddressOf Me.ShowReportPart29
+        AddHandler Me.ActionButton182.Click, AddressOf Me.ShowReportPart30
+        AddHandler Me.ActionButton192.Click, AddressOf Me.ShowReportPart31
+        AddHandler Me.ActionButton202.Click, AddressOf Me.ShowReportPart32
+        AddHandler Me.ActionButton212.Click, AddressOf Me.ShowReportPart33
+        AddHandler Me.ActionButton222.Click, AddressOf Me.ShowReportPart34
+        AddHandler Me.ActionButton23.Click, AddressOf Me.ShowReportPart35
+        AddHandler Me.ActionButton24.Click, AddressOf Me.ShowReportPart36
+        AddHandler Me.ActionButton25.Click, AddressOf Me.ShowReportPart37
+        AddHandler Me.ActionButton26.Click, AddressOf Me.ShowReportPart38
 
     End Sub
 

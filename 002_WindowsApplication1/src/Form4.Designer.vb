@@ -1,6 +1,7 @@
 Partial Class Form4
     Inherits System.Windows.Forms.Form
 
+    <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.GetTextBox04 = New System.Windows.Forms.TextBox
         Me.GetTextBox02 = New System.Windows.Forms.TextBox

@@ -1,6 +1,23 @@
-' Test helper: runs an action of a form and answers every message box it shows, returning the
-' texts. Under Mono a message box is a MessageBox+MessageBoxForm with its text in msgbox_text.
+' Test helpers shared by every test class. Messages runs an action of a form and answers every
+' message box it shows, returning the texts. Under Mono a message box is a
+' MessageBox+MessageBoxForm with its text in msgbox_text.
 Module Dialogs
+
+    ' The tokens the string stand-in gives for the ids, joined.
+    Public Function Id(ByVal ParamArray ids As Integer()) As String
+        Return String.Concat(ids.Select(Function(n) StringLookup.GetString(n)))
+    End Function
+
+    ' A key press as the form gets it: KeyPreview hands a box's key to the form's KeyDown first.
+    Public Sub Press(ByVal f As Form, ByVal key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)})
+    End Sub
+
+    ' A LinkLabel has no PerformClick: raise its LinkClicked as a click on its (visible) link does.
+    Public Sub ClickLink(ByVal link As LinkLabel)
+        Assert.True(link.Visible, link.Name)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
 
     Public Function Messages(ByVal action As Action) As List(Of String)
         Dim seen As New List(Of String)

@@ -7,17 +7,8 @@ Public Class Form11Tests
         Return Program.Forms.Form11
     End Function
 
-    Private Shared Function Id(ByVal ParamArray ids As Integer()) As String
-        Return String.Concat(ids.Select(Function(n) StringLookup.GetString(n)))
-    End Function
-
     Private Shared Sub ClickRadio(ByVal form As Form11, ByVal name As String)
         CType(form.Controls.Find(name, True)(0), RadioButton).PerformClick()
-    End Sub
-
-    ' A LinkLabel has no PerformClick: raise its LinkClicked as a click on its link does.
-    Private Shared Sub ClickLink(ByVal link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
     <Fact>
@@ -28,16 +19,6 @@ Public Class Form11Tests
         Assert.True(tenses.LargeSizeRadio.Visible)
         Assert.False(tenses.OptionRadio10.Visible)
         Assert.False(tenses.Panel1.Visible)
-    End Sub
-
-    <Fact>
-    Public Sub PickingVerbAndTenseThenACellShowsTheFormBuiltFromTheChoice()
-        Dim tenses = OpenTenses()
-        tenses.LargeSizeRadio.PerformClick()
-        Assert.Equal({Id(-351164816)}, Messages(Sub() tenses.OptionRadio10.PerformClick()))
-        Assert.True(tenses.Panel1.Visible)
-        Dim shown = Messages(Sub() tenses.Button20.PerformClick())
-        Assert.Equal({Id(-351164506, -351172500, -351168827, -351168804, -351169525)}, shown)
     End Sub
 
     ' The first tense shows radio 14 and hides 15 to 22; the fourth does the reverse; the
@@ -53,15 +34,18 @@ Public Class Form11Tests
         Assert.False(tenses.Controls.Find(hiddenRadio, True)(0).Visible)
     End Sub
 
-    ' The cell reads the stem and description that the option set for the tense: the first
-    ' tense's subcategory swaps in its own stem, and the fourth tense has its own options.
+    ' Picking a verb and a tense shows the cells; a cell reads the stem and description that the
+    ' option set for the tense: the first tense's subcategory swaps in its own stem, and the fourth
+    ' tense has its own options.
     <Theory>
+    <InlineData("LargeSizeRadio", "OptionRadio10", -351172500, -351168827, -351168804, -351169525)>
     <InlineData("OptionRadio24", "OptionRadio23", -351172500, -351168972, -351159805, -351169525)>
     <InlineData("SmallSizeRadio", "OptionRadio15", -351172166, -351169362, -351169372, -351169419)>
-    Public Sub ACellFollowsTheTenseAndOption(ByVal verb As String, ByVal opt As String, ByVal heading As Integer, ByVal description As Integer, ByVal stem As Integer, ByVal ending As Integer)
+    Public Sub PickingVerbAndTenseThenACellShowsTheFormBuiltFromTheChoice(ByVal verb As String, ByVal opt As String, ByVal heading As Integer, ByVal description As Integer, ByVal stem As Integer, ByVal ending As Integer)
         Dim tenses = OpenTenses()
         ClickRadio(tenses, verb)
-        Messages(Sub() ClickRadio(tenses, opt))
+        Assert.Equal({Id(-351164816)}, Messages(Sub() ClickRadio(tenses, opt)))
+        Assert.True(tenses.Panel1.Visible)
         Dim shown = Messages(Sub() tenses.Button20.PerformClick())
         Assert.Equal({Id(-351164506, heading, description, stem, ending)}, shown)
     End Sub

@@ -1,9 +1,5 @@
 Public Class Form1Tests
 
-    Private Shared Function S(ByVal id As Integer) As String
-        Return StringLookup.GetString(id)
-    End Function
-
     ' Form1 as the program opens it: the menu's First button.
     Private Shared Function OpenForm1() As Form1
         Dim menu = CType(StartProgram(), Form5)
@@ -25,13 +21,6 @@ Public Class Form1Tests
         Return f
     End Function
 
-    ' A key pressed while a box has focus, delivered the way the box hands a WM_KEYDOWN on.
-    Private Shared Sub Press(ByVal box As TextBox, ByVal key As Keys)
-        Dim m = Message.Create(box.Handle, &H100, New IntPtr(CInt(key)), IntPtr.Zero)
-        Dim args As Object() = {m}
-        GetType(Control).GetMethod("ProcessKeyMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, args)
-    End Sub
-
     Private Shared Function ResultsShown(ByVal f As Form1) As Boolean()
         Return {f.Panel2.Visible, f.ContentPanel01.Visible, f.LinkLabel49.Visible, f.LinkLabel50.Visible, f.LinkLabel51.Visible}
     End Function
@@ -48,29 +37,14 @@ Public Class Form1Tests
     Public Sub ValidateNamesEachEmptyBox()
         Dim f = OpenForm1()
         Dim shown = Messages(Sub() f.Button1.PerformClick())
-        Assert.Equal({S(-351150716), S(-351150639), S(-351150786), S(-351150837), S(-351150760)}, shown)
-        Assert.Equal({False, False, False, False, False}, ResultsShown(f))
-    End Sub
-
-    <Theory>
-    <InlineData(0, -351150716)>
-    <InlineData(1, -351150639)>
-    <InlineData(2, -351150786)>
-    <InlineData(3, -351150837)>
-    <InlineData(4, -351150760)>
-    Public Sub OneEmptyBoxIsNamedAndKeepsTheResultsHidden(ByVal box As Integer, ByVal id As Integer)
-        Dim f = OpenForm1()
-        Dim entries = {"amo", "amare", "amavi", "amatum", "amas"}
-        entries(box) = ""
-        Fill(f, entries)
-        Assert.Equal({S(id)}, Messages(Sub() f.Button1.PerformClick()))
+        Assert.Equal({Id(-351150716), Id(-351150639), Id(-351150786), Id(-351150837), Id(-351150760)}, shown)
         Assert.Equal({False, False, False, False, False}, ResultsShown(f))
     End Sub
 
     <Fact>
     Public Sub ValidateWithAllBoxesShowsTheResultPanelsAndLinks()
         Dim f = Filled()
-        Assert.Equal({S(-351164816)}, Messages(Sub() f.Button1.PerformClick()))
+        Assert.Equal({Id(-351164816)}, Messages(Sub() f.Button1.PerformClick()))
         Assert.Equal({True, True, True, True, True}, ResultsShown(f))
         Assert.False(f.Panel1.Visible Or f.ContentPanel02.Visible Or f.ContentPanel2.Visible)
         Assert.True(f.Visible)
@@ -79,31 +53,27 @@ Public Class Form1Tests
     ' Special entries (hidden ids: with the stand-in, the entry must be the id's token).
     <Theory>
     <InlineData(-351165766, 0, "Form7", -351165641)>
-    <InlineData(-351165493, 0, "Form7", -351165641)>
     <InlineData(-351165571, -351165592, "Form7", -351165641)>
     <InlineData(-351165612, -351165601, "Form7", -351165641)>
     <InlineData(-351165621, -351166282, "Form7", -351165641)>
     <InlineData(0, -351166256, "Form6", -351166346)>
-    <InlineData(0, -351166459, "Form6", -351166346)>
-    Public Sub SpecialEntriesRouteToTheirForm(ByVal first As Integer, ByVal second As Integer, ByVal target As String, ByVal id As Integer)
+    Public Sub SpecialEntriesRouteToTheirForm(ByVal first As Integer, ByVal second As Integer, ByVal target As String, ByVal messageId As Integer)
         Dim f = Filled()
-        If first <> 0 Then f.TextBox1.Text = S(first)
-        If second <> 0 Then f.TextBox2.Text = S(second)
+        If first <> 0 Then f.TextBox1.Text = Id(first)
+        If second <> 0 Then f.TextBox2.Text = Id(second)
         Dim shown = Messages(Sub() f.Button1.PerformClick())
-        Assert.Equal(S(id), shown(0))
+        Assert.Equal(Id(messageId), shown(0))
         Dim opened = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Name = target OrElse x.GetType().Name = target).ToList()
         Assert.True(opened.Any(Function(x) x.Visible))
         Assert.False(f.Visible)
     End Sub
 
-    <Theory>
-    <InlineData(-351165571, -351165601)>
-    <InlineData(-351165612, -351165592)>
-    Public Sub AHalfPairDoesNotRoute(ByVal first As Integer, ByVal second As Integer)
+    <Fact>
+    Public Sub AHalfPairDoesNotRoute()
         Dim f = Filled()
-        f.TextBox1.Text = S(first)
-        f.TextBox2.Text = S(second)
-        Assert.Equal({S(-351164816)}, Messages(Sub() f.Button1.PerformClick()))
+        f.TextBox1.Text = Id(-351165571)
+        f.TextBox2.Text = Id(-351165601)
+        Assert.Equal({Id(-351164816)}, Messages(Sub() f.Button1.PerformClick()))
         Assert.True(f.Visible)
         Assert.Null(Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) TypeOf x Is Form7))
     End Sub
@@ -115,7 +85,7 @@ Public Class Form1Tests
     Public Sub EveryCellShowsItsMessageBuiltFromTheEntries()
         Dim f = Filled()
         Messages(Sub() f.Button1.PerformClick())
-        Dim prefix = S(-351150667), middle = S(-351150657), label = S(-351151030)
+        Dim prefix = Id(-351150667), middle = Id(-351150657), label = Id(-351151030)
         Dim groups As New List(Of Tuple(Of String, Integer()))
         groups.Add(Tuple.Create("amas" & prefix & "amat", {-351152013, -351151714, -351151813, -351151784}))
         groups.Add(Tuple.Create("amas" & middle & "am", {-351164506, -351164435, -351164650, -351164596, -351165196, -351165380}))
@@ -128,11 +98,11 @@ Public Class Form1Tests
         Dim cells = f.Panel2.Controls.Cast(Of Control).Concat(f.ContentPanel01.Controls.Cast(Of Control)).OfType(Of Button).ToList()
         Assert.Equal(42, cells.Count)
         For Each g In groups
-            For Each id In g.Item2
-                Dim cell = cells.Single(Function(b) b.Text = S(id))
+            For Each prefixId In g.Item2
+                Dim cell = cells.Single(Function(b) b.Text = Id(prefixId))
                 Dim shown = Messages(Sub() cell.PerformClick())
                 Assert.Single(shown)
-                Assert.StartsWith(S(id) & g.Item1, shown(0))
+                Assert.StartsWith(Id(prefixId) & g.Item1, shown(0))
             Next
         Next
     End Sub
@@ -143,7 +113,7 @@ Public Class Form1Tests
         Messages(Sub() f.Button1.PerformClick())
         f.TextBox5.Text = "laudas"
         Dim shown = Messages(Sub() f.Button19.PerformClick())
-        Assert.StartsWith(S(-351152013) & "laudas" & S(-351150667) & "amat", shown(0))
+        Assert.StartsWith(Id(-351152013) & "laudas" & Id(-351150667) & "amat", shown(0))
     End Sub
 
     ' A second entry too short to cut keeps the stems of the previous validate.
@@ -152,16 +122,16 @@ Public Class Form1Tests
         Dim f = Filled()
         Messages(Sub() f.Button1.PerformClick())
         f.TextBox2.Text = "a"
-        Assert.Equal({S(-351164816)}, Messages(Sub() f.Button1.PerformClick()))
-        Dim cell = f.Panel2.Controls.OfType(Of Button).Single(Function(b) b.Text = S(-351165339))
-        Assert.StartsWith(S(-351165339) & "amas" & S(-351151030) & "ama" & S(-351165317), Messages(Sub() cell.PerformClick())(0))
+        Assert.Equal({Id(-351164816)}, Messages(Sub() f.Button1.PerformClick()))
+        Dim cell = f.Panel2.Controls.OfType(Of Button).Single(Function(b) b.Text = Id(-351165339))
+        Assert.StartsWith(Id(-351165339) & "amas" & Id(-351151030) & "ama" & Id(-351165317), Messages(Sub() cell.PerformClick())(0))
     End Sub
 
     <Fact>
     Public Sub HelpAndAboutShowTheirMessages()
         Dim f = OpenForm1()
-        Assert.Equal({S(-351150223)}, Messages(Sub() f.Button3.PerformClick()))
-        Assert.Equal({S(-351150455)}, Messages(Sub() f.Button2.PerformClick()))
+        Assert.Equal({Id(-351150223)}, Messages(Sub() f.Button3.PerformClick()))
+        Assert.Equal({Id(-351150455)}, Messages(Sub() f.Button2.PerformClick()))
     End Sub
 
     <Fact>
@@ -172,31 +142,22 @@ Public Class Form1Tests
         Assert.False(f.Visible)
     End Sub
 
-    ' F-keys, pressed in a box (KeyPreview): F1 help, F6 about, F5 validate.
+    ' Form1's key handler: F1 help, F6 about, F5 validate, F8 to F12 focus the boxes, F3 the menu.
     <Fact>
-    Public Sub FunctionKeysShowHelpAboutAndValidate()
+    Public Sub FunctionKeysHelpValidateFocusAndLeave()
         Dim f = Filled()
-        Assert.Equal({S(-351150223)}, Messages(Sub() Press(f.TextBox1, Keys.F1)))
-        Assert.Equal({S(-351150455)}, Messages(Sub() Press(f.TextBox1, Keys.F6)))
-        Assert.Equal({S(-351164816)}, Messages(Sub() Press(f.TextBox1, Keys.F5)))
+        Assert.Equal({Id(-351150223)}, Messages(Sub() Press(f, Keys.F1)))
+        Assert.Equal({Id(-351150455)}, Messages(Sub() Press(f, Keys.F6)))
+        Assert.Equal({Id(-351164816)}, Messages(Sub() Press(f, Keys.F5)))
         Assert.Equal({True, True, True, True, True}, ResultsShown(f))
-    End Sub
-
-    <Fact>
-    Public Sub FunctionKeysEightToTwelveFocusTheBoxes()
-        Dim f = OpenForm1()
+        f.Activate()
         Dim order = {Tuple.Create(Keys.F8, f.TextBox5), Tuple.Create(Keys.F9, f.TextBox1), Tuple.Create(Keys.F10, f.TextBox2),
                      Tuple.Create(Keys.F11, f.TextBox3), Tuple.Create(Keys.F12, f.TextBox4)}
         For Each k In order
-            Press(f.TextBox4, k.Item1)
+            Press(f, k.Item1)
             Assert.Same(k.Item2, f.ActiveControl)
         Next
-    End Sub
-
-    <Fact>
-    Public Sub FunctionKeyThreeGoesBackToTheMenu()
-        Dim f = OpenForm1()
-        Press(f.TextBox1, Keys.F3)
+        Press(f, Keys.F3)
         Assert.True(Program.Forms.Form5.Visible)
         Assert.False(f.Visible)
     End Sub

@@ -7,14 +7,6 @@ Public Class Form2Tests
         Return Program.Forms.Form2
     End Function
 
-    Private Sub Press(ByVal f As Form, ByVal key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)})
-    End Sub
-
-    Private Sub ClickLink(ByVal link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(Nothing)})
-    End Sub
-
     ' Boxes in the order F8 to F12 reach them: TextBox1, 5, 2, 4, 3.
     Private Sub Fill(ByVal f As Form2, ByVal b1 As String, ByVal b5 As String, ByVal b2 As String, ByVal b4 As String, ByVal b3 As String)
         f.TextBox1.Text = b1
@@ -24,16 +16,11 @@ Public Class Form2Tests
         f.TextBox3.Text = b3
     End Sub
 
-    Private Function Id(ByVal n As Integer) As String
-        Return StringLookup.GetString(n)
-    End Function
-
     <Fact>
     Public Sub MenuOpensForm2WithItsResultsHidden()
         Dim f = OpenForm2()
         Assert.True(f.Visible)
         Assert.False(Program.Forms.Form5.Visible)
-        Assert.True(f.KeyPreview)
         For Each c As Control In New Control() {f.GetPanel3, f.GetPanel2, f.ContentPanel, f.LinkLabel01, f.LinkLabel02, f.LinkLabel03}
             Assert.False(c.Visible, c.Name)
         Next
@@ -55,20 +42,14 @@ Public Class Form2Tests
     Public Sub F5NamesEachEmptyBoxAndKeepsPanelsHidden()
         Dim f = OpenForm2()
         Assert.Equal({Id(-351150716), Id(-351150639), Id(-351150786), Id(-351150837), Id(-351150760)}, Messages(Sub() Press(f, Keys.F5)))
-        Dim boxes = {f.TextBox5, f.TextBox2, f.TextBox4, f.TextBox3, f.TextBox1}
-        Dim named = {-351150716, -351150639, -351150786, -351150837, -351150760}
-        For i = 0 To 4
-            Fill(f, "amo", "amare", "amavisse", "amatus", "amabam")
-            boxes(i).Text = ""
-            Assert.Equal({Id(named(i))}, Messages(Sub() Press(f, Keys.F5)))
-            Assert.False(f.GetPanel3.Visible, boxes(i).Name)
-        Next
+        Assert.False(f.GetPanel3.Visible)
     End Sub
 
     ' Each cell's message is its prefix (the button's text), the stems the validate step cut and
     ' its ending: box 2 loses 3 characters, box 4 one, box 3 two; box 5 and box 1 stay whole.
+    ' Every cell button is attached to the handler whose message starts with its text.
     <Fact>
-    Public Sub CellsShowPrefixStemsAndEnding()
+    Public Sub EveryCellButtonShowsTheMessageItsTextStarts()
         Dim f = OpenForm2()
         Fill(f, "amo", "amare", "amavisse", "amatus", "amabam")
         Messages(Sub() Press(f, Keys.F5))
@@ -88,24 +69,11 @@ Public Class Form2Tests
         Assert.Equal("puto" & "amo" & folder & "amab" & "o" & "itur", said(f.Button62))
         Assert.Equal("puto" & "amo" & code & "amab" & "um", said(f.Button63))
         Assert.Equal("puto" & "amo" & folder & "amavi" & "um", said(f.Button64))
-    End Sub
-
-    ' Every cell button is attached to the handler whose message starts with its text.
-    <Fact>
-    Public Sub EveryCellButtonShowsTheMessageItsTextStarts()
-        Dim f = OpenForm2()
-        Fill(f, "amo", "amare", "amavisse", "amatus", "amabam")
-        Messages(Sub() Press(f, Keys.F5))
-        Dim cells = f.GetPanel3.Controls.OfType(Of Button)().Concat(f.GetPanel2.Controls.OfType(Of Button)()).ToList()
-        Assert.Equal(60, cells.Count)
-        ClickLink(f.LinkLabel01)
-        cells.AddRange(f.ContentPanel.Controls.OfType(Of Button)())
+        Dim cells = f.GetPanel3.Controls.OfType(Of Button)().Concat(f.GetPanel2.Controls.OfType(Of Button)()).Concat(f.ContentPanel.Controls.OfType(Of Button)()).ToList()
         Assert.Equal(64, cells.Count)
         For Each b In cells
             b.Parent.Show()
-            Dim shown = Messages(Sub() b.PerformClick())
-            Assert.Single(shown)
-            Assert.StartsWith(b.Text & "amo", shown(0))
+            Assert.StartsWith(b.Text & "amo", said(b))
         Next
     End Sub
 

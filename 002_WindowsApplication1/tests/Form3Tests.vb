@@ -1,10 +1,6 @@
 ' Form3, the conjugation form that the menu's Second button opens, driven as the program joins it.
 Public Class Form3Tests
 
-    Private Shared Function S(ByVal id As Integer) As String
-        Return StringLookup.GetString(id)
-    End Function
-
     Private Shared Function OpenForm3() As Form3
         Dim menu = CType(StartProgram(), Form5)
         menu.SecondButton.PerformClick()
@@ -31,18 +27,6 @@ Public Class Form3Tests
         Return Messages(Sub() b.PerformClick())
     End Function
 
-    Private Shared Sub ClickLink(ByVal link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-    End Sub
-
-    ' A key pressed in an entry box; it reaches the form's KeyDown only through KeyPreview.
-    Private Shared Function Press(ByVal f As Form3, ByVal key As Keys) As List(Of String)
-        Dim box = f.GetTextBox04
-        Dim m = Message.Create(box.Handle, &H100, New IntPtr(CInt(key)), IntPtr.Zero)
-        Dim preview = GetType(Control).GetMethod("ProcessKeyPreview", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Return Messages(Sub() preview.Invoke(box, New Object() {m}))
-    End Function
-
     Private Shared Function IsOpen(ByVal f As Form) As Boolean
         Return Application.OpenForms.Cast(Of Form).Contains(f)
     End Function
@@ -66,7 +50,7 @@ Public Class Form3Tests
     Public Sub ValidateWithAllEntriesShowsTheFirstViewAndTheViewLinks()
         Dim f = OpenForm3()
         Fill(f, "amo", "amare", "amavi", "amatum", "ama")
-        Assert.Equal({S(-351164816)}, Click(f.Button1))
+        Assert.Equal({Id(-351164816)}, Click(f.Button1))
         AssertFirstViewShown(f)
         Assert.True(f.GetLinkLabel1.Visible And f.GetLinkLabel2.Visible And f.GetLinkLabel3.Visible)
     End Sub
@@ -82,7 +66,7 @@ Public Class Form3Tests
         Dim entries = New String() {"amo", "amare", "amavi", "amatum", "ama"}
         entries(empty) = ""
         Fill(f, entries(0), entries(1), entries(2), entries(3), entries(4))
-        Assert.Equal({S(message)}, Click(f.Button1))
+        Assert.Equal({Id(message)}, Click(f.Button1))
         Assert.False(f.GetPanel01.Visible Or f.GetLinkLabel1.Visible)
     End Sub
 
@@ -96,53 +80,45 @@ Public Class Form3Tests
     <InlineData(-351165571, 0, False)>
     Public Sub SpecialEntriesRouteToTheSpecialVerbsForm(ByVal first As Integer, ByVal second As Integer, ByVal routes As Boolean)
         Dim f = OpenForm3()
-        Fill(f, S(first), If(second = 0, "amare", S(second)), "amavi", "amatum", "ama")
+        Fill(f, Id(first), If(second = 0, "amare", Id(second)), "amavi", "amatum", "ama")
         Dim shown = Click(f.Button1)
-        Assert.Equal(routes, shown.Contains(S(-351165641)))
+        Assert.Equal(routes, shown.Contains(Id(-351165641)))
         Assert.Equal(routes, IsOpen(Program.Forms.Form7))
         Assert.Equal(Not routes, IsOpen(f))
     End Sub
 
     ' Cells in each of the four handler files join their prefix, box 1 as the validate step leaves
-    ' it, the shared stem piece and their ending.
+    ' it, the stem piece and their ending. Box 2 loses three letters, box 5 one, box 3 two; box 4
+    ' is kept whole. ItemName is right on the first validation.
     <Fact>
     Public Sub CellsJoinPrefixEntryStemPieceAndEnding()
         Dim f = OpenFilledAndValidated()
-        Dim piece = S(-351151030)
-        Assert.Equal({S(-351165339) & "ama" & piece & "am" & S(-351165317)}, Click(f.Button31))
+        Dim piece = Id(-351151030), detail = Id(-351150667)
+        Assert.Equal({Id(-351165339) & "ama" & piece & "am" & Id(-351165317)}, Click(f.Button31))
+        Assert.Equal({Id(-351152979) & "ama" & detail & "amat" & Id(-351152988) & Id(-351152967)}, Click(f.Button7))
+        Assert.Equal({Id(-351163808) & "ama" & piece & "amav" & Id(-351163787)}, Click(f.Button37))
+        Assert.Equal({Id(-351153436) & "ama" & detail & "amo" & Id(-351153412)}, Click(f.Button57))
         ClickLink(f.GetLinkLabel2)
-        Assert.Equal({S(-351156845) & "ama" & piece & "am" & S(-351181219)}, Click(f.Button148))
-        Assert.Equal({S(-351163434) & "ama" & piece & "amav" & S(-351155114)}, Click(f.Button72))
+        Assert.Equal({Id(-351162761) & "ama" & piece & "am" & Id(-351181047)}, Click(f.Button118))
+        Assert.Equal({Id(-351156845) & "ama" & piece & "am" & Id(-351181219)}, Click(f.Button148))
+        Assert.Equal({Id(-351163434) & "ama" & piece & "amav" & Id(-351155114)}, Click(f.Button72))
         ClickLink(f.GetLinkLabel1)
         Assert.Equal({"Conjugation: ama" & piece & "amat" & "ending"}, Click(f.button189))
-    End Sub
-
-    ' Box 2 loses three letters, box 5 one, box 3 two; box 4 is kept whole. ItemName is right on
-    ' the first validation.
-    <Fact>
-    Public Sub EachEntryIsCutToItsStem()
-        Dim f = OpenFilledAndValidated()
-        Dim detail = S(-351150667)
-        Assert.Equal({S(-351152979) & "ama" & detail & "amat" & S(-351152988) & S(-351152967)}, Click(f.Button7))
-        Assert.Equal({S(-351163808) & "ama" & S(-351151030) & "amav" & S(-351163787)}, Click(f.Button37))
-        Assert.Equal({S(-351153436) & "ama" & detail & "amo" & S(-351153412)}, Click(f.Button57))
-        ClickLink(f.GetLinkLabel2)
-        Assert.Equal({S(-351162761) & "ama" & S(-351151030) & "am" & S(-351181047)}, Click(f.Button118))
     End Sub
 
     <Fact>
     Public Sub ModeCellsFollowTheModeLinks()
         Dim f = OpenFilledAndValidated()
-        Dim price = S(-351150704)
+        Dim price = Id(-351150704)
         ClickLink(f.GetLinkLabel1)
         Assert.Empty(Click(f.button176))
         ClickLink(f.GetSecondLinkLabel)
         Assert.False(f.GetSecondLinkLabel.Visible)
-        Assert.Equal({S(-351159795) & "ama" & price & "am" & S(-351151015)}, Click(f.button176))
+        Assert.Equal({Id(-351159795) & "ama" & price & "am" & Id(-351151015)}, Click(f.button176))
         Assert.Equal({"Conjugation: ama" & price & "am" & "root"}, Click(f.button181))
         ClickLink(f.GetStatusLinkLabel64)
         Assert.True(f.GetSecondLinkLabel.Visible And Not f.GetStatusLinkLabel64.Visible)
-        Assert.Equal({S(-351159388) & "ama" & price & S(-351159368) & "amare"}, Click(f.button176))
+        Assert.Equal({Id(-351159388) & "ama" & price & Id(-351159368) & "amare"}, Click(f.button176))
         Assert.Equal({"Conjugation: ama" & price & "person" & "amat" & "tense"}, Click(f.button181))
     End Sub
 
@@ -155,7 +131,7 @@ Public Class Form3Tests
         Fill(f, "amo", second, "amavi", "amatum", "ama")
         Click(f.Button1)
         ClickLink(f.GetLinkLabel2)
-        Assert.Equal({S(-351156360) & "ama" & S(-351150657) & stem & S(ending)}, Click(f.Button143))
+        Assert.Equal({Id(-351156360) & "ama" & Id(-351150657) & stem & Id(ending)}, Click(f.Button143))
     End Sub
 
     <Fact>
@@ -175,8 +151,8 @@ Public Class Form3Tests
     <Fact>
     Public Sub HelpAndAboutButtonsShowTheirMessages()
         Dim f = OpenForm3()
-        Assert.Equal({S(-351150455)}, Click(f.Button2))
-        Assert.Equal({S(-351150223)}, Click(f.Button3))
+        Assert.Equal({Id(-351150455)}, Click(f.Button2))
+        Assert.Equal({Id(-351150223)}, Click(f.Button3))
     End Sub
 
     <Fact>
@@ -190,16 +166,16 @@ Public Class Form3Tests
     <Fact>
     Public Sub InformationKeysShowTheirMessages()
         Dim f = OpenForm3()
-        Assert.StartsWith("This is a conjugator", Assert.Single(Press(f, Keys.F1)))
-        Assert.StartsWith("made by", Assert.Single(Press(f, Keys.F6)))
-        Assert.StartsWith("This program", Assert.Single(Press(f, Keys.F7)))
+        Assert.StartsWith("This is a conjugator", Assert.Single(Messages(Sub() Press(f, Keys.F1))))
+        Assert.StartsWith("made by", Assert.Single(Messages(Sub() Press(f, Keys.F6))))
+        Assert.StartsWith("This program", Assert.Single(Messages(Sub() Press(f, Keys.F7))))
     End Sub
 
     <Fact>
     Public Sub F5Validates()
         Dim f = OpenForm3()
         Fill(f, "amo", "amare", "amavi", "amatum", "ama")
-        Assert.Equal({S(-351164816)}, Press(f, Keys.F5))
+        Assert.Equal({Id(-351164816)}, Messages(Sub() Press(f, Keys.F5)))
         AssertFirstViewShown(f)
     End Sub
 

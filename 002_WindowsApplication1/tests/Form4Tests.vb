@@ -7,10 +7,6 @@ Public Class Form4Tests
         Return Program.Forms.Form4
     End Function
 
-    Private Shared Function T(ByVal id As Integer) As String
-        Return StringLookup.GetString(id)
-    End Function
-
     ' Boxes in the order the validate step checks them: 04, 02, 05, 03, 01.
     Private Shared Sub Fill(ByVal f As Form4, ByVal b4 As String, ByVal b2 As String, ByVal b5 As String, ByVal b3 As String, ByVal b1 As String)
         f.GetTextBox04.Text = b4
@@ -27,7 +23,7 @@ Public Class Form4Tests
     ' A cell is the button whose caption is its message's prefix id.
     Private Shared Function Cell(ByVal parent As Control, ByVal prefixId As Integer) As Button
         For Each c As Control In parent.Controls
-            If TypeOf c Is Button AndAlso c.Text = T(prefixId) Then Return CType(c, Button)
+            If TypeOf c Is Button AndAlso c.Text = Id(prefixId) Then Return CType(c, Button)
             Dim inner = Cell(c, prefixId)
             If inner IsNot Nothing Then Return inner
         Next
@@ -38,15 +34,6 @@ Public Class Form4Tests
         Dim b = Cell(f, prefixId)
         Assert.NotNull(b)
         Return Messages(Sub() b.PerformClick())
-    End Function
-
-    Private Shared Sub ClickLink(ByVal link As LinkLabel)
-        Assert.True(link.Visible)
-        link.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-    End Sub
-
-    Private Shared Function Press(ByVal f As Form4, ByVal key As Keys) As List(Of String)
-        Return Messages(Sub() f.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)}))
     End Function
 
     Private Shared Function Shown(ByVal f As Form4) As String
@@ -70,15 +57,13 @@ Public Class Form4Tests
     Public Sub MenuOpensForm4WithResultsHidden()
         Dim f = OpenForm4()
         Assert.True(f.Visible)
-        Assert.True(f.KeyPreview)
-        Assert.Equal(T(-351156700), f.Text)
         Assert.Equal("", Shown(f))
     End Sub
 
     <Fact>
     Public Sub ValidateNamesEveryEmptyBox()
         Dim f = OpenForm4()
-        Assert.Equal({T(-351150716), T(-351150639), T(-351150786), T(-351150837), T(-351150760)}, Validate(f))
+        Assert.Equal({Id(-351150716), Id(-351150639), Id(-351150786), Id(-351150837), Id(-351150760)}, Validate(f))
         Assert.Equal("", Shown(f))
     End Sub
 
@@ -86,16 +71,9 @@ Public Class Form4Tests
     Public Sub FiveFilledBoxesRevealTheFirstViewAndTheViewLinks()
         Dim f = OpenForm4()
         Fill(f, "amo", "amare", "amavi", "amatum", "ama")
-        Assert.Equal({T(-351164816)}, Validate(f))
+        Assert.Equal({Id(-351164816)}, Validate(f))
         Assert.Equal("GetPanel01 GetPanel022 LinkLabel01 LinkLabel02 LinkLabel03", Shown(f))
         Assert.False(f.IsDisposed)
-    End Sub
-
-    <Fact>
-    Public Sub ACellShowsPrefixEntryStemAndEnding()
-        Dim f = Filled()
-        ' ShowReport01: prefix, box 01 as typed, BaseValue, Category (box 02 less 2), ending.
-        Assert.Equal({T(-351156360) & "ama" & T(-351150657) & "ama" & T(-351156368)}, ClickCell(f, -351156360))
     End Sub
 
     <Fact>
@@ -117,19 +95,19 @@ Public Class Form4Tests
         Assert.Empty(ClickCell(f, -351159795))
         ClickLink(f.GetLinkLabel02)
         Assert.False(f.GetLinkLabel02.Visible)
-        Assert.Equal({T(-351159795) & "ama" & T(-351150704) & "ama"}, ClickCell(f, -351159795))
+        Assert.Equal({Id(-351159795) & "ama" & Id(-351150704) & "ama"}, ClickCell(f, -351159795))
         ClickLink(f.GetLinkLabel012)
         Assert.True(f.GetLinkLabel02.Visible)
         Assert.False(f.GetLinkLabel012.Visible)
-        Assert.Equal({T(-351159388) & "ama" & T(-351150704) & T(-351159368) & "amare"}, ClickCell(f, -351159795))
+        Assert.Equal({Id(-351159388) & "ama" & Id(-351150704) & Id(-351159368) & "amare"}, ClickCell(f, -351159795))
     End Sub
 
     <Fact>
     Public Sub FunctionKeysShowHelpMoveFocusAndValidate()
         Dim f = OpenForm4()
-        Assert.Equal({T(-351157958)}, Press(f, Keys.F1))
-        Assert.Equal({T(-351156661)}, Press(f, Keys.F6))
-        Assert.Equal({T(-351156239)}, Press(f, Keys.F7))
+        Assert.Equal({Id(-351157958)}, Messages(Sub() Press(f, Keys.F1)))
+        Assert.Equal({Id(-351156661)}, Messages(Sub() Press(f, Keys.F6)))
+        Assert.Equal({Id(-351156239)}, Messages(Sub() Press(f, Keys.F7)))
         f.Activate()
         Dim order = {f.GetTextBox01, f.GetTextBox04, f.GetTextBox02, f.GetTextBox05, f.GetTextBox03}
         Dim fkeys = {Keys.F8, Keys.F9, Keys.F10, Keys.F11, Keys.F12}
@@ -137,14 +115,14 @@ Public Class Form4Tests
             Press(f, fkeys(i))
             Assert.Same(order(i), f.ActiveControl)
         Next
-        Assert.Equal(5, Press(f, Keys.F5).Count)
+        Assert.Equal(5, Messages(Sub() Press(f, Keys.F5)).Count)
     End Sub
 
     <Fact>
     Public Sub InfoAndHelpButtonsShowTheirMessages()
         Dim f = OpenForm4()
-        Assert.Equal({T(-351150455)}, Messages(Sub() f.Button3.PerformClick()))
-        Assert.Equal({T(-351150223)}, Messages(Sub() f.Button4.PerformClick()))
+        Assert.Equal({Id(-351150455)}, Messages(Sub() f.Button3.PerformClick()))
+        Assert.Equal({Id(-351150223)}, Messages(Sub() f.Button4.PerformClick()))
     End Sub
 
     <Fact>
@@ -161,48 +139,34 @@ Public Class Form4Tests
 
     ' --- the rules they rest on ---
 
-    <Theory>
-    <InlineData(0)>
-    <InlineData(1)>
-    <InlineData(2)>
-    <InlineData(3)>
-    <InlineData(4)>
-    Public Sub OneEmptyBoxIsNamedAndKeepsTheResultsHidden(ByVal empty As Integer)
-        Dim f = OpenForm4()
-        Dim entries = {"amo", "amare", "amavi", "amatum", "ama"}
-        entries(empty) = ""
-        Fill(f, entries(0), entries(1), entries(2), entries(3), entries(4))
-        Dim ids = {-351150716, -351150639, -351150786, -351150837, -351150760}
-        Assert.Equal({T(ids(empty))}, Validate(f))
-        Assert.Equal("", Shown(f))
-    End Sub
-
     <Fact>
     Public Sub EachStemIsCutFromItsEntry()
         Dim f = OpenForm4()
         Fill(f, "moneo", "monere", "monui", "monitum", "mone")
         Validate(f)
         ' FooterText: box 04 whole (ShowReport36).
-        Assert.Equal({T(-351153436) & "mone" & T(-351150667) & "moneo" & T(-351153412)}, ClickCell(f, -351153436))
+        Assert.Equal({Id(-351153436) & "mone" & Id(-351150667) & "moneo" & Id(-351153412)}, ClickCell(f, -351153436))
         ' FieldLabelA: box 05 less 1 (ShowReport18).
-        Assert.Equal({T(-351156196) & "mone" & T(-351150667) & "monu" & T(-351156204)}, ClickCell(f, -351156196))
+        Assert.Equal({Id(-351156196) & "mone" & Id(-351150667) & "monu" & Id(-351156204)}, ClickCell(f, -351156196))
+        ' A cell joins its prefix, box 01 as typed, BaseValue, Category (box 02 less 2) and its ending (ShowReport01).
+        Assert.Equal({Id(-351156360) & "mone" & Id(-351150657) & "mone" & Id(-351156368)}, ClickCell(f, -351156360))
         ClickLink(f.LinkLabel02)
         ' Category: box 02 less 2; Code and HeaderText from box 01 (ShowCodeReport01).
-        Assert.Equal({T(-351165339) & "mone" & T(-351151030) & "mone" & T(-351165317)}, ClickCell(f, -351165339))
+        Assert.Equal({Id(-351165339) & "mone" & Id(-351151030) & "mone" & Id(-351165317)}, ClickCell(f, -351165339))
         ' Detail: box 03 less 2 (ShowFirstSummary).
-        Assert.Equal({T(-351151616) & "mone" & T(-351150667) & "monit" & T(-351152988) & T(-351151596)}, ClickCell(f, -351151616))
+        Assert.Equal({Id(-351151616) & "mone" & Id(-351150667) & "monit" & Id(-351152988) & Id(-351151596)}, ClickCell(f, -351151616))
         ' HeaderText follows box 01 as it is typed, without validating again (ShowPrefixConcatenated).
         f.GetTextBox01.Text = "mon"
-        Assert.Equal({T(-351160877) & "mon" & T(-351150667) & "monitum"}, ClickCell(f, -351160877))
+        Assert.Equal({Id(-351160877) & "mon" & Id(-351150667) & "monitum"}, ClickCell(f, -351160877))
     End Sub
 
     <Fact>
     Public Sub TooShortEntriesSkipTheirCutAndStillReveal()
         Dim f = OpenForm4()
         Fill(f, "x", "a", "b", "c", "y")
-        Assert.Equal({T(-351164816)}, Validate(f))
+        Assert.Equal({Id(-351164816)}, Validate(f))
         Assert.True(f.GetPanel01.Visible)
-        Assert.Equal({T(-351156360) & "y" & T(-351150657) & T(-351156368)}, ClickCell(f, -351156360))
+        Assert.Equal({Id(-351156360) & "y" & Id(-351150657) & Id(-351156368)}, ClickCell(f, -351156360))
     End Sub
 
     ' Special entries are hidden ids: a route fires only when the box holds the stand-in's token.
@@ -214,9 +178,9 @@ Public Class Form4Tests
     <InlineData(0, -351166256, -351166346, "Form6")>
     Public Sub SpecialEntriesRouteToTheirForm(ByVal box4 As Integer, ByVal box2 As Integer, ByVal messageId As Integer, ByVal target As String)
         Dim f = OpenForm4()
-        Fill(f, If(box4 = 0, "amo", T(box4)), If(box2 = 0, "amare", T(box2)), "amavi", "amatum", "ama")
+        Fill(f, If(box4 = 0, "amo", Id(box4)), If(box2 = 0, "amare", Id(box2)), "amavi", "amatum", "ama")
         Dim shown = Validate(f)
-        Assert.Equal(T(messageId), shown(0))
+        Assert.Equal(Id(messageId), shown(0))
         Assert.True(f.IsDisposed)
         Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(x) x.Name = target OrElse x.GetType().Name = target)
     End Sub

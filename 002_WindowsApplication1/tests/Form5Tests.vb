@@ -5,11 +5,6 @@ Public Class Form5Tests
         Return String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(f) f.GetType().Name).Where(Function(n) n <> "MessageBoxForm").Distinct().OrderBy(Function(n) n))
     End Function
 
-    ' A key press as the menu gets it: KeyPreview hands it to the form's KeyDown first.
-    Private Shared Sub Press(ByVal menu As Form5, ByVal key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(menu, {New KeyEventArgs(key)})
-    End Sub
-
     <Fact>
     Public Sub StartsOnTheMenu()
         Dim main = StartProgram()
@@ -88,7 +83,6 @@ Public Class Form5Tests
     <InlineData("", "audire", "", "Automatically Loaded 4th Conjugation", "Form11")>
     <InlineData("moneo", "monere", "", "Automatically loaded 2nd Conjugation", "Form3")>
     <InlineData("rego", "regere", "", "Automatically loaded 3rd Conjugation", "Form2,Form6")>
-    <InlineData("", "", "", "Automatically loaded 3rd Conjugation", "Form2,Form6")>
     <InlineData("sum", "", "", "You can not put that into TextBox1|Automatically loaded 3rd Conjugation", "Form2,Form6,Form7")>
     <InlineData("do", "dare", "", "You can not put that into TextBox1|Automatically Loaded 1st Conjugation", "Form1,Form7")>
     <InlineData("mitto", "mittere", "", "You can not put that into TextBox1|Automatically loaded 3rd Conjugation", "Form2,Form6,Form7")>

@@ -30,14 +30,6 @@ Public Class Form6Tests
         Return f
     End Function
 
-    Private Shared Sub Press(f As Form, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)})
-    End Sub
-
-    Private Shared Sub ClickLink(link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(New LinkLabel.Link())})
-    End Sub
-
     Private Shared Function OpenOf(name As String) As Form
         Return Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.GetType().Name = name AndAlso x.Visible)
     End Function

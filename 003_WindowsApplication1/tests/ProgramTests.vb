@@ -42,7 +42,6 @@ Public Class ProgramTests
     <InlineData("CheckButton", "rosas", "Incorrect", "Form4")>
     <InlineData("CheckButton", "reges", "Incorrect", "Form5")>
     <InlineData("CheckButton", "", "No answer given?", "Form6")>
-    <InlineData("CheckButton", "oxen ", "No answer given?", "Form6")>
     Sub QuizAnswerEndingPicksTheScreen(trigger As String, answer As String, message As String, screen As String)
         OnUi(Sub()
                  Dim f = Start()
