@@ -2079,12 +2079,15 @@ namespace adjfin
 			// option. Its work is plain assignments and Show/Hide calls, so whichever handler runs
 			// last sets the final state.
 			this.declension = g.ac(302670405);
+			// The sub-choice buttons are unchecked as well as hidden, so re-picking one after
+			// switching back raises CheckedChanged again. What their handlers do here is undone
+			// by the lines below.
+			this.RadioButton3.Checked = false;
+			this.RadioButton4.Checked = false;
+			this.RadioButton5.Checked = false;
 			// Cleared so a sub-choice left over from the other group can't steer the grid
 			// handlers. Each of them tests terminations only inside the second-group block.
 			this.terminations = string.Empty;
-			// The sub-choice buttons only hide here; any Checked state they hold stays. Re-picking
-			// the same sub-choice after switching back then raises no CheckedChanged, and
-			// terminations stays empty until another sub-choice is picked.
 			this.RadioButton3.Hide();
 			this.RadioButton4.Hide();
 			this.RadioButton5.Hide();

@@ -97,6 +97,7 @@ namespace adjfinTests
 		[InlineData("RadioButton2 RadioButton4", "RadioButton3 RadioButton4 RadioButton5 TextBox1 TextBox2 Label1 Label2")]
 		[InlineData("RadioButton2 RadioButton5", "RadioButton3 RadioButton4 RadioButton5 TextBox1 TextBox2 TextBox3 Label1 Label2 Label3")]
 		[InlineData("RadioButton2 RadioButton3 RadioButton1", "TextBox1 TextBox2 TextBox3 Label4 Label5 Label6")]
+		[InlineData("RadioButton2 RadioButton3 RadioButton1 RadioButton2 RadioButton3", "RadioButton3 RadioButton4 RadioButton5 TextBox1 TextBox2 Label7 Label8")]
 		public void ChoiceShowsItsBoxesAndCaptions(string radios, string shown)
 		{
 			this.Choose(radios.Split(' '));
