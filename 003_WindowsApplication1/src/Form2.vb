@@ -93,10 +93,9 @@ Public Class Form2
                 fb1 = AnswerInput2.Text
                 fb2 = AnswerInput2.Text & "ae"
             End If
-            ' This drops the last character of CodeInput2, so "abc" gives "ab". CodeInput2 must
-            ' not be empty here. If it is, ml is 0 and Left gets a length of -1, which raises an
-            ' ArgumentException.
-            ecc = Microsoft.VisualBasic.Left(CodeInput2.Text, ml - 1)
+            ' This drops the last character of CodeInput2, so "abc" gives "ab". Math.Max keeps the
+            ' count at zero for an empty CodeInput2, because Left rejects a negative length.
+            ecc = Microsoft.VisualBasic.Left(CodeInput2.Text, Math.Max(ml - 1, 0))
             ea = NameInput.Text
             typeend1 = "ae"
             typeend2 = "F"
@@ -113,7 +112,7 @@ Public Class Form2
                 fb2 = AnswerInput2.Text & "ae"
             End If
             ea = NameInput.Text
-            ecc = Microsoft.VisualBasic.Left(CodeInput2.Text, ml - 1)
+            ecc = Microsoft.VisualBasic.Left(CodeInput2.Text, Math.Max(ml - 1, 0))
             typeend1 = "ae"
             typeend2 = "F"
             fct = "f"
@@ -134,7 +133,7 @@ Public Class Form2
             ecc = Microsoft.VisualBasic.Left(NameInput.Text, ml - 2)
             ea = NameInput.Text
             typeend1 = "ae"
-            typeend2 = "F"
+            typeend2 = "M"
             fct = "f"
         End If
         'M1
@@ -160,33 +159,35 @@ Public Class Form2
         If NameInput.Text = "" Then
             MsgBox("Please enter in the nominal singular ending", MsgBoxStyle.Critical, "ALD")
         End If
-        ' This shows the same text as the NameInput check above, so the user cannot tell which box
-        ' is empty.
         If CodeInput2.Text = "" Then
-            MsgBox("Please enter in the nominal singular ending", MsgBoxStyle.Critical, "ALD")
+            MsgBox("Please enter in the nominal", MsgBoxStyle.Critical, "ALD")
         End If
         If AnswerInput2.Text = "" Then
             MsgBox("Please enter in the type of the ending", MsgBoxStyle.Critical, "ALD")
         End If
         ' Only one of these redirects can run, because they form one ElseIf chain. Each one shows
-        ' the target form before closing this one. Close does not leave this handler, so the check
-        ' below still runs afterwards.
+        ' the target form before closing this one, then leaves this handler, so the check below
+        ' does not run.
         If Microsoft.VisualBasic.Right(CodeInput2.Text, 4) = "bb/u" Then
             MsgBox("Programatical Error not reaching out to... in this case form 1 i and form 2 u." & vbCrLf & vbCrLf & "In further enhancements customized codes will be created for accomedating these points.", MsgBoxStyle.Critical, "ALD")
             Form5.Show()
             Me.Close()
+            Exit Sub
         ElseIf Microsoft.VisualBasic.Right(CodeInput2.Text, 3) = "e/u" Then
             MsgBox("Programatical Error not putting together 1 + 2 at the place of i and u. In this case form 1 e and form 2 a.", MsgBoxStyle.Critical, "ALD")
             Form3.Show()
             Me.Close()
+            Exit Sub
         ElseIf Microsoft.VisualBasic.Right(CodeInput2.Text, 4) = "T3/o" Then
             MsgBox("Programatical Error in that there is no ending phrase accomplished by itself in programaticalism. In this case a + o.", MsgBoxStyle.Critical, "ALD")
             Form8.Show()
             Me.Close()
+            Exit Sub
         ElseIf Microsoft.VisualBasic.Right(CodeInput2.Text, 7) = "os/ei/e" Then
             MsgBox("Programatical Error in idea that E + U = anything." & vbCrLf & "If they as is mentioned in the CLI meet themselves they will create a toknan hyre (and? And Hi/Hy?) The life half of the illusion the toknan and then they will create another toknan and at least in the code that is the sign the sign um. Inversion idea of clarification (S) is only when the halves are going down hill after meeting. This is the computer is the man and the machine meet halfway but it is anything but hyre. Hyre is coming home together though at the end (in reference to maleism and femaleism). . inversions in the user code 1 to the -un -e declension and user code 6 (retard) -ignis -ig nominal singular ends. Examples follow 'egunDEP.exe /-un/-ig.     ", MsgBoxStyle.Critical, "ALD")
             Form4.Show()
             Me.Close()
+            Exit Sub
         End If
         ' Every operand of And is evaluated. Each one is a plain Text comparison, so switching to
         ' AndAlso would not change the outcome. The panel is hidden only when all three boxes hold

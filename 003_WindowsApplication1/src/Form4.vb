@@ -90,7 +90,7 @@ Public Class Form4
         ' and the stem plus ending, so it appears as a line in each result.
         NounEss = "Basic Information Recap:" & vbCrLf
         If Microsoft.VisualBasic.Right(TextBox1.Text, 2) = "or" Then
-            ' x stays in the field after this method ends, and the "r" block below overwrites it.
+            ' x stays in the field after this method ends.
             x = Len(TextBox1.Text)
             If Microsoft.VisualBasic.Right(TextBox3.Text, 1) = "a" Then
                 NewString2 = TextBox3.Text
@@ -111,9 +111,8 @@ Public Class Form4
             DdeclineEss = TextBox1.Text
             DoingThis = "Yes"
         End If
-        ' A first word ending in "or" also ends in "r", so this block runs after the one above.
-        ' Its values for ConjugateAN, DdeclineEss and DoingThis are the ones that remain.
-        If Microsoft.VisualBasic.Right(TextBox1.Text, 1) = "r" Then
+        ' A first word ending in "or" is left to the block above, so its values remain.
+        If Microsoft.VisualBasic.Right(TextBox1.Text, 1) = "r" And Microsoft.VisualBasic.Right(TextBox1.Text, 2) <> "or" Then
             x = Len(TextBox1.Text)
             If Microsoft.VisualBasic.Right(TextBox3.Text, 1) = "a" Then
                 NewString2 = TextBox3.Text
@@ -143,28 +142,33 @@ Public Class Form4
         If TextBox3.Text = String.Empty Then
             MsgBox("Make sure to have something on the Third Word Box?", MsgBoxStyle.Critical, "Album The Noun (3rd Declension)")
         End If
-        ' Only the first matching ending is acted on. Me.Close does not leave this method, so the
-        ' check at the end still runs after another form is shown.
+        ' Only the first matching ending is acted on. Each one leaves this method after another
+        ' form is shown, so the check at the end does not run.
         If Microsoft.VisualBasic.Right(TextBox2.Text, 2) = "us" Then
             MsgBox("You have created a Masculine Noun, that you can't use here.", MsgBoxStyle.Critical, "Album The Noun (3rd Declension)")
             My.Forms.MasculineNounForm.Show()
             Me.Close()
+            Exit Sub
         ElseIf Microsoft.VisualBasic.Right(TextBox2.Text, 2) = "en" Then
             MsgBox("You have created a Feminine Noun, that you can't use here.", MsgBoxStyle.Critical, "Album The Noun (3rd Declension)")
             My.Forms.FeminineNounForm.Show()
             Me.Close()
+            Exit Sub
         ElseIf Microsoft.VisualBasic.Right(TextBox2.Text, 1) = "a" Then
             MsgBox("You have created a 1st Declension Noun, that you can't use here.", MsgBoxStyle.Critical, "Album The Noun (3rd Declension)")
             My.Forms.Form3.Show()
             Me.Close()
+            Exit Sub
         ElseIf Microsoft.VisualBasic.Right(TextBox2.Text, 2) = "ae" Then
             MsgBox("You have created a 1st Declension Noun, that you can't use here.", MsgBoxStyle.Critical, "Album The Noun (3rd Declension)")
             My.Forms.Form3.Show()
             Me.Close()
+            Exit Sub
         ElseIf Microsoft.VisualBasic.Right(TextBox2.Text, 2) = "um" Then
             MsgBox("You have created a N. Neuter Noun, that you can't use here.", MsgBoxStyle.Critical, "Album The Noun (3rd Declension)")
             My.Forms.NeuterNounForm.Show()
             Me.Close()
+            Exit Sub
         End If
 
 

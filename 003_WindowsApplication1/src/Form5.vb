@@ -86,25 +86,29 @@ Public Class Form5
         If nameBox2.Text = String.Empty Then
             MsgBox("Please fill in the prefix.", MsgBoxStyle.Critical, "Task Finished")
         End If
-        ' The branches are tested in order and the first match wins. Strings.Right returns the
-        ' whole text when it is shorter than the count, so a one-letter "o" still matches the
-        ' second test.
+        ' The branches are tested in order and the first match wins; each leaves this method. The
+        ' second test leaves "ao" and "bo" to their own branches. Strings.Right returns the whole
+        ' text when it is shorter than the count, so a one-letter "o" still matches the second test.
         If Strings.Right(codeBox.Text, 2) = "eo" Then
             MsgBox("The ending indeterminate due to lack of sufficient length.", MsgBoxStyle.Critical, "Task Finished")
             Form9.Show()
             Me.Close()
-        ElseIf Strings.Right(codeBox.Text, 1) = "o" Then
+            Exit Sub
+        ElseIf Strings.Right(codeBox.Text, 1) = "o" And Strings.Right(codeBox.Text, 2) <> "ao" And Strings.Right(codeBox.Text, 2) <> "bo" Then
             MsgBox("This word is not present tense.", MsgBoxStyle.Critical, "Task Finished")
             Form10.Show()
             Me.Close()
+            Exit Sub
         ElseIf Strings.Right(codeBox.Text, 2) = "ao" Then
             MsgBox("This is the first conjugation.", MsgBoxStyle.Critical, "Task Finished")
             Form13.Show()
             Me.Close()
+            Exit Sub
         ElseIf Strings.Right(codeBox.Text, 2) = "bo" Then
             MsgBox("This is the idiosyncratic third conjugation.", MsgBoxStyle.Critical, "Task Finished")
             Form14.Show()
             Me.Close()
+            Exit Sub
         End If
         returnto = "Let's go back to the form."
 
@@ -112,7 +116,7 @@ Public Class Form5
         ' because the early exits come after it.
         label1 = "Right"
 
-        wordlength = Len(customerBox.Text)
+        wordlength = Len(codeBox.Text)
         ' For example, "porta" becomes "portum" and "serv" becomes "servum". The left column uses
         ' longword and the right column uses longword2.
         If Strings.Right(nameBox2.Text, 1) = "a" Then
@@ -123,10 +127,9 @@ Public Class Form5
             longword = nameBox2.Text
             longword2 = nameBox2.Text & "um"
         End If
-        ' The number of characters kept from codeBox comes from the length of customerBox, not
-        ' codeBox. For example, customerBox "3rd" has length 3, so one character of "amo" gives
-        ' "a". Math.Max keeps the count at zero or more for one-character input, because
-        ' Strings.Left rejects a negative length.
+        ' The stem is codeBox less its last two characters, so "amat" gives "am". Math.Max keeps
+        ' the count at zero or more for one-character input, because Strings.Left rejects a
+        ' negative length.
         stem = Strings.Left(codeBox.Text, Math.Max(wordlength - 2, 0))
         suffix = customerBox.Text
         If customerBox.Text = String.Empty Then

@@ -33,7 +33,7 @@ Public Class Form2Tests
     Sub EachEmptyBoxIsNamedAndTheButtonsStayHidden()
         OnUi(Sub()
                  Dim f = Reach("PageOneButton")
-                 Assert.Equal({"Please enter in the nominal singular ending", "Please enter in the nominal singular ending", "Please enter in the type of the ending"}, Boxes(f, "F5"))
+                 Assert.Equal({"Please enter in the nominal singular ending", "Please enter in the nominal", "Please enter in the type of the ending"}, Boxes(f, "F5"))
                  Assert.True(Find(f, "ResultPanel").Visible)
              End Sub)
     End Sub
@@ -47,14 +47,15 @@ Public Class Form2Tests
         OnUi(Sub()
                  Dim f = Reach("PageOneButton")
                  Fill(f, "NameInput", "x", "CodeInput2", code, "AnswerInput2", "rosa")
-                 Assert.Contains(message, Boxes(f, "F5").First())
+                 Assert.Contains(message, Boxes(f, "F5").Single())
                  Assert.Equal(screen, Shown())
              End Sub)
     End Sub
 
     <Theory>
     <InlineData("i/o", "abc", "puer", "pueraei/o|pueraeab|pueraeaeab")>
-    <InlineData("domos/ei/e", "abc", "rosa", "rosaaedomos/ei/e|rosaaedomos/ei|rosaeaedomos/ei")>
+    <InlineData("i/o", "", "puer", "pueraei/o|puerae|pueraeae")>
+    <InlineData("domos/ei/e", "abc", "rosa", "rosaaedomos/ei|rosaaedomos/ei/e|rosaeaedomos/ei/e")>
     <InlineData("ignis/ni", "abc", "rosa", "rosaaeignis/is/ni|rosaaeignis/|rosaeaeignis/")>
     <InlineData("nom", "abc", "rosa", "")>
     Sub NameEndingPicksTheStemAndTheType(name As String, code As String, answer As String, expected As String)

@@ -24,6 +24,7 @@ Public Class Form4Tests
 
     <Theory>
     <InlineData("pater", "patris", "flos", "flos|patror,flosae|patr")>
+    <InlineData("amor", "amoris", "rosa", "rosa|amor,rosae|amor")>
     <InlineData("rex", "regis", "rosa", "")>
     Sub FirstWordEndingDecidesTheCaseForms(first As String, second As String, third As String, expected As String)
         OnUi(Sub()
@@ -53,7 +54,7 @@ Public Class Form4Tests
         OnUi(Sub()
                  Dim f = Reach("PageThreeButton")
                  Fill(f, "TextBox1", "pater", "TextBox2", second, "TextBox3", "rosa")
-                 Assert.Contains(message, Boxes(f, "F5").First())
+                 Assert.Contains(message, Boxes(f, "F5").Single())
                  Assert.Equal(screen, Shown())
              End Sub)
     End Sub

@@ -12,16 +12,16 @@ Public Class Form5Tests
                  Assert.Equal({"All three texboxes are required to lauch the test."}, Boxes(f, "logoPictureBox"))
                  Assert.False(Find(f, "resultPanel").Visible)
                  Dim l = "The ending is porta" & Back
-                 Dim r = "The ending is portum" & Back & "a"
-                 Assert.Equal({l & "3rd", l & "apresent active indicative", l & "apresent active indicative", l & "aperfect active indicative", l & "aperfect active subjunctive", l & "apresent passive indicative",
+                 Dim r = "The ending is portum" & Back & "am"
+                 Assert.Equal({l & "3rd", l & "ampresent active indicative", l & "ampresent active indicative", l & "amperfect active indicative", l & "amperfect active subjunctive", l & "ampresent passive indicative",
                                r & "perfect active subjunctive", r & "moved from pluperfect active subjunctive", r & "moved from pluperfect active indicative", r & "perfect active subjunctive", r & "perfect active subjunctive", r & "moved from pluperfect active indicative"},
                               Columns.Select(Function(b) Boxes(f, b).Single()))
              End Sub)
     End Sub
 
     <Theory>
-    <InlineData("3rd", "serv", "The ending is servum" & Back & "aperfect active subjunctive")>
-    <InlineData("x", "porta", "The ending is portum" & Back & "perfect active subjunctive")>
+    <InlineData("3rd", "serv", "The ending is servum" & Back & "amperfect active subjunctive")>
+    <InlineData("x", "porta", "The ending is portum" & Back & "amperfect active subjunctive")>
     Sub PartsGiveTheStemAndTheUmForm(ending As String, prefix As String, expected As String)
         OnUi(Sub()
                  Dim f = Reach("PageFourButton")
@@ -43,6 +43,8 @@ Public Class Form5Tests
     <Theory>
     <InlineData("moneo", "Form9", "The ending indeterminate due to lack of sufficient length.")>
     <InlineData("amo", "Form10", "This word is not present tense.")>
+    <InlineData("cacao", "Form13", "This is the first conjugation.")>
+    <InlineData("bibo", "Form14", "This is the idiosyncratic third conjugation.")>
     Sub VerbEndingRoutesToItsForm(suffix As String, screen As String, message As String)
         OnUi(Sub()
                  Dim f = Reach("PageFourButton")
