@@ -119,8 +119,7 @@ Partial Public Class Form1
     ''' panels are shown only when all five boxes have text.
     ''' </summary>
     Private Sub ValidateAndOpenForm(ByVal sender As Object, ByVal e As EventArgs)
-        ' From here on, a failing statement is skipped and the method carries on. A stem whose
-        ' Strings.Left call fails (a negative length) keeps its previous value.
+        ' From here on, a failing statement is skipped and the method carries on.
         On Error Resume Next
         ' Each empty box shows its own message but does not stop the later checks.
         If TextBox1.Text = "" Then
@@ -133,8 +132,8 @@ Partial Public Class Form1
         Else
             SecondLength = Len(TextBox2.Text)
             ' Drops the last two characters, so 7 characters give a 5-character stem. A
-            ' one-character entry gives length -1 and the assignment is skipped.
-            SecondValueStem = Strings.Left(TextBox2.Text, SecondLength - 2)
+            ' one-character entry leaves nothing.
+            SecondValueStem = Strings.Left(TextBox2.Text, Math.Max(SecondLength - 2, 0))
         End If
         If TextBox3.Text = "" Then
             MsgBox(StringLookup.GetString(-351150786), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))
@@ -148,7 +147,7 @@ Partial Public Class Form1
         Else
             FourthLength = Len(TextBox4.Text)
             ' Drops the last two characters, so 6 characters give a 4-character stem.
-            FourthValueStem = Strings.Left(TextBox4.Text, FourthLength - 2)
+            FourthValueStem = Strings.Left(TextBox4.Text, Math.Max(FourthLength - 2, 0))
         End If
         ' TextBox5 is only checked here. BaseText comes from ParseMainText.
         If TextBox5.Text = "" Then
@@ -161,36 +160,41 @@ Partial Public Class Form1
         If SpecialVerbs.Contains(TextBox1.Text) Then
             MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly)
             Form7.Show()
-            ' Close does not end this method. The checks below still run, so one entry can raise
-            ' several messages and open several forms.
+            ' Close does not end this method, so each route leaves it with Exit Sub.
             Close()
+            Exit Sub
         End If
         If TextBox1.Text = StringLookup.GetString(-351165571) And TextBox2.Text = StringLookup.GetString(-351165592) Then
             MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly)
             Form7.Show()
             Close()
+            Exit Sub
         End If
         If TextBox1.Text = StringLookup.GetString(-351165612) And TextBox2.Text = StringLookup.GetString(-351165601) Then
             MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly)
             Form7.Show()
             Close()
+            Exit Sub
         End If
         If TextBox1.Text = StringLookup.GetString(-351165621) And TextBox2.Text = StringLookup.GetString(-351166282) Then
             MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly)
             Form7.Show()
             Close()
+            Exit Sub
         End If
         ' Only the last three characters of the second part are compared.
         If Strings.Right(TextBox2.Text, 3) = StringLookup.GetString(-351166302) Then
             MsgBox(StringLookup.GetString(-351166292), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
             My.Forms.Form1.Show()
             Close()
+            Exit Sub
         End If
         Dim SecondVerbs() As String = {StringLookup.GetString(-351166256), StringLookup.GetString(-351166244), StringLookup.GetString(-351166261), StringLookup.GetString(-351166407), StringLookup.GetString(-351166425), StringLookup.GetString(-351166441), StringLookup.GetString(-351166459)}
         If SecondVerbs.Contains(TextBox2.Text) Then
             MsgBox(StringLookup.GetString(-351166346), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
             Form6.Show()
             Close()
+            Exit Sub
         End If
         ' Uses the same lookup key as one of the SpecialVerbs entries, compared here against the
         ' last two characters of the first part.
@@ -198,6 +202,7 @@ Partial Public Class Form1
             MsgBox(StringLookup.GetString(-351166044), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
             Form3.Show()
             Close()
+            Exit Sub
         End If
         ' These two checks only warn. No form is opened and processing continues.
         If Strings.Right(TextBox4.Text, 1) = StringLookup.GetString(-351165976) Then
@@ -206,12 +211,12 @@ Partial Public Class Form1
         If Strings.Right(TextBox4.Text, 2) = StringLookup.GetString(-351164740) Then
             MsgBox(StringLookup.GetString(-351164763), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
         End If
-        ' Drops the last three characters, so 7 characters give 4. If TextBox2 was empty,
-        ' SecondLength keeps its earlier value (0 at first), the length is negative, and the
-        ' assignment is skipped.
-        SecondValueShort = Strings.Left(TextBox2.Text, SecondLength - 3)
-        ' The panels and links appear only when all five boxes are non-empty. This holds even if a
-        ' special-case form was opened above.
+        ' Drops the last three characters, so 7 characters give 4; a shorter entry leaves
+        ' nothing. If TextBox2 was empty, SecondLength keeps its earlier value, applied to an
+        ' empty text.
+        SecondValueShort = Strings.Left(TextBox2.Text, Math.Max(SecondLength - 3, 0))
+        ' The panels and links appear only when all five boxes are non-empty and no special-case
+        ' form was opened above.
         If Not TextBox1.Text = "" And Not TextBox2.Text = "" And Not TextBox3.Text = "" And Not TextBox4.Text = "" And Not TextBox5.Text = "" Then
             MsgBox(StringLookup.GetString(-351164816), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
             Panel2.Show()

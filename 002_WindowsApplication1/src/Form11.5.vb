@@ -4,7 +4,7 @@ Partial Public Class Form11
     Private Sub ComputeResult(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Later matches overwrite Detail and Heading from earlier ones, so the order of these
         ' checks decides the result. For example, with BaseValue "" and Description "I", this line
-        ' gives the message "you you were Ibam".
+        ' gives the message "you were Ibam".
         If Category = StringLookup.ac(-351173416) Then Detail = BaseValue & "bam" : Heading = "you were "
         ' This check runs after the Category checks, so it overrides them. With Category
         ' key -351173416 and this subcategory, Detail becomes "ero" instead of "bam".
@@ -15,8 +15,8 @@ Partial Public Class Form11
         If Category = StringLookup.ac(-351166282) Then Detail = BaseValue & "[form]" : Heading = "[translation] "
         If Category = StringLookup.ac(-351165592) Then Detail = BaseValue & "fu" : Heading = "you will have been "
         ' If no option handler has run yet, every field is Nothing. Visual Basic's & treats
-        ' Nothing as an empty string, so the message is just "you ".
-        MsgBox("you " & Heading & Description & Detail, MsgBoxStyle.OkOnly, "Result")
+        ' Nothing as an empty string, so the message is empty.
+        MsgBox(Heading & Description & Detail, MsgBoxStyle.OkOnly, "Result")
     End Sub
     Private Sub NavigateToMainMenu(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         ' This swaps back to the menu panel and hides the second content panel along with its back

@@ -439,7 +439,7 @@ Partial Public Class Form2
             MsgBox(StringLookup.GetString(-351150639), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))
         Else
             _number2 = Len(TextBox2.Text)
-            _closing = Strings.Left(TextBox2.Text, _number2 - 3)
+            _closing = Strings.Left(TextBox2.Text, Math.Max(_number2 - 3, 0))
         End If
         If TextBox4.Text = String.Empty Then
             MsgBox(StringLookup.GetString(-351150786), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))
@@ -451,7 +451,7 @@ Partial Public Class Form2
             MsgBox(StringLookup.GetString(-351150837), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))
         Else
             _number4 = Len(TextBox3.Text)
-            _dateValue = Strings.Left(TextBox3.Text, _number4 - 2)
+            _dateValue = Strings.Left(TextBox3.Text, Math.Max(_number4 - 2, 0))
         End If
         If TextBox1.Text = String.Empty Then
             MsgBox(StringLookup.GetString(-351150760), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))
@@ -471,21 +471,25 @@ Partial Public Class Form2
             MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
         If TextBox5.Text = StringLookup.GetString(-351165571) And TextBox2.Text = StringLookup.GetString(-351165592) Then
             MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
         If TextBox5.Text = StringLookup.GetString(-351165612) And TextBox2.Text = StringLookup.GetString(-351165601) Then
             MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
         If TextBox5.Text = StringLookup.GetString(-351165621) And TextBox2.Text = StringLookup.GetString(-351166282) Then
             MsgBox(StringLookup.GetString(-351165641), MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
         Dim secondList() As String = {StringLookup.GetString(-351166256), StringLookup.GetString(-351166244), StringLookup.GetString(-351166261),
                                       StringLookup.GetString(-351166407), StringLookup.GetString(-351166425), StringLookup.GetString(-351166441),
@@ -494,21 +498,25 @@ Partial Public Class Form2
             MsgBox(StringLookup.GetString(-351166346), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
             Form6.Show()
             Me.Close()
+            Exit Sub
         End If
         If Strings.Right(TextBox2.Text, 3) = StringLookup.GetString(-351166302) Then
             MsgBox(StringLookup.GetString(-351166292), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
             Form1.Show()
             Me.Close()
+            Exit Sub
         End If
         If Strings.Right(TextBox2.Text, 3) = StringLookup.GetString(-351182551) Then
             MsgBox(StringLookup.GetString(-351182573), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
             Form11.Show()
             Me.Close()
+            Exit Sub
         End If
         If Strings.Right(TextBox5.Text, 2) = StringLookup.GetString(-351165923) Then
             MsgBox(StringLookup.GetString(-351166044), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
             Form3.Show()
             Me.Close()
+            Exit Sub
         End If
         If TextBox5.Text <> String.Empty And TextBox2.Text <> String.Empty And TextBox4.Text <> String.Empty And TextBox3.Text <> String.Empty And TextBox1.Text <> String.Empty Then
             MsgBox(StringLookup.GetString(-351164816), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))

@@ -153,11 +153,10 @@ Partial Public Class Form3
             MsgBox(StringLookup.ac(-351150639), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
             NameLength = Len(GetTextBox02().Text)
-            ItemName = Strings.Left(GetTextBox02().Text, NameLength - 3)
+            ItemName = Strings.Left(GetTextBox02().Text, Math.Max(NameLength - 3, 0))
             ' Selection drops the last three characters, so a 7-character entry gives its first 4.
-            ' A shorter entry makes Strings.Left raise an error, which is skipped, so Selection
-            ' keeps its earlier value.
-            Selection = Strings.Left(GetTextBox02().Text, NameLength - 3)
+            ' A shorter entry leaves nothing.
+            Selection = Strings.Left(GetTextBox02().Text, Math.Max(NameLength - 3, 0))
             Category = StringLookup.ac(-351181205)
             ' These seven values are exactly the ones compared in the If chain below. Keep both
             ' lists in step, or Category and the Selection override will disagree.
@@ -205,9 +204,8 @@ Partial Public Class Form3
             MsgBox(StringLookup.ac(-351150837), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
             TagLength = Len(GetTextBox03().Text)
-            ' Quantity drops two trailing characters. A 1-character entry makes Strings.Left raise
-            ' an error, which is skipped, so Quantity keeps its earlier value.
-            Quantity = Strings.Left(GetTextBox03().Text, TagLength - 2)
+            ' Quantity drops two trailing characters. A 1-character entry leaves nothing.
+            Quantity = Strings.Left(GetTextBox03().Text, Math.Max(TagLength - 2, 0))
         End If
         If GetTextBox01().Text = String.Empty Then
             MsgBox(StringLookup.ac(-351150760), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
@@ -224,27 +222,31 @@ Partial Public Class Form3
                                                        StringLookup.ac(-351165467), StringLookup.ac(-351165487), StringLookup.ac(-351165475),
                                                        StringLookup.ac(-351165493)}
         ' An exact match here shows the message, opens another form and closes this one. Close
-        ' does not leave the handler, so the checks below still run on the same entries.
+        ' does not leave the handler, so each route leaves it with Exit Sub.
         If blockedEntries.Contains(GetTextBox04().Text) Then
             MsgBox(StringLookup.ac(-351165641), MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
         ' These three checks turn an entry away only as a pair: box 04 and box 02 must both match.
         If GetTextBox04().Text = StringLookup.ac(-351165571) And GetTextBox02().Text = StringLookup.ac(-351165592) Then
             MsgBox(StringLookup.ac(-351165641), MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
         If GetTextBox04().Text = StringLookup.ac(-351165612) And GetTextBox02().Text = StringLookup.ac(-351165601) Then
             MsgBox(StringLookup.ac(-351165641), MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
         If GetTextBox04().Text = StringLookup.ac(-351165621) And GetTextBox02().Text = StringLookup.ac(-351166282) Then
             MsgBox(StringLookup.ac(-351165641), MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
         ' Only the last three characters of box 02 are tested. If the text is shorter,
         ' Strings.Right returns the whole text.
@@ -252,11 +254,13 @@ Partial Public Class Form3
             MsgBox(StringLookup.ac(-351166292), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
             Form1.Show()
             Me.Close()
+            Exit Sub
         End If
         If Strings.Right(GetTextBox02().Text, 3) = StringLookup.ac(-351182551) Then
             MsgBox(StringLookup.ac(-351182573), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
             Form11.Show()
             Me.Close()
+            Exit Sub
         End If
         ' The lookup value tested against the last two characters of box 04 is the same one that
         ' appears in blockedEntries.
@@ -264,6 +268,7 @@ Partial Public Class Form3
             MsgBox(StringLookup.ac(-351166044), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
             My.Forms.Form3.Show()
             Me.Close()
+            Exit Sub
         End If
         ' This check and the next only show a message; unlike the checks above, they neither
         ' switch forms nor close this one.

@@ -113,10 +113,9 @@ Partial Public Class Form4
             MsgBox(StringLookup.ac(-351150639), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
             ' Category drops the last two characters: a 6-character entry keeps its first 4. A
-            ' 1-character entry gives a length of -1, so Left raises an error and the assignment
-            ' is skipped.
+            ' 1-character entry leaves nothing.
             _number2 = Len(GetTextBox02().Text)
-            Category = Strings.Left(GetTextBox02().Text, _number2 - 2)
+            Category = Strings.Left(GetTextBox02().Text, Math.Max(_number2 - 2, 0))
         End If
         If GetTextBox05().Text = "" Then
             MsgBox(StringLookup.ac(-351150786), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
@@ -130,7 +129,7 @@ Partial Public Class Form4
         Else
             _fourthLength = Len(GetTextBox03().Text)
             ' Detail drops the last two characters, the same way Category does.
-            Detail = Strings.Left(GetTextBox03().Text, _fourthLength - 2)
+            Detail = Strings.Left(GetTextBox03().Text, Math.Max(_fourthLength - 2, 0))
         End If
         If GetTextBox01().Text = "" Then
             MsgBox(StringLookup.ac(-351150760), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
@@ -138,12 +137,12 @@ Partial Public Class Form4
         ' The list is rebuilt on every click. Contains matches the whole entry exactly and is
         ' case-sensitive.
         Dim FirstList() As String = {StringLookup.ac(-351165766), StringLookup.ac(-351165788), StringLookup.ac(-351165808), StringLookup.ac(-351165796), StringLookup.ac(-351165816), StringLookup.ac(-351165708), StringLookup.ac(-351165725), StringLookup.ac(-351165713), StringLookup.ac(-351165732), StringLookup.ac(-351165750), StringLookup.ac(-351165897), StringLookup.ac(-351165916), StringLookup.ac(-351165933), StringLookup.ac(-351165923), StringLookup.ac(-351165946), StringLookup.ac(-351165839), StringLookup.ac(-351165828), StringLookup.ac(-351165848), StringLookup.ac(-351165865), StringLookup.ac(-351165886), StringLookup.ac(-351165520), StringLookup.ac(-351165509), StringLookup.ac(-351165530), StringLookup.ac(-351165548), StringLookup.ac(-351165537), StringLookup.ac(-351165557), StringLookup.ac(-351165448), StringLookup.ac(-351165467), StringLookup.ac(-351165487), StringLookup.ac(-351165475), StringLookup.ac(-351165493)}
-        ' Close does not return from this method, so the checks below still run and may open
-        ' another screen.
+        ' Close does not return from this method, so each route leaves it with Exit Sub.
         If FirstList.Contains(GetTextBox04().Text) Then
             MsgBox(StringLookup.ac(-351165641))
             Form7.Show()
             Close()
+            Exit Sub
         End If
         ' These three checks route only when the fourth and second entries match as a pair;
         ' neither entry alone triggers them.
@@ -151,16 +150,19 @@ Partial Public Class Form4
             MsgBox(StringLookup.ac(-351165641))
             Form7.Show()
             Close()
+            Exit Sub
         End If
         If GetTextBox04().Text = StringLookup.ac(-351165612) And GetTextBox02().Text = StringLookup.ac(-351165601) Then
             MsgBox(StringLookup.ac(-351165641))
             Form7.Show()
             Close()
+            Exit Sub
         End If
         If GetTextBox04().Text = StringLookup.ac(-351165621) And GetTextBox02().Text = StringLookup.ac(-351166282) Then
             MsgBox(StringLookup.ac(-351165641))
             Form7.Show()
             Close()
+            Exit Sub
         End If
         Dim SecondList() As String = {StringLookup.ac(-351166256), StringLookup.ac(-351166244), StringLookup.ac(-351166261), StringLookup.ac(-351166407), StringLookup.ac(-351166425), StringLookup.ac(-351166441), StringLookup.ac(-351166459)}
         ' Compares the whole second entry, not a suffix of it.
@@ -168,6 +170,7 @@ Partial Public Class Form4
             MsgBox(StringLookup.ac(-351166346), , StringLookup.ac(-351156700))
             Form6.Show()
             Close()
+            Exit Sub
         End If
         ' Only the last three characters of the second entry are compared. An entry shorter than
         ' three characters is compared whole.
@@ -175,12 +178,14 @@ Partial Public Class Form4
             MsgBox(StringLookup.ac(-351182573), , StringLookup.ac(-351156700))
             Form11.Show()
             Close()
+            Exit Sub
         End If
         ' The two-character suffix compared here is also one of the values in FirstList.
         If Strings.Right(GetTextBox04().Text, 2) = StringLookup.ac(-351165923) Then
             MsgBox(StringLookup.ac(-351166044), , StringLookup.ac(-351156700))
             Form3.Show()
             Close()
+            Exit Sub
         End If
         ' These two checks only show a message. They neither route nor close, so the panels can
         ' still be revealed below.
@@ -191,9 +196,8 @@ Partial Public Class Form4
             MsgBox(StringLookup.ac(-351164763), , StringLookup.ac(-351156700))
         End If
         ' _number2 is the second entry's length from this call, or from an earlier call if that
-        ' entry is now empty. A length under 3 makes Left raise an error, and the assignment is
-        ' skipped.
-        _secondBase = Strings.Left(GetTextBox02().Text, _number2 - 3)
+        ' entry is now empty. A length under 3 leaves nothing.
+        _secondBase = Strings.Left(GetTextBox02().Text, Math.Max(_number2 - 3, 0))
         ' Whitespace counts as filled; only an exactly empty entry blocks the reveal.
         If Not (GetTextBox04().Text = "") And Not (GetTextBox02().Text = "") And Not (GetTextBox05().Text = "") And Not (GetTextBox03().Text = "") And Not (GetTextBox01().Text = "") Then
             MsgBox(StringLookup.ac(-351164816), , StringLookup.ac(-351156700))

@@ -83,8 +83,8 @@ Public Class Form5
     End Sub
 
     ''' <summary>
-    ''' Closing the form does not leave this Sub. Every later check still runs on the same input, so
-    ''' one entry can show several messages and open more than one form.
+    ''' Closing the form does not leave this Sub, so a rejected entry leaves it with Exit Sub once
+    ''' its form is open.
     ''' </summary>
     Private Sub SeventhButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SeventhButton.Click
 
@@ -97,28 +97,33 @@ Public Class Form5
             MsgBox("You can not put that into TextBox1")
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
         ' These pairs need both boxes to match exactly. "do" with any other second part passes.
         If FirstTextBox.Text = "do" And SecondTextBox.Text = "dare" Then
             MsgBox("You can not put that into TextBox1")
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
         If FirstTextBox.Text = "mitto" And SecondTextBox.Text = "mittere" Then
             MsgBox("You can not put that into TextBox1")
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
         If FirstTextBox.Text = "eo" And SecondTextBox.Text = "ire" Then
             MsgBox("You can not put that into TextBox1")
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
         ' This list is checked against the second box, not the first.
         If asdas.Contains(SecondTextBox.Text) = True Then
             MsgBox("You can not put that into TextBox2", , "Information")
             Form6.Show()
             Me.Close()
+            Exit Sub
         End If
         ' These two checks only warn. They do not stop the conjugation choice below.
         If Microsoft.VisualBasic.Right(FourthTextBox.Text, 1) = "o" Then

@@ -113,9 +113,8 @@ Partial Public Class Form6
     End Sub
 
     Private Sub ValidateAndRoute(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' Every runtime error below is skipped and the next line runs. A failing Left call leaves
-        ' its target field holding whatever it held before, and the routing checks still run after
-        ' a missing-input message.
+        ' Every runtime error below is skipped and the next line runs. The routing checks still run
+        ' after a missing-input message.
         On Error Resume Next
 
         If Me.TextBox05.Text = String.Empty Then
@@ -129,9 +128,8 @@ Partial Public Class Form6
         Else
             _numberValue2 = Len(Me.TextBox02.Text)
             ' Drops the last three characters of the infinitive: "amāre" (5) keeps 2 characters,
-            ' "am". Text of one or two characters gives a negative length, Left throws, and
-            ' FooterText keeps its previous value.
-            FooterText = Microsoft.VisualBasic.Left(Me.TextBox02.Text, _numberValue2 - 3)
+            ' "am". Text of one or two characters leaves nothing.
+            FooterText = Microsoft.VisualBasic.Left(Me.TextBox02.Text, Math.Max(_numberValue2 - 3, 0))
         End If
         If Me.TextBox04.Text = String.Empty Then
             MsgBox("Insert your verb's sīgmātic stem (Aor. Stem)!", MsgBoxStyle.Critical, "Imperator")
@@ -147,7 +145,7 @@ Partial Public Class Form6
             _fourthLength = Len(Me.TextBox03.Text)
             ' Drops the last two characters of the perfect infinitive: "amāvisse" (8) keeps
             ' "amāvis" (6).
-            NameText = Microsoft.VisualBasic.Left(Me.TextBox03.Text, _fourthLength - 2)
+            NameText = Microsoft.VisualBasic.Left(Me.TextBox03.Text, Math.Max(_fourthLength - 2, 0))
         End If
         If Me.TextBox01.Text = String.Empty Then
             MsgBox("Insert your verb's paradigm (e.g. frʋ*1)!", MsgBoxStyle.Critical, "Imperator")
@@ -158,9 +156,9 @@ Partial Public Class Form6
         If Me.TextBox05.Text = "esse" Or Me.TextBox05.Text = "εσμι" Or Me.TextBox05.Text = "поէμи" Or Me.TextBox05.Text = "εсmе" Or Me.TextBox05.Text = "εimΙ" Or Me.TextBox05.Text = "єiмi" Or Me.TextBox05.Text = "εειμι" Or Me.TextBox05.Text = "eesse" Or Me.TextBox05.Text = "εсse" Or Me.TextBox05.Text = "ԑssе" Then
             MsgBox("Sum = IRR Verb! Soon...", MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
-            ' Close does not leave this method, so every later check still runs on the same input
-            ' and can open further screens.
+            ' Close does not leave this method, so each route leaves it with Exit Sub.
             Me.Close()
+            Exit Sub
         End If
 
         ' Both the nominative and the infinitive must match exactly. One of them alone does not
@@ -169,28 +167,32 @@ Partial Public Class Form6
             MsgBox("Edo ~ IRR Verb! Soon...", MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
 
         If Me.TextBox05.Text = "fero" And Me.TextBox02.Text = "ferre" Then
             MsgBox("Fero ~ IRR Verb! Soon...", MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
 
         If Me.TextBox05.Text = "eo" And Me.TextBox02.Text = StringLookup.ac(-351166282) Then
             MsgBox("Eo ~ IRR Verb! Soon...", MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
+            Exit Sub
         End If
 
         Dim Paradigms4() As String = {"frt*2", "frv*2", "frw*2", "frs*2", "frp", "frq", "f*2"}
 
-        ' The infinitive box, not the paradigm box, is compared here, and only a whole-text match
-        ' against an entry in the list counts.
-        If Paradigms4.Contains(Me.TextBox02.Text) Then
+        ' The paradigm box is compared here, and only a whole-text match against an entry in the
+        ' list counts.
+        If Paradigms4.Contains(Me.TextBox01.Text) Then
             MsgBox("Please use ""Imperator"" for fr*2 instead!", MsgBoxStyle.OkOnly, "Imperator")
             My.Forms.Form6.Show()
             Me.Close()
+            Exit Sub
         End If
 
         ' Only the macron spelling "īre" at the end of the infinitive matches.
@@ -198,6 +200,7 @@ Partial Public Class Form6
             MsgBox("All perfect īnfīnītīvus (Perf. Act. Inf.) in ""īre"" are irregular perfect actives (eg. fugiō, fugere, fūgī, perfectum)! Please use ""Imperator"" instead.", MsgBoxStyle.OkOnly, "Imperator")
             Form11.Show()
             Me.Close()
+            Exit Sub
         End If
 
         ' Only a nominative ending in the macron spelling "ēo" is sent to the second-conjugation
@@ -206,6 +209,7 @@ Partial Public Class Form6
             MsgBox("Second Conjugation Verbs tend to have IRR perfect stems or just correspond with the 4th Conjugation (e.g. doceō to docui (doc-uisti) or audeō to ἀvsus sum)! Please check them out on ""Imperator"".", MsgBoxStyle.OkOnly, "Imperator")
             Form3.Show()
             Me.Close()
+            Exit Sub
         End If
 
         ' This is a warning only and nothing is routed. It fires when "^" is the last character,
@@ -220,12 +224,11 @@ Partial Public Class Form6
 
         ' This is the same cut as FooterText, but _numberValue2 is refreshed only when the
         ' infinitive box is filled. With that box empty, the old length is applied to an empty
-        ' string, so DetailText becomes empty, or stays unchanged when the stored length is below
-        ' 3.
-        DetailText = Microsoft.VisualBasic.Left(Me.TextBox02.Text, _numberValue2 - 3)
+        ' string, so DetailText becomes empty.
+        DetailText = Microsoft.VisualBasic.Left(Me.TextBox02.Text, Math.Max(_numberValue2 - 3, 0))
 
-        ' Result panels and links appear only when all five boxes hold text. The messages above do
-        ' not stop this check from running.
+        ' Result panels and links appear only when all five boxes hold text. The missing-entry
+        ' messages and warnings above do not stop this check from running.
         If Not Me.TextBox05.Text = String.Empty And Not Me.TextBox02.Text = String.Empty And Not Me.TextBox04.Text = String.Empty And Not Me.TextBox03.Text = String.Empty And Not Me.TextBox01.Text = String.Empty Then
             MsgBox("Verb editing is done inside the parentheses (e.g. (Ability)). Type in the form you'd like to change. Press enter, and if you would like to revert to the previous size, delete the spaces of the previous style in the parentheses. If you need further help, contact me via LINE or through the provided email.", MsgBoxStyle.OkOnly, "Imperator")
             Me.Panel01.Show()

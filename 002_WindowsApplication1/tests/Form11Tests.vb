@@ -65,7 +65,7 @@ Public Class Form11Tests
         Messages(Sub() tenses.OptionRadio23.PerformClick())
         ClickLink(tenses.LinkLabel4)
         Dim shown = Messages(Sub() tenses.ActionButton01.PerformClick())
-        Assert.Equal({"you " & heading & Id(description) & detail}, shown)
+        Assert.Equal({heading & Id(description) & detail}, shown)
     End Sub
 
     <Fact>

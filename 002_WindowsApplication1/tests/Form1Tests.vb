@@ -116,15 +116,15 @@ Public Class Form1Tests
         Assert.StartsWith(Id(-351152013) & "laudas" & Id(-351150667) & "amat", shown(0))
     End Sub
 
-    ' A second entry too short to cut keeps the stems of the previous validate.
+    ' A second entry too short to cut leaves no stem, not the stem of the previous validate.
     <Fact>
-    Public Sub AStemThatCannotBeCutKeepsItsPreviousValue()
+    Public Sub AStemThatCannotBeCutLeavesNoStem()
         Dim f = Filled()
         Messages(Sub() f.Button1.PerformClick())
         f.TextBox2.Text = "a"
         Assert.Equal({Id(-351164816)}, Messages(Sub() f.Button1.PerformClick()))
         Dim cell = f.Panel2.Controls.OfType(Of Button).Single(Function(b) b.Text = Id(-351165339))
-        Assert.StartsWith(Id(-351165339) & "amas" & Id(-351151030) & "ama" & Id(-351165317), Messages(Sub() cell.PerformClick())(0))
+        Assert.StartsWith(Id(-351165339) & "amas" & Id(-351151030) & Id(-351165317), Messages(Sub() cell.PerformClick())(0))
     End Sub
 
     <Fact>

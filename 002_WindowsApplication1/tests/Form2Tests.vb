@@ -174,16 +174,16 @@ Public Class Form2Tests
         Assert.False(f.IsDisposed)
     End Sub
 
-    ' A box too short for its cut keeps the stem of the previous validate step.
+    ' A box too short for its cut leaves no stem, not the stem of the previous validate step.
     <Fact>
-    Public Sub ShortEntryKeepsThePreviousStem()
+    Public Sub ShortEntryLeavesNoStem()
         Dim f = OpenForm2()
         Fill(f, "amo", "amare", "amavisse", "amatus", "amabam")
         Messages(Sub() Press(f, Keys.F5))
         f.TextBox2.Text = "am"
         f.TextBox3.Text = "a"
         Messages(Sub() Press(f, Keys.F5))
-        Assert.Equal(Id(-351156360) & "amo" & Id(-351150657) & "amavi" & Id(-351156368), Messages(Sub() f.Button2.PerformClick()).Single())
-        Assert.Equal(Id(-351152979) & "amo" & Id(-351150667) & "amab" & Id(-351152988) & Id(-351152967), Messages(Sub() f.Button55.PerformClick()).Single())
+        Assert.Equal(Id(-351156360) & "amo" & Id(-351150657) & Id(-351156368), Messages(Sub() f.Button2.PerformClick()).Single())
+        Assert.Equal(Id(-351152979) & "amo" & Id(-351150667) & Id(-351152988) & Id(-351152967), Messages(Sub() f.Button55.PerformClick()).Single())
     End Sub
 End Class

@@ -82,6 +82,7 @@ Public Class Form3Tests
         Dim f = OpenForm3()
         Fill(f, Id(first), If(second = 0, "amare", Id(second)), "amavi", "amatum", "ama")
         Dim shown = Click(f.Button1)
+        Assert.Single(shown)
         Assert.Equal(routes, shown.Contains(Id(-351165641)))
         Assert.Equal(routes, IsOpen(Program.Forms.Form7))
         Assert.Equal(Not routes, IsOpen(f))
@@ -104,6 +105,11 @@ Public Class Form3Tests
         Assert.Equal({Id(-351163434) & "ama" & piece & "amav" & Id(-351155114)}, Click(f.Button72))
         ClickLink(f.GetLinkLabel1)
         Assert.Equal({"Conjugation: ama" & piece & "amat" & "ending"}, Click(f.button189))
+        ' Box 2 shorter than its cut, box 3 of one letter: no stem is left, none kept from before.
+        f.GetTextBox02.Text = "ab" : f.GetTextBox03.Text = "a"
+        Click(f.Button1)
+        Assert.Equal({Id(-351165339) & "ama" & piece & Id(-351165317)}, Click(f.Button31))
+        Assert.Equal({Id(-351152979) & "ama" & detail & Id(-351152988) & Id(-351152967)}, Click(f.Button7))
     End Sub
 
     <Fact>

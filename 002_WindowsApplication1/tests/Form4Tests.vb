@@ -180,7 +180,7 @@ Public Class Form4Tests
         Dim f = OpenForm4()
         Fill(f, If(box4 = 0, "amo", Id(box4)), If(box2 = 0, "amare", Id(box2)), "amavi", "amatum", "ama")
         Dim shown = Validate(f)
-        Assert.Equal(Id(messageId), shown(0))
+        Assert.Equal({Id(messageId)}, shown)
         Assert.True(f.IsDisposed)
         Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(x) x.Name = target OrElse x.GetType().Name = target)
     End Sub

@@ -77,17 +77,17 @@ Public Class Form5Tests
 
     ' Challenge Mode: the special verbs warn and open Form7, the second box's list opens Form6,
     ' a 1st box ending in "o" or "es" only warns, then the endings pick the conjugation form.
-    ' Closing the menu does not leave the check, so one entry can open several forms.
+    ' A rejected entry opens only its own form.
     <Theory>
     <InlineData("", "amare", "", "Automatically Loaded 1st Conjugation", "Form1")>
     <InlineData("", "audire", "", "Automatically Loaded 4th Conjugation", "Form11")>
     <InlineData("moneo", "monere", "", "Automatically loaded 2nd Conjugation", "Form3")>
     <InlineData("rego", "regere", "", "Automatically loaded 3rd Conjugation", "Form2,Form6")>
-    <InlineData("sum", "", "", "You can not put that into TextBox1|Automatically loaded 3rd Conjugation", "Form2,Form6,Form7")>
-    <InlineData("do", "dare", "", "You can not put that into TextBox1|Automatically Loaded 1st Conjugation", "Form1,Form7")>
-    <InlineData("mitto", "mittere", "", "You can not put that into TextBox1|Automatically loaded 3rd Conjugation", "Form2,Form6,Form7")>
-    <InlineData("eo", "ire", "", "You can not put that into TextBox1|You can not put that into TextBox1|Automatically Loaded 4th Conjugation", "Form11,Form7")>
-    <InlineData("", "impero", "", "You can not put that into TextBox2|Automatically loaded 3rd Conjugation", "Form2,Form6")>
+    <InlineData("sum", "", "", "You can not put that into TextBox1", "Form7")>
+    <InlineData("do", "dare", "", "You can not put that into TextBox1", "Form7")>
+    <InlineData("mitto", "mittere", "", "You can not put that into TextBox1", "Form7")>
+    <InlineData("eo", "ire", "", "You can not put that into TextBox1", "Form7")>
+    <InlineData("", "impero", "", "You can not put that into TextBox2", "Form6")>
     <InlineData("", "amare", "amo", "1st Principal Parts should not dend in this way please fix it before conjugate|Automatically Loaded 1st Conjugation", "Form1")>
     <InlineData("", "amare", "ames", "1st Principal Parts should not dend in this way please fix it before conjugate|Automatically Loaded 1st Conjugation", "Form1")>
     Public Sub ChallengeModeChecksTheEntriesAndRoutes(ByVal first As String, ByVal second As String, ByVal fourth As String, ByVal messages As String, ByVal forms As String)

@@ -172,11 +172,11 @@ Public Class Form6Tests
     End Sub
 
     <Fact>
-    Public Sub TooShortAnInfinitiveKeepsTheEarlierCut()
+    Public Sub TooShortAnInfinitiveLeavesNoStem()
         Dim f = Validated()
         f.TextBox02.Text = "am"
         Assert.Single(Messages(Sub() f.button1.PerformClick()))
-        Assert.Equal({"Present: p1Λlaud다현"}, Messages(Sub() f.Button117.PerformClick()))
+        Assert.Equal({"Present: p1Λ다현"}, Messages(Sub() f.Button117.PerformClick()))
     End Sub
 
     <Theory>
@@ -185,12 +185,12 @@ Public Class Form6Tests
     <InlineData("fero", "ferre", "Fero ~ IRR Verb! Soon...", "Form7")>
     <InlineData("rego", "audīre", "All perfect īnfīnītīvus (Perf. Act. Inf.) in ""īre"" are irregular perfect actives (eg. fugiō, fugere, fūgī, perfectum)! Please use ""Imperator"" instead.", "Form11")>
     <InlineData("docēo", "docere", "Second Conjugation Verbs tend to have IRR perfect stems or just correspond with the 4th Conjugation (e.g. doceō to docui (doc-uisti) or audeō to ἀvsus sum)! Please check them out on ""Imperator"".", "Form3")>
-    <InlineData("rego", "frt*2", "Please use ""Imperator"" for fr*2 instead!", "")>
-    Public Sub SpecialEntriesAreRouted(nominative As String, infinitive As String, message As String, target As String)
+    <InlineData("rego", "laudare", "Please use ""Imperator"" for fr*2 instead!", "", "frt*2")>
+    Public Sub SpecialEntriesAreRouted(nominative As String, infinitive As String, message As String, target As String, Optional paradigm As String = "p1")
         Dim f = OpenForm6()
-        Fill(f, nominative, infinitive, "scrips", "monuisse", "p1")
+        Fill(f, nominative, infinitive, "scrips", "monuisse", paradigm)
         Dim shown = Messages(Sub() f.button1.PerformClick())
-        Assert.Equal(message, shown(0))
+        Assert.Equal({message}, shown)
         Assert.True(f.IsDisposed)
         ' The fr*2 list routes to Form6 itself: the form only closes.
         If target <> "" Then Assert.NotNull(OpenOf(target))
