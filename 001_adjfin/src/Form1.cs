@@ -661,15 +661,15 @@ namespace adjfin
 				// A new delegate instance works for removal: delegates compare equal by target and
 				// method, so -= detaches the one added earlier. Replacing the control moves the
 				// Click subscription onto the new instance.
-				EventHandler value2 = new EventHandler(this.PictureBox1_Click);
+				EventHandler handler = new EventHandler(this.PictureBox1_Click);
 				if (this._PictureBox1 != null)
 				{
-					this._PictureBox1.Click -= value2;
+					this._PictureBox1.Click -= handler;
 				}
 				this._PictureBox1 = value;
 				if (this._PictureBox1 != null)
 				{
-					this._PictureBox1.Click += value2;
+					this._PictureBox1.Click += handler;
 				}
 			}
 		}
@@ -793,15 +793,15 @@ namespace adjfin
 				// The same swap pattern keeps exactly one CheckedChanged subscription on whichever
 				// RadioButton3 instance is current. Assigning null unsubscribes and attaches
 				// nothing.
-				EventHandler value2 = new EventHandler(this.RadioButton3_CheckedChanged);
+				EventHandler handler = new EventHandler(this.RadioButton3_CheckedChanged);
 				if (this._RadioButton3 != null)
 				{
-					this._RadioButton3.CheckedChanged -= value2;
+					this._RadioButton3.CheckedChanged -= handler;
 				}
 				this._RadioButton3 = value;
 				if (this._RadioButton3 != null)
 				{
-					this._RadioButton3.CheckedChanged += value2;
+					this._RadioButton3.CheckedChanged += handler;
 				}
 			}
 		}
@@ -817,15 +817,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.RadioButton4_CheckedChanged);
+				EventHandler handler = new EventHandler(this.RadioButton4_CheckedChanged);
 				if (this._RadioButton4 != null)
 				{
-					this._RadioButton4.CheckedChanged -= value2;
+					this._RadioButton4.CheckedChanged -= handler;
 				}
 				this._RadioButton4 = value;
 				if (this._RadioButton4 != null)
 				{
-					this._RadioButton4.CheckedChanged += value2;
+					this._RadioButton4.CheckedChanged += handler;
 				}
 			}
 		}
@@ -841,15 +841,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.RadioButton5_CheckedChanged);
+				EventHandler handler = new EventHandler(this.RadioButton5_CheckedChanged);
 				if (this._RadioButton5 != null)
 				{
-					this._RadioButton5.CheckedChanged -= value2;
+					this._RadioButton5.CheckedChanged -= handler;
 				}
 				this._RadioButton5 = value;
 				if (this._RadioButton5 != null)
 				{
-					this._RadioButton5.CheckedChanged += value2;
+					this._RadioButton5.CheckedChanged += handler;
 				}
 			}
 		}
@@ -882,15 +882,15 @@ namespace adjfin
 			{
 				// This wiring is the only place RadioButton1 gets its handler. Controls created
 				// without passing through this property would not respond.
-				EventHandler value2 = new EventHandler(this.RadioButton1_CheckedChanged);
+				EventHandler handler = new EventHandler(this.RadioButton1_CheckedChanged);
 				if (this._RadioButton1 != null)
 				{
-					this._RadioButton1.CheckedChanged -= value2;
+					this._RadioButton1.CheckedChanged -= handler;
 				}
 				this._RadioButton1 = value;
 				if (this._RadioButton1 != null)
 				{
-					this._RadioButton1.CheckedChanged += value2;
+					this._RadioButton1.CheckedChanged += handler;
 				}
 			}
 		}
@@ -906,15 +906,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.RadioButton2_CheckedChanged);
+				EventHandler handler = new EventHandler(this.RadioButton2_CheckedChanged);
 				if (this._RadioButton2 != null)
 				{
-					this._RadioButton2.CheckedChanged -= value2;
+					this._RadioButton2.CheckedChanged -= handler;
 				}
 				this._RadioButton2 = value;
 				if (this._RadioButton2 != null)
 				{
-					this._RadioButton2.CheckedChanged += value2;
+					this._RadioButton2.CheckedChanged += handler;
 				}
 			}
 		}
@@ -1157,15 +1157,15 @@ namespace adjfin
 			{
 				// Each grid button is bound to its own handler here. Which case and gender a click
 				// means is fixed by the handler body, not by the button's position.
-				EventHandler value2 = new EventHandler(this.Button1_Click);
+				EventHandler handler = new EventHandler(this.Button1_Click);
 				if (this._Button1 != null)
 				{
-					this._Button1.Click -= value2;
+					this._Button1.Click -= handler;
 				}
 				this._Button1 = value;
 				if (this._Button1 != null)
 				{
-					this._Button1.Click += value2;
+					this._Button1.Click += handler;
 				}
 			}
 		}
@@ -1181,15 +1181,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button2_Click);
+				EventHandler handler = new EventHandler(this.Button2_Click);
 				if (this._Button2 != null)
 				{
-					this._Button2.Click -= value2;
+					this._Button2.Click -= handler;
 				}
 				this._Button2 = value;
 				if (this._Button2 != null)
 				{
-					this._Button2.Click += value2;
+					this._Button2.Click += handler;
 				}
 			}
 		}
@@ -1205,15 +1205,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button3_Click);
+				EventHandler handler = new EventHandler(this.Button3_Click);
 				if (this._Button3 != null)
 				{
-					this._Button3.Click -= value2;
+					this._Button3.Click -= handler;
 				}
 				this._Button3 = value;
 				if (this._Button3 != null)
 				{
-					this._Button3.Click += value2;
+					this._Button3.Click += handler;
 				}
 			}
 		}
@@ -1229,15 +1229,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button4_Click);
+				EventHandler handler = new EventHandler(this.Button4_Click);
 				if (this._Button4 != null)
 				{
-					this._Button4.Click -= value2;
+					this._Button4.Click -= handler;
 				}
 				this._Button4 = value;
 				if (this._Button4 != null)
 				{
-					this._Button4.Click += value2;
+					this._Button4.Click += handler;
 				}
 			}
 		}
@@ -1253,15 +1253,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button5_Click);
+				EventHandler handler = new EventHandler(this.Button5_Click);
 				if (this._Button5 != null)
 				{
-					this._Button5.Click -= value2;
+					this._Button5.Click -= handler;
 				}
 				this._Button5 = value;
 				if (this._Button5 != null)
 				{
-					this._Button5.Click += value2;
+					this._Button5.Click += handler;
 				}
 			}
 		}
@@ -1277,15 +1277,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button6_Click);
+				EventHandler handler = new EventHandler(this.Button6_Click);
 				if (this._Button6 != null)
 				{
-					this._Button6.Click -= value2;
+					this._Button6.Click -= handler;
 				}
 				this._Button6 = value;
 				if (this._Button6 != null)
 				{
-					this._Button6.Click += value2;
+					this._Button6.Click += handler;
 				}
 			}
 		}
@@ -1301,15 +1301,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button7_Click);
+				EventHandler handler = new EventHandler(this.Button7_Click);
 				if (this._Button7 != null)
 				{
-					this._Button7.Click -= value2;
+					this._Button7.Click -= handler;
 				}
 				this._Button7 = value;
 				if (this._Button7 != null)
 				{
-					this._Button7.Click += value2;
+					this._Button7.Click += handler;
 				}
 			}
 		}
@@ -1325,15 +1325,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button8_Click);
+				EventHandler handler = new EventHandler(this.Button8_Click);
 				if (this._Button8 != null)
 				{
-					this._Button8.Click -= value2;
+					this._Button8.Click -= handler;
 				}
 				this._Button8 = value;
 				if (this._Button8 != null)
 				{
-					this._Button8.Click += value2;
+					this._Button8.Click += handler;
 				}
 			}
 		}
@@ -1349,15 +1349,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button9_Click);
+				EventHandler handler = new EventHandler(this.Button9_Click);
 				if (this._Button9 != null)
 				{
-					this._Button9.Click -= value2;
+					this._Button9.Click -= handler;
 				}
 				this._Button9 = value;
 				if (this._Button9 != null)
 				{
-					this._Button9.Click += value2;
+					this._Button9.Click += handler;
 				}
 			}
 		}
@@ -1373,15 +1373,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button10_Click);
+				EventHandler handler = new EventHandler(this.Button10_Click);
 				if (this._Button10 != null)
 				{
-					this._Button10.Click -= value2;
+					this._Button10.Click -= handler;
 				}
 				this._Button10 = value;
 				if (this._Button10 != null)
 				{
-					this._Button10.Click += value2;
+					this._Button10.Click += handler;
 				}
 			}
 		}
@@ -1397,15 +1397,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button11_Click);
+				EventHandler handler = new EventHandler(this.Button11_Click);
 				if (this._Button11 != null)
 				{
-					this._Button11.Click -= value2;
+					this._Button11.Click -= handler;
 				}
 				this._Button11 = value;
 				if (this._Button11 != null)
 				{
-					this._Button11.Click += value2;
+					this._Button11.Click += handler;
 				}
 			}
 		}
@@ -1421,15 +1421,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button12_Click);
+				EventHandler handler = new EventHandler(this.Button12_Click);
 				if (this._Button12 != null)
 				{
-					this._Button12.Click -= value2;
+					this._Button12.Click -= handler;
 				}
 				this._Button12 = value;
 				if (this._Button12 != null)
 				{
-					this._Button12.Click += value2;
+					this._Button12.Click += handler;
 				}
 			}
 		}
@@ -1445,15 +1445,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button13_Click);
+				EventHandler handler = new EventHandler(this.Button13_Click);
 				if (this._Button13 != null)
 				{
-					this._Button13.Click -= value2;
+					this._Button13.Click -= handler;
 				}
 				this._Button13 = value;
 				if (this._Button13 != null)
 				{
-					this._Button13.Click += value2;
+					this._Button13.Click += handler;
 				}
 			}
 		}
@@ -1469,15 +1469,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button14_Click);
+				EventHandler handler = new EventHandler(this.Button14_Click);
 				if (this._Button14 != null)
 				{
-					this._Button14.Click -= value2;
+					this._Button14.Click -= handler;
 				}
 				this._Button14 = value;
 				if (this._Button14 != null)
 				{
-					this._Button14.Click += value2;
+					this._Button14.Click += handler;
 				}
 			}
 		}
@@ -1493,15 +1493,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button15_Click);
+				EventHandler handler = new EventHandler(this.Button15_Click);
 				if (this._Button15 != null)
 				{
-					this._Button15.Click -= value2;
+					this._Button15.Click -= handler;
 				}
 				this._Button15 = value;
 				if (this._Button15 != null)
 				{
-					this._Button15.Click += value2;
+					this._Button15.Click += handler;
 				}
 			}
 		}
@@ -1517,15 +1517,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button16_Click);
+				EventHandler handler = new EventHandler(this.Button16_Click);
 				if (this._Button16 != null)
 				{
-					this._Button16.Click -= value2;
+					this._Button16.Click -= handler;
 				}
 				this._Button16 = value;
 				if (this._Button16 != null)
 				{
-					this._Button16.Click += value2;
+					this._Button16.Click += handler;
 				}
 			}
 		}
@@ -1541,15 +1541,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button17_Click);
+				EventHandler handler = new EventHandler(this.Button17_Click);
 				if (this._Button17 != null)
 				{
-					this._Button17.Click -= value2;
+					this._Button17.Click -= handler;
 				}
 				this._Button17 = value;
 				if (this._Button17 != null)
 				{
-					this._Button17.Click += value2;
+					this._Button17.Click += handler;
 				}
 			}
 		}
@@ -1565,15 +1565,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button18_Click);
+				EventHandler handler = new EventHandler(this.Button18_Click);
 				if (this._Button18 != null)
 				{
-					this._Button18.Click -= value2;
+					this._Button18.Click -= handler;
 				}
 				this._Button18 = value;
 				if (this._Button18 != null)
 				{
-					this._Button18.Click += value2;
+					this._Button18.Click += handler;
 				}
 			}
 		}
@@ -1589,15 +1589,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button19_Click);
+				EventHandler handler = new EventHandler(this.Button19_Click);
 				if (this._Button19 != null)
 				{
-					this._Button19.Click -= value2;
+					this._Button19.Click -= handler;
 				}
 				this._Button19 = value;
 				if (this._Button19 != null)
 				{
-					this._Button19.Click += value2;
+					this._Button19.Click += handler;
 				}
 			}
 		}
@@ -1613,15 +1613,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button20_Click);
+				EventHandler handler = new EventHandler(this.Button20_Click);
 				if (this._Button20 != null)
 				{
-					this._Button20.Click -= value2;
+					this._Button20.Click -= handler;
 				}
 				this._Button20 = value;
 				if (this._Button20 != null)
 				{
-					this._Button20.Click += value2;
+					this._Button20.Click += handler;
 				}
 			}
 		}
@@ -1637,15 +1637,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button21_Click);
+				EventHandler handler = new EventHandler(this.Button21_Click);
 				if (this._Button21 != null)
 				{
-					this._Button21.Click -= value2;
+					this._Button21.Click -= handler;
 				}
 				this._Button21 = value;
 				if (this._Button21 != null)
 				{
-					this._Button21.Click += value2;
+					this._Button21.Click += handler;
 				}
 			}
 		}
@@ -1661,15 +1661,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button22_Click);
+				EventHandler handler = new EventHandler(this.Button22_Click);
 				if (this._Button22 != null)
 				{
-					this._Button22.Click -= value2;
+					this._Button22.Click -= handler;
 				}
 				this._Button22 = value;
 				if (this._Button22 != null)
 				{
-					this._Button22.Click += value2;
+					this._Button22.Click += handler;
 				}
 			}
 		}
@@ -1685,15 +1685,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button23_Click);
+				EventHandler handler = new EventHandler(this.Button23_Click);
 				if (this._Button23 != null)
 				{
-					this._Button23.Click -= value2;
+					this._Button23.Click -= handler;
 				}
 				this._Button23 = value;
 				if (this._Button23 != null)
 				{
-					this._Button23.Click += value2;
+					this._Button23.Click += handler;
 				}
 			}
 		}
@@ -1709,15 +1709,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button24_Click);
+				EventHandler handler = new EventHandler(this.Button24_Click);
 				if (this._Button24 != null)
 				{
-					this._Button24.Click -= value2;
+					this._Button24.Click -= handler;
 				}
 				this._Button24 = value;
 				if (this._Button24 != null)
 				{
-					this._Button24.Click += value2;
+					this._Button24.Click += handler;
 				}
 			}
 		}
@@ -1733,15 +1733,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button25_Click);
+				EventHandler handler = new EventHandler(this.Button25_Click);
 				if (this._Button25 != null)
 				{
-					this._Button25.Click -= value2;
+					this._Button25.Click -= handler;
 				}
 				this._Button25 = value;
 				if (this._Button25 != null)
 				{
-					this._Button25.Click += value2;
+					this._Button25.Click += handler;
 				}
 			}
 		}
@@ -1757,15 +1757,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button26_Click);
+				EventHandler handler = new EventHandler(this.Button26_Click);
 				if (this._Button26 != null)
 				{
-					this._Button26.Click -= value2;
+					this._Button26.Click -= handler;
 				}
 				this._Button26 = value;
 				if (this._Button26 != null)
 				{
-					this._Button26.Click += value2;
+					this._Button26.Click += handler;
 				}
 			}
 		}
@@ -1781,15 +1781,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button27_Click);
+				EventHandler handler = new EventHandler(this.Button27_Click);
 				if (this._Button27 != null)
 				{
-					this._Button27.Click -= value2;
+					this._Button27.Click -= handler;
 				}
 				this._Button27 = value;
 				if (this._Button27 != null)
 				{
-					this._Button27.Click += value2;
+					this._Button27.Click += handler;
 				}
 			}
 		}
@@ -1805,15 +1805,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button28_Click);
+				EventHandler handler = new EventHandler(this.Button28_Click);
 				if (this._Button28 != null)
 				{
-					this._Button28.Click -= value2;
+					this._Button28.Click -= handler;
 				}
 				this._Button28 = value;
 				if (this._Button28 != null)
 				{
-					this._Button28.Click += value2;
+					this._Button28.Click += handler;
 				}
 			}
 		}
@@ -1829,15 +1829,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button29_Click);
+				EventHandler handler = new EventHandler(this.Button29_Click);
 				if (this._Button29 != null)
 				{
-					this._Button29.Click -= value2;
+					this._Button29.Click -= handler;
 				}
 				this._Button29 = value;
 				if (this._Button29 != null)
 				{
-					this._Button29.Click += value2;
+					this._Button29.Click += handler;
 				}
 			}
 		}
@@ -1853,15 +1853,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				EventHandler value2 = new EventHandler(this.Button30_Click);
+				EventHandler handler = new EventHandler(this.Button30_Click);
 				if (this._Button30 != null)
 				{
-					this._Button30.Click -= value2;
+					this._Button30.Click -= handler;
 				}
 				this._Button30 = value;
 				if (this._Button30 != null)
 				{
-					this._Button30.Click += value2;
+					this._Button30.Click += handler;
 				}
 			}
 		}
@@ -1999,15 +1999,15 @@ namespace adjfin
 			{
 				// LinkClicked uses its own delegate type. It follows the same remove-then-add swap
 				// as the Click wirings.
-				LinkLabelLinkClickedEventHandler value2 = new LinkLabelLinkClickedEventHandler(this.LinkLabel2_LinkClicked);
+				LinkLabelLinkClickedEventHandler handler = new LinkLabelLinkClickedEventHandler(this.LinkLabel2_LinkClicked);
 				if (this._LinkLabel2 != null)
 				{
-					this._LinkLabel2.LinkClicked -= value2;
+					this._LinkLabel2.LinkClicked -= handler;
 				}
 				this._LinkLabel2 = value;
 				if (this._LinkLabel2 != null)
 				{
-					this._LinkLabel2.LinkClicked += value2;
+					this._LinkLabel2.LinkClicked += handler;
 				}
 			}
 		}
@@ -2023,15 +2023,15 @@ namespace adjfin
 			[DebuggerNonUserCode]
 			set
 			{
-				LinkLabelLinkClickedEventHandler value2 = new LinkLabelLinkClickedEventHandler(this.LinkLabel1_LinkClicked);
+				LinkLabelLinkClickedEventHandler handler = new LinkLabelLinkClickedEventHandler(this.LinkLabel1_LinkClicked);
 				if (this._LinkLabel1 != null)
 				{
-					this._LinkLabel1.LinkClicked -= value2;
+					this._LinkLabel1.LinkClicked -= handler;
 				}
 				this._LinkLabel1 = value;
 				if (this._LinkLabel1 != null)
 				{
-					this._LinkLabel1.LinkClicked += value2;
+					this._LinkLabel1.LinkClicked += handler;
 				}
 			}
 		}
