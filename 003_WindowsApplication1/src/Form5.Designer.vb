@@ -23,7 +23,7 @@ Partial Class Form5
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form5))
-        Me.nameBox2 = New System.Windows.Forms.TextBox
+        Me.prefixBox = New System.Windows.Forms.TextBox
         Me.backButton = New System.Windows.Forms.Button
         Me.helpButton2 = New System.Windows.Forms.Button
         Me.aboutButton2 = New System.Windows.Forms.Button
@@ -47,8 +47,8 @@ Partial Class Form5
         Me.rowSixLabel = New System.Windows.Forms.Label
         Me.topRightLabel = New System.Windows.Forms.Label
         Me.topMiddleLabel = New System.Windows.Forms.Label
-        Me.codeBox = New System.Windows.Forms.TextBox
-        Me.customerBox = New System.Windows.Forms.TextBox
+        Me.suffixBox = New System.Windows.Forms.TextBox
+        Me.endingBox = New System.Windows.Forms.TextBox
         Me.detailsPanel = New System.Windows.Forms.Panel
         Me.panelFootnoteLabel = New System.Windows.Forms.Label
         Me.panelRowLabel4 = New System.Windows.Forms.Label
@@ -63,12 +63,12 @@ Partial Class Form5
         CType(Me.logoPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'nameBox2
+        'prefixBox
         '
-        Me.nameBox2.Location = New System.Drawing.Point(116, 144)
-        Me.nameBox2.Name = "nameBox2"
-        Me.nameBox2.Size = New System.Drawing.Size(100, 20)
-        Me.nameBox2.TabIndex = 87
+        Me.prefixBox.Location = New System.Drawing.Point(116, 144)
+        Me.prefixBox.Name = "prefixBox"
+        Me.prefixBox.Size = New System.Drawing.Size(100, 20)
+        Me.prefixBox.TabIndex = 87
         '
         'backButton
         '
@@ -265,19 +265,19 @@ Partial Class Form5
         Me.topMiddleLabel.TabIndex = 63
         Me.topMiddleLabel.Text = "Button5"
         '
-        'codeBox
+        'suffixBox
         '
-        Me.codeBox.Location = New System.Drawing.Point(116, 120)
-        Me.codeBox.Name = "codeBox"
-        Me.codeBox.Size = New System.Drawing.Size(100, 20)
-        Me.codeBox.TabIndex = 62
+        Me.suffixBox.Location = New System.Drawing.Point(116, 120)
+        Me.suffixBox.Name = "suffixBox"
+        Me.suffixBox.Size = New System.Drawing.Size(100, 20)
+        Me.suffixBox.TabIndex = 62
         '
-        'customerBox
+        'endingBox
         '
-        Me.customerBox.Location = New System.Drawing.Point(116, 94)
-        Me.customerBox.Name = "customerBox"
-        Me.customerBox.Size = New System.Drawing.Size(100, 20)
-        Me.customerBox.TabIndex = 61
+        Me.endingBox.Location = New System.Drawing.Point(116, 94)
+        Me.endingBox.Name = "endingBox"
+        Me.endingBox.Size = New System.Drawing.Size(100, 20)
+        Me.endingBox.TabIndex = 61
         '
         'detailsPanel
         '
@@ -385,7 +385,7 @@ Partial Class Form5
         Me.Controls.Add(Me.resultPanel)
         Me.Controls.Add(Me.supportLink)
         Me.Controls.Add(Me.homepageLink)
-        Me.Controls.Add(Me.nameBox2)
+        Me.Controls.Add(Me.prefixBox)
         Me.Controls.Add(Me.backButton)
         Me.Controls.Add(Me.helpButton2)
         Me.Controls.Add(Me.aboutButton2)
@@ -410,8 +410,8 @@ Partial Class Form5
         Me.Controls.Add(Me.rowSixLabel)
         Me.Controls.Add(Me.topRightLabel)
         Me.Controls.Add(Me.topMiddleLabel)
-        Me.Controls.Add(Me.codeBox)
-        Me.Controls.Add(Me.customerBox)
+        Me.Controls.Add(Me.suffixBox)
+        Me.Controls.Add(Me.endingBox)
         Me.Controls.Add(Me.detailsPanel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -427,7 +427,7 @@ Partial Class Form5
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents nameBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents prefixBox As System.Windows.Forms.TextBox
     Friend WithEvents backButton As System.Windows.Forms.Button
     Friend WithEvents helpButton2 As System.Windows.Forms.Button
     Friend WithEvents aboutButton2 As System.Windows.Forms.Button
@@ -452,8 +452,8 @@ Partial Class Form5
     Friend WithEvents rowSixLabel As System.Windows.Forms.Label
     Friend WithEvents topRightLabel As System.Windows.Forms.Label
     Friend WithEvents topMiddleLabel As System.Windows.Forms.Label
-    Friend WithEvents codeBox As System.Windows.Forms.TextBox
-    Friend WithEvents customerBox As System.Windows.Forms.TextBox
+    Friend WithEvents suffixBox As System.Windows.Forms.TextBox
+    Friend WithEvents endingBox As System.Windows.Forms.TextBox
     Friend WithEvents detailsPanel As System.Windows.Forms.Panel
     Friend WithEvents panelRowLabel4 As System.Windows.Forms.Label
     Friend WithEvents panelRowLabel2 As System.Windows.Forms.Label

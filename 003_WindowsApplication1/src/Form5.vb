@@ -50,15 +50,15 @@ Public Class Form5
         End If
 
         If e.KeyCode = Keys.F8 Then
-            nameBox2.Focus()
+            prefixBox.Focus()
         End If
 
         If e.KeyCode = Keys.F9 Then
-            customerBox.Focus()
+            endingBox.Focus()
         End If
 
         If e.KeyCode = Keys.F10 Then
-            codeBox.Focus()
+            suffixBox.Focus()
         End If
 
         If e.KeyCode = Keys.F11 Then
@@ -77,34 +77,34 @@ Public Class Form5
     Private Sub logoPictureBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles logoPictureBox.Click
         ' These three checks only warn. The method returns at the matching checks further down,
         ' after the fields have been set.
-        If customerBox.Text = String.Empty Then
+        If endingBox.Text = String.Empty Then
             MsgBox("Please fill in the number and type of the ending.", MsgBoxStyle.Critical, "Task Finished")
         End If
-        If codeBox.Text = String.Empty Then
+        If suffixBox.Text = String.Empty Then
             MsgBox("Please fill in the suffix.", MsgBoxStyle.Critical, "Task Finished")
         End If
-        If nameBox2.Text = String.Empty Then
+        If prefixBox.Text = String.Empty Then
             MsgBox("Please fill in the prefix.", MsgBoxStyle.Critical, "Task Finished")
         End If
         ' The branches are tested in order and the first match wins; each leaves this method. The
         ' second test leaves "ao" and "bo" to their own branches. Strings.Right returns the whole
         ' text when it is shorter than the count, so a one-letter "o" still matches the second test.
-        If Strings.Right(codeBox.Text, 2) = "eo" Then
+        If Strings.Right(suffixBox.Text, 2) = "eo" Then
             MsgBox("The ending indeterminate due to lack of sufficient length.", MsgBoxStyle.Critical, "Task Finished")
             Form9.Show()
             Me.Close()
             Exit Sub
-        ElseIf Strings.Right(codeBox.Text, 1) = "o" And Strings.Right(codeBox.Text, 2) <> "ao" And Strings.Right(codeBox.Text, 2) <> "bo" Then
+        ElseIf Strings.Right(suffixBox.Text, 1) = "o" And Strings.Right(suffixBox.Text, 2) <> "ao" And Strings.Right(suffixBox.Text, 2) <> "bo" Then
             MsgBox("This word is not present tense.", MsgBoxStyle.Critical, "Task Finished")
             Form10.Show()
             Me.Close()
             Exit Sub
-        ElseIf Strings.Right(codeBox.Text, 2) = "ao" Then
+        ElseIf Strings.Right(suffixBox.Text, 2) = "ao" Then
             MsgBox("This is the first conjugation.", MsgBoxStyle.Critical, "Task Finished")
             Form13.Show()
             Me.Close()
             Exit Sub
-        ElseIf Strings.Right(codeBox.Text, 2) = "bo" Then
+        ElseIf Strings.Right(suffixBox.Text, 2) = "bo" Then
             MsgBox("This is the idiosyncratic third conjugation.", MsgBoxStyle.Critical, "Task Finished")
             Form14.Show()
             Me.Close()
@@ -116,33 +116,33 @@ Public Class Form5
         ' because the early exits come after it.
         label1 = "Right"
 
-        wordlength = Len(codeBox.Text)
+        wordlength = Len(suffixBox.Text)
         ' For example, "porta" becomes "portum" and "serv" becomes "servum". The left column uses
         ' longword and the right column uses longword2.
-        If Strings.Right(nameBox2.Text, 1) = "a" Then
-            longword = nameBox2.Text
-            Dim namelength As Integer = Len(nameBox2.Text)
-            longword2 = Strings.Left(nameBox2.Text, (namelength - 1)) & "um"
+        If Strings.Right(prefixBox.Text, 1) = "a" Then
+            longword = prefixBox.Text
+            Dim namelength As Integer = Len(prefixBox.Text)
+            longword2 = Strings.Left(prefixBox.Text, (namelength - 1)) & "um"
         Else
-            longword = nameBox2.Text
-            longword2 = nameBox2.Text & "um"
+            longword = prefixBox.Text
+            longword2 = prefixBox.Text & "um"
         End If
-        ' The stem is codeBox less its last two characters, so "amat" gives "am". Math.Max keeps
+        ' The stem is suffixBox less its last two characters, so "amat" gives "am". Math.Max keeps
         ' the count at zero or more for one-character input, because Strings.Left rejects a
         ' negative length.
-        stem = Strings.Left(codeBox.Text, Math.Max(wordlength - 2, 0))
-        suffix = customerBox.Text
-        If customerBox.Text = String.Empty Then
+        stem = Strings.Left(suffixBox.Text, Math.Max(wordlength - 2, 0))
+        suffix = endingBox.Text
+        If endingBox.Text = String.Empty Then
             Exit Sub
 
         End If
-        If codeBox.Text = String.Empty Then
+        If suffixBox.Text = String.Empty Then
             Exit Sub
 
         End If
         ' The success message is reached only when all three boxes are non-empty, and it hides
         ' resultPanel.
-        If nameBox2.Text = String.Empty Then
+        If prefixBox.Text = String.Empty Then
             Exit Sub
         Else
             MsgBox("All three texboxes are required to lauch the test.", MsgBoxStyle.OkOnly, "Task Finished")

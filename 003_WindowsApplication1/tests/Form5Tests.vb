@@ -8,7 +8,7 @@ Public Class Form5Tests
     Sub LogoClickWithAllPartsShowsTheButtonsAndEachShowsItsForm()
         OnUi(Sub()
                  Dim f = Reach("PageFourButton")
-                 Fill(f, "customerBox", "3rd", "codeBox", "amat", "nameBox2", "porta")
+                 Fill(f, "endingBox", "3rd", "suffixBox", "amat", "prefixBox", "porta")
                  Assert.Equal({"All three texboxes are required to lauch the test."}, Boxes(f, "logoPictureBox"))
                  Assert.False(Find(f, "resultPanel").Visible)
                  Dim l = "The ending is porta" & Back
@@ -25,7 +25,7 @@ Public Class Form5Tests
     Sub PartsGiveTheStemAndTheUmForm(ending As String, prefix As String, expected As String)
         OnUi(Sub()
                  Dim f = Reach("PageFourButton")
-                 Fill(f, "customerBox", ending, "codeBox", "amat", "nameBox2", prefix)
+                 Fill(f, "endingBox", ending, "suffixBox", "amat", "prefixBox", prefix)
                  Boxes(f, "F5")
                  Assert.Equal(expected, Boxes(f, "rightColumnButton62").Single())
              End Sub)
@@ -48,7 +48,7 @@ Public Class Form5Tests
     Sub VerbEndingRoutesToItsForm(suffix As String, screen As String, message As String)
         OnUi(Sub()
                  Dim f = Reach("PageFourButton")
-                 Fill(f, "customerBox", "3rd", "codeBox", suffix, "nameBox2", "porta")
+                 Fill(f, "endingBox", "3rd", "suffixBox", suffix, "prefixBox", "porta")
                  Assert.Equal(message, Boxes(f, "F5").First())
                  Assert.Equal(screen, Shown())
              End Sub)
@@ -77,9 +77,9 @@ Public Class Form5Tests
     End Sub
 
     <Theory>
-    <InlineData("F8", "nameBox2")>
-    <InlineData("F9", "customerBox")>
-    <InlineData("F10", "codeBox")>
+    <InlineData("F8", "prefixBox")>
+    <InlineData("F9", "endingBox")>
+    <InlineData("F10", "suffixBox")>
     Sub FocusKeys(key As String, box As String)
         OnUi(Sub()
                  Dim f = Reach("PageFourButton")
