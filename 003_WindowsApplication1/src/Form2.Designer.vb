@@ -23,7 +23,7 @@ Partial Class Form2
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form2))
-        Me.AnswerInput2 = New System.Windows.Forms.TextBox
+        Me.EndingTypeInput = New System.Windows.Forms.TextBox
         Me.OpenMainMenuButton = New System.Windows.Forms.Button
         Me.AboutButton2 = New System.Windows.Forms.Button
         Me.HelpButton2 = New System.Windows.Forms.Button
@@ -47,8 +47,8 @@ Partial Class Form2
         Me.SixthCaptionLabel = New System.Windows.Forms.Label
         Me.SeventhCaptionLabel = New System.Windows.Forms.Label
         Me.EighthCaptionLabel = New System.Windows.Forms.Label
-        Me.CodeInput2 = New System.Windows.Forms.TextBox
-        Me.NameInput = New System.Windows.Forms.TextBox
+        Me.NominalInput = New System.Windows.Forms.TextBox
+        Me.SingularEndingInput = New System.Windows.Forms.TextBox
         Me.InputPanel = New System.Windows.Forms.Panel
         Me.PanelHintLabel = New System.Windows.Forms.Label
         Me.GroupTitleLabel2 = New System.Windows.Forms.Label
@@ -63,12 +63,12 @@ Partial Class Form2
         CType(Me.LogoPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'AnswerInput2
+        'EndingTypeInput
         '
-        Me.AnswerInput2.Location = New System.Drawing.Point(116, 144)
-        Me.AnswerInput2.Name = "AnswerInput2"
-        Me.AnswerInput2.Size = New System.Drawing.Size(100, 20)
-        Me.AnswerInput2.TabIndex = 59
+        Me.EndingTypeInput.Location = New System.Drawing.Point(116, 144)
+        Me.EndingTypeInput.Name = "EndingTypeInput"
+        Me.EndingTypeInput.Size = New System.Drawing.Size(100, 20)
+        Me.EndingTypeInput.TabIndex = 59
         '
         'OpenMainMenuButton
         '
@@ -265,19 +265,19 @@ Partial Class Form2
         Me.EighthCaptionLabel.TabIndex = 35
         Me.EighthCaptionLabel.Text = "Nominal"
         '
-        'CodeInput2
+        'NominalInput
         '
-        Me.CodeInput2.Location = New System.Drawing.Point(116, 120)
-        Me.CodeInput2.Name = "CodeInput2"
-        Me.CodeInput2.Size = New System.Drawing.Size(100, 20)
-        Me.CodeInput2.TabIndex = 34
+        Me.NominalInput.Location = New System.Drawing.Point(116, 120)
+        Me.NominalInput.Name = "NominalInput"
+        Me.NominalInput.Size = New System.Drawing.Size(100, 20)
+        Me.NominalInput.TabIndex = 34
         '
-        'NameInput
+        'SingularEndingInput
         '
-        Me.NameInput.Location = New System.Drawing.Point(116, 94)
-        Me.NameInput.Name = "NameInput"
-        Me.NameInput.Size = New System.Drawing.Size(100, 20)
-        Me.NameInput.TabIndex = 33
+        Me.SingularEndingInput.Location = New System.Drawing.Point(116, 94)
+        Me.SingularEndingInput.Name = "SingularEndingInput"
+        Me.SingularEndingInput.Size = New System.Drawing.Size(100, 20)
+        Me.SingularEndingInput.TabIndex = 33
         '
         'InputPanel
         '
@@ -385,7 +385,7 @@ Partial Class Form2
         Me.Controls.Add(Me.ResultPanel)
         Me.Controls.Add(Me.ContactLinkLabel)
         Me.Controls.Add(Me.SupportLinkLabel)
-        Me.Controls.Add(Me.AnswerInput2)
+        Me.Controls.Add(Me.EndingTypeInput)
         Me.Controls.Add(Me.OpenMainMenuButton)
         Me.Controls.Add(Me.AboutButton2)
         Me.Controls.Add(Me.HelpButton2)
@@ -410,8 +410,8 @@ Partial Class Form2
         Me.Controls.Add(Me.SixthCaptionLabel)
         Me.Controls.Add(Me.SeventhCaptionLabel)
         Me.Controls.Add(Me.EighthCaptionLabel)
-        Me.Controls.Add(Me.CodeInput2)
-        Me.Controls.Add(Me.NameInput)
+        Me.Controls.Add(Me.NominalInput)
+        Me.Controls.Add(Me.SingularEndingInput)
         Me.Controls.Add(Me.InputPanel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -427,7 +427,7 @@ Partial Class Form2
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents AnswerInput2 As System.Windows.Forms.TextBox
+    Friend WithEvents EndingTypeInput As System.Windows.Forms.TextBox
     Friend WithEvents OpenMainMenuButton As System.Windows.Forms.Button
     Friend WithEvents AboutButton2 As System.Windows.Forms.Button
     Friend WithEvents HelpButton2 As System.Windows.Forms.Button
@@ -452,8 +452,8 @@ Partial Class Form2
     Friend WithEvents SixthCaptionLabel As System.Windows.Forms.Label
     Friend WithEvents SeventhCaptionLabel As System.Windows.Forms.Label
     Friend WithEvents EighthCaptionLabel As System.Windows.Forms.Label
-    Friend WithEvents CodeInput2 As System.Windows.Forms.TextBox
-    Friend WithEvents NameInput As System.Windows.Forms.TextBox
+    Friend WithEvents NominalInput As System.Windows.Forms.TextBox
+    Friend WithEvents SingularEndingInput As System.Windows.Forms.TextBox
     Friend WithEvents InputPanel As System.Windows.Forms.Panel
     Friend WithEvents GroupTitleLabel2 As System.Windows.Forms.Label
     Friend WithEvents SerialLabel As System.Windows.Forms.Label

@@ -3,11 +3,11 @@ Public Class Form2Tests
     Private Shared ReadOnly Cases As String() = {"AnswerZeroButton2", "AnswerOneButton2", "AnswerTwoButton2", "AnswerThreeButton2", "AnswerFourButton2", "AnswerFiveButton2",
                                                  "AnswerSixButton2", "AnswerSevenButton2", "AnswerEightButton2", "AnswerNineButton2", "AnswerTenButton2", "AnswerElevenButton2"}
 
-    Private Shared Function Decline(name As String, code As String, answer As String, Optional buttons As String() = Nothing) As List(Of String)
+    Private Shared Function Decline(ending As String, nominal As String, endingType As String, Optional buttons As String() = Nothing) As List(Of String)
         Dim result As New List(Of String)
         OnUi(Sub()
                  Dim f = Reach("PageOneButton")
-                 Fill(f, "NameInput", name, "CodeInput2", code, "AnswerInput2", answer)
+                 Fill(f, "SingularEndingInput", ending, "NominalInput", nominal, "EndingTypeInput", endingType)
                  Boxes(f, "F5")
                  For Each b In If(buttons, Cases)
                      result.AddRange(Boxes(f, b))
@@ -20,7 +20,7 @@ Public Class Form2Tests
     Sub LogoClickWithAllBoxesShowsTheCaseButtonsAndEachShowsItsForm()
         OnUi(Sub()
                  Dim f = Reach("PageOneButton")
-                 Fill(f, "NameInput", "-ossa/i/o", "CodeInput2", "abc", "AnswerInput2", "rosa")
+                 Fill(f, "SingularEndingInput", "-ossa/i/o", "NominalInput", "abc", "EndingTypeInput", "rosa")
                  Assert.StartsWith("This program is currently being upgraded", Boxes(f, "LogoPictureBox").Single())
                  Assert.False(Find(f, "ResultPanel").Visible)
                  Dim shown = Cases.Select(Function(b) Boxes(f, b).Single())
@@ -43,10 +43,10 @@ Public Class Form2Tests
     <InlineData("ae/u", "Form3", "not putting together 1 + 2")>
     <InlineData("aT3/o", "Form8", "no ending phrase")>
     <InlineData("aos/ei/e", "Form4", "E + U = anything")>
-    Sub CodeEndingRoutesToItsForm(code As String, screen As String, message As String)
+    Sub NominalEndingRoutesToItsForm(nominal As String, screen As String, message As String)
         OnUi(Sub()
                  Dim f = Reach("PageOneButton")
-                 Fill(f, "NameInput", "x", "CodeInput2", code, "AnswerInput2", "rosa")
+                 Fill(f, "SingularEndingInput", "x", "NominalInput", nominal, "EndingTypeInput", "rosa")
                  Assert.Contains(message, Boxes(f, "F5").Single())
                  Assert.Equal(screen, Shown())
              End Sub)
@@ -58,8 +58,8 @@ Public Class Form2Tests
     <InlineData("domos/ei/e", "abc", "rosa", "rosaaedomos/ei|rosaaedomos/ei/e|rosaeaedomos/ei/e")>
     <InlineData("ignis/ni", "abc", "rosa", "rosaaeignis/is/ni|rosaaeignis/|rosaeaeignis/")>
     <InlineData("nom", "abc", "rosa", "")>
-    Sub NameEndingPicksTheStemAndTheType(name As String, code As String, answer As String, expected As String)
-        Dim shown = Decline(name, code, answer, {"AnswerZeroButton2", "AnswerOneButton2", "AnswerSixButton2"})
+    Sub SingularEndingPicksTheStemAndTheType(ending As String, nominal As String, endingType As String, expected As String)
+        Dim shown = Decline(ending, nominal, endingType, {"AnswerZeroButton2", "AnswerOneButton2", "AnswerSixButton2"})
         Assert.Equal(expected, String.Join("|", shown))
     End Sub
 
@@ -86,9 +86,9 @@ Public Class Form2Tests
     End Sub
 
     <Theory>
-    <InlineData("F8", "AnswerInput2")>
-    <InlineData("F9", "NameInput")>
-    <InlineData("F10", "CodeInput2")>
+    <InlineData("F8", "EndingTypeInput")>
+    <InlineData("F9", "SingularEndingInput")>
+    <InlineData("F10", "NominalInput")>
     Sub FocusKeys(key As String, box As String)
         OnUi(Sub()
                  Dim f = Reach("PageOneButton")

@@ -107,7 +107,7 @@ Public Class ProgramTests
     Sub BreaktimePageAndGoBackToForm2()
         OnUi(Sub()
                  Dim f2 = Reach("PageOneButton")
-                 Fill(f2, "NameInput", "x", "CodeInput2", "aT3/o", "AnswerInput2", "rosa")
+                 Fill(f2, "SingularEndingInput", "x", "NominalInput", "aT3/o", "EndingTypeInput", "rosa")
                  Boxes(f2, "LogoPictureBox")
                  Dim f8 = Current()
                  Assert.Equal("Breaktime", f8.Text)
