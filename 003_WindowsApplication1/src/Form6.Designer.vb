@@ -44,7 +44,7 @@ Partial Class Form6
         Me.HintButton = New System.Windows.Forms.Button()
         Me.HintPanel = New System.Windows.Forms.Panel()
         Me.ButtonsPanel = New System.Windows.Forms.Panel()
-        Me.ExitButton = New System.Windows.Forms.Button()
+        Me.NotesButton = New System.Windows.Forms.Button()
         Me.NoteLabel = New System.Windows.Forms.Label()
         Me.NoteHeadingLabel = New System.Windows.Forms.Label()
         Me.FooterLabel = New System.Windows.Forms.Label()
@@ -249,7 +249,7 @@ Partial Class Form6
         'ButtonsPanel
         '
         Me.ButtonsPanel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.ButtonsPanel.Controls.Add(Me.ExitButton)
+        Me.ButtonsPanel.Controls.Add(Me.NotesButton)
         Me.ButtonsPanel.Controls.Add(Me.NoteLabel)
         Me.ButtonsPanel.Controls.Add(Me.NoteHeadingLabel)
         Me.ButtonsPanel.Location = New System.Drawing.Point(224, 122)
@@ -257,14 +257,14 @@ Partial Class Form6
         Me.ButtonsPanel.Size = New System.Drawing.Size(248, 120)
         Me.ButtonsPanel.TabIndex = 107
         '
-        'ExitButton
+        'NotesButton
         '
-        Me.ExitButton.Location = New System.Drawing.Point(48, 52)
-        Me.ExitButton.Name = "ExitButton"
-        Me.ExitButton.Size = New System.Drawing.Size(141, 23)
-        Me.ExitButton.TabIndex = 109
-        Me.ExitButton.Text = "Notes on Declensions"
-        Me.ExitButton.UseVisualStyleBackColor = True
+        Me.NotesButton.Location = New System.Drawing.Point(48, 52)
+        Me.NotesButton.Name = "NotesButton"
+        Me.NotesButton.Size = New System.Drawing.Size(141, 23)
+        Me.NotesButton.TabIndex = 109
+        Me.NotesButton.Text = "Notes on Declensions"
+        Me.NotesButton.UseVisualStyleBackColor = True
         '
         'NoteLabel
         '
@@ -351,7 +351,7 @@ Partial Class Form6
     Friend WithEvents HintButton As System.Windows.Forms.Button
     Friend WithEvents HintPanel As System.Windows.Forms.Panel
     Friend WithEvents ButtonsPanel As System.Windows.Forms.Panel
-    Friend WithEvents ExitButton As System.Windows.Forms.Button
+    Friend WithEvents NotesButton As System.Windows.Forms.Button
     Friend WithEvents NoteLabel As System.Windows.Forms.Label
     Friend WithEvents NoteHeadingLabel As System.Windows.Forms.Label
     Friend WithEvents FooterLabel As System.Windows.Forms.Label

@@ -63,8 +63,8 @@ Public Class Form6
             CheckButton_Click(sender, New System.EventArgs)
         End If
         If e.KeyCode = Keys.F7 Then
-            ' F7 only moves focus to ExitButton. It does not open Form9.
-            ExitButton.Focus()
+            ' F7 only moves focus to NotesButton. It does not open Form9.
+            NotesButton.Focus()
         End If
         If e.KeyCode = Keys.F8 Then
             ' F8 to F12 open the same screens as PageOneButton to PageFiveButton, in that order.
@@ -172,7 +172,7 @@ Public Class Form6
         MsgBox("The accusative form refers to the object of the sentence." & vbNewLine & vbNewLine & "The books enjoy the examination.", MsgBoxStyle.OkOnly, "Reminder")
     End Sub
 
-    Private Sub ExitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click
+    Private Sub NotesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotesButton.Click
         Form9.Show()
         Me.Close()
     End Sub

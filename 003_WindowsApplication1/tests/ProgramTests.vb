@@ -72,7 +72,7 @@ Public Class ProgramTests
     <InlineData("PageTwoButton", "Form3")>
     <InlineData("PageThreeButton", "Form4")>
     <InlineData("PageFourButton", "Form5")>
-    <InlineData("ExitButton", "Form9")>
+    <InlineData("NotesButton", "Form9")>
     <InlineData("F8", "Form2")>
     <InlineData("F9", "Form3")>
     <InlineData("F10", "Form4")>
@@ -90,7 +90,7 @@ Public Class ProgramTests
         OnUi(Sub()
                  Dim f = Start()
                  Act(f, "F7")
-                 Assert.Same(Find(f, "ExitButton"), f.ActiveControl)
+                 Assert.Same(Find(f, "NotesButton"), f.ActiveControl)
              End Sub)
     End Sub
 
