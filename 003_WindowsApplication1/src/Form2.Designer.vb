@@ -39,11 +39,11 @@ Partial Class Form2
         Me.AnswerTwoButton2 = New System.Windows.Forms.Button
         Me.AnswerOneButton2 = New System.Windows.Forms.Button
         Me.AnswerZeroButton2 = New System.Windows.Forms.Button
-        Me.ResultHeaderLabel = New System.Windows.Forms.Label
+        Me.FirstCaptionLabel = New System.Windows.Forms.Label
         Me.SecondCaptionLabel = New System.Windows.Forms.Label
         Me.ThirdCaptionLabel = New System.Windows.Forms.Label
         Me.FourthCaptionLabel = New System.Windows.Forms.Label
-        Me.FifthCaptionLabel2 = New System.Windows.Forms.Label
+        Me.FifthCaptionLabel = New System.Windows.Forms.Label
         Me.SixthCaptionLabel = New System.Windows.Forms.Label
         Me.SeventhCaptionLabel = New System.Windows.Forms.Label
         Me.EighthCaptionLabel = New System.Windows.Forms.Label
@@ -193,14 +193,14 @@ Partial Class Form2
         Me.AnswerZeroButton2.TabIndex = 43
         Me.AnswerZeroButton2.UseVisualStyleBackColor = True
         '
-        'ResultHeaderLabel
+        'FirstCaptionLabel
         '
-        Me.ResultHeaderLabel.AutoSize = True
-        Me.ResultHeaderLabel.Location = New System.Drawing.Point(231, 229)
-        Me.ResultHeaderLabel.Name = "ResultHeaderLabel"
-        Me.ResultHeaderLabel.Size = New System.Drawing.Size(45, 13)
-        Me.ResultHeaderLabel.TabIndex = 42
-        Me.ResultHeaderLabel.Text = "dative -"
+        Me.FirstCaptionLabel.AutoSize = True
+        Me.FirstCaptionLabel.Location = New System.Drawing.Point(231, 229)
+        Me.FirstCaptionLabel.Name = "FirstCaptionLabel"
+        Me.FirstCaptionLabel.Size = New System.Drawing.Size(45, 13)
+        Me.FirstCaptionLabel.TabIndex = 42
+        Me.FirstCaptionLabel.Text = "dative -"
         '
         'SecondCaptionLabel
         '
@@ -229,14 +229,14 @@ Partial Class Form2
         Me.FourthCaptionLabel.TabIndex = 39
         Me.FourthCaptionLabel.Text = "norm -"
         '
-        'FifthCaptionLabel2
+        'FifthCaptionLabel
         '
-        Me.FifthCaptionLabel2.AutoSize = True
-        Me.FifthCaptionLabel2.Location = New System.Drawing.Point(230, 84)
-        Me.FifthCaptionLabel2.Name = "FifthCaptionLabel2"
-        Me.FifthCaptionLabel2.Size = New System.Drawing.Size(46, 13)
-        Me.FifthCaptionLabel2.TabIndex = 38
-        Me.FifthCaptionLabel2.Text = "acc:erg -"
+        Me.FifthCaptionLabel.AutoSize = True
+        Me.FifthCaptionLabel.Location = New System.Drawing.Point(230, 84)
+        Me.FifthCaptionLabel.Name = "FifthCaptionLabel"
+        Me.FifthCaptionLabel.Size = New System.Drawing.Size(46, 13)
+        Me.FifthCaptionLabel.TabIndex = 38
+        Me.FifthCaptionLabel.Text = "acc:erg -"
         '
         'SixthCaptionLabel
         '
@@ -402,11 +402,11 @@ Partial Class Form2
         Me.Controls.Add(Me.AnswerTwoButton2)
         Me.Controls.Add(Me.AnswerOneButton2)
         Me.Controls.Add(Me.AnswerZeroButton2)
-        Me.Controls.Add(Me.ResultHeaderLabel)
+        Me.Controls.Add(Me.FirstCaptionLabel)
         Me.Controls.Add(Me.SecondCaptionLabel)
         Me.Controls.Add(Me.ThirdCaptionLabel)
         Me.Controls.Add(Me.FourthCaptionLabel)
-        Me.Controls.Add(Me.FifthCaptionLabel2)
+        Me.Controls.Add(Me.FifthCaptionLabel)
         Me.Controls.Add(Me.SixthCaptionLabel)
         Me.Controls.Add(Me.SeventhCaptionLabel)
         Me.Controls.Add(Me.EighthCaptionLabel)
@@ -444,11 +444,11 @@ Partial Class Form2
     Friend WithEvents AnswerTwoButton2 As System.Windows.Forms.Button
     Friend WithEvents AnswerOneButton2 As System.Windows.Forms.Button
     Friend WithEvents AnswerZeroButton2 As System.Windows.Forms.Button
-    Friend WithEvents ResultHeaderLabel As System.Windows.Forms.Label
+    Friend WithEvents FirstCaptionLabel As System.Windows.Forms.Label
     Friend WithEvents SecondCaptionLabel As System.Windows.Forms.Label
     Friend WithEvents ThirdCaptionLabel As System.Windows.Forms.Label
     Friend WithEvents FourthCaptionLabel As System.Windows.Forms.Label
-    Friend WithEvents FifthCaptionLabel2 As System.Windows.Forms.Label
+    Friend WithEvents FifthCaptionLabel As System.Windows.Forms.Label
     Friend WithEvents SixthCaptionLabel As System.Windows.Forms.Label
     Friend WithEvents SeventhCaptionLabel As System.Windows.Forms.Label
     Friend WithEvents EighthCaptionLabel As System.Windows.Forms.Label

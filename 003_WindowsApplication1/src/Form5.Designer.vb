@@ -42,7 +42,7 @@ Partial Class Form5
         Me.rowOneLabel = New System.Windows.Forms.Label
         Me.rowTwoLabel = New System.Windows.Forms.Label
         Me.rowThreeLabel = New System.Windows.Forms.Label
-        Me.rowFourLabel2 = New System.Windows.Forms.Label
+        Me.rowFourLabel = New System.Windows.Forms.Label
         Me.rowFiveLabel = New System.Windows.Forms.Label
         Me.rowSixLabel = New System.Windows.Forms.Label
         Me.topRightLabel = New System.Windows.Forms.Label
@@ -54,7 +54,7 @@ Partial Class Form5
         Me.panelRowLabel4 = New System.Windows.Forms.Label
         Me.panelRowLabel1 = New System.Windows.Forms.Label
         Me.panelRowLabel2 = New System.Windows.Forms.Label
-        Me.panelRowLabel32 = New System.Windows.Forms.Label
+        Me.panelRowLabel3 = New System.Windows.Forms.Label
         Me.logoPictureBox = New System.Windows.Forms.PictureBox
         Me.supportLink = New System.Windows.Forms.LinkLabel
         Me.homepageLink = New System.Windows.Forms.LinkLabel
@@ -220,14 +220,14 @@ Partial Class Form5
         Me.rowThreeLabel.TabIndex = 68
         Me.rowThreeLabel.Text = "Dropdown2"
         '
-        'rowFourLabel2
+        'rowFourLabel
         '
-        Me.rowFourLabel2.AutoSize = True
-        Me.rowFourLabel2.Location = New System.Drawing.Point(228, 117)
-        Me.rowFourLabel2.Name = "rowFourLabel2"
-        Me.rowFourLabel2.Size = New System.Drawing.Size(38, 13)
-        Me.rowFourLabel2.TabIndex = 67
-        Me.rowFourLabel2.Text = "Label7"
+        Me.rowFourLabel.AutoSize = True
+        Me.rowFourLabel.Location = New System.Drawing.Point(228, 117)
+        Me.rowFourLabel.Name = "rowFourLabel"
+        Me.rowFourLabel.Size = New System.Drawing.Size(38, 13)
+        Me.rowFourLabel.TabIndex = 67
+        Me.rowFourLabel.Text = "Label7"
         '
         'rowFiveLabel
         '
@@ -286,7 +286,7 @@ Partial Class Form5
         Me.detailsPanel.Controls.Add(Me.panelRowLabel4)
         Me.detailsPanel.Controls.Add(Me.panelRowLabel1)
         Me.detailsPanel.Controls.Add(Me.panelRowLabel2)
-        Me.detailsPanel.Controls.Add(Me.panelRowLabel32)
+        Me.detailsPanel.Controls.Add(Me.panelRowLabel3)
         Me.detailsPanel.Location = New System.Drawing.Point(12, 65)
         Me.detailsPanel.Name = "detailsPanel"
         Me.detailsPanel.Size = New System.Drawing.Size(212, 122)
@@ -330,14 +330,14 @@ Partial Class Form5
         Me.panelRowLabel2.TabIndex = 2
         Me.panelRowLabel2.Text = "Present Active: F3"
         '
-        'panelRowLabel32
+        'panelRowLabel3
         '
-        Me.panelRowLabel32.AutoSize = True
-        Me.panelRowLabel32.Location = New System.Drawing.Point(3, 56)
-        Me.panelRowLabel32.Name = "panelRowLabel32"
-        Me.panelRowLabel32.Size = New System.Drawing.Size(87, 13)
-        Me.panelRowLabel32.TabIndex = 3
-        Me.panelRowLabel32.Text = "Perfect Passive"
+        Me.panelRowLabel3.AutoSize = True
+        Me.panelRowLabel3.Location = New System.Drawing.Point(3, 56)
+        Me.panelRowLabel3.Name = "panelRowLabel3"
+        Me.panelRowLabel3.Size = New System.Drawing.Size(87, 13)
+        Me.panelRowLabel3.TabIndex = 3
+        Me.panelRowLabel3.Text = "Perfect Passive"
         '
         'logoPictureBox
         '
@@ -405,7 +405,7 @@ Partial Class Form5
         Me.Controls.Add(Me.rowOneLabel)
         Me.Controls.Add(Me.rowTwoLabel)
         Me.Controls.Add(Me.rowThreeLabel)
-        Me.Controls.Add(Me.rowFourLabel2)
+        Me.Controls.Add(Me.rowFourLabel)
         Me.Controls.Add(Me.rowFiveLabel)
         Me.Controls.Add(Me.rowSixLabel)
         Me.Controls.Add(Me.topRightLabel)
@@ -447,7 +447,7 @@ Partial Class Form5
     Friend WithEvents rowOneLabel As System.Windows.Forms.Label
     Friend WithEvents rowTwoLabel As System.Windows.Forms.Label
     Friend WithEvents rowThreeLabel As System.Windows.Forms.Label
-    Friend WithEvents rowFourLabel2 As System.Windows.Forms.Label
+    Friend WithEvents rowFourLabel As System.Windows.Forms.Label
     Friend WithEvents rowFiveLabel As System.Windows.Forms.Label
     Friend WithEvents rowSixLabel As System.Windows.Forms.Label
     Friend WithEvents topRightLabel As System.Windows.Forms.Label
@@ -457,7 +457,7 @@ Partial Class Form5
     Friend WithEvents detailsPanel As System.Windows.Forms.Panel
     Friend WithEvents panelRowLabel4 As System.Windows.Forms.Label
     Friend WithEvents panelRowLabel2 As System.Windows.Forms.Label
-    Friend WithEvents panelRowLabel32 As System.Windows.Forms.Label
+    Friend WithEvents panelRowLabel3 As System.Windows.Forms.Label
     Friend WithEvents supportLink As System.Windows.Forms.LinkLabel
     Friend WithEvents homepageLink As System.Windows.Forms.LinkLabel
     Friend WithEvents panelFootnoteLabel As System.Windows.Forms.Label
