@@ -1,5 +1,4 @@
-' Written in the generated form of My Project's Application tab, which this project lacked:
-' the program starts on Form6 and ends when its last form closes, since every screen change
+' The program starts on Form6 and ends when its last form closes, since every screen change
 ' shows the next form and closes the current one.
 
 Namespace My
