@@ -12,11 +12,11 @@ Public Class Form4
     Dim DeclineCJ As String
     Dim DeclineCJS As String
     Dim NounEss As String
-    Dim DoingThis As String
     ''' <summary>
     ''' DoingThis is "Yes", "No" or Nothing. Before the first parse it is Nothing, which equals
     ''' neither string, so every case button does nothing.
     ''' </summary>
+    Dim DoingThis As String
     Dim PopUpMeaning As String
 
     ''' <summary>
