@@ -51,7 +51,7 @@ Partial Class Form2
         Me.SingularEndingInput = New System.Windows.Forms.TextBox
         Me.InputPanel = New System.Windows.Forms.Panel
         Me.PanelHintLabel = New System.Windows.Forms.Label
-        Me.GroupTitleLabel2 = New System.Windows.Forms.Label
+        Me.EndingTypeLabel = New System.Windows.Forms.Label
         Me.PanelDetailLabel = New System.Windows.Forms.Label
         Me.SerialLabel = New System.Windows.Forms.Label
         Me.NoteLabel = New System.Windows.Forms.Label
@@ -283,7 +283,7 @@ Partial Class Form2
         '
         Me.InputPanel.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.InputPanel.Controls.Add(Me.PanelHintLabel)
-        Me.InputPanel.Controls.Add(Me.GroupTitleLabel2)
+        Me.InputPanel.Controls.Add(Me.EndingTypeLabel)
         Me.InputPanel.Controls.Add(Me.PanelDetailLabel)
         Me.InputPanel.Controls.Add(Me.SerialLabel)
         Me.InputPanel.Controls.Add(Me.NoteLabel)
@@ -302,14 +302,14 @@ Partial Class Form2
         Me.PanelHintLabel.TabIndex = 64
         Me.PanelHintLabel.Text = "Enter the Nominal"
         '
-        'GroupTitleLabel2
+        'EndingTypeLabel
         '
-        Me.GroupTitleLabel2.AutoSize = True
-        Me.GroupTitleLabel2.Location = New System.Drawing.Point(3, 80)
-        Me.GroupTitleLabel2.Name = "GroupTitleLabel2"
-        Me.GroupTitleLabel2.Size = New System.Drawing.Size(90, 13)
-        Me.GroupTitleLabel2.TabIndex = 31
-        Me.GroupTitleLabel2.Text = "*Type of Ending"
+        Me.EndingTypeLabel.AutoSize = True
+        Me.EndingTypeLabel.Location = New System.Drawing.Point(3, 80)
+        Me.EndingTypeLabel.Name = "EndingTypeLabel"
+        Me.EndingTypeLabel.Size = New System.Drawing.Size(90, 13)
+        Me.EndingTypeLabel.TabIndex = 31
+        Me.EndingTypeLabel.Text = "*Type of Ending"
         '
         'PanelDetailLabel
         '
@@ -455,7 +455,7 @@ Partial Class Form2
     Friend WithEvents NominalInput As System.Windows.Forms.TextBox
     Friend WithEvents SingularEndingInput As System.Windows.Forms.TextBox
     Friend WithEvents InputPanel As System.Windows.Forms.Panel
-    Friend WithEvents GroupTitleLabel2 As System.Windows.Forms.Label
+    Friend WithEvents EndingTypeLabel As System.Windows.Forms.Label
     Friend WithEvents SerialLabel As System.Windows.Forms.Label
     Friend WithEvents NoteLabel As System.Windows.Forms.Label
     Friend WithEvents ContactLinkLabel As System.Windows.Forms.LinkLabel
