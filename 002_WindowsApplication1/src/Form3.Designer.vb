@@ -1907,7 +1907,7 @@ Partial Class Form3
         Me.ResumeLayout(False)
         Me.PerformLayout()
         '
-        'Attachments: the handlers in Form3.3.vb to Form3.6.vb
+        'Attachments
         '
         AddHandler Me.GetTextBox01.TextChanged, AddressOf Me.ReadInputFields
         AddHandler Me.Button1.Click, AddressOf Me.ValidateAndProceed
