@@ -17,10 +17,10 @@ Partial Public Class Form3
         If Mode = StringLookup.ac(-351159805) Then Result = "root"
         ' Example: with box text "am", PriceText "o" and ItemName still Nothing, the box reads
         ' "Conjugation: amoroot".
-        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + GetTextBox01().Text + PriceText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + GetTextBox01.Text + PriceText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = "tense"
         If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = "person"
-        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + GetTextBox01().Text + PriceText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + GetTextBox01.Text + PriceText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub ShowCodeMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
@@ -68,14 +68,14 @@ Partial Public Class Form3
     ''' panel.
     ''' </summary>
     Private Sub OpenMainPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        GetPanel1().Show()
-        GetPanel01().Hide()
-        GetPanel02().Hide()
-        GetPanel12().Hide()
-        GetPanel2().Hide()
-        GetLinkLabel1().Hide()
-        GetLinkLabel3().Show()
-        GetLinkLabel2().Show()
+        GetPanel1.Show()
+        GetPanel01.Hide()
+        GetPanel02.Hide()
+        GetPanel12.Hide()
+        GetPanel2.Hide()
+        GetLinkLabel1.Hide()
+        GetLinkLabel3.Show()
+        GetLinkLabel2.Show()
     End Sub
 
     Private Sub ShowQuantityMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
@@ -106,13 +106,13 @@ Partial Public Class Form3
         ' This hides the second link label and shows the status one, and ShowModeBPanel does the
         ' reverse, so after either click only one of the two is visible.
         Mode = StringLookup.ac(-351159805)
-        GetSecondLinkLabel().Hide()
-        GetStatusLinkLabel64().Show()
+        GetSecondLinkLabel.Hide()
+        GetStatusLinkLabel64.Show()
     End Sub
 
     Private Sub ShowModeBPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Mode = StringLookup.ac(-351159730)
-        GetStatusLinkLabel64().Hide()
-        GetSecondLinkLabel().Show()
+        GetStatusLinkLabel64.Hide()
+        GetSecondLinkLabel.Show()
     End Sub
 End Class

@@ -6,14 +6,14 @@ Partial Public Class Form4
     ''' whatever state the last toggle gave it.
     ''' </summary>
     Private Sub ShowHomeScreen(ByVal e As Object, ByVal [as] As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        GetPanel03().Show()
-        GetPanel01().Hide()
-        GetPanel022().Hide()
-        GetPanel04().Hide()
-        GetPanel012().Hide()
-        LinkLabel01().Hide()
-        LinkLabel03().Show()
-        LinkLabel02().Show()
+        GetPanel03.Show()
+        GetPanel01.Hide()
+        GetPanel022.Hide()
+        GetPanel04.Hide()
+        GetPanel012.Hide()
+        LinkLabel01.Hide()
+        LinkLabel03.Show()
+        LinkLabel02.Show()
     End Sub
 
 
@@ -52,12 +52,12 @@ Partial Public Class Form4
     ''' </summary>
     Private Sub SwitchToAltPage(ByVal e As Object, ByVal [as] As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         CurrentPage = StringLookup.ac(-351159805)
-        GetLinkLabel02().Hide()
-        GetLinkLabel012().Show()
+        GetLinkLabel02.Hide()
+        GetLinkLabel012.Show()
     End Sub
     Private Sub SwitchBackToPage(ByVal e As Object, ByVal [as] As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         CurrentPage = StringLookup.ac(-351159730)
-        GetLinkLabel012().Hide()
-        GetLinkLabel02().Show()
+        GetLinkLabel012.Hide()
+        GetLinkLabel02.Show()
     End Sub
 End Class

@@ -22,14 +22,14 @@ Partial Public Class Form6
     Private Sub ShowMainPanel2(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         ' Only ContentPanel stays visible among the panels. LinkLabel03 and LinkLabel02 remain
         ' shown for further navigation.
-        ContentPanel().Show()
-        Panel01().Hide()
-        Panel02().Hide()
-        Panel03().Hide()
-        GetPanel02().Hide()
-        LinkLabel012().Hide()
-        LinkLabel03().Show()
-        LinkLabel02().Show()
+        ContentPanel.Show()
+        Panel01.Hide()
+        Panel02.Hide()
+        Panel03.Hide()
+        GetPanel02.Hide()
+        LinkLabel012.Hide()
+        LinkLabel03.Show()
+        LinkLabel02.Show()
 
     End Sub
 
@@ -59,14 +59,14 @@ Partial Public Class Form6
         ' The active sample verb decides which combo box is visible, and only one of the two is
         ' shown at a time.
         Me.ActivePage = StringLookup.ac(-351159805)
-        ComboBox5().Hide()
-        ComboBox6().Show()
+        ComboBox5.Hide()
+        ComboBox6.Show()
     End Sub
 
     Private Sub ShowPageOne(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Me.ActivePage = StringLookup.ac(-351159730)
-        ComboBox6().Hide()
-        ComboBox5().Show()
+        ComboBox6.Hide()
+        ComboBox5.Show()
     End Sub
 
 End Class
