@@ -535,7 +535,7 @@ Partial Public Class Form11
         ' panel and links are revealed on every apply, including the Else case.
         MsgBox(StringLookup.ac(-351164816), vbOKOnly, StringLookup.ac(-351156700))
         Panel1.Show()
-        GetLinkLabel01.Show()
+        LinkLabel01.Show()
         LinkLabel3.Show()
         LinkLabel4.Show()
 

@@ -76,67 +76,67 @@ Partial Class Form11
         Me.ActionButton20 = New System.Windows.Forms.Button
         Me.ActionButton21 = New System.Windows.Forms.Button
         Me.ActionButton22 = New System.Windows.Forms.Button
-        Me.GetButton02 = New System.Windows.Forms.Button
-        Me.GetButton03 = New System.Windows.Forms.Button
-        Me.GetButton04 = New System.Windows.Forms.Button
-        Me.GetButton05 = New System.Windows.Forms.Button
-        Me.GetButton06 = New System.Windows.Forms.Button
-        Me.GetButton07 = New System.Windows.Forms.Button
-        Me.GetLabel01 = New System.Windows.Forms.Label
-        Me.GetLabel02 = New System.Windows.Forms.Label
-        Me.GetButton08 = New System.Windows.Forms.Button
-        Me.GetLabel03 = New System.Windows.Forms.Label
-        Me.GetButton09 = New System.Windows.Forms.Button
-        Me.GetLabel04 = New System.Windows.Forms.Label
-        Me.GetButton10 = New System.Windows.Forms.Button
-        Me.GetLabel05 = New System.Windows.Forms.Label
-        Me.GetButton11 = New System.Windows.Forms.Button
-        Me.GetLabel06 = New System.Windows.Forms.Label
-        Me.GetButton12 = New System.Windows.Forms.Button
-        Me.GetLabel07 = New System.Windows.Forms.Label
-        Me.GetLabel08 = New System.Windows.Forms.Label
-        Me.GetButton13 = New System.Windows.Forms.Button
-        Me.GetLabel09 = New System.Windows.Forms.Label
-        Me.GetLabel10 = New System.Windows.Forms.Label
-        Me.GetButton14 = New System.Windows.Forms.Button
-        Me.GetButton15 = New System.Windows.Forms.Button
-        Me.GetButton16 = New System.Windows.Forms.Button
-        Me.GetButton17 = New System.Windows.Forms.Button
-        Me.GetButton18 = New System.Windows.Forms.Button
-        Me.GetButton19 = New System.Windows.Forms.Button
-        Me.GetButton20 = New System.Windows.Forms.Button
-        Me.GetLabel11 = New System.Windows.Forms.Label
-        Me.GetLabel12 = New System.Windows.Forms.Label
-        Me.GetLabel13 = New System.Windows.Forms.Label
-        Me.GetLabel14 = New System.Windows.Forms.Label
-        Me.GetLabel15 = New System.Windows.Forms.Label
-        Me.GetLabel16 = New System.Windows.Forms.Label
-        Me.GetLabel17 = New System.Windows.Forms.Label
-        Me.GetLabel18 = New System.Windows.Forms.Label
-        Me.GetLabel19 = New System.Windows.Forms.Label
-        Me.GetButton21 = New System.Windows.Forms.Button
-        Me.GetLabel20 = New System.Windows.Forms.Label
-        Me.GetLabel21 = New System.Windows.Forms.Label
-        Me.GetButton22 = New System.Windows.Forms.Button
-        Me.GetLabel22 = New System.Windows.Forms.Label
-        Me.GetLabel23 = New System.Windows.Forms.Label
-        Me.GetLabel24 = New System.Windows.Forms.Label
-        Me.GetLabel25 = New System.Windows.Forms.Label
-        Me.GetButton23 = New System.Windows.Forms.Button
-        Me.GetLabel26 = New System.Windows.Forms.Label
-        Me.GetButton24 = New System.Windows.Forms.Button
-        Me.GetLabel27 = New System.Windows.Forms.Label
-        Me.GetButton25 = New System.Windows.Forms.Button
-        Me.GetLabel28 = New System.Windows.Forms.Label
-        Me.GetButton26 = New System.Windows.Forms.Button
-        Me.GetLabel29 = New System.Windows.Forms.Label
-        Me.GetButton27 = New System.Windows.Forms.Button
-        Me.GetLabel30 = New System.Windows.Forms.Label
-        Me.GetButton28 = New System.Windows.Forms.Button
-        Me.GetButton29 = New System.Windows.Forms.Button
-        Me.GetLabel31 = New System.Windows.Forms.Label
-        Me.GetButton30 = New System.Windows.Forms.Button
-        Me.GetLinkLabel01 = New System.Windows.Forms.LinkLabel
+        Me.CellButton02 = New System.Windows.Forms.Button
+        Me.CellButton03 = New System.Windows.Forms.Button
+        Me.CellButton04 = New System.Windows.Forms.Button
+        Me.CellButton05 = New System.Windows.Forms.Button
+        Me.CellButton06 = New System.Windows.Forms.Button
+        Me.CellButton07 = New System.Windows.Forms.Button
+        Me.CaptionLabel01 = New System.Windows.Forms.Label
+        Me.CaptionLabel02 = New System.Windows.Forms.Label
+        Me.CellButton08 = New System.Windows.Forms.Button
+        Me.CaptionLabel03 = New System.Windows.Forms.Label
+        Me.CellButton09 = New System.Windows.Forms.Button
+        Me.CaptionLabel04 = New System.Windows.Forms.Label
+        Me.CellButton10 = New System.Windows.Forms.Button
+        Me.CaptionLabel05 = New System.Windows.Forms.Label
+        Me.CellButton11 = New System.Windows.Forms.Button
+        Me.CaptionLabel06 = New System.Windows.Forms.Label
+        Me.CellButton12 = New System.Windows.Forms.Button
+        Me.CaptionLabel07 = New System.Windows.Forms.Label
+        Me.CaptionLabel08 = New System.Windows.Forms.Label
+        Me.CellButton13 = New System.Windows.Forms.Button
+        Me.CaptionLabel09 = New System.Windows.Forms.Label
+        Me.CaptionLabel10 = New System.Windows.Forms.Label
+        Me.CellButton14 = New System.Windows.Forms.Button
+        Me.CellButton15 = New System.Windows.Forms.Button
+        Me.CellButton16 = New System.Windows.Forms.Button
+        Me.CellButton17 = New System.Windows.Forms.Button
+        Me.CellButton18 = New System.Windows.Forms.Button
+        Me.CellButton19 = New System.Windows.Forms.Button
+        Me.CellButton20 = New System.Windows.Forms.Button
+        Me.CaptionLabel11 = New System.Windows.Forms.Label
+        Me.CaptionLabel12 = New System.Windows.Forms.Label
+        Me.CaptionLabel13 = New System.Windows.Forms.Label
+        Me.CaptionLabel14 = New System.Windows.Forms.Label
+        Me.CaptionLabel15 = New System.Windows.Forms.Label
+        Me.CaptionLabel16 = New System.Windows.Forms.Label
+        Me.CaptionLabel17 = New System.Windows.Forms.Label
+        Me.CaptionLabel18 = New System.Windows.Forms.Label
+        Me.CaptionLabel19 = New System.Windows.Forms.Label
+        Me.CellButton21 = New System.Windows.Forms.Button
+        Me.CaptionLabel20 = New System.Windows.Forms.Label
+        Me.CaptionLabel21 = New System.Windows.Forms.Label
+        Me.CellButton22 = New System.Windows.Forms.Button
+        Me.CaptionLabel22 = New System.Windows.Forms.Label
+        Me.CaptionLabel23 = New System.Windows.Forms.Label
+        Me.CaptionLabel24 = New System.Windows.Forms.Label
+        Me.CaptionLabel25 = New System.Windows.Forms.Label
+        Me.CellButton23 = New System.Windows.Forms.Button
+        Me.CaptionLabel26 = New System.Windows.Forms.Label
+        Me.CellButton24 = New System.Windows.Forms.Button
+        Me.CaptionLabel27 = New System.Windows.Forms.Label
+        Me.CellButton25 = New System.Windows.Forms.Button
+        Me.CaptionLabel28 = New System.Windows.Forms.Label
+        Me.CellButton26 = New System.Windows.Forms.Button
+        Me.CaptionLabel29 = New System.Windows.Forms.Label
+        Me.CellButton27 = New System.Windows.Forms.Button
+        Me.CaptionLabel30 = New System.Windows.Forms.Label
+        Me.CellButton28 = New System.Windows.Forms.Button
+        Me.CellButton29 = New System.Windows.Forms.Button
+        Me.CaptionLabel31 = New System.Windows.Forms.Label
+        Me.CellButton30 = New System.Windows.Forms.Button
+        Me.LinkLabel01 = New System.Windows.Forms.LinkLabel
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel
         Me.LinkLabel2 = New System.Windows.Forms.LinkLabel
         Me.LinkLabel3 = New System.Windows.Forms.LinkLabel
@@ -863,52 +863,52 @@ Partial Class Form11
         Me.ContentPanel02.Controls.Add(Me.ActionButton20)
         Me.ContentPanel02.Controls.Add(Me.ActionButton21)
         Me.ContentPanel02.Controls.Add(Me.ActionButton22)
-        Me.ContentPanel02.Controls.Add(Me.GetButton02)
-        Me.ContentPanel02.Controls.Add(Me.GetButton03)
-        Me.ContentPanel02.Controls.Add(Me.GetButton04)
-        Me.ContentPanel02.Controls.Add(Me.GetButton05)
-        Me.ContentPanel02.Controls.Add(Me.GetButton06)
-        Me.ContentPanel02.Controls.Add(Me.GetButton07)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel01)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel02)
-        Me.ContentPanel02.Controls.Add(Me.GetButton08)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel03)
-        Me.ContentPanel02.Controls.Add(Me.GetButton09)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel04)
-        Me.ContentPanel02.Controls.Add(Me.GetButton10)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel05)
-        Me.ContentPanel02.Controls.Add(Me.GetButton11)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel06)
-        Me.ContentPanel02.Controls.Add(Me.GetButton12)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel07)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel08)
-        Me.ContentPanel02.Controls.Add(Me.GetButton13)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel09)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel10)
-        Me.ContentPanel02.Controls.Add(Me.GetButton14)
-        Me.ContentPanel02.Controls.Add(Me.GetButton15)
-        Me.ContentPanel02.Controls.Add(Me.GetButton16)
-        Me.ContentPanel02.Controls.Add(Me.GetButton17)
-        Me.ContentPanel02.Controls.Add(Me.GetButton18)
-        Me.ContentPanel02.Controls.Add(Me.GetButton19)
-        Me.ContentPanel02.Controls.Add(Me.GetButton20)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel11)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel12)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel13)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel14)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel15)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel16)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel17)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel18)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel19)
-        Me.ContentPanel02.Controls.Add(Me.GetButton21)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel20)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel21)
-        Me.ContentPanel02.Controls.Add(Me.GetButton22)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel22)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel23)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel24)
-        Me.ContentPanel02.Controls.Add(Me.GetLabel25)
+        Me.ContentPanel02.Controls.Add(Me.CellButton02)
+        Me.ContentPanel02.Controls.Add(Me.CellButton03)
+        Me.ContentPanel02.Controls.Add(Me.CellButton04)
+        Me.ContentPanel02.Controls.Add(Me.CellButton05)
+        Me.ContentPanel02.Controls.Add(Me.CellButton06)
+        Me.ContentPanel02.Controls.Add(Me.CellButton07)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel01)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel02)
+        Me.ContentPanel02.Controls.Add(Me.CellButton08)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel03)
+        Me.ContentPanel02.Controls.Add(Me.CellButton09)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel04)
+        Me.ContentPanel02.Controls.Add(Me.CellButton10)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel05)
+        Me.ContentPanel02.Controls.Add(Me.CellButton11)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel06)
+        Me.ContentPanel02.Controls.Add(Me.CellButton12)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel07)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel08)
+        Me.ContentPanel02.Controls.Add(Me.CellButton13)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel09)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel10)
+        Me.ContentPanel02.Controls.Add(Me.CellButton14)
+        Me.ContentPanel02.Controls.Add(Me.CellButton15)
+        Me.ContentPanel02.Controls.Add(Me.CellButton16)
+        Me.ContentPanel02.Controls.Add(Me.CellButton17)
+        Me.ContentPanel02.Controls.Add(Me.CellButton18)
+        Me.ContentPanel02.Controls.Add(Me.CellButton19)
+        Me.ContentPanel02.Controls.Add(Me.CellButton20)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel11)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel12)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel13)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel14)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel15)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel16)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel17)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel18)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel19)
+        Me.ContentPanel02.Controls.Add(Me.CellButton21)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel20)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel21)
+        Me.ContentPanel02.Controls.Add(Me.CellButton22)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel22)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel23)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel24)
+        Me.ContentPanel02.Controls.Add(Me.CaptionLabel25)
         Me.ContentPanel02.Location = New System.Drawing.Point(142, 23)
         Me.ContentPanel02.Name = "ContentPanel02"
         Me.ContentPanel02.Size = New System.Drawing.Size(359, 499)
@@ -938,527 +938,527 @@ Partial Class Form11
         Me.ActionButton22.TabIndex = 27
         Me.ActionButton22.UseVisualStyleBackColor = True
         '
-        'GetButton02
-        '
-        Me.GetButton02.Location = New System.Drawing.Point(224, 382)
-        Me.GetButton02.Name = "GetButton02"
-        Me.GetButton02.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton02.TabIndex = 33
-        Me.GetButton02.UseVisualStyleBackColor = True
-        '
-        'GetButton03
-        '
-        Me.GetButton03.Location = New System.Drawing.Point(71, 281)
-        Me.GetButton03.Name = "GetButton03"
-        Me.GetButton03.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton03.TabIndex = 27
-        Me.GetButton03.UseVisualStyleBackColor = True
-        '
-        'GetButton04
-        '
-        Me.GetButton04.Location = New System.Drawing.Point(71, 382)
-        Me.GetButton04.Name = "GetButton04"
-        Me.GetButton04.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton04.TabIndex = 29
-        Me.GetButton04.UseVisualStyleBackColor = True
-        '
-        'GetButton05
-        '
-        Me.GetButton05.Location = New System.Drawing.Point(224, 125)
-        Me.GetButton05.Name = "GetButton05"
-        Me.GetButton05.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton05.TabIndex = 32
-        Me.GetButton05.UseVisualStyleBackColor = True
-        '
-        'GetButton06
-        '
-        Me.GetButton06.Location = New System.Drawing.Point(224, 338)
-        Me.GetButton06.Name = "GetButton06"
-        Me.GetButton06.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton06.TabIndex = 31
-        Me.GetButton06.UseVisualStyleBackColor = True
-        '
-        'GetButton07
-        '
-        Me.GetButton07.Location = New System.Drawing.Point(224, 304)
-        Me.GetButton07.Name = "GetButton07"
-        Me.GetButton07.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton07.TabIndex = 33
-        Me.GetButton07.UseVisualStyleBackColor = True
-        '
-        'GetLabel01
-        '
-        Me.GetLabel01.AutoSize = True
-        Me.GetLabel01.Location = New System.Drawing.Point(43, 338)
-        Me.GetLabel01.Name = "GetLabel01"
-        Me.GetLabel01.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel01.TabIndex = 25
-        Me.GetLabel01.Text = StringLookup.ac(-351149489)
-        '
-        'GetLabel02
-        '
-        Me.GetLabel02.AutoSize = True
-        Me.GetLabel02.Location = New System.Drawing.Point(43, 360)
-        Me.GetLabel02.Name = "GetLabel02"
-        Me.GetLabel02.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel02.TabIndex = 28
-        Me.GetLabel02.Text = "eu"
-        '
-        'GetButton08
-        '
-        Me.GetButton08.Location = New System.Drawing.Point(71, 304)
-        Me.GetButton08.Name = "GetButton08"
-        Me.GetButton08.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton08.TabIndex = 29
-        Me.GetButton08.UseVisualStyleBackColor = True
-        '
-        'GetLabel03
-        '
-        Me.GetLabel03.AutoSize = True
-        Me.GetLabel03.Location = New System.Drawing.Point(43, 382)
-        Me.GetLabel03.Name = "GetLabel03"
-        Me.GetLabel03.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel03.TabIndex = 30
-        Me.GetLabel03.Text = "tu"
-        '
-        'GetButton09
-        '
-        Me.GetButton09.Location = New System.Drawing.Point(224, 47)
-        Me.GetButton09.Name = "GetButton09"
-        Me.GetButton09.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton09.TabIndex = 20
-        Me.GetButton09.UseVisualStyleBackColor = True
-        '
-        'GetLabel04
-        '
-        Me.GetLabel04.AutoSize = True
-        Me.GetLabel04.Location = New System.Drawing.Point(247, 318)
-        Me.GetLabel04.Name = "GetLabel04"
-        Me.GetLabel04.Size = New System.Drawing.Size(14, 13)
-        Me.GetLabel04.TabIndex = 34
-        Me.GetLabel04.Text = "m"
-        '
-        'GetButton10
-        '
-        Me.GetButton10.Location = New System.Drawing.Point(224, 260)
-        Me.GetButton10.Name = "GetButton10"
-        Me.GetButton10.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton10.TabIndex = 31
-        Me.GetButton10.UseVisualStyleBackColor = True
-        '
-        'GetLabel05
-        '
-        Me.GetLabel05.AutoSize = True
-        Me.GetLabel05.Location = New System.Drawing.Point(92, 321)
-        Me.GetLabel05.Name = "GetLabel05"
-        Me.GetLabel05.Size = New System.Drawing.Size(14, 13)
-        Me.GetLabel05.TabIndex = 26
-        Me.GetLabel05.Text = "s"
-        '
-        'GetButton11
-        '
-        Me.GetButton11.Location = New System.Drawing.Point(71, 338)
-        Me.GetButton11.Name = "GetButton11"
-        Me.GetButton11.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton11.TabIndex = 24
-        Me.GetButton11.UseVisualStyleBackColor = True
-        '
-        'GetLabel06
-        '
-        Me.GetLabel06.AutoSize = True
-        Me.GetLabel06.Location = New System.Drawing.Point(43, 260)
-        Me.GetLabel06.Name = "GetLabel06"
-        Me.GetLabel06.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel06.TabIndex = 25
-        Me.GetLabel06.Text = StringLookup.ac(-351149489)
-        '
-        'GetButton12
-        '
-        Me.GetButton12.Location = New System.Drawing.Point(71, 125)
-        Me.GetButton12.Name = "GetButton12"
-        Me.GetButton12.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton12.TabIndex = 27
-        Me.GetButton12.UseVisualStyleBackColor = True
-        '
-        'GetLabel07
-        '
-        Me.GetLabel07.AutoSize = True
-        Me.GetLabel07.Location = New System.Drawing.Point(43, 282)
-        Me.GetLabel07.Name = "GetLabel07"
-        Me.GetLabel07.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel07.TabIndex = 28
-        Me.GetLabel07.Text = "eu"
-        '
-        'GetLabel08
-        '
-        Me.GetLabel08.AutoSize = True
-        Me.GetLabel08.Location = New System.Drawing.Point(43, 304)
-        Me.GetLabel08.Name = "GetLabel08"
-        Me.GetLabel08.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel08.TabIndex = 30
-        Me.GetLabel08.Text = "tu"
-        '
-        'GetButton13
-        '
-        Me.GetButton13.Location = New System.Drawing.Point(71, 47)
-        Me.GetButton13.Name = "GetButton13"
-        Me.GetButton13.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton13.TabIndex = 17
-        Me.GetButton13.UseVisualStyleBackColor = True
-        '
-        'GetLabel09
-        '
-        Me.GetLabel09.AutoSize = True
-        Me.GetLabel09.Location = New System.Drawing.Point(247, 240)
-        Me.GetLabel09.Name = "GetLabel09"
-        Me.GetLabel09.Size = New System.Drawing.Size(14, 13)
-        Me.GetLabel09.TabIndex = 34
-        Me.GetLabel09.Text = "m"
-        '
-        'GetLabel10
-        '
-        Me.GetLabel10.AutoSize = True
-        Me.GetLabel10.Location = New System.Drawing.Point(92, 243)
-        Me.GetLabel10.Name = "GetLabel10"
-        Me.GetLabel10.Size = New System.Drawing.Size(14, 13)
-        Me.GetLabel10.TabIndex = 26
-        Me.GetLabel10.Text = "s"
-        '
-        'GetButton14
-        '
-        Me.GetButton14.Location = New System.Drawing.Point(71, 260)
-        Me.GetButton14.Name = "GetButton14"
-        Me.GetButton14.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton14.TabIndex = 24
-        Me.GetButton14.UseVisualStyleBackColor = True
-        '
-        'GetButton15
-        '
-        Me.GetButton15.Location = New System.Drawing.Point(224, 148)
-        Me.GetButton15.Name = "GetButton15"
-        Me.GetButton15.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton15.TabIndex = 33
-        Me.GetButton15.UseVisualStyleBackColor = True
-        '
-        'GetButton16
-        '
-        Me.GetButton16.Location = New System.Drawing.Point(224, 70)
-        Me.GetButton16.Name = "GetButton16"
-        Me.GetButton16.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton16.TabIndex = 21
-        Me.GetButton16.UseVisualStyleBackColor = True
-        '
-        'GetButton17
-        '
-        Me.GetButton17.Location = New System.Drawing.Point(71, 148)
-        Me.GetButton17.Name = "GetButton17"
-        Me.GetButton17.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton17.TabIndex = 29
-        Me.GetButton17.UseVisualStyleBackColor = True
-        '
-        'GetButton18
-        '
-        Me.GetButton18.Location = New System.Drawing.Point(71, 70)
-        Me.GetButton18.Name = "GetButton18"
-        Me.GetButton18.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton18.TabIndex = 18
-        Me.GetButton18.UseVisualStyleBackColor = True
-        '
-        'GetButton19
-        '
-        Me.GetButton19.Location = New System.Drawing.Point(224, 104)
-        Me.GetButton19.Name = "GetButton19"
-        Me.GetButton19.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton19.TabIndex = 31
-        Me.GetButton19.UseVisualStyleBackColor = True
-        '
-        'GetButton20
-        '
-        Me.GetButton20.Location = New System.Drawing.Point(224, 26)
-        Me.GetButton20.Name = "GetButton20"
-        Me.GetButton20.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton20.TabIndex = 19
-        Me.GetButton20.UseVisualStyleBackColor = True
-        '
-        'GetLabel11
-        '
-        Me.GetLabel11.AutoSize = True
-        Me.GetLabel11.Location = New System.Drawing.Point(43, 104)
-        Me.GetLabel11.Name = "GetLabel11"
-        Me.GetLabel11.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel11.TabIndex = 25
-        Me.GetLabel11.Text = StringLookup.ac(-351149489)
-        '
-        'GetLabel12
-        '
-        Me.GetLabel12.AutoSize = True
-        Me.GetLabel12.Location = New System.Drawing.Point(43, 26)
-        Me.GetLabel12.Name = "GetLabel12"
-        Me.GetLabel12.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel12.TabIndex = 17
-        Me.GetLabel12.Text = StringLookup.ac(-351149489)
-        '
-        'GetLabel13
-        '
-        Me.GetLabel13.AutoSize = True
-        Me.GetLabel13.Location = New System.Drawing.Point(43, 126)
-        Me.GetLabel13.Name = "GetLabel13"
-        Me.GetLabel13.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel13.TabIndex = 28
-        Me.GetLabel13.Text = "eu"
-        '
-        'GetLabel14
-        '
-        Me.GetLabel14.AutoSize = True
-        Me.GetLabel14.Location = New System.Drawing.Point(43, 48)
-        Me.GetLabel14.Name = "GetLabel14"
-        Me.GetLabel14.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel14.TabIndex = 18
-        Me.GetLabel14.Text = "eu"
-        '
-        'GetLabel15
-        '
-        Me.GetLabel15.AutoSize = True
-        Me.GetLabel15.Location = New System.Drawing.Point(43, 148)
-        Me.GetLabel15.Name = "GetLabel15"
-        Me.GetLabel15.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel15.TabIndex = 30
-        Me.GetLabel15.Text = "tu"
-        '
-        'GetLabel16
-        '
-        Me.GetLabel16.AutoSize = True
-        Me.GetLabel16.Location = New System.Drawing.Point(43, 70)
-        Me.GetLabel16.Name = "GetLabel16"
-        Me.GetLabel16.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel16.TabIndex = 19
-        Me.GetLabel16.Text = "tu"
-        '
-        'GetLabel17
-        '
-        Me.GetLabel17.AutoSize = True
-        Me.GetLabel17.Location = New System.Drawing.Point(247, 84)
-        Me.GetLabel17.Name = "GetLabel17"
-        Me.GetLabel17.Size = New System.Drawing.Size(14, 13)
-        Me.GetLabel17.TabIndex = 34
-        Me.GetLabel17.Text = "m"
-        '
-        'GetLabel18
-        '
-        Me.GetLabel18.AutoSize = True
-        Me.GetLabel18.Location = New System.Drawing.Point(247, 6)
-        Me.GetLabel18.Name = "GetLabel18"
-        Me.GetLabel18.Size = New System.Drawing.Size(14, 13)
-        Me.GetLabel18.TabIndex = 23
-        Me.GetLabel18.Text = "m"
-        '
-        'GetLabel19
-        '
-        Me.GetLabel19.AutoSize = True
-        Me.GetLabel19.Location = New System.Drawing.Point(92, 87)
-        Me.GetLabel19.Name = "GetLabel19"
-        Me.GetLabel19.Size = New System.Drawing.Size(14, 13)
-        Me.GetLabel19.TabIndex = 26
-        Me.GetLabel19.Text = "s"
-        '
-        'GetButton21
-        '
-        Me.GetButton21.Location = New System.Drawing.Point(71, 104)
-        Me.GetButton21.Name = "GetButton21"
-        Me.GetButton21.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton21.TabIndex = 24
-        Me.GetButton21.UseVisualStyleBackColor = True
-        '
-        'GetLabel20
-        '
-        Me.GetLabel20.AutoSize = True
-        Me.GetLabel20.Location = New System.Drawing.Point(92, 9)
-        Me.GetLabel20.Name = "GetLabel20"
-        Me.GetLabel20.Size = New System.Drawing.Size(14, 13)
-        Me.GetLabel20.TabIndex = 17
-        Me.GetLabel20.Text = "s"
-        '
-        'GetLabel21
-        '
-        Me.GetLabel21.AutoSize = True
-        Me.GetLabel21.Location = New System.Drawing.Point(2, 13)
-        Me.GetLabel21.Name = "GetLabel21"
-        Me.GetLabel21.Size = New System.Drawing.Size(43, 13)
-        Me.GetLabel21.TabIndex = 17
-        Me.GetLabel21.Text = "impér."
-        '
-        'GetButton22
-        '
-        Me.GetButton22.Location = New System.Drawing.Point(71, 26)
-        Me.GetButton22.Name = "GetButton22"
-        Me.GetButton22.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton22.TabIndex = 4
-        Me.GetButton22.UseVisualStyleBackColor = True
-        '
-        'GetLabel22
-        '
-        Me.GetLabel22.AutoSize = True
-        Me.GetLabel22.Location = New System.Drawing.Point(2, 84)
-        Me.GetLabel22.Name = "GetLabel22"
-        Me.GetLabel22.Size = New System.Drawing.Size(51, 13)
-        Me.GetLabel22.TabIndex = 18
-        Me.GetLabel22.Text = StringLookup.ac(-351148537)
-        '
-        'GetLabel23
-        '
-        Me.GetLabel23.AutoSize = True
-        Me.GetLabel23.Location = New System.Drawing.Point(2, 239)
-        Me.GetLabel23.Name = "GetLabel23"
-        Me.GetLabel23.Size = New System.Drawing.Size(41, 13)
-        Me.GetLabel23.TabIndex = 20
-        Me.GetLabel23.Text = "ideal 2"
-        '
-        'GetLabel24
-        '
-        Me.GetLabel24.AutoSize = True
-        Me.GetLabel24.Location = New System.Drawing.Point(2, 317)
-        Me.GetLabel24.Name = "GetLabel24"
-        Me.GetLabel24.Size = New System.Drawing.Size(55, 13)
-        Me.GetLabel24.TabIndex = 21
-        Me.GetLabel24.Text = StringLookup.ac(-351148335)
-        '
-        'GetLabel25
-        '
-        Me.GetLabel25.AutoSize = True
-        Me.GetLabel25.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.GetLabel25.Location = New System.Drawing.Point(141, 0)
-        Me.GetLabel25.Name = "GetLabel25"
-        Me.GetLabel25.Size = New System.Drawing.Size(71, 25)
-        Me.GetLabel25.TabIndex = 12
-        Me.GetLabel25.Text = "Pres."
-        '
-        'GetButton23
-        '
-        Me.GetButton23.Location = New System.Drawing.Point(224, 382)
-        Me.GetButton23.Name = "GetButton23"
-        Me.GetButton23.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton23.TabIndex = 33
-        Me.GetButton23.UseVisualStyleBackColor = True
-        '
-        'GetLabel26
-        '
-        Me.GetLabel26.AutoSize = True
-        Me.GetLabel26.Location = New System.Drawing.Point(43, 416)
-        Me.GetLabel26.Name = "GetLabel26"
-        Me.GetLabel26.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel26.TabIndex = 25
-        Me.GetLabel26.Text = StringLookup.ac(-351149489)
-        '
-        'GetButton24
-        '
-        Me.GetButton24.Location = New System.Drawing.Point(71, 281)
-        Me.GetButton24.Name = "GetButton24"
-        Me.GetButton24.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton24.TabIndex = 27
-        Me.GetButton24.UseVisualStyleBackColor = True
-        '
-        'GetLabel27
-        '
-        Me.GetLabel27.AutoSize = True
-        Me.GetLabel27.Location = New System.Drawing.Point(43, 438)
-        Me.GetLabel27.Name = "GetLabel27"
-        Me.GetLabel27.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel27.TabIndex = 28
-        Me.GetLabel27.Text = "eu"
-        '
-        'GetButton25
-        '
-        Me.GetButton25.Location = New System.Drawing.Point(71, 382)
-        Me.GetButton25.Name = "GetButton25"
-        Me.GetButton25.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton25.TabIndex = 29
-        Me.GetButton25.UseVisualStyleBackColor = True
-        '
-        'GetLabel28
-        '
-        Me.GetLabel28.AutoSize = True
-        Me.GetLabel28.Location = New System.Drawing.Point(43, 460)
-        Me.GetLabel28.Name = "GetLabel28"
-        Me.GetLabel28.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel28.TabIndex = 30
-        Me.GetLabel28.Text = "tu"
-        '
-        'GetButton26
-        '
-        Me.GetButton26.Location = New System.Drawing.Point(224, 125)
-        Me.GetButton26.Name = "GetButton26"
-        Me.GetButton26.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton26.TabIndex = 32
-        Me.GetButton26.UseVisualStyleBackColor = True
-        '
-        'GetLabel29
-        '
-        Me.GetLabel29.AutoSize = True
-        Me.GetLabel29.Location = New System.Drawing.Point(247, 396)
-        Me.GetLabel29.Name = "GetLabel29"
-        Me.GetLabel29.Size = New System.Drawing.Size(14, 13)
-        Me.GetLabel29.TabIndex = 34
-        Me.GetLabel29.Text = "m"
-        '
-        'GetButton27
-        '
-        Me.GetButton27.Location = New System.Drawing.Point(224, 338)
-        Me.GetButton27.Name = "GetButton27"
-        Me.GetButton27.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton27.TabIndex = 31
-        Me.GetButton27.UseVisualStyleBackColor = True
-        '
-        'GetLabel30
-        '
-        Me.GetLabel30.AutoSize = True
-        Me.GetLabel30.Location = New System.Drawing.Point(92, 399)
-        Me.GetLabel30.Name = "GetLabel30"
-        Me.GetLabel30.Size = New System.Drawing.Size(14, 13)
-        Me.GetLabel30.TabIndex = 26
-        Me.GetLabel30.Text = "s"
-        '
-        'GetButton28
-        '
-        Me.GetButton28.Location = New System.Drawing.Point(71, 416)
-        Me.GetButton28.Name = "GetButton28"
-        Me.GetButton28.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton28.TabIndex = 24
-        Me.GetButton28.UseVisualStyleBackColor = True
-        '
-        'GetButton29
-        '
-        Me.GetButton29.Location = New System.Drawing.Point(224, 304)
-        Me.GetButton29.Name = "GetButton29"
-        Me.GetButton29.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton29.TabIndex = 33
-        Me.GetButton29.UseVisualStyleBackColor = True
-        '
-        'GetLabel31
-        '
-        Me.GetLabel31.AutoSize = True
-        Me.GetLabel31.Location = New System.Drawing.Point(43, 338)
-        Me.GetLabel31.Name = "GetLabel31"
-        Me.GetLabel31.Size = New System.Drawing.Size(13, 13)
-        Me.GetLabel31.TabIndex = 25
-        Me.GetLabel31.Text = StringLookup.ac(-351149489)
-        '
-        'GetButton30
-        '
-        Me.GetButton30.Location = New System.Drawing.Point(71, 203)
-        Me.GetButton30.Name = "GetButton30"
-        Me.GetButton30.Size = New System.Drawing.Size(55, 14)
-        Me.GetButton30.TabIndex = 27
-        Me.GetButton30.UseVisualStyleBackColor = True
-        '
-        'GetLinkLabel01
-        '
-        Me.GetLinkLabel01.AutoSize = True
-        Me.GetLinkLabel01.Location = New System.Drawing.Point(135, 3)
-        Me.GetLinkLabel01.Name = "GetLinkLabel01"
-        Me.GetLinkLabel01.Size = New System.Drawing.Size(53, 13)
-        Me.GetLinkLabel01.TabIndex = 45
-        Me.GetLinkLabel01.TabStop = True
-        Me.GetLinkLabel01.Text = StringLookup.ac(-351147217)
+        'CellButton02
+        '
+        Me.CellButton02.Location = New System.Drawing.Point(224, 382)
+        Me.CellButton02.Name = "CellButton02"
+        Me.CellButton02.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton02.TabIndex = 33
+        Me.CellButton02.UseVisualStyleBackColor = True
+        '
+        'CellButton03
+        '
+        Me.CellButton03.Location = New System.Drawing.Point(71, 281)
+        Me.CellButton03.Name = "CellButton03"
+        Me.CellButton03.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton03.TabIndex = 27
+        Me.CellButton03.UseVisualStyleBackColor = True
+        '
+        'CellButton04
+        '
+        Me.CellButton04.Location = New System.Drawing.Point(71, 382)
+        Me.CellButton04.Name = "CellButton04"
+        Me.CellButton04.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton04.TabIndex = 29
+        Me.CellButton04.UseVisualStyleBackColor = True
+        '
+        'CellButton05
+        '
+        Me.CellButton05.Location = New System.Drawing.Point(224, 125)
+        Me.CellButton05.Name = "CellButton05"
+        Me.CellButton05.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton05.TabIndex = 32
+        Me.CellButton05.UseVisualStyleBackColor = True
+        '
+        'CellButton06
+        '
+        Me.CellButton06.Location = New System.Drawing.Point(224, 338)
+        Me.CellButton06.Name = "CellButton06"
+        Me.CellButton06.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton06.TabIndex = 31
+        Me.CellButton06.UseVisualStyleBackColor = True
+        '
+        'CellButton07
+        '
+        Me.CellButton07.Location = New System.Drawing.Point(224, 304)
+        Me.CellButton07.Name = "CellButton07"
+        Me.CellButton07.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton07.TabIndex = 33
+        Me.CellButton07.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel01
+        '
+        Me.CaptionLabel01.AutoSize = True
+        Me.CaptionLabel01.Location = New System.Drawing.Point(43, 338)
+        Me.CaptionLabel01.Name = "CaptionLabel01"
+        Me.CaptionLabel01.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel01.TabIndex = 25
+        Me.CaptionLabel01.Text = StringLookup.ac(-351149489)
+        '
+        'CaptionLabel02
+        '
+        Me.CaptionLabel02.AutoSize = True
+        Me.CaptionLabel02.Location = New System.Drawing.Point(43, 360)
+        Me.CaptionLabel02.Name = "CaptionLabel02"
+        Me.CaptionLabel02.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel02.TabIndex = 28
+        Me.CaptionLabel02.Text = "eu"
+        '
+        'CellButton08
+        '
+        Me.CellButton08.Location = New System.Drawing.Point(71, 304)
+        Me.CellButton08.Name = "CellButton08"
+        Me.CellButton08.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton08.TabIndex = 29
+        Me.CellButton08.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel03
+        '
+        Me.CaptionLabel03.AutoSize = True
+        Me.CaptionLabel03.Location = New System.Drawing.Point(43, 382)
+        Me.CaptionLabel03.Name = "CaptionLabel03"
+        Me.CaptionLabel03.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel03.TabIndex = 30
+        Me.CaptionLabel03.Text = "tu"
+        '
+        'CellButton09
+        '
+        Me.CellButton09.Location = New System.Drawing.Point(224, 47)
+        Me.CellButton09.Name = "CellButton09"
+        Me.CellButton09.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton09.TabIndex = 20
+        Me.CellButton09.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel04
+        '
+        Me.CaptionLabel04.AutoSize = True
+        Me.CaptionLabel04.Location = New System.Drawing.Point(247, 318)
+        Me.CaptionLabel04.Name = "CaptionLabel04"
+        Me.CaptionLabel04.Size = New System.Drawing.Size(14, 13)
+        Me.CaptionLabel04.TabIndex = 34
+        Me.CaptionLabel04.Text = "m"
+        '
+        'CellButton10
+        '
+        Me.CellButton10.Location = New System.Drawing.Point(224, 260)
+        Me.CellButton10.Name = "CellButton10"
+        Me.CellButton10.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton10.TabIndex = 31
+        Me.CellButton10.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel05
+        '
+        Me.CaptionLabel05.AutoSize = True
+        Me.CaptionLabel05.Location = New System.Drawing.Point(92, 321)
+        Me.CaptionLabel05.Name = "CaptionLabel05"
+        Me.CaptionLabel05.Size = New System.Drawing.Size(14, 13)
+        Me.CaptionLabel05.TabIndex = 26
+        Me.CaptionLabel05.Text = "s"
+        '
+        'CellButton11
+        '
+        Me.CellButton11.Location = New System.Drawing.Point(71, 338)
+        Me.CellButton11.Name = "CellButton11"
+        Me.CellButton11.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton11.TabIndex = 24
+        Me.CellButton11.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel06
+        '
+        Me.CaptionLabel06.AutoSize = True
+        Me.CaptionLabel06.Location = New System.Drawing.Point(43, 260)
+        Me.CaptionLabel06.Name = "CaptionLabel06"
+        Me.CaptionLabel06.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel06.TabIndex = 25
+        Me.CaptionLabel06.Text = StringLookup.ac(-351149489)
+        '
+        'CellButton12
+        '
+        Me.CellButton12.Location = New System.Drawing.Point(71, 125)
+        Me.CellButton12.Name = "CellButton12"
+        Me.CellButton12.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton12.TabIndex = 27
+        Me.CellButton12.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel07
+        '
+        Me.CaptionLabel07.AutoSize = True
+        Me.CaptionLabel07.Location = New System.Drawing.Point(43, 282)
+        Me.CaptionLabel07.Name = "CaptionLabel07"
+        Me.CaptionLabel07.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel07.TabIndex = 28
+        Me.CaptionLabel07.Text = "eu"
+        '
+        'CaptionLabel08
+        '
+        Me.CaptionLabel08.AutoSize = True
+        Me.CaptionLabel08.Location = New System.Drawing.Point(43, 304)
+        Me.CaptionLabel08.Name = "CaptionLabel08"
+        Me.CaptionLabel08.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel08.TabIndex = 30
+        Me.CaptionLabel08.Text = "tu"
+        '
+        'CellButton13
+        '
+        Me.CellButton13.Location = New System.Drawing.Point(71, 47)
+        Me.CellButton13.Name = "CellButton13"
+        Me.CellButton13.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton13.TabIndex = 17
+        Me.CellButton13.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel09
+        '
+        Me.CaptionLabel09.AutoSize = True
+        Me.CaptionLabel09.Location = New System.Drawing.Point(247, 240)
+        Me.CaptionLabel09.Name = "CaptionLabel09"
+        Me.CaptionLabel09.Size = New System.Drawing.Size(14, 13)
+        Me.CaptionLabel09.TabIndex = 34
+        Me.CaptionLabel09.Text = "m"
+        '
+        'CaptionLabel10
+        '
+        Me.CaptionLabel10.AutoSize = True
+        Me.CaptionLabel10.Location = New System.Drawing.Point(92, 243)
+        Me.CaptionLabel10.Name = "CaptionLabel10"
+        Me.CaptionLabel10.Size = New System.Drawing.Size(14, 13)
+        Me.CaptionLabel10.TabIndex = 26
+        Me.CaptionLabel10.Text = "s"
+        '
+        'CellButton14
+        '
+        Me.CellButton14.Location = New System.Drawing.Point(71, 260)
+        Me.CellButton14.Name = "CellButton14"
+        Me.CellButton14.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton14.TabIndex = 24
+        Me.CellButton14.UseVisualStyleBackColor = True
+        '
+        'CellButton15
+        '
+        Me.CellButton15.Location = New System.Drawing.Point(224, 148)
+        Me.CellButton15.Name = "CellButton15"
+        Me.CellButton15.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton15.TabIndex = 33
+        Me.CellButton15.UseVisualStyleBackColor = True
+        '
+        'CellButton16
+        '
+        Me.CellButton16.Location = New System.Drawing.Point(224, 70)
+        Me.CellButton16.Name = "CellButton16"
+        Me.CellButton16.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton16.TabIndex = 21
+        Me.CellButton16.UseVisualStyleBackColor = True
+        '
+        'CellButton17
+        '
+        Me.CellButton17.Location = New System.Drawing.Point(71, 148)
+        Me.CellButton17.Name = "CellButton17"
+        Me.CellButton17.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton17.TabIndex = 29
+        Me.CellButton17.UseVisualStyleBackColor = True
+        '
+        'CellButton18
+        '
+        Me.CellButton18.Location = New System.Drawing.Point(71, 70)
+        Me.CellButton18.Name = "CellButton18"
+        Me.CellButton18.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton18.TabIndex = 18
+        Me.CellButton18.UseVisualStyleBackColor = True
+        '
+        'CellButton19
+        '
+        Me.CellButton19.Location = New System.Drawing.Point(224, 104)
+        Me.CellButton19.Name = "CellButton19"
+        Me.CellButton19.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton19.TabIndex = 31
+        Me.CellButton19.UseVisualStyleBackColor = True
+        '
+        'CellButton20
+        '
+        Me.CellButton20.Location = New System.Drawing.Point(224, 26)
+        Me.CellButton20.Name = "CellButton20"
+        Me.CellButton20.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton20.TabIndex = 19
+        Me.CellButton20.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel11
+        '
+        Me.CaptionLabel11.AutoSize = True
+        Me.CaptionLabel11.Location = New System.Drawing.Point(43, 104)
+        Me.CaptionLabel11.Name = "CaptionLabel11"
+        Me.CaptionLabel11.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel11.TabIndex = 25
+        Me.CaptionLabel11.Text = StringLookup.ac(-351149489)
+        '
+        'CaptionLabel12
+        '
+        Me.CaptionLabel12.AutoSize = True
+        Me.CaptionLabel12.Location = New System.Drawing.Point(43, 26)
+        Me.CaptionLabel12.Name = "CaptionLabel12"
+        Me.CaptionLabel12.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel12.TabIndex = 17
+        Me.CaptionLabel12.Text = StringLookup.ac(-351149489)
+        '
+        'CaptionLabel13
+        '
+        Me.CaptionLabel13.AutoSize = True
+        Me.CaptionLabel13.Location = New System.Drawing.Point(43, 126)
+        Me.CaptionLabel13.Name = "CaptionLabel13"
+        Me.CaptionLabel13.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel13.TabIndex = 28
+        Me.CaptionLabel13.Text = "eu"
+        '
+        'CaptionLabel14
+        '
+        Me.CaptionLabel14.AutoSize = True
+        Me.CaptionLabel14.Location = New System.Drawing.Point(43, 48)
+        Me.CaptionLabel14.Name = "CaptionLabel14"
+        Me.CaptionLabel14.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel14.TabIndex = 18
+        Me.CaptionLabel14.Text = "eu"
+        '
+        'CaptionLabel15
+        '
+        Me.CaptionLabel15.AutoSize = True
+        Me.CaptionLabel15.Location = New System.Drawing.Point(43, 148)
+        Me.CaptionLabel15.Name = "CaptionLabel15"
+        Me.CaptionLabel15.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel15.TabIndex = 30
+        Me.CaptionLabel15.Text = "tu"
+        '
+        'CaptionLabel16
+        '
+        Me.CaptionLabel16.AutoSize = True
+        Me.CaptionLabel16.Location = New System.Drawing.Point(43, 70)
+        Me.CaptionLabel16.Name = "CaptionLabel16"
+        Me.CaptionLabel16.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel16.TabIndex = 19
+        Me.CaptionLabel16.Text = "tu"
+        '
+        'CaptionLabel17
+        '
+        Me.CaptionLabel17.AutoSize = True
+        Me.CaptionLabel17.Location = New System.Drawing.Point(247, 84)
+        Me.CaptionLabel17.Name = "CaptionLabel17"
+        Me.CaptionLabel17.Size = New System.Drawing.Size(14, 13)
+        Me.CaptionLabel17.TabIndex = 34
+        Me.CaptionLabel17.Text = "m"
+        '
+        'CaptionLabel18
+        '
+        Me.CaptionLabel18.AutoSize = True
+        Me.CaptionLabel18.Location = New System.Drawing.Point(247, 6)
+        Me.CaptionLabel18.Name = "CaptionLabel18"
+        Me.CaptionLabel18.Size = New System.Drawing.Size(14, 13)
+        Me.CaptionLabel18.TabIndex = 23
+        Me.CaptionLabel18.Text = "m"
+        '
+        'CaptionLabel19
+        '
+        Me.CaptionLabel19.AutoSize = True
+        Me.CaptionLabel19.Location = New System.Drawing.Point(92, 87)
+        Me.CaptionLabel19.Name = "CaptionLabel19"
+        Me.CaptionLabel19.Size = New System.Drawing.Size(14, 13)
+        Me.CaptionLabel19.TabIndex = 26
+        Me.CaptionLabel19.Text = "s"
+        '
+        'CellButton21
+        '
+        Me.CellButton21.Location = New System.Drawing.Point(71, 104)
+        Me.CellButton21.Name = "CellButton21"
+        Me.CellButton21.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton21.TabIndex = 24
+        Me.CellButton21.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel20
+        '
+        Me.CaptionLabel20.AutoSize = True
+        Me.CaptionLabel20.Location = New System.Drawing.Point(92, 9)
+        Me.CaptionLabel20.Name = "CaptionLabel20"
+        Me.CaptionLabel20.Size = New System.Drawing.Size(14, 13)
+        Me.CaptionLabel20.TabIndex = 17
+        Me.CaptionLabel20.Text = "s"
+        '
+        'CaptionLabel21
+        '
+        Me.CaptionLabel21.AutoSize = True
+        Me.CaptionLabel21.Location = New System.Drawing.Point(2, 13)
+        Me.CaptionLabel21.Name = "CaptionLabel21"
+        Me.CaptionLabel21.Size = New System.Drawing.Size(43, 13)
+        Me.CaptionLabel21.TabIndex = 17
+        Me.CaptionLabel21.Text = "impér."
+        '
+        'CellButton22
+        '
+        Me.CellButton22.Location = New System.Drawing.Point(71, 26)
+        Me.CellButton22.Name = "CellButton22"
+        Me.CellButton22.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton22.TabIndex = 4
+        Me.CellButton22.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel22
+        '
+        Me.CaptionLabel22.AutoSize = True
+        Me.CaptionLabel22.Location = New System.Drawing.Point(2, 84)
+        Me.CaptionLabel22.Name = "CaptionLabel22"
+        Me.CaptionLabel22.Size = New System.Drawing.Size(51, 13)
+        Me.CaptionLabel22.TabIndex = 18
+        Me.CaptionLabel22.Text = StringLookup.ac(-351148537)
+        '
+        'CaptionLabel23
+        '
+        Me.CaptionLabel23.AutoSize = True
+        Me.CaptionLabel23.Location = New System.Drawing.Point(2, 239)
+        Me.CaptionLabel23.Name = "CaptionLabel23"
+        Me.CaptionLabel23.Size = New System.Drawing.Size(41, 13)
+        Me.CaptionLabel23.TabIndex = 20
+        Me.CaptionLabel23.Text = "ideal 2"
+        '
+        'CaptionLabel24
+        '
+        Me.CaptionLabel24.AutoSize = True
+        Me.CaptionLabel24.Location = New System.Drawing.Point(2, 317)
+        Me.CaptionLabel24.Name = "CaptionLabel24"
+        Me.CaptionLabel24.Size = New System.Drawing.Size(55, 13)
+        Me.CaptionLabel24.TabIndex = 21
+        Me.CaptionLabel24.Text = StringLookup.ac(-351148335)
+        '
+        'CaptionLabel25
+        '
+        Me.CaptionLabel25.AutoSize = True
+        Me.CaptionLabel25.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CaptionLabel25.Location = New System.Drawing.Point(141, 0)
+        Me.CaptionLabel25.Name = "CaptionLabel25"
+        Me.CaptionLabel25.Size = New System.Drawing.Size(71, 25)
+        Me.CaptionLabel25.TabIndex = 12
+        Me.CaptionLabel25.Text = "Pres."
+        '
+        'CellButton23
+        '
+        Me.CellButton23.Location = New System.Drawing.Point(224, 382)
+        Me.CellButton23.Name = "CellButton23"
+        Me.CellButton23.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton23.TabIndex = 33
+        Me.CellButton23.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel26
+        '
+        Me.CaptionLabel26.AutoSize = True
+        Me.CaptionLabel26.Location = New System.Drawing.Point(43, 416)
+        Me.CaptionLabel26.Name = "CaptionLabel26"
+        Me.CaptionLabel26.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel26.TabIndex = 25
+        Me.CaptionLabel26.Text = StringLookup.ac(-351149489)
+        '
+        'CellButton24
+        '
+        Me.CellButton24.Location = New System.Drawing.Point(71, 281)
+        Me.CellButton24.Name = "CellButton24"
+        Me.CellButton24.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton24.TabIndex = 27
+        Me.CellButton24.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel27
+        '
+        Me.CaptionLabel27.AutoSize = True
+        Me.CaptionLabel27.Location = New System.Drawing.Point(43, 438)
+        Me.CaptionLabel27.Name = "CaptionLabel27"
+        Me.CaptionLabel27.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel27.TabIndex = 28
+        Me.CaptionLabel27.Text = "eu"
+        '
+        'CellButton25
+        '
+        Me.CellButton25.Location = New System.Drawing.Point(71, 382)
+        Me.CellButton25.Name = "CellButton25"
+        Me.CellButton25.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton25.TabIndex = 29
+        Me.CellButton25.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel28
+        '
+        Me.CaptionLabel28.AutoSize = True
+        Me.CaptionLabel28.Location = New System.Drawing.Point(43, 460)
+        Me.CaptionLabel28.Name = "CaptionLabel28"
+        Me.CaptionLabel28.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel28.TabIndex = 30
+        Me.CaptionLabel28.Text = "tu"
+        '
+        'CellButton26
+        '
+        Me.CellButton26.Location = New System.Drawing.Point(224, 125)
+        Me.CellButton26.Name = "CellButton26"
+        Me.CellButton26.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton26.TabIndex = 32
+        Me.CellButton26.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel29
+        '
+        Me.CaptionLabel29.AutoSize = True
+        Me.CaptionLabel29.Location = New System.Drawing.Point(247, 396)
+        Me.CaptionLabel29.Name = "CaptionLabel29"
+        Me.CaptionLabel29.Size = New System.Drawing.Size(14, 13)
+        Me.CaptionLabel29.TabIndex = 34
+        Me.CaptionLabel29.Text = "m"
+        '
+        'CellButton27
+        '
+        Me.CellButton27.Location = New System.Drawing.Point(224, 338)
+        Me.CellButton27.Name = "CellButton27"
+        Me.CellButton27.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton27.TabIndex = 31
+        Me.CellButton27.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel30
+        '
+        Me.CaptionLabel30.AutoSize = True
+        Me.CaptionLabel30.Location = New System.Drawing.Point(92, 399)
+        Me.CaptionLabel30.Name = "CaptionLabel30"
+        Me.CaptionLabel30.Size = New System.Drawing.Size(14, 13)
+        Me.CaptionLabel30.TabIndex = 26
+        Me.CaptionLabel30.Text = "s"
+        '
+        'CellButton28
+        '
+        Me.CellButton28.Location = New System.Drawing.Point(71, 416)
+        Me.CellButton28.Name = "CellButton28"
+        Me.CellButton28.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton28.TabIndex = 24
+        Me.CellButton28.UseVisualStyleBackColor = True
+        '
+        'CellButton29
+        '
+        Me.CellButton29.Location = New System.Drawing.Point(224, 304)
+        Me.CellButton29.Name = "CellButton29"
+        Me.CellButton29.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton29.TabIndex = 33
+        Me.CellButton29.UseVisualStyleBackColor = True
+        '
+        'CaptionLabel31
+        '
+        Me.CaptionLabel31.AutoSize = True
+        Me.CaptionLabel31.Location = New System.Drawing.Point(43, 338)
+        Me.CaptionLabel31.Name = "CaptionLabel31"
+        Me.CaptionLabel31.Size = New System.Drawing.Size(13, 13)
+        Me.CaptionLabel31.TabIndex = 25
+        Me.CaptionLabel31.Text = StringLookup.ac(-351149489)
+        '
+        'CellButton30
+        '
+        Me.CellButton30.Location = New System.Drawing.Point(71, 203)
+        Me.CellButton30.Name = "CellButton30"
+        Me.CellButton30.Size = New System.Drawing.Size(55, 14)
+        Me.CellButton30.TabIndex = 27
+        Me.CellButton30.UseVisualStyleBackColor = True
+        '
+        'LinkLabel01
+        '
+        Me.LinkLabel01.AutoSize = True
+        Me.LinkLabel01.Location = New System.Drawing.Point(135, 3)
+        Me.LinkLabel01.Name = "LinkLabel01"
+        Me.LinkLabel01.Size = New System.Drawing.Size(53, 13)
+        Me.LinkLabel01.TabIndex = 45
+        Me.LinkLabel01.TabStop = True
+        Me.LinkLabel01.Text = StringLookup.ac(-351147217)
         '
         'LinkLabel1
         '
@@ -1554,20 +1554,20 @@ Partial Class Form11
         Me.Panel1.Controls.Add(Me.ActionButton18)
         Me.Panel1.Controls.Add(Me.ActionButton19)
         Me.Panel1.Controls.Add(Me.Button1)
-        Me.Panel1.Controls.Add(Me.GetButton23)
-        Me.Panel1.Controls.Add(Me.GetLabel26)
-        Me.Panel1.Controls.Add(Me.GetButton24)
-        Me.Panel1.Controls.Add(Me.GetLabel27)
-        Me.Panel1.Controls.Add(Me.GetButton25)
-        Me.Panel1.Controls.Add(Me.GetLabel28)
-        Me.Panel1.Controls.Add(Me.GetButton26)
-        Me.Panel1.Controls.Add(Me.GetLabel29)
-        Me.Panel1.Controls.Add(Me.GetButton27)
-        Me.Panel1.Controls.Add(Me.GetLabel30)
-        Me.Panel1.Controls.Add(Me.GetButton28)
-        Me.Panel1.Controls.Add(Me.GetButton29)
-        Me.Panel1.Controls.Add(Me.GetLabel31)
-        Me.Panel1.Controls.Add(Me.GetButton30)
+        Me.Panel1.Controls.Add(Me.CellButton23)
+        Me.Panel1.Controls.Add(Me.CaptionLabel26)
+        Me.Panel1.Controls.Add(Me.CellButton24)
+        Me.Panel1.Controls.Add(Me.CaptionLabel27)
+        Me.Panel1.Controls.Add(Me.CellButton25)
+        Me.Panel1.Controls.Add(Me.CaptionLabel28)
+        Me.Panel1.Controls.Add(Me.CellButton26)
+        Me.Panel1.Controls.Add(Me.CaptionLabel29)
+        Me.Panel1.Controls.Add(Me.CellButton27)
+        Me.Panel1.Controls.Add(Me.CaptionLabel30)
+        Me.Panel1.Controls.Add(Me.CellButton28)
+        Me.Panel1.Controls.Add(Me.CellButton29)
+        Me.Panel1.Controls.Add(Me.CaptionLabel31)
+        Me.Panel1.Controls.Add(Me.CellButton30)
         Me.Panel1.Controls.Add(Me.Label1)
         Me.Panel1.Controls.Add(Me.Button2)
         Me.Panel1.Controls.Add(Me.Label2)
@@ -2493,7 +2493,7 @@ Partial Class Form11
         Me.Controls.Add(Me.ResultLabel1)
         Me.Controls.Add(Me.ContentPanel01)
         Me.Controls.Add(Me.ContentPanel02)
-        Me.Controls.Add(Me.GetLinkLabel01)
+        Me.Controls.Add(Me.LinkLabel01)
         Me.Controls.Add(Me.LinkLabel1)
         Me.Controls.Add(Me.LinkLabel2)
         Me.Controls.Add(Me.LinkLabel3)
@@ -2548,7 +2548,7 @@ Partial Class Form11
         AddHandler Me.OptionRadio19.Click, AddressOf Me.ApplySelection
         AddHandler Me.OptionRadio18.Click, AddressOf Me.ApplySelection
         AddHandler Me.OptionRadio23.Click, AddressOf Me.ApplySelection
-        AddHandler Me.GetLinkLabel01.LinkClicked, AddressOf Me.ShowMainPanelLink
+        AddHandler Me.LinkLabel01.LinkClicked, AddressOf Me.ShowMainPanelLink
         AddHandler Me.LinkLabel3.LinkClicked, AddressOf Me.ShowAlternatePanelLink
         AddHandler Me.LinkLabel4.LinkClicked, AddressOf Me.NavigateToMainMenu
         AddHandler Me.HelpLink.LinkClicked, AddressOf Me.OpenHelpLink
@@ -2567,27 +2567,27 @@ Partial Class Form11
         AddHandler Me.Button7.Click, AddressOf Me.ShowSelectionSummary8
         AddHandler Me.Button14.Click, AddressOf Me.ShowSelectionSummary9
         AddHandler Me.Button16.Click, AddressOf Me.ShowSelectionSummary10
-        AddHandler Me.GetButton26.Click, AddressOf Me.ShowSelectionSummary11
+        AddHandler Me.CellButton26.Click, AddressOf Me.ShowSelectionSummary11
         AddHandler Me.Button12.Click, AddressOf Me.ShowSelectionSummary12
         AddHandler Me.Button17.Click, AddressOf Me.ShowSelectionSummary13
-        AddHandler Me.GetButton30.Click, AddressOf Me.ShowSelectionSummary14
+        AddHandler Me.CellButton30.Click, AddressOf Me.ShowSelectionSummary14
         AddHandler Me.Button8.Click, AddressOf Me.ShowSelectionSummary15
         AddHandler Me.Button10.Click, AddressOf Me.ShowSelectionSummary16
         AddHandler Me.ActionButton19.Click, AddressOf Me.ShowSelectionSummary17
         AddHandler Me.Button6.Click, AddressOf Me.ShowSummaryOne
         AddHandler Me.Button11.Click, AddressOf Me.ShowSummaryTwo
-        AddHandler Me.GetButton24.Click, AddressOf Me.ShowSummaryThree
+        AddHandler Me.CellButton24.Click, AddressOf Me.ShowSummaryThree
         AddHandler Me.Button2.Click, AddressOf Me.ShowSummaryFour
         AddHandler Me.Button4.Click, AddressOf Me.ShowSummaryFive
         AddHandler Me.ActionButton15.Click, AddressOf Me.ShowSummarySix
-        AddHandler Me.GetButton29.Click, AddressOf Me.ShowSummarySeven
+        AddHandler Me.CellButton29.Click, AddressOf Me.ShowSummarySeven
         AddHandler Me.Button5.Click, AddressOf Me.ShowPriceA
         AddHandler Me.ActionButton17.Click, AddressOf Me.ShowPriceB
-        AddHandler Me.GetButton25.Click, AddressOf Me.ShowPriceC
-        AddHandler Me.GetButton27.Click, AddressOf Me.ShowPriceD
+        AddHandler Me.CellButton25.Click, AddressOf Me.ShowPriceC
+        AddHandler Me.CellButton27.Click, AddressOf Me.ShowPriceD
         AddHandler Me.ActionButton13.Click, AddressOf Me.ShowPriceE
-        AddHandler Me.GetButton23.Click, AddressOf Me.ShowPriceF
-        AddHandler Me.GetButton28.Click, AddressOf Me.ShowPriceG
+        AddHandler Me.CellButton23.Click, AddressOf Me.ShowPriceF
+        AddHandler Me.CellButton28.Click, AddressOf Me.ShowPriceG
         AddHandler Me.ActionButton14.Click, AddressOf Me.ShowPriceH
         AddHandler Me.ActionButton18.Click, AddressOf Me.ShowPriceI
         AddHandler Me.Button1.Click, AddressOf Me.ShowPriceJ
@@ -2604,24 +2604,24 @@ Partial Class Form11
         AddHandler Me.ActionButton03.Click, AddressOf Me.ShowSummarySixteen
         AddHandler Me.ActionButton02.Click, AddressOf Me.ShowSummarySeventeen
         AddHandler Me.ActionButton01.Click, AddressOf Me.ComputeResult
-        AddHandler Me.GetButton22.Click, AddressOf Me.ShowSummary01
-        AddHandler Me.GetButton13.Click, AddressOf Me.ShowSummary02
-        AddHandler Me.GetButton18.Click, AddressOf Me.ShowSummary03
-        AddHandler Me.GetButton20.Click, AddressOf Me.ShowSummary04
-        AddHandler Me.GetButton09.Click, AddressOf Me.ShowSummary05
-        AddHandler Me.GetButton16.Click, AddressOf Me.ShowSummary06
-        AddHandler Me.GetButton21.Click, AddressOf Me.ShowSummary07
-        AddHandler Me.GetButton12.Click, AddressOf Me.ShowSummary08
-        AddHandler Me.GetButton17.Click, AddressOf Me.ShowSummary09
-        AddHandler Me.GetButton19.Click, AddressOf Me.ShowSummary10
-        AddHandler Me.GetButton05.Click, AddressOf Me.ShowSummary11
-        AddHandler Me.GetButton15.Click, AddressOf Me.ShowSummary12
-        AddHandler Me.GetButton14.Click, AddressOf Me.ShowSummary13
-        AddHandler Me.GetButton03.Click, AddressOf Me.ShowSummary14
-        AddHandler Me.GetButton08.Click, AddressOf Me.ShowSummary15
-        AddHandler Me.GetButton10.Click, AddressOf Me.ShowSummary16
+        AddHandler Me.CellButton22.Click, AddressOf Me.ShowSummary01
+        AddHandler Me.CellButton13.Click, AddressOf Me.ShowSummary02
+        AddHandler Me.CellButton18.Click, AddressOf Me.ShowSummary03
+        AddHandler Me.CellButton20.Click, AddressOf Me.ShowSummary04
+        AddHandler Me.CellButton09.Click, AddressOf Me.ShowSummary05
+        AddHandler Me.CellButton16.Click, AddressOf Me.ShowSummary06
+        AddHandler Me.CellButton21.Click, AddressOf Me.ShowSummary07
+        AddHandler Me.CellButton12.Click, AddressOf Me.ShowSummary08
+        AddHandler Me.CellButton17.Click, AddressOf Me.ShowSummary09
+        AddHandler Me.CellButton19.Click, AddressOf Me.ShowSummary10
+        AddHandler Me.CellButton05.Click, AddressOf Me.ShowSummary11
+        AddHandler Me.CellButton15.Click, AddressOf Me.ShowSummary12
+        AddHandler Me.CellButton14.Click, AddressOf Me.ShowSummary13
+        AddHandler Me.CellButton03.Click, AddressOf Me.ShowSummary14
+        AddHandler Me.CellButton08.Click, AddressOf Me.ShowSummary15
+        AddHandler Me.CellButton10.Click, AddressOf Me.ShowSummary16
         AddHandler Me.ActionButton21.Click, AddressOf Me.ShowSummary17
-        AddHandler Me.GetButton07.Click, AddressOf Me.ShowSummary18
+        AddHandler Me.CellButton07.Click, AddressOf Me.ShowSummary18
 
     End Sub
 
@@ -2667,37 +2667,37 @@ Partial Class Form11
     Friend WithEvents InfoLabel40 As System.Windows.Forms.Label
     Friend WithEvents InfoLabel41 As System.Windows.Forms.Label
     Friend WithEvents InfoLabel42 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel01 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel02 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel03 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel04 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel05 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel06 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel07 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel08 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel09 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel10 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel11 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel12 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel13 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel14 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel15 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel16 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel17 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel18 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel19 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel20 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel21 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel22 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel23 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel24 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel25 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel26 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel27 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel28 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel29 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel30 As System.Windows.Forms.Label
-    Friend WithEvents GetLabel31 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel01 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel02 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel03 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel04 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel05 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel06 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel07 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel08 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel09 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel10 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel11 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel12 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel13 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel14 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel15 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel16 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel17 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel18 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel19 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel20 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel21 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel22 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel23 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel24 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel25 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel26 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel27 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel28 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel29 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel30 As System.Windows.Forms.Label
+    Friend WithEvents CaptionLabel31 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
@@ -2759,35 +2759,35 @@ Partial Class Form11
     Friend WithEvents ActionButton20 As System.Windows.Forms.Button
     Friend WithEvents ActionButton21 As System.Windows.Forms.Button
     Friend WithEvents ActionButton22 As System.Windows.Forms.Button
-    Friend WithEvents GetButton02 As System.Windows.Forms.Button
-    Friend WithEvents GetButton03 As System.Windows.Forms.Button
-    Friend WithEvents GetButton04 As System.Windows.Forms.Button
-    Friend WithEvents GetButton05 As System.Windows.Forms.Button
-    Friend WithEvents GetButton06 As System.Windows.Forms.Button
-    Friend WithEvents GetButton07 As System.Windows.Forms.Button
-    Friend WithEvents GetButton08 As System.Windows.Forms.Button
-    Friend WithEvents GetButton09 As System.Windows.Forms.Button
-    Friend WithEvents GetButton10 As System.Windows.Forms.Button
-    Friend WithEvents GetButton11 As System.Windows.Forms.Button
-    Friend WithEvents GetButton12 As System.Windows.Forms.Button
-    Friend WithEvents GetButton13 As System.Windows.Forms.Button
-    Friend WithEvents GetButton14 As System.Windows.Forms.Button
-    Friend WithEvents GetButton15 As System.Windows.Forms.Button
-    Friend WithEvents GetButton16 As System.Windows.Forms.Button
-    Friend WithEvents GetButton17 As System.Windows.Forms.Button
-    Friend WithEvents GetButton18 As System.Windows.Forms.Button
-    Friend WithEvents GetButton19 As System.Windows.Forms.Button
-    Friend WithEvents GetButton20 As System.Windows.Forms.Button
-    Friend WithEvents GetButton21 As System.Windows.Forms.Button
-    Friend WithEvents GetButton22 As System.Windows.Forms.Button
-    Friend WithEvents GetButton23 As System.Windows.Forms.Button
-    Friend WithEvents GetButton24 As System.Windows.Forms.Button
-    Friend WithEvents GetButton25 As System.Windows.Forms.Button
-    Friend WithEvents GetButton26 As System.Windows.Forms.Button
-    Friend WithEvents GetButton27 As System.Windows.Forms.Button
-    Friend WithEvents GetButton28 As System.Windows.Forms.Button
-    Friend WithEvents GetButton29 As System.Windows.Forms.Button
-    Friend WithEvents GetButton30 As System.Windows.Forms.Button
+    Friend WithEvents CellButton02 As System.Windows.Forms.Button
+    Friend WithEvents CellButton03 As System.Windows.Forms.Button
+    Friend WithEvents CellButton04 As System.Windows.Forms.Button
+    Friend WithEvents CellButton05 As System.Windows.Forms.Button
+    Friend WithEvents CellButton06 As System.Windows.Forms.Button
+    Friend WithEvents CellButton07 As System.Windows.Forms.Button
+    Friend WithEvents CellButton08 As System.Windows.Forms.Button
+    Friend WithEvents CellButton09 As System.Windows.Forms.Button
+    Friend WithEvents CellButton10 As System.Windows.Forms.Button
+    Friend WithEvents CellButton11 As System.Windows.Forms.Button
+    Friend WithEvents CellButton12 As System.Windows.Forms.Button
+    Friend WithEvents CellButton13 As System.Windows.Forms.Button
+    Friend WithEvents CellButton14 As System.Windows.Forms.Button
+    Friend WithEvents CellButton15 As System.Windows.Forms.Button
+    Friend WithEvents CellButton16 As System.Windows.Forms.Button
+    Friend WithEvents CellButton17 As System.Windows.Forms.Button
+    Friend WithEvents CellButton18 As System.Windows.Forms.Button
+    Friend WithEvents CellButton19 As System.Windows.Forms.Button
+    Friend WithEvents CellButton20 As System.Windows.Forms.Button
+    Friend WithEvents CellButton21 As System.Windows.Forms.Button
+    Friend WithEvents CellButton22 As System.Windows.Forms.Button
+    Friend WithEvents CellButton23 As System.Windows.Forms.Button
+    Friend WithEvents CellButton24 As System.Windows.Forms.Button
+    Friend WithEvents CellButton25 As System.Windows.Forms.Button
+    Friend WithEvents CellButton26 As System.Windows.Forms.Button
+    Friend WithEvents CellButton27 As System.Windows.Forms.Button
+    Friend WithEvents CellButton28 As System.Windows.Forms.Button
+    Friend WithEvents CellButton29 As System.Windows.Forms.Button
+    Friend WithEvents CellButton30 As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button3 As System.Windows.Forms.Button
@@ -2810,7 +2810,7 @@ Partial Class Form11
     Friend WithEvents Button20 As System.Windows.Forms.Button
     Friend WithEvents Button21 As System.Windows.Forms.Button
     Friend WithEvents Button22 As System.Windows.Forms.Button
-    Friend WithEvents GetLinkLabel01 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel01 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel3 As System.Windows.Forms.LinkLabel

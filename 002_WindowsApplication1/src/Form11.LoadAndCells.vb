@@ -10,7 +10,7 @@ Partial Public Class Form11
         Panel1.Hide()
         ContentPanel02.Hide()
         ContentPanel01.Hide()
-        GetLinkLabel01.Hide()
+        LinkLabel01.Hide()
         LinkLabel3.Hide()
         LinkLabel4.Hide()
         OptionRadio10.Hide()

@@ -24,7 +24,7 @@ Partial Public Class Form11
         ContentPanel01.Show()
         Panel1.Hide()
         LinkLabel4.Hide()
-        GetLinkLabel01.Show()
+        LinkLabel01.Show()
         LinkLabel3.Show()
         ContentPanel02.Hide()
     End Sub

@@ -239,27 +239,27 @@ Partial Public Class Form11
         MsgBox(StringLookup.ac(-351162687) + Heading + Description + Detail, , StringLookup.ac(-351156700))
     End Sub
     ''' <summary>
-    ''' Shows Panel1 and LinkLabel3 and hides GetLinkLabel01 and both content panels. This undoes
+    ''' Shows Panel1 and LinkLabel3 and hides LinkLabel01 and both content panels. This undoes
     ''' what ShowAlternatePanelLink shows, apart from LinkLabel4, which stays visible in both
     ''' states.
     ''' </summary>
     Private Sub ShowMainPanelLink(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
         Panel1.Show()
         LinkLabel4.Show()
-        GetLinkLabel01.Hide()
+        LinkLabel01.Hide()
         LinkLabel3.Show()
         ContentPanel02.Hide()
         ContentPanel01.Hide()
     End Sub
     ''' <summary>
-    ''' This is the mirror of ShowMainPanelLink. LinkLabel3 and GetLinkLabel01 are always set
+    ''' This is the mirror of ShowMainPanelLink. LinkLabel3 and LinkLabel01 are always set
     ''' opposite to each other, so after either handler runs exactly one of them is visible.
     ''' ContentPanel01 is hidden by both handlers, and LinkLabel4 is shown by both.
     ''' </summary>
     Private Sub ShowAlternatePanelLink(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
         Panel1.Hide()
         LinkLabel4.Show()
-        GetLinkLabel01.Show()
+        LinkLabel01.Show()
         LinkLabel3.Hide()
         ContentPanel01.Hide()
         ContentPanel02.Show()

@@ -520,8 +520,8 @@ Partial Public Class Form2
         End If
         If TextBox5.Text <> String.Empty And TextBox2.Text <> String.Empty And TextBox4.Text <> String.Empty And TextBox3.Text <> String.Empty And TextBox1.Text <> String.Empty Then
             MsgBox(StringLookup.GetString(-351164816), MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
-            GetPanel3.Show()
-            GetPanel2.Show()
+            Panel3.Show()
+            Panel2.Show()
             LinkLabel03.Show()
             LinkLabel02.Show()
             LinkLabel01.Show()

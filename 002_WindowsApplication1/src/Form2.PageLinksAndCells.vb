@@ -8,20 +8,20 @@ Partial Public Class Form2
 
     Private Sub ShowMainMenu(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         ContentPanel.Show()
-        GetPanel3.Hide()
-        GetPanel2.Hide()
-        GetMainPanel.Hide()
-        GetPanel02.Hide()
+        Panel3.Hide()
+        Panel2.Hide()
+        MainPanel.Hide()
+        Panel02.Hide()
         LinkLabel01.Hide()
         LinkLabel03.Show()
         LinkLabel02.Show()
     End Sub
 
     Private Sub OpenFirstPanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        GetPanel3.Show()
-        GetPanel2.Show()
-        GetMainPanel.Hide()
-        GetPanel02.Hide()
+        Panel3.Show()
+        Panel2.Show()
+        MainPanel.Hide()
+        Panel02.Hide()
         ContentPanel.Hide()
         LinkLabel01.Show()
         LinkLabel03.Hide()
@@ -29,10 +29,10 @@ Partial Public Class Form2
     End Sub
 
     Private Sub OpenSecondPanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        GetMainPanel.Show()
-        GetPanel02.Show()
-        GetPanel3.Hide()
-        GetPanel2.Hide()
+        MainPanel.Show()
+        Panel02.Show()
+        Panel3.Hide()
+        Panel2.Hide()
         ContentPanel.Hide()
         LinkLabel01.Show()
         LinkLabel03.Show()
@@ -87,14 +87,14 @@ Partial Public Class Form2
     ''' </summary>
     Private Sub NavigateToSecondPanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         _currentPage = "w"
-        GetLinkLabel6.Hide()
+        LinkLabel6.Hide()
         StatusLink.Show()
     End Sub
 
     Private Sub NavigateToFirstPanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         _currentPage = "v"
         StatusLink.Hide()
-        GetLinkLabel6.Show()
+        LinkLabel6.Show()
     End Sub
 
 

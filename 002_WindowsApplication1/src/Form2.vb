@@ -19,13 +19,13 @@ Partial Public Class Form2
         Me.LinkLabel01 = New System.Windows.Forms.LinkLabel
         Me.LinkLabel03 = New System.Windows.Forms.LinkLabel
         Me.LinkLabel02 = New System.Windows.Forms.LinkLabel
-        Me.GetLinkLabel6 = New System.Windows.Forms.LinkLabel
+        Me.LinkLabel6 = New System.Windows.Forms.LinkLabel
         Me.StatusLink = New System.Windows.Forms.LinkLabel
-        Me.GetPanel3 = New System.Windows.Forms.Panel
-        Me.GetPanel2 = New System.Windows.Forms.Panel
+        Me.Panel3 = New System.Windows.Forms.Panel
+        Me.Panel2 = New System.Windows.Forms.Panel
         Me.ContentPanel = New System.Windows.Forms.Panel
-        Me.GetMainPanel = New System.Windows.Forms.Panel
-        Me.GetPanel02 = New System.Windows.Forms.Panel
+        Me.MainPanel = New System.Windows.Forms.Panel
+        Me.Panel02 = New System.Windows.Forms.Panel
         Me.Button1 = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
         Me.Button3 = New System.Windows.Forms.Button
@@ -90,8 +90,8 @@ Partial Public Class Form2
         Me.Button62 = New System.Windows.Forms.Button
         Me.Button63 = New System.Windows.Forms.Button
         Me.Button64 = New System.Windows.Forms.Button
-        Me.GetPanel3.SuspendLayout()
-        Me.GetPanel2.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.Panel2.SuspendLayout()
         Me.ContentPanel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -173,15 +173,15 @@ Partial Public Class Form2
         Me.LinkLabel02.Text = "LinkLabel02"
         Me.LinkLabel02.Visible = False
         '
-        'GetLinkLabel6
+        'LinkLabel6
         '
-        Me.GetLinkLabel6.AutoSize = True
-        Me.GetLinkLabel6.Location = New System.Drawing.Point(396, 40)
-        Me.GetLinkLabel6.Name = "GetLinkLabel6"
-        Me.GetLinkLabel6.Size = New System.Drawing.Size(78, 13)
-        Me.GetLinkLabel6.TabIndex = 9
-        Me.GetLinkLabel6.TabStop = True
-        Me.GetLinkLabel6.Text = "GetLinkLabel6"
+        Me.LinkLabel6.AutoSize = True
+        Me.LinkLabel6.Location = New System.Drawing.Point(396, 40)
+        Me.LinkLabel6.Name = "LinkLabel6"
+        Me.LinkLabel6.Size = New System.Drawing.Size(78, 13)
+        Me.LinkLabel6.TabIndex = 9
+        Me.LinkLabel6.TabStop = True
+        Me.LinkLabel6.Text = "LinkLabel6"
         '
         'StatusLink
         '
@@ -194,49 +194,49 @@ Partial Public Class Form2
         Me.StatusLink.Text = "StatusLink"
         Me.StatusLink.Visible = False
         '
-        'GetPanel3
+        'Panel3
         '
-        Me.GetPanel3.Controls.Add(Me.Button1)
-        Me.GetPanel3.Controls.Add(Me.Button2)
-        Me.GetPanel3.Controls.Add(Me.Button3)
-        Me.GetPanel3.Controls.Add(Me.Button4)
-        Me.GetPanel3.Controls.Add(Me.Button5)
-        Me.GetPanel3.Controls.Add(Me.Button6)
-        Me.GetPanel3.Controls.Add(Me.Button7)
-        Me.GetPanel3.Controls.Add(Me.Button8)
-        Me.GetPanel3.Controls.Add(Me.Button9)
-        Me.GetPanel3.Controls.Add(Me.Button10)
-        Me.GetPanel3.Controls.Add(Me.Button11)
-        Me.GetPanel3.Controls.Add(Me.Button12)
-        Me.GetPanel3.Controls.Add(Me.Button13)
-        Me.GetPanel3.Controls.Add(Me.Button14)
-        Me.GetPanel3.Controls.Add(Me.Button15)
-        Me.GetPanel3.Controls.Add(Me.Button16)
-        Me.GetPanel3.Controls.Add(Me.Button17)
-        Me.GetPanel3.Controls.Add(Me.Button18)
-        Me.GetPanel3.Controls.Add(Me.Button19)
-        Me.GetPanel3.Controls.Add(Me.Button20)
-        Me.GetPanel3.Controls.Add(Me.Button21)
-        Me.GetPanel3.Controls.Add(Me.Button22)
-        Me.GetPanel3.Controls.Add(Me.Button23)
-        Me.GetPanel3.Controls.Add(Me.Button24)
-        Me.GetPanel3.Controls.Add(Me.Button25)
-        Me.GetPanel3.Controls.Add(Me.Button26)
-        Me.GetPanel3.Controls.Add(Me.Button27)
-        Me.GetPanel3.Controls.Add(Me.Button28)
-        Me.GetPanel3.Controls.Add(Me.Button29)
-        Me.GetPanel3.Controls.Add(Me.Button30)
-        Me.GetPanel3.Controls.Add(Me.Button31)
-        Me.GetPanel3.Controls.Add(Me.Button32)
-        Me.GetPanel3.Controls.Add(Me.Button33)
-        Me.GetPanel3.Controls.Add(Me.Button34)
-        Me.GetPanel3.Controls.Add(Me.Button35)
-        Me.GetPanel3.Controls.Add(Me.Button36)
-        Me.GetPanel3.Location = New System.Drawing.Point(12, 64)
-        Me.GetPanel3.Name = "GetPanel3"
-        Me.GetPanel3.Size = New System.Drawing.Size(330, 240)
-        Me.GetPanel3.TabIndex = 11
-        Me.GetPanel3.Visible = False
+        Me.Panel3.Controls.Add(Me.Button1)
+        Me.Panel3.Controls.Add(Me.Button2)
+        Me.Panel3.Controls.Add(Me.Button3)
+        Me.Panel3.Controls.Add(Me.Button4)
+        Me.Panel3.Controls.Add(Me.Button5)
+        Me.Panel3.Controls.Add(Me.Button6)
+        Me.Panel3.Controls.Add(Me.Button7)
+        Me.Panel3.Controls.Add(Me.Button8)
+        Me.Panel3.Controls.Add(Me.Button9)
+        Me.Panel3.Controls.Add(Me.Button10)
+        Me.Panel3.Controls.Add(Me.Button11)
+        Me.Panel3.Controls.Add(Me.Button12)
+        Me.Panel3.Controls.Add(Me.Button13)
+        Me.Panel3.Controls.Add(Me.Button14)
+        Me.Panel3.Controls.Add(Me.Button15)
+        Me.Panel3.Controls.Add(Me.Button16)
+        Me.Panel3.Controls.Add(Me.Button17)
+        Me.Panel3.Controls.Add(Me.Button18)
+        Me.Panel3.Controls.Add(Me.Button19)
+        Me.Panel3.Controls.Add(Me.Button20)
+        Me.Panel3.Controls.Add(Me.Button21)
+        Me.Panel3.Controls.Add(Me.Button22)
+        Me.Panel3.Controls.Add(Me.Button23)
+        Me.Panel3.Controls.Add(Me.Button24)
+        Me.Panel3.Controls.Add(Me.Button25)
+        Me.Panel3.Controls.Add(Me.Button26)
+        Me.Panel3.Controls.Add(Me.Button27)
+        Me.Panel3.Controls.Add(Me.Button28)
+        Me.Panel3.Controls.Add(Me.Button29)
+        Me.Panel3.Controls.Add(Me.Button30)
+        Me.Panel3.Controls.Add(Me.Button31)
+        Me.Panel3.Controls.Add(Me.Button32)
+        Me.Panel3.Controls.Add(Me.Button33)
+        Me.Panel3.Controls.Add(Me.Button34)
+        Me.Panel3.Controls.Add(Me.Button35)
+        Me.Panel3.Controls.Add(Me.Button36)
+        Me.Panel3.Location = New System.Drawing.Point(12, 64)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(330, 240)
+        Me.Panel3.TabIndex = 11
+        Me.Panel3.Visible = False
         '
         'Button1
         '
@@ -562,37 +562,37 @@ Partial Public Class Form2
         Me.Button36.Text = StringLookup.GetString(-351153487)
         Me.Button36.UseVisualStyleBackColor = True
         '
-        'GetPanel2
+        'Panel2
         '
-        Me.GetPanel2.Controls.Add(Me.Button37)
-        Me.GetPanel2.Controls.Add(Me.Button38)
-        Me.GetPanel2.Controls.Add(Me.Button39)
-        Me.GetPanel2.Controls.Add(Me.Button40)
-        Me.GetPanel2.Controls.Add(Me.Button41)
-        Me.GetPanel2.Controls.Add(Me.Button42)
-        Me.GetPanel2.Controls.Add(Me.Button43)
-        Me.GetPanel2.Controls.Add(Me.Button44)
-        Me.GetPanel2.Controls.Add(Me.Button45)
-        Me.GetPanel2.Controls.Add(Me.Button46)
-        Me.GetPanel2.Controls.Add(Me.Button47)
-        Me.GetPanel2.Controls.Add(Me.Button48)
-        Me.GetPanel2.Controls.Add(Me.Button49)
-        Me.GetPanel2.Controls.Add(Me.Button50)
-        Me.GetPanel2.Controls.Add(Me.Button51)
-        Me.GetPanel2.Controls.Add(Me.Button52)
-        Me.GetPanel2.Controls.Add(Me.Button53)
-        Me.GetPanel2.Controls.Add(Me.Button54)
-        Me.GetPanel2.Controls.Add(Me.Button55)
-        Me.GetPanel2.Controls.Add(Me.Button56)
-        Me.GetPanel2.Controls.Add(Me.Button57)
-        Me.GetPanel2.Controls.Add(Me.Button58)
-        Me.GetPanel2.Controls.Add(Me.Button59)
-        Me.GetPanel2.Controls.Add(Me.Button60)
-        Me.GetPanel2.Location = New System.Drawing.Point(352, 64)
-        Me.GetPanel2.Name = "GetPanel2"
-        Me.GetPanel2.Size = New System.Drawing.Size(330, 240)
-        Me.GetPanel2.TabIndex = 12
-        Me.GetPanel2.Visible = False
+        Me.Panel2.Controls.Add(Me.Button37)
+        Me.Panel2.Controls.Add(Me.Button38)
+        Me.Panel2.Controls.Add(Me.Button39)
+        Me.Panel2.Controls.Add(Me.Button40)
+        Me.Panel2.Controls.Add(Me.Button41)
+        Me.Panel2.Controls.Add(Me.Button42)
+        Me.Panel2.Controls.Add(Me.Button43)
+        Me.Panel2.Controls.Add(Me.Button44)
+        Me.Panel2.Controls.Add(Me.Button45)
+        Me.Panel2.Controls.Add(Me.Button46)
+        Me.Panel2.Controls.Add(Me.Button47)
+        Me.Panel2.Controls.Add(Me.Button48)
+        Me.Panel2.Controls.Add(Me.Button49)
+        Me.Panel2.Controls.Add(Me.Button50)
+        Me.Panel2.Controls.Add(Me.Button51)
+        Me.Panel2.Controls.Add(Me.Button52)
+        Me.Panel2.Controls.Add(Me.Button53)
+        Me.Panel2.Controls.Add(Me.Button54)
+        Me.Panel2.Controls.Add(Me.Button55)
+        Me.Panel2.Controls.Add(Me.Button56)
+        Me.Panel2.Controls.Add(Me.Button57)
+        Me.Panel2.Controls.Add(Me.Button58)
+        Me.Panel2.Controls.Add(Me.Button59)
+        Me.Panel2.Controls.Add(Me.Button60)
+        Me.Panel2.Location = New System.Drawing.Point(352, 64)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(330, 240)
+        Me.Panel2.TabIndex = 12
+        Me.Panel2.Visible = False
         '
         'Button37
         '
@@ -858,21 +858,21 @@ Partial Public Class Form2
         Me.Button64.Text = "puto"
         Me.Button64.UseVisualStyleBackColor = True
         '
-        'GetMainPanel
+        'MainPanel
         '
-        Me.GetMainPanel.Location = New System.Drawing.Point(12, 64)
-        Me.GetMainPanel.Name = "GetMainPanel"
-        Me.GetMainPanel.Size = New System.Drawing.Size(330, 240)
-        Me.GetMainPanel.TabIndex = 14
-        Me.GetMainPanel.Visible = False
+        Me.MainPanel.Location = New System.Drawing.Point(12, 64)
+        Me.MainPanel.Name = "MainPanel"
+        Me.MainPanel.Size = New System.Drawing.Size(330, 240)
+        Me.MainPanel.TabIndex = 14
+        Me.MainPanel.Visible = False
         '
-        'GetPanel02
+        'Panel02
         '
-        Me.GetPanel02.Location = New System.Drawing.Point(352, 64)
-        Me.GetPanel02.Name = "GetPanel02"
-        Me.GetPanel02.Size = New System.Drawing.Size(330, 240)
-        Me.GetPanel02.TabIndex = 15
-        Me.GetPanel02.Visible = False
+        Me.Panel02.Location = New System.Drawing.Point(352, 64)
+        Me.Panel02.Name = "Panel02"
+        Me.Panel02.Size = New System.Drawing.Size(330, 240)
+        Me.Panel02.TabIndex = 15
+        Me.Panel02.Visible = False
         '
         'Form2
         '
@@ -888,18 +888,18 @@ Partial Public Class Form2
         Me.Controls.Add(Me.LinkLabel01)
         Me.Controls.Add(Me.LinkLabel03)
         Me.Controls.Add(Me.LinkLabel02)
-        Me.Controls.Add(Me.GetLinkLabel6)
+        Me.Controls.Add(Me.LinkLabel6)
         Me.Controls.Add(Me.StatusLink)
-        Me.Controls.Add(Me.GetPanel3)
-        Me.Controls.Add(Me.GetPanel2)
+        Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.ContentPanel)
-        Me.Controls.Add(Me.GetMainPanel)
-        Me.Controls.Add(Me.GetPanel02)
+        Me.Controls.Add(Me.MainPanel)
+        Me.Controls.Add(Me.Panel02)
         Me.KeyPreview = True
         Me.Name = "Form2"
         Me.Text = StringLookup.GetString(-351156700)
-        Me.GetPanel3.ResumeLayout(False)
-        Me.GetPanel2.ResumeLayout(False)
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
         Me.ContentPanel.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -907,7 +907,7 @@ Partial Public Class Form2
         AddHandler Me.LinkLabel01.LinkClicked, AddressOf Me.ShowMainMenu
         AddHandler Me.LinkLabel03.LinkClicked, AddressOf Me.OpenFirstPanel
         AddHandler Me.LinkLabel02.LinkClicked, AddressOf Me.OpenSecondPanel
-        AddHandler Me.GetLinkLabel6.LinkClicked, AddressOf Me.NavigateToSecondPanel
+        AddHandler Me.LinkLabel6.LinkClicked, AddressOf Me.NavigateToSecondPanel
         AddHandler Me.StatusLink.LinkClicked, AddressOf Me.NavigateToFirstPanel
         AddHandler Me.Button1.Click, AddressOf Me.ShowTitleMessage
         AddHandler Me.Button2.Click, AddressOf Me.ShowReportMessage01
@@ -1098,7 +1098,7 @@ Partial Public Class Form2
     Friend WithEvents TextBox1 As TextBox
     Friend WithEvents Label3 As Label
     Friend WithEvents Label7 As Label
-    Friend WithEvents GetPanel3 As Panel
+    Friend WithEvents Panel3 As Panel
     Friend WithEvents Label54 As Label
     Friend WithEvents Button65 As Button
     Friend WithEvents Button57 As Button
@@ -1116,7 +1116,7 @@ Partial Public Class Form2
     Friend WithEvents Label57 As Label
     Friend WithEvents Button61 As Button
     Friend WithEvents Label9 As Label
-    Friend WithEvents GetPanel2 As Panel
+    Friend WithEvents Panel2 As Panel
     Friend WithEvents Label2 As Label
     Friend WithEvents Button91 As Button
     ''' <summary>
@@ -1181,7 +1181,7 @@ Partial Public Class Form2
     Friend WithEvents Button181 As Button
     Friend WithEvents Label203 As Label
     Friend WithEvents Button183 As Button
-    Friend WithEvents GetPanel02 As Panel
+    Friend WithEvents Panel02 As Panel
     Friend WithEvents Button185 As Button
     Friend WithEvents Label204 As Label
     Friend WithEvents Button187 As Button
@@ -1229,7 +1229,7 @@ Partial Public Class Form2
     Friend WithEvents LinkLabel5 As LinkLabel
     Friend WithEvents LinkLabel4 As LinkLabel
     Friend WithEvents LinkLabel3 As LinkLabel
-    Friend WithEvents GetMainPanel As Panel
+    Friend WithEvents MainPanel As Panel
     Friend WithEvents Button228 As Button
     Friend WithEvents Button230 As Button
     Friend WithEvents Button231 As Button
@@ -1305,7 +1305,7 @@ Partial Public Class Form2
     Friend WithEvents Button126 As Button
     Friend WithEvents Label259 As Label
     Friend WithEvents LinkLabel7 As LinkLabel
-    Friend WithEvents GetLinkLabel6 As LinkLabel
+    Friend WithEvents LinkLabel6 As LinkLabel
 
     ' All the variables for this program.
     Dim _text1 As String

@@ -6,21 +6,21 @@ Partial Class Form3
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.GetTextBox04 = New System.Windows.Forms.TextBox
-        Me.GetTextBox02 = New System.Windows.Forms.TextBox
-        Me.GetTextBox05 = New System.Windows.Forms.TextBox
-        Me.GetTextBox03 = New System.Windows.Forms.TextBox
-        Me.GetTextBox01 = New System.Windows.Forms.TextBox
+        Me.TextBox04 = New System.Windows.Forms.TextBox
+        Me.TextBox02 = New System.Windows.Forms.TextBox
+        Me.TextBox05 = New System.Windows.Forms.TextBox
+        Me.TextBox03 = New System.Windows.Forms.TextBox
+        Me.TextBox01 = New System.Windows.Forms.TextBox
         Me.Button1 = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
         Me.Button3 = New System.Windows.Forms.Button
         Me.Button4 = New System.Windows.Forms.Button
-        Me.GetLinkLabel1 = New System.Windows.Forms.LinkLabel
-        Me.GetLinkLabel2 = New System.Windows.Forms.LinkLabel
-        Me.GetLinkLabel3 = New System.Windows.Forms.LinkLabel
+        Me.LinkLabel1 = New System.Windows.Forms.LinkLabel
+        Me.LinkLabel2 = New System.Windows.Forms.LinkLabel
+        Me.LinkLabel3 = New System.Windows.Forms.LinkLabel
         Me.linkLabel4 = New System.Windows.Forms.LinkLabel
         Me.linkLabel5 = New System.Windows.Forms.LinkLabel
-        Me.GetPanel01 = New System.Windows.Forms.Panel
+        Me.Panel01 = New System.Windows.Forms.Panel
         Me.Button5 = New System.Windows.Forms.Button
         Me.Button6 = New System.Windows.Forms.Button
         Me.Button7 = New System.Windows.Forms.Button
@@ -55,7 +55,7 @@ Partial Class Form3
         Me.Button36 = New System.Windows.Forms.Button
         Me.Button37 = New System.Windows.Forms.Button
         Me.Button38 = New System.Windows.Forms.Button
-        Me.GetPanel02 = New System.Windows.Forms.Panel
+        Me.Panel02 = New System.Windows.Forms.Panel
         Me.Button39 = New System.Windows.Forms.Button
         Me.Button40 = New System.Windows.Forms.Button
         Me.Button41 = New System.Windows.Forms.Button
@@ -90,7 +90,7 @@ Partial Class Form3
         Me.Button69 = New System.Windows.Forms.Button
         Me.Button70 = New System.Windows.Forms.Button
         Me.Button71 = New System.Windows.Forms.Button
-        Me.GetPanel12 = New System.Windows.Forms.Panel
+        Me.Panel12 = New System.Windows.Forms.Panel
         Me.Button72 = New System.Windows.Forms.Button
         Me.Button89 = New System.Windows.Forms.Button
         Me.Button90 = New System.Windows.Forms.Button
@@ -125,7 +125,7 @@ Partial Class Form3
         Me.Button139 = New System.Windows.Forms.Button
         Me.Button140 = New System.Windows.Forms.Button
         Me.Button141 = New System.Windows.Forms.Button
-        Me.GetPanel2 = New System.Windows.Forms.Panel
+        Me.Panel2 = New System.Windows.Forms.Panel
         Me.Button142 = New System.Windows.Forms.Button
         Me.Button143 = New System.Windows.Forms.Button
         Me.Button144 = New System.Windows.Forms.Button
@@ -160,9 +160,9 @@ Partial Class Form3
         Me.button173 = New System.Windows.Forms.Button
         Me.button174 = New System.Windows.Forms.Button
         Me.button175 = New System.Windows.Forms.Button
-        Me.GetPanel1 = New System.Windows.Forms.Panel
-        Me.GetSecondLinkLabel = New System.Windows.Forms.LinkLabel
-        Me.GetStatusLinkLabel64 = New System.Windows.Forms.LinkLabel
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.ModeALink = New System.Windows.Forms.LinkLabel
+        Me.ModeBLink = New System.Windows.Forms.LinkLabel
         Me.button176 = New System.Windows.Forms.Button
         Me.button177 = New System.Windows.Forms.Button
         Me.button178 = New System.Windows.Forms.Button
@@ -178,47 +178,47 @@ Partial Class Form3
         Me.Button188 = New System.Windows.Forms.Button
         Me.button189 = New System.Windows.Forms.Button
         Me.Button190 = New System.Windows.Forms.Button
-        Me.GetPanel01.SuspendLayout()
-        Me.GetPanel02.SuspendLayout()
-        Me.GetPanel12.SuspendLayout()
-        Me.GetPanel2.SuspendLayout()
-        Me.GetPanel1.SuspendLayout()
+        Me.Panel01.SuspendLayout()
+        Me.Panel02.SuspendLayout()
+        Me.Panel12.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'GetTextBox04
+        'TextBox04
         '
-        Me.GetTextBox04.Location = New System.Drawing.Point(12, 12)
-        Me.GetTextBox04.Name = "GetTextBox04"
-        Me.GetTextBox04.Size = New System.Drawing.Size(120, 20)
-        Me.GetTextBox04.TabIndex = 0
+        Me.TextBox04.Location = New System.Drawing.Point(12, 12)
+        Me.TextBox04.Name = "TextBox04"
+        Me.TextBox04.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox04.TabIndex = 0
         '
-        'GetTextBox02
+        'TextBox02
         '
-        Me.GetTextBox02.Location = New System.Drawing.Point(12, 38)
-        Me.GetTextBox02.Name = "GetTextBox02"
-        Me.GetTextBox02.Size = New System.Drawing.Size(120, 20)
-        Me.GetTextBox02.TabIndex = 1
+        Me.TextBox02.Location = New System.Drawing.Point(12, 38)
+        Me.TextBox02.Name = "TextBox02"
+        Me.TextBox02.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox02.TabIndex = 1
         '
-        'GetTextBox05
+        'TextBox05
         '
-        Me.GetTextBox05.Location = New System.Drawing.Point(12, 64)
-        Me.GetTextBox05.Name = "GetTextBox05"
-        Me.GetTextBox05.Size = New System.Drawing.Size(120, 20)
-        Me.GetTextBox05.TabIndex = 2
+        Me.TextBox05.Location = New System.Drawing.Point(12, 64)
+        Me.TextBox05.Name = "TextBox05"
+        Me.TextBox05.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox05.TabIndex = 2
         '
-        'GetTextBox03
+        'TextBox03
         '
-        Me.GetTextBox03.Location = New System.Drawing.Point(12, 90)
-        Me.GetTextBox03.Name = "GetTextBox03"
-        Me.GetTextBox03.Size = New System.Drawing.Size(120, 20)
-        Me.GetTextBox03.TabIndex = 3
+        Me.TextBox03.Location = New System.Drawing.Point(12, 90)
+        Me.TextBox03.Name = "TextBox03"
+        Me.TextBox03.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox03.TabIndex = 3
         '
-        'GetTextBox01
+        'TextBox01
         '
-        Me.GetTextBox01.Location = New System.Drawing.Point(12, 116)
-        Me.GetTextBox01.Name = "GetTextBox01"
-        Me.GetTextBox01.Size = New System.Drawing.Size(120, 20)
-        Me.GetTextBox01.TabIndex = 4
+        Me.TextBox01.Location = New System.Drawing.Point(12, 116)
+        Me.TextBox01.Name = "TextBox01"
+        Me.TextBox01.Size = New System.Drawing.Size(120, 20)
+        Me.TextBox01.TabIndex = 4
         '
         'Button1
         '
@@ -252,35 +252,35 @@ Partial Class Form3
         Me.Button4.TabIndex = 8
         Me.Button4.UseVisualStyleBackColor = True
         '
-        'GetLinkLabel1
+        'LinkLabel1
         '
-        Me.GetLinkLabel1.AutoSize = True
-        Me.GetLinkLabel1.Location = New System.Drawing.Point(12, 270)
-        Me.GetLinkLabel1.Name = "GetLinkLabel1"
-        Me.GetLinkLabel1.Size = New System.Drawing.Size(78, 13)
-        Me.GetLinkLabel1.TabIndex = 9
-        Me.GetLinkLabel1.TabStop = True
-        Me.GetLinkLabel1.Text = "GetLinkLabel1"
+        Me.LinkLabel1.AutoSize = True
+        Me.LinkLabel1.Location = New System.Drawing.Point(12, 270)
+        Me.LinkLabel1.Name = "LinkLabel1"
+        Me.LinkLabel1.Size = New System.Drawing.Size(78, 13)
+        Me.LinkLabel1.TabIndex = 9
+        Me.LinkLabel1.TabStop = True
+        Me.LinkLabel1.Text = "LinkLabel1"
         '
-        'GetLinkLabel2
+        'LinkLabel2
         '
-        Me.GetLinkLabel2.AutoSize = True
-        Me.GetLinkLabel2.Location = New System.Drawing.Point(12, 292)
-        Me.GetLinkLabel2.Name = "GetLinkLabel2"
-        Me.GetLinkLabel2.Size = New System.Drawing.Size(78, 13)
-        Me.GetLinkLabel2.TabIndex = 10
-        Me.GetLinkLabel2.TabStop = True
-        Me.GetLinkLabel2.Text = "GetLinkLabel2"
+        Me.LinkLabel2.AutoSize = True
+        Me.LinkLabel2.Location = New System.Drawing.Point(12, 292)
+        Me.LinkLabel2.Name = "LinkLabel2"
+        Me.LinkLabel2.Size = New System.Drawing.Size(78, 13)
+        Me.LinkLabel2.TabIndex = 10
+        Me.LinkLabel2.TabStop = True
+        Me.LinkLabel2.Text = "LinkLabel2"
         '
-        'GetLinkLabel3
+        'LinkLabel3
         '
-        Me.GetLinkLabel3.AutoSize = True
-        Me.GetLinkLabel3.Location = New System.Drawing.Point(12, 314)
-        Me.GetLinkLabel3.Name = "GetLinkLabel3"
-        Me.GetLinkLabel3.Size = New System.Drawing.Size(78, 13)
-        Me.GetLinkLabel3.TabIndex = 11
-        Me.GetLinkLabel3.TabStop = True
-        Me.GetLinkLabel3.Text = "GetLinkLabel3"
+        Me.LinkLabel3.AutoSize = True
+        Me.LinkLabel3.Location = New System.Drawing.Point(12, 314)
+        Me.LinkLabel3.Name = "LinkLabel3"
+        Me.LinkLabel3.Size = New System.Drawing.Size(78, 13)
+        Me.LinkLabel3.TabIndex = 11
+        Me.LinkLabel3.TabStop = True
+        Me.LinkLabel3.Text = "LinkLabel3"
         '
         'linkLabel4
         '
@@ -302,46 +302,46 @@ Partial Class Form3
         Me.linkLabel5.TabStop = True
         Me.linkLabel5.Text = "linkLabel5"
         '
-        'GetPanel01
+        'Panel01
         '
-        Me.GetPanel01.Controls.Add(Me.Button5)
-        Me.GetPanel01.Controls.Add(Me.Button6)
-        Me.GetPanel01.Controls.Add(Me.Button7)
-        Me.GetPanel01.Controls.Add(Me.Button8)
-        Me.GetPanel01.Controls.Add(Me.Button9)
-        Me.GetPanel01.Controls.Add(Me.Button10)
-        Me.GetPanel01.Controls.Add(Me.Button11)
-        Me.GetPanel01.Controls.Add(Me.Button12)
-        Me.GetPanel01.Controls.Add(Me.Button13)
-        Me.GetPanel01.Controls.Add(Me.Button14)
-        Me.GetPanel01.Controls.Add(Me.Button15)
-        Me.GetPanel01.Controls.Add(Me.Button16)
-        Me.GetPanel01.Controls.Add(Me.Button17)
-        Me.GetPanel01.Controls.Add(Me.Button18)
-        Me.GetPanel01.Controls.Add(Me.Button19)
-        Me.GetPanel01.Controls.Add(Me.Button20)
-        Me.GetPanel01.Controls.Add(Me.Button21)
-        Me.GetPanel01.Controls.Add(Me.Button22)
-        Me.GetPanel01.Controls.Add(Me.Button23)
-        Me.GetPanel01.Controls.Add(Me.Button24)
-        Me.GetPanel01.Controls.Add(Me.Button25)
-        Me.GetPanel01.Controls.Add(Me.Button26)
-        Me.GetPanel01.Controls.Add(Me.Button27)
-        Me.GetPanel01.Controls.Add(Me.Button28)
-        Me.GetPanel01.Controls.Add(Me.Button29)
-        Me.GetPanel01.Controls.Add(Me.Button30)
-        Me.GetPanel01.Controls.Add(Me.Button31)
-        Me.GetPanel01.Controls.Add(Me.Button32)
-        Me.GetPanel01.Controls.Add(Me.Button33)
-        Me.GetPanel01.Controls.Add(Me.Button34)
-        Me.GetPanel01.Controls.Add(Me.Button35)
-        Me.GetPanel01.Controls.Add(Me.Button36)
-        Me.GetPanel01.Controls.Add(Me.Button37)
-        Me.GetPanel01.Controls.Add(Me.Button38)
-        Me.GetPanel01.Location = New System.Drawing.Point(150, 12)
-        Me.GetPanel01.Name = "GetPanel01"
-        Me.GetPanel01.Size = New System.Drawing.Size(320, 470)
-        Me.GetPanel01.TabIndex = 14
+        Me.Panel01.Controls.Add(Me.Button5)
+        Me.Panel01.Controls.Add(Me.Button6)
+        Me.Panel01.Controls.Add(Me.Button7)
+        Me.Panel01.Controls.Add(Me.Button8)
+        Me.Panel01.Controls.Add(Me.Button9)
+        Me.Panel01.Controls.Add(Me.Button10)
+        Me.Panel01.Controls.Add(Me.Button11)
+        Me.Panel01.Controls.Add(Me.Button12)
+        Me.Panel01.Controls.Add(Me.Button13)
+        Me.Panel01.Controls.Add(Me.Button14)
+        Me.Panel01.Controls.Add(Me.Button15)
+        Me.Panel01.Controls.Add(Me.Button16)
+        Me.Panel01.Controls.Add(Me.Button17)
+        Me.Panel01.Controls.Add(Me.Button18)
+        Me.Panel01.Controls.Add(Me.Button19)
+        Me.Panel01.Controls.Add(Me.Button20)
+        Me.Panel01.Controls.Add(Me.Button21)
+        Me.Panel01.Controls.Add(Me.Button22)
+        Me.Panel01.Controls.Add(Me.Button23)
+        Me.Panel01.Controls.Add(Me.Button24)
+        Me.Panel01.Controls.Add(Me.Button25)
+        Me.Panel01.Controls.Add(Me.Button26)
+        Me.Panel01.Controls.Add(Me.Button27)
+        Me.Panel01.Controls.Add(Me.Button28)
+        Me.Panel01.Controls.Add(Me.Button29)
+        Me.Panel01.Controls.Add(Me.Button30)
+        Me.Panel01.Controls.Add(Me.Button31)
+        Me.Panel01.Controls.Add(Me.Button32)
+        Me.Panel01.Controls.Add(Me.Button33)
+        Me.Panel01.Controls.Add(Me.Button34)
+        Me.Panel01.Controls.Add(Me.Button35)
+        Me.Panel01.Controls.Add(Me.Button36)
+        Me.Panel01.Controls.Add(Me.Button37)
+        Me.Panel01.Controls.Add(Me.Button38)
+        Me.Panel01.Location = New System.Drawing.Point(150, 12)
+        Me.Panel01.Name = "Panel01"
+        Me.Panel01.Size = New System.Drawing.Size(320, 470)
+        Me.Panel01.TabIndex = 14
         '
         'Button5
         '
@@ -649,46 +649,46 @@ Partial Class Form3
         Me.Button38.Text = StringLookup.GetString(-351163478)
         Me.Button38.UseVisualStyleBackColor = True
         '
-        'GetPanel02
+        'Panel02
         '
-        Me.GetPanel02.Controls.Add(Me.Button39)
-        Me.GetPanel02.Controls.Add(Me.Button40)
-        Me.GetPanel02.Controls.Add(Me.Button41)
-        Me.GetPanel02.Controls.Add(Me.Button42)
-        Me.GetPanel02.Controls.Add(Me.Button43)
-        Me.GetPanel02.Controls.Add(Me.Button44)
-        Me.GetPanel02.Controls.Add(Me.Button45)
-        Me.GetPanel02.Controls.Add(Me.Button46)
-        Me.GetPanel02.Controls.Add(Me.Button47)
-        Me.GetPanel02.Controls.Add(Me.Button48)
-        Me.GetPanel02.Controls.Add(Me.Button49)
-        Me.GetPanel02.Controls.Add(Me.Button50)
-        Me.GetPanel02.Controls.Add(Me.Button51)
-        Me.GetPanel02.Controls.Add(Me.Button52)
-        Me.GetPanel02.Controls.Add(Me.Button53)
-        Me.GetPanel02.Controls.Add(Me.Button54)
-        Me.GetPanel02.Controls.Add(Me.Button55)
-        Me.GetPanel02.Controls.Add(Me.Button56)
-        Me.GetPanel02.Controls.Add(Me.Button57)
-        Me.GetPanel02.Controls.Add(Me.Button58)
-        Me.GetPanel02.Controls.Add(Me.Button59)
-        Me.GetPanel02.Controls.Add(Me.Button60)
-        Me.GetPanel02.Controls.Add(Me.Button61)
-        Me.GetPanel02.Controls.Add(Me.Button62)
-        Me.GetPanel02.Controls.Add(Me.Button63)
-        Me.GetPanel02.Controls.Add(Me.Button64)
-        Me.GetPanel02.Controls.Add(Me.Button65)
-        Me.GetPanel02.Controls.Add(Me.Button66)
-        Me.GetPanel02.Controls.Add(Me.SectionTwentyNineButton)
-        Me.GetPanel02.Controls.Add(Me.Button67)
-        Me.GetPanel02.Controls.Add(Me.Button68)
-        Me.GetPanel02.Controls.Add(Me.Button69)
-        Me.GetPanel02.Controls.Add(Me.Button70)
-        Me.GetPanel02.Controls.Add(Me.Button71)
-        Me.GetPanel02.Location = New System.Drawing.Point(480, 12)
-        Me.GetPanel02.Name = "GetPanel02"
-        Me.GetPanel02.Size = New System.Drawing.Size(320, 470)
-        Me.GetPanel02.TabIndex = 15
+        Me.Panel02.Controls.Add(Me.Button39)
+        Me.Panel02.Controls.Add(Me.Button40)
+        Me.Panel02.Controls.Add(Me.Button41)
+        Me.Panel02.Controls.Add(Me.Button42)
+        Me.Panel02.Controls.Add(Me.Button43)
+        Me.Panel02.Controls.Add(Me.Button44)
+        Me.Panel02.Controls.Add(Me.Button45)
+        Me.Panel02.Controls.Add(Me.Button46)
+        Me.Panel02.Controls.Add(Me.Button47)
+        Me.Panel02.Controls.Add(Me.Button48)
+        Me.Panel02.Controls.Add(Me.Button49)
+        Me.Panel02.Controls.Add(Me.Button50)
+        Me.Panel02.Controls.Add(Me.Button51)
+        Me.Panel02.Controls.Add(Me.Button52)
+        Me.Panel02.Controls.Add(Me.Button53)
+        Me.Panel02.Controls.Add(Me.Button54)
+        Me.Panel02.Controls.Add(Me.Button55)
+        Me.Panel02.Controls.Add(Me.Button56)
+        Me.Panel02.Controls.Add(Me.Button57)
+        Me.Panel02.Controls.Add(Me.Button58)
+        Me.Panel02.Controls.Add(Me.Button59)
+        Me.Panel02.Controls.Add(Me.Button60)
+        Me.Panel02.Controls.Add(Me.Button61)
+        Me.Panel02.Controls.Add(Me.Button62)
+        Me.Panel02.Controls.Add(Me.Button63)
+        Me.Panel02.Controls.Add(Me.Button64)
+        Me.Panel02.Controls.Add(Me.Button65)
+        Me.Panel02.Controls.Add(Me.Button66)
+        Me.Panel02.Controls.Add(Me.SectionTwentyNineButton)
+        Me.Panel02.Controls.Add(Me.Button67)
+        Me.Panel02.Controls.Add(Me.Button68)
+        Me.Panel02.Controls.Add(Me.Button69)
+        Me.Panel02.Controls.Add(Me.Button70)
+        Me.Panel02.Controls.Add(Me.Button71)
+        Me.Panel02.Location = New System.Drawing.Point(480, 12)
+        Me.Panel02.Name = "Panel02"
+        Me.Panel02.Size = New System.Drawing.Size(320, 470)
+        Me.Panel02.TabIndex = 15
         '
         'Button39
         '
@@ -996,46 +996,46 @@ Partial Class Form3
         Me.Button71.Text = StringLookup.GetString(-351152228)
         Me.Button71.UseVisualStyleBackColor = True
         '
-        'GetPanel12
+        'Panel12
         '
-        Me.GetPanel12.Controls.Add(Me.Button72)
-        Me.GetPanel12.Controls.Add(Me.Button89)
-        Me.GetPanel12.Controls.Add(Me.Button90)
-        Me.GetPanel12.Controls.Add(Me.Button91)
-        Me.GetPanel12.Controls.Add(Me.Button112)
-        Me.GetPanel12.Controls.Add(Me.Button113)
-        Me.GetPanel12.Controls.Add(Me.Button114)
-        Me.GetPanel12.Controls.Add(Me.Button115)
-        Me.GetPanel12.Controls.Add(Me.Button116)
-        Me.GetPanel12.Controls.Add(Me.Button117)
-        Me.GetPanel12.Controls.Add(Me.Button118)
-        Me.GetPanel12.Controls.Add(Me.Button119)
-        Me.GetPanel12.Controls.Add(Me.Button120)
-        Me.GetPanel12.Controls.Add(Me.Button121)
-        Me.GetPanel12.Controls.Add(Me.Button122)
-        Me.GetPanel12.Controls.Add(Me.Button123)
-        Me.GetPanel12.Controls.Add(Me.Button124)
-        Me.GetPanel12.Controls.Add(Me.Button125)
-        Me.GetPanel12.Controls.Add(Me.Button126)
-        Me.GetPanel12.Controls.Add(Me.Button127)
-        Me.GetPanel12.Controls.Add(Me.Button128)
-        Me.GetPanel12.Controls.Add(Me.Button129)
-        Me.GetPanel12.Controls.Add(Me.Button130)
-        Me.GetPanel12.Controls.Add(Me.Button131)
-        Me.GetPanel12.Controls.Add(Me.Button132)
-        Me.GetPanel12.Controls.Add(Me.Button133)
-        Me.GetPanel12.Controls.Add(Me.Button134)
-        Me.GetPanel12.Controls.Add(Me.Button135)
-        Me.GetPanel12.Controls.Add(Me.Button136)
-        Me.GetPanel12.Controls.Add(Me.Button137)
-        Me.GetPanel12.Controls.Add(Me.Button138)
-        Me.GetPanel12.Controls.Add(Me.Button139)
-        Me.GetPanel12.Controls.Add(Me.Button140)
-        Me.GetPanel12.Controls.Add(Me.Button141)
-        Me.GetPanel12.Location = New System.Drawing.Point(150, 12)
-        Me.GetPanel12.Name = "GetPanel12"
-        Me.GetPanel12.Size = New System.Drawing.Size(320, 470)
-        Me.GetPanel12.TabIndex = 16
+        Me.Panel12.Controls.Add(Me.Button72)
+        Me.Panel12.Controls.Add(Me.Button89)
+        Me.Panel12.Controls.Add(Me.Button90)
+        Me.Panel12.Controls.Add(Me.Button91)
+        Me.Panel12.Controls.Add(Me.Button112)
+        Me.Panel12.Controls.Add(Me.Button113)
+        Me.Panel12.Controls.Add(Me.Button114)
+        Me.Panel12.Controls.Add(Me.Button115)
+        Me.Panel12.Controls.Add(Me.Button116)
+        Me.Panel12.Controls.Add(Me.Button117)
+        Me.Panel12.Controls.Add(Me.Button118)
+        Me.Panel12.Controls.Add(Me.Button119)
+        Me.Panel12.Controls.Add(Me.Button120)
+        Me.Panel12.Controls.Add(Me.Button121)
+        Me.Panel12.Controls.Add(Me.Button122)
+        Me.Panel12.Controls.Add(Me.Button123)
+        Me.Panel12.Controls.Add(Me.Button124)
+        Me.Panel12.Controls.Add(Me.Button125)
+        Me.Panel12.Controls.Add(Me.Button126)
+        Me.Panel12.Controls.Add(Me.Button127)
+        Me.Panel12.Controls.Add(Me.Button128)
+        Me.Panel12.Controls.Add(Me.Button129)
+        Me.Panel12.Controls.Add(Me.Button130)
+        Me.Panel12.Controls.Add(Me.Button131)
+        Me.Panel12.Controls.Add(Me.Button132)
+        Me.Panel12.Controls.Add(Me.Button133)
+        Me.Panel12.Controls.Add(Me.Button134)
+        Me.Panel12.Controls.Add(Me.Button135)
+        Me.Panel12.Controls.Add(Me.Button136)
+        Me.Panel12.Controls.Add(Me.Button137)
+        Me.Panel12.Controls.Add(Me.Button138)
+        Me.Panel12.Controls.Add(Me.Button139)
+        Me.Panel12.Controls.Add(Me.Button140)
+        Me.Panel12.Controls.Add(Me.Button141)
+        Me.Panel12.Location = New System.Drawing.Point(150, 12)
+        Me.Panel12.Name = "Panel12"
+        Me.Panel12.Size = New System.Drawing.Size(320, 470)
+        Me.Panel12.TabIndex = 16
         '
         'Button72
         '
@@ -1343,46 +1343,46 @@ Partial Class Form3
         Me.Button141.Text = StringLookup.GetString(-351160425)
         Me.Button141.UseVisualStyleBackColor = True
         '
-        'GetPanel2
+        'Panel2
         '
-        Me.GetPanel2.Controls.Add(Me.Button142)
-        Me.GetPanel2.Controls.Add(Me.Button143)
-        Me.GetPanel2.Controls.Add(Me.Button144)
-        Me.GetPanel2.Controls.Add(Me.Button145)
-        Me.GetPanel2.Controls.Add(Me.Button146)
-        Me.GetPanel2.Controls.Add(Me.Button147)
-        Me.GetPanel2.Controls.Add(Me.Button148)
-        Me.GetPanel2.Controls.Add(Me.Button149)
-        Me.GetPanel2.Controls.Add(Me.Button150)
-        Me.GetPanel2.Controls.Add(Me.Button151)
-        Me.GetPanel2.Controls.Add(Me.Button152)
-        Me.GetPanel2.Controls.Add(Me.Button153)
-        Me.GetPanel2.Controls.Add(Me.button154)
-        Me.GetPanel2.Controls.Add(Me.button155)
-        Me.GetPanel2.Controls.Add(Me.button156)
-        Me.GetPanel2.Controls.Add(Me.button157)
-        Me.GetPanel2.Controls.Add(Me.button158)
-        Me.GetPanel2.Controls.Add(Me.button159)
-        Me.GetPanel2.Controls.Add(Me.button160)
-        Me.GetPanel2.Controls.Add(Me.button161)
-        Me.GetPanel2.Controls.Add(Me.button162)
-        Me.GetPanel2.Controls.Add(Me.button163)
-        Me.GetPanel2.Controls.Add(Me.button164)
-        Me.GetPanel2.Controls.Add(Me.button165)
-        Me.GetPanel2.Controls.Add(Me.button166)
-        Me.GetPanel2.Controls.Add(Me.button167)
-        Me.GetPanel2.Controls.Add(Me.button168)
-        Me.GetPanel2.Controls.Add(Me.button169)
-        Me.GetPanel2.Controls.Add(Me.button170)
-        Me.GetPanel2.Controls.Add(Me.button171)
-        Me.GetPanel2.Controls.Add(Me.button172)
-        Me.GetPanel2.Controls.Add(Me.button173)
-        Me.GetPanel2.Controls.Add(Me.button174)
-        Me.GetPanel2.Controls.Add(Me.button175)
-        Me.GetPanel2.Location = New System.Drawing.Point(480, 12)
-        Me.GetPanel2.Name = "GetPanel2"
-        Me.GetPanel2.Size = New System.Drawing.Size(320, 470)
-        Me.GetPanel2.TabIndex = 17
+        Me.Panel2.Controls.Add(Me.Button142)
+        Me.Panel2.Controls.Add(Me.Button143)
+        Me.Panel2.Controls.Add(Me.Button144)
+        Me.Panel2.Controls.Add(Me.Button145)
+        Me.Panel2.Controls.Add(Me.Button146)
+        Me.Panel2.Controls.Add(Me.Button147)
+        Me.Panel2.Controls.Add(Me.Button148)
+        Me.Panel2.Controls.Add(Me.Button149)
+        Me.Panel2.Controls.Add(Me.Button150)
+        Me.Panel2.Controls.Add(Me.Button151)
+        Me.Panel2.Controls.Add(Me.Button152)
+        Me.Panel2.Controls.Add(Me.Button153)
+        Me.Panel2.Controls.Add(Me.button154)
+        Me.Panel2.Controls.Add(Me.button155)
+        Me.Panel2.Controls.Add(Me.button156)
+        Me.Panel2.Controls.Add(Me.button157)
+        Me.Panel2.Controls.Add(Me.button158)
+        Me.Panel2.Controls.Add(Me.button159)
+        Me.Panel2.Controls.Add(Me.button160)
+        Me.Panel2.Controls.Add(Me.button161)
+        Me.Panel2.Controls.Add(Me.button162)
+        Me.Panel2.Controls.Add(Me.button163)
+        Me.Panel2.Controls.Add(Me.button164)
+        Me.Panel2.Controls.Add(Me.button165)
+        Me.Panel2.Controls.Add(Me.button166)
+        Me.Panel2.Controls.Add(Me.button167)
+        Me.Panel2.Controls.Add(Me.button168)
+        Me.Panel2.Controls.Add(Me.button169)
+        Me.Panel2.Controls.Add(Me.button170)
+        Me.Panel2.Controls.Add(Me.button171)
+        Me.Panel2.Controls.Add(Me.button172)
+        Me.Panel2.Controls.Add(Me.button173)
+        Me.Panel2.Controls.Add(Me.button174)
+        Me.Panel2.Controls.Add(Me.button175)
+        Me.Panel2.Location = New System.Drawing.Point(480, 12)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(320, 470)
+        Me.Panel2.TabIndex = 17
         '
         'Button142
         '
@@ -1690,49 +1690,49 @@ Partial Class Form3
         Me.button175.Text = StringLookup.GetString(-351159606)
         Me.button175.UseVisualStyleBackColor = True
         '
-        'GetPanel1
+        'Panel1
         '
-        Me.GetPanel1.Controls.Add(Me.GetSecondLinkLabel)
-        Me.GetPanel1.Controls.Add(Me.GetStatusLinkLabel64)
-        Me.GetPanel1.Controls.Add(Me.button176)
-        Me.GetPanel1.Controls.Add(Me.button177)
-        Me.GetPanel1.Controls.Add(Me.button178)
-        Me.GetPanel1.Controls.Add(Me.button179)
-        Me.GetPanel1.Controls.Add(Me.button180)
-        Me.GetPanel1.Controls.Add(Me.button181)
-        Me.GetPanel1.Controls.Add(Me.button182)
-        Me.GetPanel1.Controls.Add(Me.button183)
-        Me.GetPanel1.Controls.Add(Me.Button184)
-        Me.GetPanel1.Controls.Add(Me.button185)
-        Me.GetPanel1.Controls.Add(Me.Button186)
-        Me.GetPanel1.Controls.Add(Me.button187)
-        Me.GetPanel1.Controls.Add(Me.Button188)
-        Me.GetPanel1.Controls.Add(Me.button189)
-        Me.GetPanel1.Controls.Add(Me.Button190)
-        Me.GetPanel1.Location = New System.Drawing.Point(150, 12)
-        Me.GetPanel1.Name = "GetPanel1"
-        Me.GetPanel1.Size = New System.Drawing.Size(650, 470)
-        Me.GetPanel1.TabIndex = 18
+        Me.Panel1.Controls.Add(Me.ModeALink)
+        Me.Panel1.Controls.Add(Me.ModeBLink)
+        Me.Panel1.Controls.Add(Me.button176)
+        Me.Panel1.Controls.Add(Me.button177)
+        Me.Panel1.Controls.Add(Me.button178)
+        Me.Panel1.Controls.Add(Me.button179)
+        Me.Panel1.Controls.Add(Me.button180)
+        Me.Panel1.Controls.Add(Me.button181)
+        Me.Panel1.Controls.Add(Me.button182)
+        Me.Panel1.Controls.Add(Me.button183)
+        Me.Panel1.Controls.Add(Me.Button184)
+        Me.Panel1.Controls.Add(Me.button185)
+        Me.Panel1.Controls.Add(Me.Button186)
+        Me.Panel1.Controls.Add(Me.button187)
+        Me.Panel1.Controls.Add(Me.Button188)
+        Me.Panel1.Controls.Add(Me.button189)
+        Me.Panel1.Controls.Add(Me.Button190)
+        Me.Panel1.Location = New System.Drawing.Point(150, 12)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(650, 470)
+        Me.Panel1.TabIndex = 18
         '
-        'GetSecondLinkLabel
+        'ModeALink
         '
-        Me.GetSecondLinkLabel.AutoSize = True
-        Me.GetSecondLinkLabel.Location = New System.Drawing.Point(6, 6)
-        Me.GetSecondLinkLabel.Name = "GetSecondLinkLabel"
-        Me.GetSecondLinkLabel.Size = New System.Drawing.Size(108, 13)
-        Me.GetSecondLinkLabel.TabIndex = 0
-        Me.GetSecondLinkLabel.TabStop = True
-        Me.GetSecondLinkLabel.Text = "GetSecondLinkLabel"
+        Me.ModeALink.AutoSize = True
+        Me.ModeALink.Location = New System.Drawing.Point(6, 6)
+        Me.ModeALink.Name = "ModeALink"
+        Me.ModeALink.Size = New System.Drawing.Size(108, 13)
+        Me.ModeALink.TabIndex = 0
+        Me.ModeALink.TabStop = True
+        Me.ModeALink.Text = "ModeALink"
         '
-        'GetStatusLinkLabel64
+        'ModeBLink
         '
-        Me.GetStatusLinkLabel64.AutoSize = True
-        Me.GetStatusLinkLabel64.Location = New System.Drawing.Point(166, 6)
-        Me.GetStatusLinkLabel64.Name = "GetStatusLinkLabel64"
-        Me.GetStatusLinkLabel64.Size = New System.Drawing.Size(120, 13)
-        Me.GetStatusLinkLabel64.TabIndex = 1
-        Me.GetStatusLinkLabel64.TabStop = True
-        Me.GetStatusLinkLabel64.Text = "GetStatusLinkLabel64"
+        Me.ModeBLink.AutoSize = True
+        Me.ModeBLink.Location = New System.Drawing.Point(166, 6)
+        Me.ModeBLink.Name = "ModeBLink"
+        Me.ModeBLink.Size = New System.Drawing.Size(120, 13)
+        Me.ModeBLink.TabIndex = 1
+        Me.ModeBLink.TabStop = True
+        Me.ModeBLink.Text = "ModeBLink"
         '
         'button176
         '
@@ -1872,51 +1872,51 @@ Partial Class Form3
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(812, 494)
-        Me.Controls.Add(Me.GetTextBox04)
-        Me.Controls.Add(Me.GetTextBox02)
-        Me.Controls.Add(Me.GetTextBox05)
-        Me.Controls.Add(Me.GetTextBox03)
-        Me.Controls.Add(Me.GetTextBox01)
+        Me.Controls.Add(Me.TextBox04)
+        Me.Controls.Add(Me.TextBox02)
+        Me.Controls.Add(Me.TextBox05)
+        Me.Controls.Add(Me.TextBox03)
+        Me.Controls.Add(Me.TextBox01)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button3)
         Me.Controls.Add(Me.Button4)
-        Me.Controls.Add(Me.GetLinkLabel1)
-        Me.Controls.Add(Me.GetLinkLabel2)
-        Me.Controls.Add(Me.GetLinkLabel3)
+        Me.Controls.Add(Me.LinkLabel1)
+        Me.Controls.Add(Me.LinkLabel2)
+        Me.Controls.Add(Me.LinkLabel3)
         Me.Controls.Add(Me.linkLabel4)
         Me.Controls.Add(Me.linkLabel5)
-        Me.Controls.Add(Me.GetPanel01)
-        Me.Controls.Add(Me.GetPanel02)
-        Me.Controls.Add(Me.GetPanel12)
-        Me.Controls.Add(Me.GetPanel2)
-        Me.Controls.Add(Me.GetPanel1)
+        Me.Controls.Add(Me.Panel01)
+        Me.Controls.Add(Me.Panel02)
+        Me.Controls.Add(Me.Panel12)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Panel1)
         Me.KeyPreview = True
         Me.Name = "Form3"
         Me.Text = StringLookup.GetString(-351156700)
-        Me.GetPanel01.ResumeLayout(False)
-        Me.GetPanel01.PerformLayout()
-        Me.GetPanel02.ResumeLayout(False)
-        Me.GetPanel02.PerformLayout()
-        Me.GetPanel12.ResumeLayout(False)
-        Me.GetPanel12.PerformLayout()
-        Me.GetPanel2.ResumeLayout(False)
-        Me.GetPanel2.PerformLayout()
-        Me.GetPanel1.ResumeLayout(False)
-        Me.GetPanel1.PerformLayout()
+        Me.Panel01.ResumeLayout(False)
+        Me.Panel01.PerformLayout()
+        Me.Panel02.ResumeLayout(False)
+        Me.Panel02.PerformLayout()
+        Me.Panel12.ResumeLayout(False)
+        Me.Panel12.PerformLayout()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
         '
         'Attachments
         '
-        AddHandler Me.GetTextBox01.TextChanged, AddressOf Me.ReadInputFields
+        AddHandler Me.TextBox01.TextChanged, AddressOf Me.ReadInputFields
         AddHandler Me.Button1.Click, AddressOf Me.ValidateAndProceed
         AddHandler Me.Button2.Click, AddressOf Me.ShowCriticalNotice
         AddHandler Me.Button3.Click, AddressOf Me.ShowInfoNotice
         AddHandler Me.Button4.Click, AddressOf Me.OpenNextFormAndClose
-        AddHandler Me.GetLinkLabel1.LinkClicked, AddressOf Me.OpenMainPanel
-        AddHandler Me.GetLinkLabel2.LinkClicked, AddressOf Me.ShowOtherPanel
-        AddHandler Me.GetLinkLabel3.LinkClicked, AddressOf Me.ShowMainPanel
+        AddHandler Me.LinkLabel1.LinkClicked, AddressOf Me.OpenMainPanel
+        AddHandler Me.LinkLabel2.LinkClicked, AddressOf Me.ShowOtherPanel
+        AddHandler Me.LinkLabel3.LinkClicked, AddressOf Me.ShowMainPanel
         AddHandler Me.linkLabel4.LinkClicked, AddressOf Me.OpenHomepageLink
         AddHandler Me.linkLabel5.LinkClicked, AddressOf Me.OpenSupportLink
         AddHandler Me.Button5.Click, AddressOf Me.ShowResultMessage01
@@ -2055,8 +2055,8 @@ Partial Class Form3
         AddHandler Me.button173.Click, AddressOf Me.ShowSelectionCategory
         AddHandler Me.button174.Click, AddressOf Me.ShowQuantityCategory
         AddHandler Me.button175.Click, AddressOf Me.ShowQuantityPrice
-        AddHandler Me.GetSecondLinkLabel.LinkClicked, AddressOf Me.ShowModeAPanel
-        AddHandler Me.GetStatusLinkLabel64.LinkClicked, AddressOf Me.ShowModeBPanel
+        AddHandler Me.ModeALink.LinkClicked, AddressOf Me.ShowModeAPanel
+        AddHandler Me.ModeBLink.LinkClicked, AddressOf Me.ShowModeBPanel
         AddHandler Me.button176.Click, AddressOf Me.ShowModeOneStatus
         AddHandler Me.button177.Click, AddressOf Me.ShowModeTwoStatus
         AddHandler Me.button178.Click, AddressOf Me.ShowModeThreeStatus

@@ -63,7 +63,7 @@ Partial Class Form3
     Friend WithEvents label202 As System.Windows.Forms.Label
     Friend WithEvents label203 As System.Windows.Forms.Label
     Friend WithEvents button183 As System.Windows.Forms.Button
-    Friend WithEvents GetPanel12 As System.Windows.Forms.Panel
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
     Friend WithEvents button185 As System.Windows.Forms.Button
     Friend WithEvents label204 As System.Windows.Forms.Label
     Friend WithEvents button187 As System.Windows.Forms.Button

@@ -54,23 +54,23 @@ Partial Public Class Form3
         If e.KeyCode = Keys.F8 Then
             ' F8 to F12 map to the text boxes in the order 01, 04, 02, 05, 03, not in numeric
             ' order. Keep this mapping in step with whatever help describes the keys.
-            GetTextBox01.Focus()
+            TextBox01.Focus()
         End If
 
         If e.KeyCode = Keys.F9 Then
-            GetTextBox04.Focus()
+            TextBox04.Focus()
         End If
 
         If e.KeyCode = Keys.F10 Then
-            GetTextBox02.Focus()
+            TextBox02.Focus()
         End If
 
         If e.KeyCode = Keys.F11 Then
-            GetTextBox05.Focus()
+            TextBox05.Focus()
         End If
 
         If e.KeyCode = Keys.F12 Then
-            GetTextBox03.Focus()
+            TextBox03.Focus()
         End If
     End Sub
 
@@ -95,16 +95,16 @@ Partial Public Class Form3
         ' shows no message at all. Both branches here build the same text, so the category has no
         ' effect on what this method shows.
         If Category = StringLookup.GetString(-351181205) Then
-            ' GetTextBox01.Text is read when the message is built, so it reflects the box as it is
+            ' TextBox01.Text is read when the message is built, so it reflects the box as it is
             ' now rather than a copy taken during validation.
-            MsgBox(StringLookup.GetString(-351156425) & GetTextBox01.Text & Customer & FirstInputText, , "Brivelia")
+            MsgBox(StringLookup.GetString(-351156425) & TextBox01.Text & Customer & FirstInputText, , "Brivelia")
         ElseIf Category = StringLookup.GetString(-351151023) Then
-            MsgBox(StringLookup.GetString(-351156425) & GetTextBox01.Text & Customer & FirstInputText, , "Brivelia")
+            MsgBox(StringLookup.GetString(-351156425) & TextBox01.Text & Customer & FirstInputText, , "Brivelia")
         End If
     End Sub
 
     ''' <summary>
-    ''' The choice messages share one pattern: a lead text, the live contents of GetTextBox01, a
+    ''' The choice messages share one pattern: a lead text, the live contents of TextBox01, a
     ''' person field, Selection, and an ending that depends on Category. Without a matching Category
     ''' nothing is shown.
     ''' </summary>
@@ -114,9 +114,9 @@ Partial Public Class Form3
             ' Only the active branch stores its ending in Result. The passive branch passes its
             ' ending inline, so after a passive call Result still holds whatever an earlier
             ' message left there.
-            MsgBox(StringLookup.GetString(-351156360) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
+            MsgBox(StringLookup.GetString(-351156360) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
         ElseIf Category = StringLookup.GetString(-351151023) Then
-            MsgBox(StringLookup.GetString(-351156360) & GetTextBox01.Text & Customer & Selection & StringLookup.GetString(-351156368), , "Brivelia")
+            MsgBox(StringLookup.GetString(-351156360) & TextBox01.Text & Customer & Selection & StringLookup.GetString(-351156368), , "Brivelia")
         End If
     End Sub
 
@@ -126,39 +126,39 @@ Partial Public Class Form3
             ' This active branch joins Kind, where the passive branch and the other choice
             ' messages join Customer. A change to either field therefore affects only one category
             ' here.
-            MsgBox(StringLookup.GetString(-351157061) & GetTextBox01.Text & Kind & Selection & Result, , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157061) & TextBox01.Text & Kind & Selection & Result, , "Brivelia")
         ElseIf Category = StringLookup.GetString(-351151023) Then
-            MsgBox(StringLookup.GetString(-351157061) & GetTextBox01.Text & Customer & Selection & StringLookup.GetString(-351157069), , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157061) & TextBox01.Text & Customer & Selection & StringLookup.GetString(-351157069), , "Brivelia")
         End If
     End Sub
 
     Private Sub ShowChoiceMessageThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Category = StringLookup.GetString(-351181205) Then
             Result = StringLookup.GetString(-351155912)
-            MsgBox(StringLookup.GetString(-351157013) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157013) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
         ElseIf Category = StringLookup.GetString(-351151023) Then
             ' Both categories use the same lookup id for the ending, so active and passive show
             ' the same closing text. The active branch also leaves it in Result.
-            MsgBox(StringLookup.GetString(-351157013) & GetTextBox01.Text & Customer & Selection & StringLookup.GetString(-351155912), , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157013) & TextBox01.Text & Customer & Selection & StringLookup.GetString(-351155912), , "Brivelia")
         End If
     End Sub
 
     Private Sub ShowChoiceMessageFour(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Category = StringLookup.GetString(-351181205) Then
             Result = StringLookup.GetString(-351171841)
-            MsgBox(StringLookup.GetString(-351157203) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157203) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
         ElseIf Category = StringLookup.GetString(-351151023) Then
-            MsgBox(StringLookup.GetString(-351157203) & GetTextBox01.Text & Customer & Selection & StringLookup.GetString(-351157213), , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157203) & TextBox01.Text & Customer & Selection & StringLookup.GetString(-351157213), , "Brivelia")
         End If
     End Sub
 
     Private Sub ShowChoiceMessageFive(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Category = StringLookup.GetString(-351181205) Then
             Result = StringLookup.GetString(-351181229)
-            MsgBox(StringLookup.GetString(-351157137) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157137) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
         ElseIf Category = StringLookup.GetString(-351151023) Then
             ' As in ShowChoiceMessageThree, one lookup id serves both categories here.
-            MsgBox(StringLookup.GetString(-351157137) & GetTextBox01.Text & Customer & Selection & StringLookup.GetString(-351181229), , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157137) & TextBox01.Text & Customer & Selection & StringLookup.GetString(-351181229), , "Brivelia")
         End If
     End Sub
 
@@ -197,37 +197,37 @@ Partial Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' The text messages take the live GetTextBox01 contents plus Customer and Selection, unlike
+    ''' The text messages take the live TextBox01 contents plus Customer and Selection, unlike
     ''' the status messages, which use Branch and Stem. These run regardless of Category.
     ''' </summary>
     Private Sub ShowTextMessageOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351180924)
-        MsgBox(StringLookup.GetString(-351155648) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155648) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowTextMessageTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351164444)
-        MsgBox(StringLookup.GetString(-351155321) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155321) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowTextMessageThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351164627)
-        MsgBox(StringLookup.GetString(-351155408) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155408) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowTextMessageFour(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351164607)
-        MsgBox(StringLookup.GetString(-351155354) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155354) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowTextMessageFive(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351165303)
-        MsgBox(StringLookup.GetString(-351156050) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351156050) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowTextMessageSix(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351165390)
-        MsgBox(StringLookup.GetString(-351156010) & GetTextBox01.Text & Customer & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351156010) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
     End Sub
 
     ''' <summary>

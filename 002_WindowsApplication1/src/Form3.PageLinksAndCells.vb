@@ -17,10 +17,10 @@ Partial Public Class Form3
         If Mode = StringLookup.ac(-351159805) Then Result = "root"
         ' Example: with box text "am", PriceText "o" and ItemName still Nothing, the box reads
         ' "Conjugation: amoroot".
-        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + GetTextBox01.Text + PriceText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + TextBox01.Text + PriceText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = "tense"
         If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = "person"
-        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + GetTextBox01.Text + PriceText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + TextBox01.Text + PriceText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub ShowCodeMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
@@ -68,14 +68,14 @@ Partial Public Class Form3
     ''' panel.
     ''' </summary>
     Private Sub OpenMainPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        GetPanel1.Show()
-        GetPanel01.Hide()
-        GetPanel02.Hide()
-        GetPanel12.Hide()
-        GetPanel2.Hide()
-        GetLinkLabel1.Hide()
-        GetLinkLabel3.Show()
-        GetLinkLabel2.Show()
+        Panel1.Show()
+        Panel01.Hide()
+        Panel02.Hide()
+        Panel12.Hide()
+        Panel2.Hide()
+        LinkLabel1.Hide()
+        LinkLabel3.Show()
+        LinkLabel2.Show()
     End Sub
 
     Private Sub ShowQuantityMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
@@ -103,16 +103,16 @@ Partial Public Class Form3
     End Sub
 
     Private Sub ShowModeAPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        ' This hides the second link label and shows the status one, and ShowModeBPanel does the
+        ' This hides ModeALink and shows ModeBLink, and ShowModeBPanel does the
         ' reverse, so after either click only one of the two is visible.
         Mode = StringLookup.ac(-351159805)
-        GetSecondLinkLabel.Hide()
-        GetStatusLinkLabel64.Show()
+        ModeALink.Hide()
+        ModeBLink.Show()
     End Sub
 
     Private Sub ShowModeBPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Mode = StringLookup.ac(-351159730)
-        GetStatusLinkLabel64.Hide()
-        GetSecondLinkLabel.Show()
+        ModeBLink.Hide()
+        ModeALink.Show()
     End Sub
 End Class

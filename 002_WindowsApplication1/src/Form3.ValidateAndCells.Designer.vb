@@ -43,8 +43,8 @@ Partial Class Form3
     Friend WithEvents button219 As System.Windows.Forms.Button
     Friend WithEvents linkLabel5 As System.Windows.Forms.LinkLabel
     Friend WithEvents linkLabel4 As System.Windows.Forms.LinkLabel
-    Friend WithEvents GetLinkLabel3 As System.Windows.Forms.LinkLabel
-    Friend WithEvents GetPanel02 As System.Windows.Forms.Panel
+    Friend WithEvents LinkLabel3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Panel02 As System.Windows.Forms.Panel
     Friend WithEvents button228 As System.Windows.Forms.Button
     Friend WithEvents button230 As System.Windows.Forms.Button
     Friend WithEvents button231 As System.Windows.Forms.Button

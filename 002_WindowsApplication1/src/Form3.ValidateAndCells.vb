@@ -123,14 +123,14 @@ Partial Public Class Form3
     Private Sub ReadInputFields(ByVal e As Object, ByVal [as] As System.EventArgs)
         ' This handler fills Branch and the shared fragments that the message handlers join. Until
         ' it runs those fields are Nothing, which & joins as empty text.
-        LastChar = Strings.Right(GetTextBox01.Text, 1)
-        InputLength = Len(GetTextBox01.Text)
+        LastChar = Strings.Right(TextBox01.Text, 1)
+        InputLength = Len(TextBox01.Text)
         If LastChar = StringLookup.ac(-351151015) Then
             ' Only one trailing character is removed, and only when it matches the lookup value.
             ' For a 6-character entry ending in it, Branch is the first 5 characters; any other
             ' entry is used whole.
-            Branch = Strings.Left(GetTextBox01.Text, InputLength - 1)
-        Else : Branch = GetTextBox01.Text
+            Branch = Strings.Left(TextBox01.Text, InputLength - 1)
+        Else : Branch = TextBox01.Text
         End If
         Stem = StringLookup.ac(-351151030)
         DetailText = StringLookup.ac(-351150667)
@@ -145,18 +145,18 @@ Partial Public Class Form3
         On Error Resume Next
         ' FirstInputText is only assigned when the box has text. An empty box leaves the previous
         ' value.
-        If GetTextBox04.Text = String.Empty Then
+        If TextBox04.Text = String.Empty Then
             MsgBox(StringLookup.ac(-351150716), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
-        Else : FirstInputText = GetTextBox04.Text
+        Else : FirstInputText = TextBox04.Text
         End If
-        If GetTextBox02.Text = String.Empty Then
+        If TextBox02.Text = String.Empty Then
             MsgBox(StringLookup.ac(-351150639), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
-            NameLength = Len(GetTextBox02.Text)
-            ItemName = Strings.Left(GetTextBox02.Text, Math.Max(NameLength - 3, 0))
+            NameLength = Len(TextBox02.Text)
+            ItemName = Strings.Left(TextBox02.Text, Math.Max(NameLength - 3, 0))
             ' Selection drops the last three characters, so a 7-character entry gives its first 4.
             ' A shorter entry leaves nothing.
-            Selection = Strings.Left(GetTextBox02.Text, Math.Max(NameLength - 3, 0))
+            Selection = Strings.Left(TextBox02.Text, Math.Max(NameLength - 3, 0))
             Category = StringLookup.ac(-351181205)
             ' These seven values are exactly the ones compared in the If chain below. Keep both
             ' lists in step, or Category and the Selection override will disagree.
@@ -165,49 +165,49 @@ Partial Public Class Form3
                                                         StringLookup.ac(-351166459)}
             ' Contains needs an exact, case-sensitive match of the whole entry, not just its
             ' ending.
-            If stemEndings.Contains(GetTextBox02.Text) Then
+            If stemEndings.Contains(TextBox02.Text) Then
                 Category = StringLookup.ac(-351151023)
             End If
             ' For the seven listed entries, the trimmed Selection is replaced, and ItemName always
             ' gets the same value as Selection.
-            If GetTextBox02.Text = StringLookup.ac(-351166256) Then
+            If TextBox02.Text = StringLookup.ac(-351166256) Then
                 Selection = StringLookup.ac(-351180942)
                 ItemName = StringLookup.ac(-351180942)
-            ElseIf GetTextBox02.Text = StringLookup.ac(-351166244) Then
+            ElseIf TextBox02.Text = StringLookup.ac(-351166244) Then
                 Selection = StringLookup.ac(-351180932)
                 ItemName = StringLookup.ac(-351180932)
-            ElseIf GetTextBox02.Text = StringLookup.ac(-351166261) Then
+            ElseIf TextBox02.Text = StringLookup.ac(-351166261) Then
                 Selection = StringLookup.ac(-351180951)
                 ItemName = StringLookup.ac(-351180951)
-            ElseIf GetTextBox02.Text = StringLookup.ac(-351166425) Then
+            ElseIf TextBox02.Text = StringLookup.ac(-351166425) Then
                 Selection = StringLookup.ac(-351180971)
                 ItemName = StringLookup.ac(-351180971)
-            ElseIf GetTextBox02.Text = StringLookup.ac(-351166441) Then
+            ElseIf TextBox02.Text = StringLookup.ac(-351166441) Then
                 Selection = StringLookup.ac(-351180989)
                 ItemName = StringLookup.ac(-351180989)
-            ElseIf GetTextBox02.Text = StringLookup.ac(-351166407) Then
+            ElseIf TextBox02.Text = StringLookup.ac(-351166407) Then
                 Selection = StringLookup.ac(-351180977)
                 ItemName = StringLookup.ac(-351180977)
-            ElseIf GetTextBox02.Text = StringLookup.ac(-351166459) Then
+            ElseIf TextBox02.Text = StringLookup.ac(-351166459) Then
                 Selection = StringLookup.ac(-351181637)
                 ItemName = StringLookup.ac(-351181637)
             End If
         End If
-        If GetTextBox05.Text = String.Empty Then
+        If TextBox05.Text = String.Empty Then
             MsgBox(StringLookup.ac(-351150786), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
-            CodeLength = Len(GetTextBox05.Text)
+            CodeLength = Len(TextBox05.Text)
             ' Amount drops one trailing character, so a 5-character entry gives its first 4.
-            Amount = Strings.Left(GetTextBox05.Text, CodeLength - 1)
+            Amount = Strings.Left(TextBox05.Text, CodeLength - 1)
         End If
-        If GetTextBox03.Text = String.Empty Then
+        If TextBox03.Text = String.Empty Then
             MsgBox(StringLookup.ac(-351150837), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
-            TagLength = Len(GetTextBox03.Text)
+            TagLength = Len(TextBox03.Text)
             ' Quantity drops two trailing characters. A 1-character entry leaves nothing.
-            Quantity = Strings.Left(GetTextBox03.Text, Math.Max(TagLength - 2, 0))
+            Quantity = Strings.Left(TextBox03.Text, Math.Max(TagLength - 2, 0))
         End If
-        If GetTextBox01.Text = String.Empty Then
+        If TextBox01.Text = String.Empty Then
             MsgBox(StringLookup.ac(-351150760), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         End If
         Dim blockedEntries() As String = New String() {StringLookup.ac(-351165766), StringLookup.ac(-351165788), StringLookup.ac(-351165808),
@@ -223,26 +223,26 @@ Partial Public Class Form3
                                                        StringLookup.ac(-351165493)}
         ' An exact match here shows the message, opens another form and closes this one. Close
         ' does not leave the handler, so each route leaves it with Exit Sub.
-        If blockedEntries.Contains(GetTextBox04.Text) Then
+        If blockedEntries.Contains(TextBox04.Text) Then
             MsgBox(StringLookup.ac(-351165641), MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
             Exit Sub
         End If
         ' These three checks turn an entry away only as a pair: box 04 and box 02 must both match.
-        If GetTextBox04.Text = StringLookup.ac(-351165571) And GetTextBox02.Text = StringLookup.ac(-351165592) Then
+        If TextBox04.Text = StringLookup.ac(-351165571) And TextBox02.Text = StringLookup.ac(-351165592) Then
             MsgBox(StringLookup.ac(-351165641), MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
             Exit Sub
         End If
-        If GetTextBox04.Text = StringLookup.ac(-351165612) And GetTextBox02.Text = StringLookup.ac(-351165601) Then
+        If TextBox04.Text = StringLookup.ac(-351165612) And TextBox02.Text = StringLookup.ac(-351165601) Then
             MsgBox(StringLookup.ac(-351165641), MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
             Exit Sub
         End If
-        If GetTextBox04.Text = StringLookup.ac(-351165621) And GetTextBox02.Text = StringLookup.ac(-351166282) Then
+        If TextBox04.Text = StringLookup.ac(-351165621) And TextBox02.Text = StringLookup.ac(-351166282) Then
             MsgBox(StringLookup.ac(-351165641), MsgBoxStyle.OkOnly, Nothing)
             Form7.Show()
             Me.Close()
@@ -250,13 +250,13 @@ Partial Public Class Form3
         End If
         ' Only the last three characters of box 02 are tested. If the text is shorter,
         ' Strings.Right returns the whole text.
-        If Strings.Right(GetTextBox02.Text, 3) = StringLookup.ac(-351166302) Then
+        If Strings.Right(TextBox02.Text, 3) = StringLookup.ac(-351166302) Then
             MsgBox(StringLookup.ac(-351166292), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
             Form1.Show()
             Me.Close()
             Exit Sub
         End If
-        If Strings.Right(GetTextBox02.Text, 3) = StringLookup.ac(-351182551) Then
+        If Strings.Right(TextBox02.Text, 3) = StringLookup.ac(-351182551) Then
             MsgBox(StringLookup.ac(-351182573), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
             Form11.Show()
             Me.Close()
@@ -264,7 +264,7 @@ Partial Public Class Form3
         End If
         ' The lookup value tested against the last two characters of box 04 is the same one that
         ' appears in blockedEntries.
-        If Strings.Right(GetTextBox04.Text, 2) = StringLookup.ac(-351165923) Then
+        If Strings.Right(TextBox04.Text, 2) = StringLookup.ac(-351165923) Then
             MsgBox(StringLookup.ac(-351166044), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
             My.Forms.Form3.Show()
             Me.Close()
@@ -272,21 +272,21 @@ Partial Public Class Form3
         End If
         ' This check and the next only show a message; unlike the checks above, they neither
         ' switch forms nor close this one.
-        If Strings.Right(GetTextBox03.Text, 1) = StringLookup.ac(-351165976) Then
+        If Strings.Right(TextBox03.Text, 1) = StringLookup.ac(-351165976) Then
             MsgBox(StringLookup.ac(-351166000), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
         End If
-        If Strings.Right(GetTextBox03.Text, 2) = StringLookup.ac(-351164740) Then
+        If Strings.Right(TextBox03.Text, 2) = StringLookup.ac(-351164740) Then
             MsgBox(StringLookup.ac(-351164763), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
         End If
         ' Panels and links appear only when all five boxes hold text. This test checks only for
         ' emptiness.
-        If GetTextBox04.Text <> String.Empty And GetTextBox02.Text <> String.Empty And GetTextBox05.Text <> String.Empty And GetTextBox03.Text <> String.Empty And GetTextBox01.Text <> String.Empty Then
+        If TextBox04.Text <> String.Empty And TextBox02.Text <> String.Empty And TextBox05.Text <> String.Empty And TextBox03.Text <> String.Empty And TextBox01.Text <> String.Empty Then
             MsgBox(StringLookup.ac(-351164816), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
-            GetPanel01.Show()
-            GetPanel02.Show()
-            GetLinkLabel3.Show()
-            GetLinkLabel2.Show()
-            GetLinkLabel1.Show()
+            Panel01.Show()
+            Panel02.Show()
+            LinkLabel3.Show()
+            LinkLabel2.Show()
+            LinkLabel1.Show()
         End If
     End Sub
     Private Sub OpenNextFormAndClose(ByVal e As Object, ByVal [as] As System.EventArgs)
@@ -307,41 +307,41 @@ Partial Public Class Form3
     ''' shown code.
     ''' </summary>
     Private Sub ResetFormState(ByVal e As Object, ByVal [as] As System.EventArgs) Handles MyBase.Load
-        GetTextBox04.Focus()
-        GetPanel01.Hide()
-        GetPanel02.Hide()
-        GetPanel12.Hide()
-        GetPanel2.Hide()
-        GetPanel1.Hide()
-        GetLinkLabel3.Hide()
-        GetLinkLabel2.Hide()
-        GetLinkLabel1.Hide()
+        TextBox04.Focus()
+        Panel01.Hide()
+        Panel02.Hide()
+        Panel12.Hide()
+        Panel2.Hide()
+        Panel1.Hide()
+        LinkLabel3.Hide()
+        LinkLabel2.Hide()
+        LinkLabel1.Hide()
     End Sub
     Private Sub ShowAltMessage01(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351180924)
         ' These handlers join the raw text of box 01, not Branch, so a trailing character that
         ' ReadInputFields strips stays in this message.
-        MsgBox(StringLookup.ac(-351164506) & GetTextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164506) & TextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage02(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181654)
-        MsgBox(StringLookup.ac(-351164435) & GetTextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164435) & TextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage03(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181677)
-        MsgBox(StringLookup.ac(-351164650) & GetTextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164650) & TextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage04(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181668)
-        MsgBox(StringLookup.ac(-351164596) & GetTextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164596) & TextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage05(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181689)
-        MsgBox(StringLookup.ac(-351165196) & GetTextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165196) & TextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage06(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181582)
-        MsgBox(StringLookup.ac(-351165380) & GetTextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165380) & TextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteMessage01(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351165317)

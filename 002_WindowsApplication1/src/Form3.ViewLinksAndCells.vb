@@ -279,25 +279,25 @@ Partial Public Class Form3
     ''' added to one view must also be hidden in the other handler.
     ''' </summary>
     Private Sub ShowMainPanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Me.GetPanel01.Show()
-        Me.GetPanel02.Show()
-        Me.GetPanel12.Hide()
-        Me.GetPanel2.Hide()
-        Me.GetPanel1.Hide()
-        Me.GetLinkLabel1.Show()
-        Me.GetLinkLabel3.Hide()
-        Me.GetLinkLabel2.Show()
+        Me.Panel01.Show()
+        Me.Panel02.Show()
+        Me.Panel12.Hide()
+        Me.Panel2.Hide()
+        Me.Panel1.Hide()
+        Me.LinkLabel1.Show()
+        Me.LinkLabel3.Hide()
+        Me.LinkLabel2.Show()
     End Sub
 
     Private Sub ShowOtherPanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        Me.GetPanel12.Show()
-        Me.GetPanel2.Show()
-        Me.GetPanel01.Hide()
-        Me.GetPanel02.Hide()
-        Me.GetPanel1.Hide()
-        Me.GetLinkLabel1.Show()
-        Me.GetLinkLabel3.Show()
-        Me.GetLinkLabel2.Hide()
+        Me.Panel12.Show()
+        Me.Panel2.Show()
+        Me.Panel01.Hide()
+        Me.Panel02.Hide()
+        Me.Panel1.Hide()
+        Me.LinkLabel1.Show()
+        Me.LinkLabel3.Show()
+        Me.LinkLabel2.Hide()
     End Sub
 
     ''' <summary>
@@ -307,7 +307,7 @@ Partial Public Class Form3
     Private Sub ShowCustomerDetails(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351160370)
-        MsgBox(StringLookup.ac(-351160521) & GetTextBox01.Text & Customer & Selection & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351160521) & TextBox01.Text & Customer & Selection & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -317,7 +317,7 @@ Partial Public Class Form3
         ExtraSuffix = StringLookup.ac(-351160568)
         ' Here Result comes before ExtraSuffix, the reverse of the tax statement handlers.
         ' Swapping them changes the shown form.
-        MsgBox(StringLookup.ac(-351160460) & GetTextBox01.Text & Customer & Quantity & Result & ExtraSuffix, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351160460) & TextBox01.Text & Customer & Quantity & Result & ExtraSuffix, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -380,7 +380,7 @@ Partial Public Class Form3
 
         ' This handler neither reads nor changes Result or ExtraSuffix. The message ends with the
         ' third text box's text as typed.
-        MsgBox(StringLookup.ac(-351160877) & Branch & DetailText & GetTextBox03.Text, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351160877) & Branch & DetailText & TextBox03.Text, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -434,14 +434,14 @@ Partial Public Class Form3
         ' appears and Result and ExtraSuffix keep their previous contents.
         If Mode = StringLookup.ac(-351159805) Then
             Result = StringLookup.ac(-351151015)
-            MsgBox(StringLookup.ac(-351159795) & GetTextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159795) & TextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
         End If
         If Mode = StringLookup.ac(-351159730) Then
             ' Result is cleared so no earlier ending is appended. In this branch the form ends
             ' with the second text box's text instead.
             Result = ""
             ExtraSuffix = StringLookup.ac(-351159368)
-            MsgBox(StringLookup.ac(-351159388) & GetTextBox01.Text & PriceText & ExtraSuffix & GetTextBox02.Text & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159388) & TextBox01.Text & PriceText & ExtraSuffix & TextBox02.Text & Result, , StringLookup.ac(-351156700))
         End If
     End Sub
 
@@ -449,14 +449,14 @@ Partial Public Class Form3
 
         If Mode = StringLookup.ac(-351159805) Then
             Result = StringLookup.ac(-351182201)
-            MsgBox(StringLookup.ac(-351159340) & GetTextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159340) & TextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
         End If
         If Mode = StringLookup.ac(-351159730) Then
             ' Cleared for the same reason as in ShowModeOneStatus. This branch differs from it
             ' only in the ExtraSuffix and prefix lookups.
             Result = ""
             ExtraSuffix = StringLookup.ac(-351159529)
-            MsgBox(StringLookup.ac(-351159547) & GetTextBox01.Text & PriceText & ExtraSuffix & GetTextBox02.Text & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159547) & TextBox01.Text & PriceText & ExtraSuffix & TextBox02.Text & Result, , StringLookup.ac(-351156700))
         End If
     End Sub
 
@@ -464,7 +464,7 @@ Partial Public Class Form3
 
         If Mode = StringLookup.ac(-351159805) Then
             Result = StringLookup.ac(-351182316)
-            MsgBox(StringLookup.ac(-351160137) & GetTextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351160137) & TextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
         End If
         ' In this branch the form ends with Quantity rather than the second text box. Handlers
         ' three to five share this Result lookup, and three and five also share the ExtraSuffix
@@ -472,7 +472,7 @@ Partial Public Class Form3
         If Mode = StringLookup.ac(-351159730) Then
             Result = StringLookup.ac(-351160068)
             ExtraSuffix = StringLookup.ac(-351160084)
-            MsgBox(StringLookup.ac(-351160102) & GetTextBox01.Text & PriceText & ExtraSuffix & Quantity & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351160102) & TextBox01.Text & PriceText & ExtraSuffix & Quantity & Result, , StringLookup.ac(-351156700))
         End If
     End Sub
 
@@ -480,12 +480,12 @@ Partial Public Class Form3
 
         If Mode = StringLookup.ac(-351159805) Then
             Result = StringLookup.ac(-351181913)
-            MsgBox(StringLookup.ac(-351160306) & GetTextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351160306) & TextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
         End If
         If Mode = StringLookup.ac(-351159730) Then
             Result = StringLookup.ac(-351160068)
             ExtraSuffix = StringLookup.ac(-351159883)
-            MsgBox(StringLookup.ac(-351159899) & GetTextBox01.Text & PriceText & ExtraSuffix & Quantity & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159899) & TextBox01.Text & PriceText & ExtraSuffix & Quantity & Result, , StringLookup.ac(-351156700))
         End If
     End Sub
 
@@ -495,12 +495,12 @@ Partial Public Class Form3
             ' Same Result lookup as the first branch of ShowModeThreeStatus, so only the prefix
             ' tells the two messages apart.
             Result = StringLookup.ac(-351182316)
-            MsgBox(StringLookup.ac(-351159856) & GetTextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159856) & TextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
         End If
         If Mode = StringLookup.ac(-351159730) Then
             Result = StringLookup.ac(-351160068)
             ExtraSuffix = StringLookup.ac(-351160084)
-            MsgBox(StringLookup.ac(-351160064) & GetTextBox01.Text & PriceText & ExtraSuffix & Quantity & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351160064) & TextBox01.Text & PriceText & ExtraSuffix & Quantity & Result, , StringLookup.ac(-351156700))
         End If
     End Sub
 

@@ -89,12 +89,12 @@ Partial Public Class Form3
     Friend WithEvents Label91 As System.Windows.Forms.Label
     Friend WithEvents Label85 As System.Windows.Forms.Label
     Friend WithEvents Label93 As System.Windows.Forms.Label
-    Friend WithEvents GetTextBox05 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox05 As System.Windows.Forms.TextBox
     ''' <summary>
     ''' A Panel or GroupBox field only holds a reference. Which controls sit inside it is decided
     ''' when they are added to its Controls collection, not by where the field is declared.
     ''' </summary>
-    Friend WithEvents GetPanel2 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents Label19 As System.Windows.Forms.Label
@@ -109,14 +109,14 @@ Partial Public Class Form3
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label88 As System.Windows.Forms.Label
     Friend WithEvents Button89 As System.Windows.Forms.Button
-    Friend WithEvents GetTextBox02 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox02 As System.Windows.Forms.TextBox
     Friend WithEvents Label83 As System.Windows.Forms.Label
-    Friend WithEvents GetTextBox04 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox04 As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents GetTextBox01 As System.Windows.Forms.TextBox
-    Friend WithEvents GetTextBox03 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox01 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox03 As System.Windows.Forms.TextBox
     ''' <summary>
     ''' A GroupBox draws a caption and border but, unlike a Panel, has no AutoScroll. Content placed
     ''' beyond its bounds is clipped.
@@ -131,7 +131,7 @@ Partial Public Class Form3
     Friend WithEvents Label82 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents GetPanel01 As System.Windows.Forms.Panel
+    Friend WithEvents Panel01 As System.Windows.Forms.Panel
     Friend WithEvents Button65 As System.Windows.Forms.Button
     Friend WithEvents Button57 As System.Windows.Forms.Button
     Friend WithEvents Label60 As System.Windows.Forms.Label
@@ -147,7 +147,7 @@ Partial Public Class Form3
     Friend WithEvents Label58 As System.Windows.Forms.Label
     Friend WithEvents Label57 As System.Windows.Forms.Label
     Friend WithEvents Button61 As System.Windows.Forms.Button
-    Friend WithEvents GetPanel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
     ''' <summary>
     ''' Setting a new Image on PictureBox1 does not dispose the previous one. Whoever created an
     ''' image remains responsible for it.
@@ -158,8 +158,8 @@ Partial Public Class Form3
     ''' A LinkLabel reports clicks through LinkClicked and does not mark a link visited by itself.
     ''' LinkVisited stays False unless code sets it.
     ''' </summary>
-    Friend WithEvents GetLinkLabel1 As System.Windows.Forms.LinkLabel
-    Friend WithEvents GetLinkLabel2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
     Friend WithEvents Panel8 As System.Windows.Forms.Panel
     ''' <summary>
     ''' The Button113 through Button231 range also skips numbers (for example 190 through 193
@@ -227,8 +227,8 @@ Partial Public Class Form3
     Friend WithEvents Label170 As System.Windows.Forms.Label
     Friend WithEvents Button153 As System.Windows.Forms.Button
     Friend WithEvents Label171 As System.Windows.Forms.Label
-    Friend WithEvents GetStatusLinkLabel64 As System.Windows.Forms.LinkLabel
-    Friend WithEvents GetSecondLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents ModeBLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents ModeALink As System.Windows.Forms.LinkLabel
 
     ''' <summary>
     ''' In VB.NET, a single Dim with several names and one As clause gives every name that type, so

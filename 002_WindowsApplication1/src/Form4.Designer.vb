@@ -3,11 +3,11 @@ Partial Class Form4
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.GetTextBox04 = New System.Windows.Forms.TextBox
-        Me.GetTextBox02 = New System.Windows.Forms.TextBox
-        Me.GetTextBox05 = New System.Windows.Forms.TextBox
-        Me.GetTextBox03 = New System.Windows.Forms.TextBox
-        Me.GetTextBox01 = New System.Windows.Forms.TextBox
+        Me.TextBox04 = New System.Windows.Forms.TextBox
+        Me.TextBox02 = New System.Windows.Forms.TextBox
+        Me.TextBox05 = New System.Windows.Forms.TextBox
+        Me.TextBox03 = New System.Windows.Forms.TextBox
+        Me.TextBox01 = New System.Windows.Forms.TextBox
         Me.Button1 = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
         Me.Button3 = New System.Windows.Forms.Button
@@ -17,7 +17,7 @@ Partial Class Form4
         Me.LinkLabel03 = New System.Windows.Forms.LinkLabel
         Me.LinkLabel1 = New System.Windows.Forms.LinkLabel
         Me.LinkLabel2 = New System.Windows.Forms.LinkLabel
-        Me.GetPanel01 = New System.Windows.Forms.Panel
+        Me.Panel01 = New System.Windows.Forms.Panel
         Me.Button5 = New System.Windows.Forms.Button
         Me.Button6 = New System.Windows.Forms.Button
         Me.Button7 = New System.Windows.Forms.Button
@@ -49,7 +49,7 @@ Partial Class Form4
         Me.Button33 = New System.Windows.Forms.Button
         Me.Button34 = New System.Windows.Forms.Button
         Me.Button35 = New System.Windows.Forms.Button
-        Me.GetPanel022 = New System.Windows.Forms.Panel
+        Me.Panel022 = New System.Windows.Forms.Panel
         Me.Button36 = New System.Windows.Forms.Button
         Me.Button37 = New System.Windows.Forms.Button
         Me.Button38 = New System.Windows.Forms.Button
@@ -81,7 +81,7 @@ Partial Class Form4
         Me.Button64 = New System.Windows.Forms.Button
         Me.Button65 = New System.Windows.Forms.Button
         Me.Button66 = New System.Windows.Forms.Button
-        Me.GetPanel04 = New System.Windows.Forms.Panel
+        Me.Panel04 = New System.Windows.Forms.Panel
         Me.Button67 = New System.Windows.Forms.Button
         Me.Button68 = New System.Windows.Forms.Button
         Me.Button69 = New System.Windows.Forms.Button
@@ -121,7 +121,7 @@ Partial Class Form4
         Me.Button139 = New System.Windows.Forms.Button
         Me.Button140 = New System.Windows.Forms.Button
         Me.Button141 = New System.Windows.Forms.Button
-        Me.GetPanel012 = New System.Windows.Forms.Panel
+        Me.Panel012 = New System.Windows.Forms.Panel
         Me.Button142 = New System.Windows.Forms.Button
         Me.Button143 = New System.Windows.Forms.Button
         Me.Button144 = New System.Windows.Forms.Button
@@ -157,9 +157,9 @@ Partial Class Form4
         Me.Button174 = New System.Windows.Forms.Button
         Me.Button175 = New System.Windows.Forms.Button
         Me.Button176 = New System.Windows.Forms.Button
-        Me.GetPanel03 = New System.Windows.Forms.Panel
-        Me.GetLinkLabel02 = New System.Windows.Forms.LinkLabel
-        Me.GetLinkLabel012 = New System.Windows.Forms.LinkLabel
+        Me.Panel03 = New System.Windows.Forms.Panel
+        Me.AltPageLink = New System.Windows.Forms.LinkLabel
+        Me.FirstPageLink = New System.Windows.Forms.LinkLabel
         Me.Button177 = New System.Windows.Forms.Button
         Me.Button178 = New System.Windows.Forms.Button
         Me.Button179 = New System.Windows.Forms.Button
@@ -175,47 +175,47 @@ Partial Class Form4
         Me.Button189 = New System.Windows.Forms.Button
         Me.Button190 = New System.Windows.Forms.Button
         Me.Button191 = New System.Windows.Forms.Button
-        Me.GetPanel01.SuspendLayout()
-        Me.GetPanel022.SuspendLayout()
-        Me.GetPanel04.SuspendLayout()
-        Me.GetPanel012.SuspendLayout()
-        Me.GetPanel03.SuspendLayout()
+        Me.Panel01.SuspendLayout()
+        Me.Panel022.SuspendLayout()
+        Me.Panel04.SuspendLayout()
+        Me.Panel012.SuspendLayout()
+        Me.Panel03.SuspendLayout()
         Me.SuspendLayout()
         '
-        'GetTextBox04
+        'TextBox04
         '
-        Me.GetTextBox04.Location = New System.Drawing.Point(12, 30)
-        Me.GetTextBox04.Name = "GetTextBox04"
-        Me.GetTextBox04.Size = New System.Drawing.Size(110, 20)
-        Me.GetTextBox04.TabIndex = 0
+        Me.TextBox04.Location = New System.Drawing.Point(12, 30)
+        Me.TextBox04.Name = "TextBox04"
+        Me.TextBox04.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox04.TabIndex = 0
         '
-        'GetTextBox02
+        'TextBox02
         '
-        Me.GetTextBox02.Location = New System.Drawing.Point(12, 60)
-        Me.GetTextBox02.Name = "GetTextBox02"
-        Me.GetTextBox02.Size = New System.Drawing.Size(110, 20)
-        Me.GetTextBox02.TabIndex = 1
+        Me.TextBox02.Location = New System.Drawing.Point(12, 60)
+        Me.TextBox02.Name = "TextBox02"
+        Me.TextBox02.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox02.TabIndex = 1
         '
-        'GetTextBox05
+        'TextBox05
         '
-        Me.GetTextBox05.Location = New System.Drawing.Point(12, 90)
-        Me.GetTextBox05.Name = "GetTextBox05"
-        Me.GetTextBox05.Size = New System.Drawing.Size(110, 20)
-        Me.GetTextBox05.TabIndex = 2
+        Me.TextBox05.Location = New System.Drawing.Point(12, 90)
+        Me.TextBox05.Name = "TextBox05"
+        Me.TextBox05.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox05.TabIndex = 2
         '
-        'GetTextBox03
+        'TextBox03
         '
-        Me.GetTextBox03.Location = New System.Drawing.Point(12, 120)
-        Me.GetTextBox03.Name = "GetTextBox03"
-        Me.GetTextBox03.Size = New System.Drawing.Size(110, 20)
-        Me.GetTextBox03.TabIndex = 3
+        Me.TextBox03.Location = New System.Drawing.Point(12, 120)
+        Me.TextBox03.Name = "TextBox03"
+        Me.TextBox03.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox03.TabIndex = 3
         '
-        'GetTextBox01
+        'TextBox01
         '
-        Me.GetTextBox01.Location = New System.Drawing.Point(12, 150)
-        Me.GetTextBox01.Name = "GetTextBox01"
-        Me.GetTextBox01.Size = New System.Drawing.Size(110, 20)
-        Me.GetTextBox01.TabIndex = 4
+        Me.TextBox01.Location = New System.Drawing.Point(12, 150)
+        Me.TextBox01.Name = "TextBox01"
+        Me.TextBox01.Size = New System.Drawing.Size(110, 20)
+        Me.TextBox01.TabIndex = 4
         '
         'Button1
         '
@@ -299,43 +299,43 @@ Partial Class Form4
         Me.LinkLabel2.TabStop = True
         Me.LinkLabel2.Text = "LinkLabel2"
         '
-        'GetPanel01
+        'Panel01
         '
-        Me.GetPanel01.Controls.Add(Me.Button5)
-        Me.GetPanel01.Controls.Add(Me.Button6)
-        Me.GetPanel01.Controls.Add(Me.Button7)
-        Me.GetPanel01.Controls.Add(Me.Button8)
-        Me.GetPanel01.Controls.Add(Me.Button9)
-        Me.GetPanel01.Controls.Add(Me.Button10)
-        Me.GetPanel01.Controls.Add(Me.Button11)
-        Me.GetPanel01.Controls.Add(Me.Button12)
-        Me.GetPanel01.Controls.Add(Me.Button13)
-        Me.GetPanel01.Controls.Add(Me.Button14)
-        Me.GetPanel01.Controls.Add(Me.Button15)
-        Me.GetPanel01.Controls.Add(Me.Button16)
-        Me.GetPanel01.Controls.Add(Me.Button17)
-        Me.GetPanel01.Controls.Add(Me.Button18)
-        Me.GetPanel01.Controls.Add(Me.Button19)
-        Me.GetPanel01.Controls.Add(Me.Button20)
-        Me.GetPanel01.Controls.Add(Me.Button21)
-        Me.GetPanel01.Controls.Add(Me.Button22)
-        Me.GetPanel01.Controls.Add(Me.Button23)
-        Me.GetPanel01.Controls.Add(Me.Button24)
-        Me.GetPanel01.Controls.Add(Me.Button25)
-        Me.GetPanel01.Controls.Add(Me.Button26)
-        Me.GetPanel01.Controls.Add(Me.Button27)
-        Me.GetPanel01.Controls.Add(Me.Button28)
-        Me.GetPanel01.Controls.Add(Me.Button29)
-        Me.GetPanel01.Controls.Add(Me.Button30)
-        Me.GetPanel01.Controls.Add(Me.Button31)
-        Me.GetPanel01.Controls.Add(Me.Button32)
-        Me.GetPanel01.Controls.Add(Me.Button33)
-        Me.GetPanel01.Controls.Add(Me.Button34)
-        Me.GetPanel01.Controls.Add(Me.Button35)
-        Me.GetPanel01.Location = New System.Drawing.Point(140, 30)
-        Me.GetPanel01.Name = "GetPanel01"
-        Me.GetPanel01.Size = New System.Drawing.Size(340, 290)
-        Me.GetPanel01.TabIndex = 14
+        Me.Panel01.Controls.Add(Me.Button5)
+        Me.Panel01.Controls.Add(Me.Button6)
+        Me.Panel01.Controls.Add(Me.Button7)
+        Me.Panel01.Controls.Add(Me.Button8)
+        Me.Panel01.Controls.Add(Me.Button9)
+        Me.Panel01.Controls.Add(Me.Button10)
+        Me.Panel01.Controls.Add(Me.Button11)
+        Me.Panel01.Controls.Add(Me.Button12)
+        Me.Panel01.Controls.Add(Me.Button13)
+        Me.Panel01.Controls.Add(Me.Button14)
+        Me.Panel01.Controls.Add(Me.Button15)
+        Me.Panel01.Controls.Add(Me.Button16)
+        Me.Panel01.Controls.Add(Me.Button17)
+        Me.Panel01.Controls.Add(Me.Button18)
+        Me.Panel01.Controls.Add(Me.Button19)
+        Me.Panel01.Controls.Add(Me.Button20)
+        Me.Panel01.Controls.Add(Me.Button21)
+        Me.Panel01.Controls.Add(Me.Button22)
+        Me.Panel01.Controls.Add(Me.Button23)
+        Me.Panel01.Controls.Add(Me.Button24)
+        Me.Panel01.Controls.Add(Me.Button25)
+        Me.Panel01.Controls.Add(Me.Button26)
+        Me.Panel01.Controls.Add(Me.Button27)
+        Me.Panel01.Controls.Add(Me.Button28)
+        Me.Panel01.Controls.Add(Me.Button29)
+        Me.Panel01.Controls.Add(Me.Button30)
+        Me.Panel01.Controls.Add(Me.Button31)
+        Me.Panel01.Controls.Add(Me.Button32)
+        Me.Panel01.Controls.Add(Me.Button33)
+        Me.Panel01.Controls.Add(Me.Button34)
+        Me.Panel01.Controls.Add(Me.Button35)
+        Me.Panel01.Location = New System.Drawing.Point(140, 30)
+        Me.Panel01.Name = "Panel01"
+        Me.Panel01.Size = New System.Drawing.Size(340, 290)
+        Me.Panel01.TabIndex = 14
         '
         'Button5
         '
@@ -616,43 +616,43 @@ Partial Class Form4
         Me.Button35.Text = StringLookup.ac(-351154955)
         Me.Button35.UseVisualStyleBackColor = True
         '
-        'GetPanel022
+        'Panel022
         '
-        Me.GetPanel022.Controls.Add(Me.Button36)
-        Me.GetPanel022.Controls.Add(Me.Button37)
-        Me.GetPanel022.Controls.Add(Me.Button38)
-        Me.GetPanel022.Controls.Add(Me.Button39)
-        Me.GetPanel022.Controls.Add(Me.Button40)
-        Me.GetPanel022.Controls.Add(Me.Button41)
-        Me.GetPanel022.Controls.Add(Me.Button42)
-        Me.GetPanel022.Controls.Add(Me.Button43)
-        Me.GetPanel022.Controls.Add(Me.Button44)
-        Me.GetPanel022.Controls.Add(Me.Button45)
-        Me.GetPanel022.Controls.Add(Me.Button46)
-        Me.GetPanel022.Controls.Add(Me.Button47)
-        Me.GetPanel022.Controls.Add(Me.Button48)
-        Me.GetPanel022.Controls.Add(Me.Button49)
-        Me.GetPanel022.Controls.Add(Me.Button50)
-        Me.GetPanel022.Controls.Add(Me.Button51)
-        Me.GetPanel022.Controls.Add(Me.Button52)
-        Me.GetPanel022.Controls.Add(Me.Button53)
-        Me.GetPanel022.Controls.Add(Me.Button54)
-        Me.GetPanel022.Controls.Add(Me.Button55)
-        Me.GetPanel022.Controls.Add(Me.Button56)
-        Me.GetPanel022.Controls.Add(Me.Button57)
-        Me.GetPanel022.Controls.Add(Me.Button58)
-        Me.GetPanel022.Controls.Add(Me.Button59)
-        Me.GetPanel022.Controls.Add(Me.Button60)
-        Me.GetPanel022.Controls.Add(Me.Button61)
-        Me.GetPanel022.Controls.Add(Me.Button62)
-        Me.GetPanel022.Controls.Add(Me.Button63)
-        Me.GetPanel022.Controls.Add(Me.Button64)
-        Me.GetPanel022.Controls.Add(Me.Button65)
-        Me.GetPanel022.Controls.Add(Me.Button66)
-        Me.GetPanel022.Location = New System.Drawing.Point(490, 30)
-        Me.GetPanel022.Name = "GetPanel022"
-        Me.GetPanel022.Size = New System.Drawing.Size(340, 290)
-        Me.GetPanel022.TabIndex = 15
+        Me.Panel022.Controls.Add(Me.Button36)
+        Me.Panel022.Controls.Add(Me.Button37)
+        Me.Panel022.Controls.Add(Me.Button38)
+        Me.Panel022.Controls.Add(Me.Button39)
+        Me.Panel022.Controls.Add(Me.Button40)
+        Me.Panel022.Controls.Add(Me.Button41)
+        Me.Panel022.Controls.Add(Me.Button42)
+        Me.Panel022.Controls.Add(Me.Button43)
+        Me.Panel022.Controls.Add(Me.Button44)
+        Me.Panel022.Controls.Add(Me.Button45)
+        Me.Panel022.Controls.Add(Me.Button46)
+        Me.Panel022.Controls.Add(Me.Button47)
+        Me.Panel022.Controls.Add(Me.Button48)
+        Me.Panel022.Controls.Add(Me.Button49)
+        Me.Panel022.Controls.Add(Me.Button50)
+        Me.Panel022.Controls.Add(Me.Button51)
+        Me.Panel022.Controls.Add(Me.Button52)
+        Me.Panel022.Controls.Add(Me.Button53)
+        Me.Panel022.Controls.Add(Me.Button54)
+        Me.Panel022.Controls.Add(Me.Button55)
+        Me.Panel022.Controls.Add(Me.Button56)
+        Me.Panel022.Controls.Add(Me.Button57)
+        Me.Panel022.Controls.Add(Me.Button58)
+        Me.Panel022.Controls.Add(Me.Button59)
+        Me.Panel022.Controls.Add(Me.Button60)
+        Me.Panel022.Controls.Add(Me.Button61)
+        Me.Panel022.Controls.Add(Me.Button62)
+        Me.Panel022.Controls.Add(Me.Button63)
+        Me.Panel022.Controls.Add(Me.Button64)
+        Me.Panel022.Controls.Add(Me.Button65)
+        Me.Panel022.Controls.Add(Me.Button66)
+        Me.Panel022.Location = New System.Drawing.Point(490, 30)
+        Me.Panel022.Name = "Panel022"
+        Me.Panel022.Size = New System.Drawing.Size(340, 290)
+        Me.Panel022.TabIndex = 15
         '
         'Button36
         '
@@ -933,51 +933,51 @@ Partial Class Form4
         Me.Button66.Text = StringLookup.ac(-351151380)
         Me.Button66.UseVisualStyleBackColor = True
         '
-        'GetPanel04
+        'Panel04
         '
-        Me.GetPanel04.Controls.Add(Me.Button67)
-        Me.GetPanel04.Controls.Add(Me.Button68)
-        Me.GetPanel04.Controls.Add(Me.Button69)
-        Me.GetPanel04.Controls.Add(Me.Button70)
-        Me.GetPanel04.Controls.Add(Me.Button71)
-        Me.GetPanel04.Controls.Add(Me.Button72)
-        Me.GetPanel04.Controls.Add(Me.Button89)
-        Me.GetPanel04.Controls.Add(Me.Button90)
-        Me.GetPanel04.Controls.Add(Me.Button91)
-        Me.GetPanel04.Controls.Add(Me.Button112)
-        Me.GetPanel04.Controls.Add(Me.Button113)
-        Me.GetPanel04.Controls.Add(Me.Button114)
-        Me.GetPanel04.Controls.Add(Me.Button115)
-        Me.GetPanel04.Controls.Add(Me.Button116)
-        Me.GetPanel04.Controls.Add(Me.Button117)
-        Me.GetPanel04.Controls.Add(Me.Button118)
-        Me.GetPanel04.Controls.Add(Me.Button119)
-        Me.GetPanel04.Controls.Add(Me.Button120)
-        Me.GetPanel04.Controls.Add(Me.Button121)
-        Me.GetPanel04.Controls.Add(Me.Button122)
-        Me.GetPanel04.Controls.Add(Me.Button123)
-        Me.GetPanel04.Controls.Add(Me.Button124)
-        Me.GetPanel04.Controls.Add(Me.Button125)
-        Me.GetPanel04.Controls.Add(Me.Button126)
-        Me.GetPanel04.Controls.Add(Me.Button127)
-        Me.GetPanel04.Controls.Add(Me.Button128)
-        Me.GetPanel04.Controls.Add(Me.Button129)
-        Me.GetPanel04.Controls.Add(Me.Button130)
-        Me.GetPanel04.Controls.Add(Me.Button131)
-        Me.GetPanel04.Controls.Add(Me.Button132)
-        Me.GetPanel04.Controls.Add(Me.Button133)
-        Me.GetPanel04.Controls.Add(Me.Button134)
-        Me.GetPanel04.Controls.Add(Me.Button135)
-        Me.GetPanel04.Controls.Add(Me.Button136)
-        Me.GetPanel04.Controls.Add(Me.Button137)
-        Me.GetPanel04.Controls.Add(Me.Button138)
-        Me.GetPanel04.Controls.Add(Me.Button139)
-        Me.GetPanel04.Controls.Add(Me.Button140)
-        Me.GetPanel04.Controls.Add(Me.Button141)
-        Me.GetPanel04.Location = New System.Drawing.Point(140, 30)
-        Me.GetPanel04.Name = "GetPanel04"
-        Me.GetPanel04.Size = New System.Drawing.Size(340, 290)
-        Me.GetPanel04.TabIndex = 16
+        Me.Panel04.Controls.Add(Me.Button67)
+        Me.Panel04.Controls.Add(Me.Button68)
+        Me.Panel04.Controls.Add(Me.Button69)
+        Me.Panel04.Controls.Add(Me.Button70)
+        Me.Panel04.Controls.Add(Me.Button71)
+        Me.Panel04.Controls.Add(Me.Button72)
+        Me.Panel04.Controls.Add(Me.Button89)
+        Me.Panel04.Controls.Add(Me.Button90)
+        Me.Panel04.Controls.Add(Me.Button91)
+        Me.Panel04.Controls.Add(Me.Button112)
+        Me.Panel04.Controls.Add(Me.Button113)
+        Me.Panel04.Controls.Add(Me.Button114)
+        Me.Panel04.Controls.Add(Me.Button115)
+        Me.Panel04.Controls.Add(Me.Button116)
+        Me.Panel04.Controls.Add(Me.Button117)
+        Me.Panel04.Controls.Add(Me.Button118)
+        Me.Panel04.Controls.Add(Me.Button119)
+        Me.Panel04.Controls.Add(Me.Button120)
+        Me.Panel04.Controls.Add(Me.Button121)
+        Me.Panel04.Controls.Add(Me.Button122)
+        Me.Panel04.Controls.Add(Me.Button123)
+        Me.Panel04.Controls.Add(Me.Button124)
+        Me.Panel04.Controls.Add(Me.Button125)
+        Me.Panel04.Controls.Add(Me.Button126)
+        Me.Panel04.Controls.Add(Me.Button127)
+        Me.Panel04.Controls.Add(Me.Button128)
+        Me.Panel04.Controls.Add(Me.Button129)
+        Me.Panel04.Controls.Add(Me.Button130)
+        Me.Panel04.Controls.Add(Me.Button131)
+        Me.Panel04.Controls.Add(Me.Button132)
+        Me.Panel04.Controls.Add(Me.Button133)
+        Me.Panel04.Controls.Add(Me.Button134)
+        Me.Panel04.Controls.Add(Me.Button135)
+        Me.Panel04.Controls.Add(Me.Button136)
+        Me.Panel04.Controls.Add(Me.Button137)
+        Me.Panel04.Controls.Add(Me.Button138)
+        Me.Panel04.Controls.Add(Me.Button139)
+        Me.Panel04.Controls.Add(Me.Button140)
+        Me.Panel04.Controls.Add(Me.Button141)
+        Me.Panel04.Location = New System.Drawing.Point(140, 30)
+        Me.Panel04.Name = "Panel04"
+        Me.Panel04.Size = New System.Drawing.Size(340, 290)
+        Me.Panel04.TabIndex = 16
         '
         'Button67
         '
@@ -1330,47 +1330,47 @@ Partial Class Form4
         Me.Button141.Text = StringLookup.ac(-351162545)
         Me.Button141.UseVisualStyleBackColor = True
         '
-        'GetPanel012
+        'Panel012
         '
-        Me.GetPanel012.Controls.Add(Me.Button142)
-        Me.GetPanel012.Controls.Add(Me.Button143)
-        Me.GetPanel012.Controls.Add(Me.Button144)
-        Me.GetPanel012.Controls.Add(Me.Button145)
-        Me.GetPanel012.Controls.Add(Me.Button146)
-        Me.GetPanel012.Controls.Add(Me.Button147)
-        Me.GetPanel012.Controls.Add(Me.Button148)
-        Me.GetPanel012.Controls.Add(Me.Button149)
-        Me.GetPanel012.Controls.Add(Me.Button150)
-        Me.GetPanel012.Controls.Add(Me.Button151)
-        Me.GetPanel012.Controls.Add(Me.Button152)
-        Me.GetPanel012.Controls.Add(Me.Button153)
-        Me.GetPanel012.Controls.Add(Me.Button154)
-        Me.GetPanel012.Controls.Add(Me.Button155)
-        Me.GetPanel012.Controls.Add(Me.Button156)
-        Me.GetPanel012.Controls.Add(Me.Button157)
-        Me.GetPanel012.Controls.Add(Me.Button158)
-        Me.GetPanel012.Controls.Add(Me.Button159)
-        Me.GetPanel012.Controls.Add(Me.Button160)
-        Me.GetPanel012.Controls.Add(Me.Button161)
-        Me.GetPanel012.Controls.Add(Me.Button162)
-        Me.GetPanel012.Controls.Add(Me.Button163)
-        Me.GetPanel012.Controls.Add(Me.Button164)
-        Me.GetPanel012.Controls.Add(Me.Button165)
-        Me.GetPanel012.Controls.Add(Me.Button166)
-        Me.GetPanel012.Controls.Add(Me.Button167)
-        Me.GetPanel012.Controls.Add(Me.Button168)
-        Me.GetPanel012.Controls.Add(Me.Button169)
-        Me.GetPanel012.Controls.Add(Me.Button170)
-        Me.GetPanel012.Controls.Add(Me.Button171)
-        Me.GetPanel012.Controls.Add(Me.Button172)
-        Me.GetPanel012.Controls.Add(Me.Button173)
-        Me.GetPanel012.Controls.Add(Me.Button174)
-        Me.GetPanel012.Controls.Add(Me.Button175)
-        Me.GetPanel012.Controls.Add(Me.Button176)
-        Me.GetPanel012.Location = New System.Drawing.Point(490, 30)
-        Me.GetPanel012.Name = "GetPanel012"
-        Me.GetPanel012.Size = New System.Drawing.Size(340, 290)
-        Me.GetPanel012.TabIndex = 17
+        Me.Panel012.Controls.Add(Me.Button142)
+        Me.Panel012.Controls.Add(Me.Button143)
+        Me.Panel012.Controls.Add(Me.Button144)
+        Me.Panel012.Controls.Add(Me.Button145)
+        Me.Panel012.Controls.Add(Me.Button146)
+        Me.Panel012.Controls.Add(Me.Button147)
+        Me.Panel012.Controls.Add(Me.Button148)
+        Me.Panel012.Controls.Add(Me.Button149)
+        Me.Panel012.Controls.Add(Me.Button150)
+        Me.Panel012.Controls.Add(Me.Button151)
+        Me.Panel012.Controls.Add(Me.Button152)
+        Me.Panel012.Controls.Add(Me.Button153)
+        Me.Panel012.Controls.Add(Me.Button154)
+        Me.Panel012.Controls.Add(Me.Button155)
+        Me.Panel012.Controls.Add(Me.Button156)
+        Me.Panel012.Controls.Add(Me.Button157)
+        Me.Panel012.Controls.Add(Me.Button158)
+        Me.Panel012.Controls.Add(Me.Button159)
+        Me.Panel012.Controls.Add(Me.Button160)
+        Me.Panel012.Controls.Add(Me.Button161)
+        Me.Panel012.Controls.Add(Me.Button162)
+        Me.Panel012.Controls.Add(Me.Button163)
+        Me.Panel012.Controls.Add(Me.Button164)
+        Me.Panel012.Controls.Add(Me.Button165)
+        Me.Panel012.Controls.Add(Me.Button166)
+        Me.Panel012.Controls.Add(Me.Button167)
+        Me.Panel012.Controls.Add(Me.Button168)
+        Me.Panel012.Controls.Add(Me.Button169)
+        Me.Panel012.Controls.Add(Me.Button170)
+        Me.Panel012.Controls.Add(Me.Button171)
+        Me.Panel012.Controls.Add(Me.Button172)
+        Me.Panel012.Controls.Add(Me.Button173)
+        Me.Panel012.Controls.Add(Me.Button174)
+        Me.Panel012.Controls.Add(Me.Button175)
+        Me.Panel012.Controls.Add(Me.Button176)
+        Me.Panel012.Location = New System.Drawing.Point(490, 30)
+        Me.Panel012.Name = "Panel012"
+        Me.Panel012.Size = New System.Drawing.Size(340, 290)
+        Me.Panel012.TabIndex = 17
         '
         'Button142
         '
@@ -1687,49 +1687,49 @@ Partial Class Form4
         Me.Button176.Text = StringLookup.GetString(-351159606)
         Me.Button176.UseVisualStyleBackColor = True
         '
-        'GetPanel03
+        'Panel03
         '
-        Me.GetPanel03.Controls.Add(Me.GetLinkLabel02)
-        Me.GetPanel03.Controls.Add(Me.GetLinkLabel012)
-        Me.GetPanel03.Controls.Add(Me.Button177)
-        Me.GetPanel03.Controls.Add(Me.Button178)
-        Me.GetPanel03.Controls.Add(Me.Button179)
-        Me.GetPanel03.Controls.Add(Me.Button180)
-        Me.GetPanel03.Controls.Add(Me.Button181)
-        Me.GetPanel03.Controls.Add(Me.Button182)
-        Me.GetPanel03.Controls.Add(Me.Button183)
-        Me.GetPanel03.Controls.Add(Me.Button184)
-        Me.GetPanel03.Controls.Add(Me.Button185)
-        Me.GetPanel03.Controls.Add(Me.Button186)
-        Me.GetPanel03.Controls.Add(Me.Button187)
-        Me.GetPanel03.Controls.Add(Me.Button188)
-        Me.GetPanel03.Controls.Add(Me.Button189)
-        Me.GetPanel03.Controls.Add(Me.Button190)
-        Me.GetPanel03.Controls.Add(Me.Button191)
-        Me.GetPanel03.Location = New System.Drawing.Point(140, 30)
-        Me.GetPanel03.Name = "GetPanel03"
-        Me.GetPanel03.Size = New System.Drawing.Size(690, 290)
-        Me.GetPanel03.TabIndex = 18
+        Me.Panel03.Controls.Add(Me.AltPageLink)
+        Me.Panel03.Controls.Add(Me.FirstPageLink)
+        Me.Panel03.Controls.Add(Me.Button177)
+        Me.Panel03.Controls.Add(Me.Button178)
+        Me.Panel03.Controls.Add(Me.Button179)
+        Me.Panel03.Controls.Add(Me.Button180)
+        Me.Panel03.Controls.Add(Me.Button181)
+        Me.Panel03.Controls.Add(Me.Button182)
+        Me.Panel03.Controls.Add(Me.Button183)
+        Me.Panel03.Controls.Add(Me.Button184)
+        Me.Panel03.Controls.Add(Me.Button185)
+        Me.Panel03.Controls.Add(Me.Button186)
+        Me.Panel03.Controls.Add(Me.Button187)
+        Me.Panel03.Controls.Add(Me.Button188)
+        Me.Panel03.Controls.Add(Me.Button189)
+        Me.Panel03.Controls.Add(Me.Button190)
+        Me.Panel03.Controls.Add(Me.Button191)
+        Me.Panel03.Location = New System.Drawing.Point(140, 30)
+        Me.Panel03.Name = "Panel03"
+        Me.Panel03.Size = New System.Drawing.Size(690, 290)
+        Me.Panel03.TabIndex = 18
         '
-        'GetLinkLabel02
+        'AltPageLink
         '
-        Me.GetLinkLabel02.AutoSize = True
-        Me.GetLinkLabel02.Location = New System.Drawing.Point(3, 3)
-        Me.GetLinkLabel02.Name = "GetLinkLabel02"
-        Me.GetLinkLabel02.Size = New System.Drawing.Size(84, 13)
-        Me.GetLinkLabel02.TabIndex = 0
-        Me.GetLinkLabel02.TabStop = True
-        Me.GetLinkLabel02.Text = "GetLinkLabel02"
+        Me.AltPageLink.AutoSize = True
+        Me.AltPageLink.Location = New System.Drawing.Point(3, 3)
+        Me.AltPageLink.Name = "AltPageLink"
+        Me.AltPageLink.Size = New System.Drawing.Size(84, 13)
+        Me.AltPageLink.TabIndex = 0
+        Me.AltPageLink.TabStop = True
+        Me.AltPageLink.Text = "AltPageLink"
         '
-        'GetLinkLabel012
+        'FirstPageLink
         '
-        Me.GetLinkLabel012.AutoSize = True
-        Me.GetLinkLabel012.Location = New System.Drawing.Point(93, 3)
-        Me.GetLinkLabel012.Name = "GetLinkLabel012"
-        Me.GetLinkLabel012.Size = New System.Drawing.Size(90, 13)
-        Me.GetLinkLabel012.TabIndex = 1
-        Me.GetLinkLabel012.TabStop = True
-        Me.GetLinkLabel012.Text = "GetLinkLabel012"
+        Me.FirstPageLink.AutoSize = True
+        Me.FirstPageLink.Location = New System.Drawing.Point(93, 3)
+        Me.FirstPageLink.Name = "FirstPageLink"
+        Me.FirstPageLink.Size = New System.Drawing.Size(90, 13)
+        Me.FirstPageLink.TabIndex = 1
+        Me.FirstPageLink.TabStop = True
+        Me.FirstPageLink.Text = "FirstPageLink"
         '
         'Button177
         '
@@ -1871,11 +1871,11 @@ Partial Class Form4
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(840, 330)
-        Me.Controls.Add(Me.GetTextBox04)
-        Me.Controls.Add(Me.GetTextBox02)
-        Me.Controls.Add(Me.GetTextBox05)
-        Me.Controls.Add(Me.GetTextBox03)
-        Me.Controls.Add(Me.GetTextBox01)
+        Me.Controls.Add(Me.TextBox04)
+        Me.Controls.Add(Me.TextBox02)
+        Me.Controls.Add(Me.TextBox05)
+        Me.Controls.Add(Me.TextBox03)
+        Me.Controls.Add(Me.TextBox01)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button3)
@@ -1885,28 +1885,28 @@ Partial Class Form4
         Me.Controls.Add(Me.LinkLabel03)
         Me.Controls.Add(Me.LinkLabel1)
         Me.Controls.Add(Me.LinkLabel2)
-        Me.Controls.Add(Me.GetPanel01)
-        Me.Controls.Add(Me.GetPanel022)
-        Me.Controls.Add(Me.GetPanel04)
-        Me.Controls.Add(Me.GetPanel012)
-        Me.Controls.Add(Me.GetPanel03)
+        Me.Controls.Add(Me.Panel01)
+        Me.Controls.Add(Me.Panel022)
+        Me.Controls.Add(Me.Panel04)
+        Me.Controls.Add(Me.Panel012)
+        Me.Controls.Add(Me.Panel03)
         Me.KeyPreview = True
         Me.Name = "Form4"
         Me.Text = StringLookup.ac(-351156700)
-        Me.GetPanel01.ResumeLayout(False)
-        Me.GetPanel01.PerformLayout()
-        Me.GetPanel022.ResumeLayout(False)
-        Me.GetPanel022.PerformLayout()
-        Me.GetPanel04.ResumeLayout(False)
-        Me.GetPanel04.PerformLayout()
-        Me.GetPanel012.ResumeLayout(False)
-        Me.GetPanel012.PerformLayout()
-        Me.GetPanel03.ResumeLayout(False)
-        Me.GetPanel03.PerformLayout()
+        Me.Panel01.ResumeLayout(False)
+        Me.Panel01.PerformLayout()
+        Me.Panel022.ResumeLayout(False)
+        Me.Panel022.PerformLayout()
+        Me.Panel04.ResumeLayout(False)
+        Me.Panel04.PerformLayout()
+        Me.Panel012.ResumeLayout(False)
+        Me.Panel012.PerformLayout()
+        Me.Panel03.ResumeLayout(False)
+        Me.Panel03.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
         'Attachments
-        AddHandler Me.GetTextBox01.TextChanged, AddressOf Me.RefreshInputState
+        AddHandler Me.TextBox01.TextChanged, AddressOf Me.RefreshInputState
         AddHandler Me.Button1.Click, AddressOf Me.ValidateAndProceed
         AddHandler Me.Button2.Click, AddressOf Me.OpenMainMenu
         AddHandler Me.Button3.Click, AddressOf Me.ShowInfoMessage
@@ -1916,8 +1916,8 @@ Partial Class Form4
         AddHandler Me.LinkLabel03.LinkClicked, AddressOf Me.OpenFirstPanel
         AddHandler Me.LinkLabel1.LinkClicked, AddressOf Me.OpenWebsiteLink
         AddHandler Me.LinkLabel2.LinkClicked, AddressOf Me.OpenContactLink
-        AddHandler Me.GetLinkLabel02.LinkClicked, AddressOf Me.SwitchToAltPage
-        AddHandler Me.GetLinkLabel012.LinkClicked, AddressOf Me.SwitchBackToPage
+        AddHandler Me.AltPageLink.LinkClicked, AddressOf Me.SwitchToAltPage
+        AddHandler Me.FirstPageLink.LinkClicked, AddressOf Me.SwitchBackToPage
         AddHandler Me.Button5.Click, AddressOf Me.ShowTitleMessage
         AddHandler Me.Button6.Click, AddressOf Me.ShowReport01
         AddHandler Me.Button7.Click, AddressOf Me.ShowReport02

@@ -44,19 +44,19 @@ Partial Public Class Form4
         If e.KeyCode = Keys.F8 Then
             ' F8 to F12 move focus to boxes 01, 04, 02, 05 and 03 in that order, not in number
             ' order. Changing a box's number means changing the key that reaches it here too.
-            GetTextBox01.Focus()
+            TextBox01.Focus()
         End If
         If e.KeyCode = Keys.F9 Then
-            GetTextBox04.Focus()
+            TextBox04.Focus()
         End If
         If e.KeyCode = Keys.F10 Then
-            GetTextBox02.Focus()
+            TextBox02.Focus()
         End If
         If e.KeyCode = Keys.F11 Then
-            GetTextBox05.Focus()
+            TextBox05.Focus()
         End If
         If e.KeyCode = Keys.F12 Then
-            GetTextBox03.Focus()
+            TextBox03.Focus()
         End If
     End Sub
     Private Sub OnEventNoOp(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -71,7 +71,7 @@ Partial Public Class Form4
         ' Joins the prefix, the entry from box 01, BaseValue and FooterText. An empty box gives ""
         ' rather than Nothing, so the prompt simply shows no entry. This handler leaves
         ' CurrentValue untouched.
-        MsgBox(StringLookup.ac(-351156425) + GetTextBox01.Text + BaseValue + FooterText, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351156425) + TextBox01.Text + BaseValue + FooterText, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowReport01(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' CurrentValue must be assigned before the MsgBox line, which reads it. ShowReport01 to 05
@@ -79,26 +79,26 @@ Partial Public Class Form4
         ' CurrentValue. With entry "x" and the other three pieces "A", "B" and "C", the text after
         ' the prefix is "xABC".
         CurrentValue = StringLookup.ac(-351156368)
-        MsgBox(StringLookup.ac(-351156360) + GetTextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351156360) + TextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowReport02(ByVal sender As System.Object, ByVal e As System.EventArgs)
         CurrentValue = StringLookup.ac(-351157069)
         ' This is the only prompt built on box 01 that uses AltBaseValue in place of BaseValue.
         ' Apart from that one piece, it has the same order as the other prompts that use the
         ' entry.
-        MsgBox(StringLookup.ac(-351157061) + GetTextBox01.Text + AltBaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351157061) + TextBox01.Text + AltBaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowReport03(ByVal sender As System.Object, ByVal e As System.EventArgs)
         CurrentValue = StringLookup.ac(-351157023)
-        MsgBox(StringLookup.ac(-351157013) + GetTextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351157013) + TextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowReport04(ByVal sender As System.Object, ByVal e As System.EventArgs)
         CurrentValue = StringLookup.ac(-351157213)
-        MsgBox(StringLookup.ac(-351157203) + GetTextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351157203) + TextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowReport05(ByVal sender As System.Object, ByVal e As System.EventArgs)
         CurrentValue = StringLookup.ac(-351181229)
-        MsgBox(StringLookup.ac(-351157137) + GetTextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351157137) + TextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowReport06(ByVal sender As System.Object, ByVal e As System.EventArgs)
         CurrentValue = StringLookup.ac(-351181219)
@@ -128,27 +128,27 @@ Partial Public Class Form4
     End Sub
     Private Sub ShowReport12(ByVal sender As System.Object, ByVal e As System.EventArgs)
         CurrentValue = StringLookup.ac(-351180924)
-        MsgBox(StringLookup.ac(-351155648) + GetTextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351155648) + TextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowReport13(ByVal sender As System.Object, ByVal e As System.EventArgs)
         CurrentValue = StringLookup.ac(-351164444)
-        MsgBox(StringLookup.ac(-351155321) + GetTextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351155321) + TextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowReport14(ByVal sender As System.Object, ByVal e As System.EventArgs)
         CurrentValue = StringLookup.ac(-351164627)
-        MsgBox(StringLookup.ac(-351155408) + GetTextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351155408) + TextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowReport15(ByVal sender As System.Object, ByVal e As System.EventArgs)
         CurrentValue = StringLookup.ac(-351164607)
-        MsgBox(StringLookup.ac(-351155354) + GetTextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351155354) + TextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowReport16(ByVal sender As System.Object, ByVal e As System.EventArgs)
         CurrentValue = StringLookup.ac(-351165303)
-        MsgBox(StringLookup.ac(-351156050) + GetTextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351156050) + TextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowReport17(ByVal sender As System.Object, ByVal e As System.EventArgs)
         CurrentValue = StringLookup.ac(-351165390)
-        MsgBox(StringLookup.ac(-351156010) + GetTextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351156010) + TextBox01.Text + BaseValue + Category + CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowReport18(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The lookup argument assigned here is reused as SecondaryValue in ShowReport57 to 59.

@@ -6,11 +6,11 @@ Partial Public Class Form4
     ''' whatever state the last toggle gave it.
     ''' </summary>
     Private Sub ShowHomeScreen(ByVal e As Object, ByVal [as] As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        GetPanel03.Show()
-        GetPanel01.Hide()
-        GetPanel022.Hide()
-        GetPanel04.Hide()
-        GetPanel012.Hide()
+        Panel03.Show()
+        Panel01.Hide()
+        Panel022.Hide()
+        Panel04.Hide()
+        Panel012.Hide()
         LinkLabel01.Hide()
         LinkLabel03.Show()
         LinkLabel02.Show()
@@ -48,16 +48,16 @@ Partial Public Class Form4
 
     ''' <summary>
     ''' CurrentPage records which view is active. After either toggle, exactly one link of the
-    ''' 02/012 pair is visible.
+    ''' AltPageLink/FirstPageLink pair is visible.
     ''' </summary>
     Private Sub SwitchToAltPage(ByVal e As Object, ByVal [as] As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         CurrentPage = StringLookup.ac(-351159805)
-        GetLinkLabel02.Hide()
-        GetLinkLabel012.Show()
+        AltPageLink.Hide()
+        FirstPageLink.Show()
     End Sub
     Private Sub SwitchBackToPage(ByVal e As Object, ByVal [as] As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         CurrentPage = StringLookup.ac(-351159730)
-        GetLinkLabel012.Hide()
-        GetLinkLabel02.Show()
+        FirstPageLink.Hide()
+        AltPageLink.Show()
     End Sub
 End Class

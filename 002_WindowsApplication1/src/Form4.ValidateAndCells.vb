@@ -78,14 +78,14 @@ Partial Public Class Form4
     Private Sub RefreshInputState(ByVal sender As Object, ByVal e As EventArgs)
         ' An empty entry gives an empty _lastChar and a length of 0, so the trimming branch is
         ' skipped and Left is never called with -1.
-        _lastChar = Strings.Right(GetTextBox01.Text, 1)
-        _firstLength = Len(GetTextBox01.Text)
+        _lastChar = Strings.Right(TextBox01.Text, 1)
+        _firstLength = Len(TextBox01.Text)
         ' Only one matching trailing character is removed: a 5-character entry ending in it yields
         ' a 4-character HeaderText.
         If _lastChar = StringLookup.ac(-351151015) Then
-            HeaderText = Strings.Left(GetTextBox01.Text, _firstLength - 1)
+            HeaderText = Strings.Left(TextBox01.Text, _firstLength - 1)
         Else
-            HeaderText = GetTextBox01.Text
+            HeaderText = TextBox01.Text
         End If
         Code = StringLookup.ac(-351151030)
         Title = StringLookup.ac(-351150667)
@@ -104,41 +104,41 @@ Partial Public Class Form4
         On Error Resume Next
         ' Each empty entry gets its own error box and the checks do not stop at the first one, so
         ' a fully empty form shows five boxes in a row.
-        If GetTextBox04.Text = "" Then
+        If TextBox04.Text = "" Then
             MsgBox(StringLookup.ac(-351150716), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
-            FooterText = GetTextBox04.Text
+            FooterText = TextBox04.Text
         End If
-        If GetTextBox02.Text = "" Then
+        If TextBox02.Text = "" Then
             MsgBox(StringLookup.ac(-351150639), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
             ' Category drops the last two characters: a 6-character entry keeps its first 4. A
             ' 1-character entry leaves nothing.
-            _number2 = Len(GetTextBox02.Text)
-            Category = Strings.Left(GetTextBox02.Text, Math.Max(_number2 - 2, 0))
+            _number2 = Len(TextBox02.Text)
+            Category = Strings.Left(TextBox02.Text, Math.Max(_number2 - 2, 0))
         End If
-        If GetTextBox05.Text = "" Then
+        If TextBox05.Text = "" Then
             MsgBox(StringLookup.ac(-351150786), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
-            _number3 = Len(GetTextBox05.Text)
+            _number3 = Len(TextBox05.Text)
             ' FieldLabelA drops only the last character: 5 characters keep 4.
-            FieldLabelA = Strings.Left(GetTextBox05.Text, _number3 - 1)
+            FieldLabelA = Strings.Left(TextBox05.Text, _number3 - 1)
         End If
-        If GetTextBox03.Text = "" Then
+        If TextBox03.Text = "" Then
             MsgBox(StringLookup.ac(-351150837), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
-            _fourthLength = Len(GetTextBox03.Text)
+            _fourthLength = Len(TextBox03.Text)
             ' Detail drops the last two characters, the same way Category does.
-            Detail = Strings.Left(GetTextBox03.Text, Math.Max(_fourthLength - 2, 0))
+            Detail = Strings.Left(TextBox03.Text, Math.Max(_fourthLength - 2, 0))
         End If
-        If GetTextBox01.Text = "" Then
+        If TextBox01.Text = "" Then
             MsgBox(StringLookup.ac(-351150760), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         End If
         ' The list is rebuilt on every click. Contains matches the whole entry exactly and is
         ' case-sensitive.
         Dim FirstList() As String = {StringLookup.ac(-351165766), StringLookup.ac(-351165788), StringLookup.ac(-351165808), StringLookup.ac(-351165796), StringLookup.ac(-351165816), StringLookup.ac(-351165708), StringLookup.ac(-351165725), StringLookup.ac(-351165713), StringLookup.ac(-351165732), StringLookup.ac(-351165750), StringLookup.ac(-351165897), StringLookup.ac(-351165916), StringLookup.ac(-351165933), StringLookup.ac(-351165923), StringLookup.ac(-351165946), StringLookup.ac(-351165839), StringLookup.ac(-351165828), StringLookup.ac(-351165848), StringLookup.ac(-351165865), StringLookup.ac(-351165886), StringLookup.ac(-351165520), StringLookup.ac(-351165509), StringLookup.ac(-351165530), StringLookup.ac(-351165548), StringLookup.ac(-351165537), StringLookup.ac(-351165557), StringLookup.ac(-351165448), StringLookup.ac(-351165467), StringLookup.ac(-351165487), StringLookup.ac(-351165475), StringLookup.ac(-351165493)}
         ' Close does not return from this method, so each route leaves it with Exit Sub.
-        If FirstList.Contains(GetTextBox04.Text) Then
+        If FirstList.Contains(TextBox04.Text) Then
             MsgBox(StringLookup.ac(-351165641))
             Form7.Show()
             Close()
@@ -146,19 +146,19 @@ Partial Public Class Form4
         End If
         ' These three checks route only when the fourth and second entries match as a pair;
         ' neither entry alone triggers them.
-        If GetTextBox04.Text = StringLookup.ac(-351165571) And GetTextBox02.Text = StringLookup.ac(-351165592) Then
+        If TextBox04.Text = StringLookup.ac(-351165571) And TextBox02.Text = StringLookup.ac(-351165592) Then
             MsgBox(StringLookup.ac(-351165641))
             Form7.Show()
             Close()
             Exit Sub
         End If
-        If GetTextBox04.Text = StringLookup.ac(-351165612) And GetTextBox02.Text = StringLookup.ac(-351165601) Then
+        If TextBox04.Text = StringLookup.ac(-351165612) And TextBox02.Text = StringLookup.ac(-351165601) Then
             MsgBox(StringLookup.ac(-351165641))
             Form7.Show()
             Close()
             Exit Sub
         End If
-        If GetTextBox04.Text = StringLookup.ac(-351165621) And GetTextBox02.Text = StringLookup.ac(-351166282) Then
+        If TextBox04.Text = StringLookup.ac(-351165621) And TextBox02.Text = StringLookup.ac(-351166282) Then
             MsgBox(StringLookup.ac(-351165641))
             Form7.Show()
             Close()
@@ -166,7 +166,7 @@ Partial Public Class Form4
         End If
         Dim SecondList() As String = {StringLookup.ac(-351166256), StringLookup.ac(-351166244), StringLookup.ac(-351166261), StringLookup.ac(-351166407), StringLookup.ac(-351166425), StringLookup.ac(-351166441), StringLookup.ac(-351166459)}
         ' Compares the whole second entry, not a suffix of it.
-        If SecondList.Contains(GetTextBox02.Text) Then
+        If SecondList.Contains(TextBox02.Text) Then
             MsgBox(StringLookup.ac(-351166346), , StringLookup.ac(-351156700))
             Form6.Show()
             Close()
@@ -174,14 +174,14 @@ Partial Public Class Form4
         End If
         ' Only the last three characters of the second entry are compared. An entry shorter than
         ' three characters is compared whole.
-        If Strings.Right(GetTextBox02.Text, 3) = StringLookup.ac(-351182551) Then
+        If Strings.Right(TextBox02.Text, 3) = StringLookup.ac(-351182551) Then
             MsgBox(StringLookup.ac(-351182573), , StringLookup.ac(-351156700))
             Form11.Show()
             Close()
             Exit Sub
         End If
         ' The two-character suffix compared here is also one of the values in FirstList.
-        If Strings.Right(GetTextBox04.Text, 2) = StringLookup.ac(-351165923) Then
+        If Strings.Right(TextBox04.Text, 2) = StringLookup.ac(-351165923) Then
             MsgBox(StringLookup.ac(-351166044), , StringLookup.ac(-351156700))
             Form3.Show()
             Close()
@@ -189,20 +189,20 @@ Partial Public Class Form4
         End If
         ' These two checks only show a message. They neither route nor close, so the panels can
         ' still be revealed below.
-        If Strings.Right(GetTextBox03.Text, 1) = StringLookup.ac(-351165976) Then
+        If Strings.Right(TextBox03.Text, 1) = StringLookup.ac(-351165976) Then
             MsgBox(StringLookup.ac(-351166000), , StringLookup.ac(-351156700))
         End If
-        If Strings.Right(GetTextBox03.Text, 2) = StringLookup.ac(-351164740) Then
+        If Strings.Right(TextBox03.Text, 2) = StringLookup.ac(-351164740) Then
             MsgBox(StringLookup.ac(-351164763), , StringLookup.ac(-351156700))
         End If
         ' _number2 is the second entry's length from this call, or from an earlier call if that
         ' entry is now empty. A length under 3 leaves nothing.
-        _secondBase = Strings.Left(GetTextBox02.Text, Math.Max(_number2 - 3, 0))
+        _secondBase = Strings.Left(TextBox02.Text, Math.Max(_number2 - 3, 0))
         ' Whitespace counts as filled; only an exactly empty entry blocks the reveal.
-        If Not (GetTextBox04.Text = "") And Not (GetTextBox02.Text = "") And Not (GetTextBox05.Text = "") And Not (GetTextBox03.Text = "") And Not (GetTextBox01.Text = "") Then
+        If Not (TextBox04.Text = "") And Not (TextBox02.Text = "") And Not (TextBox05.Text = "") And Not (TextBox03.Text = "") And Not (TextBox01.Text = "") Then
             MsgBox(StringLookup.ac(-351164816), , StringLookup.ac(-351156700))
-            GetPanel01.Show()
-            GetPanel022.Show()
+            Panel01.Show()
+            Panel022.Show()
             LinkLabel03.Show()
             LinkLabel02.Show()
             LinkLabel01.Show()
@@ -224,12 +224,12 @@ Partial Public Class Form4
     ''' are shown only by the view links.
     ''' </summary>
     Private Sub ResetFormView(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        GetTextBox04.Focus()
-        GetPanel01.Hide()
-        GetPanel022.Hide()
-        GetPanel04.Hide()
-        GetPanel012.Hide()
-        GetPanel03.Hide()
+        TextBox04.Focus()
+        Panel01.Hide()
+        Panel022.Hide()
+        Panel04.Hide()
+        Panel012.Hide()
+        Panel03.Hide()
         LinkLabel03.Hide()
         LinkLabel02.Hide()
         LinkLabel01.Hide()
@@ -240,27 +240,27 @@ Partial Public Class Form4
     ''' </summary>
     Private Sub ShowOwnerDetails(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351180924)
-        MsgBox(StringLookup.ac(-351164506) & GetTextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164506) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAddressDetails(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181654)
-        MsgBox(StringLookup.ac(-351164435) & GetTextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164435) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowPhoneDetails(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181677)
-        MsgBox(StringLookup.ac(-351164650) & GetTextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164650) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowEmailDetails(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181668)
-        MsgBox(StringLookup.ac(-351164596) & GetTextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164596) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteDetails(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181689)
-        MsgBox(StringLookup.ac(-351165196) & GetTextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165196) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowDateDetails(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181582)
-        MsgBox(StringLookup.ac(-351165380) & GetTextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165380) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     ''' <summary>
     ''' Reports 01–06 and 19–23 end with Category; 07–18 end with FieldLabelA. Both are set in

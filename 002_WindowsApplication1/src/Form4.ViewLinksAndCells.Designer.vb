@@ -61,7 +61,7 @@ Partial Class Form4
     Friend WithEvents Label202 As System.Windows.Forms.Label
     Friend WithEvents Label203 As System.Windows.Forms.Label
     Friend WithEvents Button183 As System.Windows.Forms.Button
-    Friend WithEvents GetPanel012 As System.Windows.Forms.Panel
+    Friend WithEvents Panel012 As System.Windows.Forms.Panel
     Friend WithEvents Button185 As System.Windows.Forms.Button
     Friend WithEvents Label204 As System.Windows.Forms.Label
     Friend WithEvents Button187 As System.Windows.Forms.Button

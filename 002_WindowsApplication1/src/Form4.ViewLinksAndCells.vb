@@ -128,12 +128,12 @@ Partial Public Class Form4
     ''' hidden in the other.
     ''' </summary>
     Private Sub OpenFirstPanel(ByVal e As System.Object, ByVal [as] As LinkLabelLinkClickedEventArgs)
-        GetPanel01.Show()
-        GetPanel022.Show()
-        GetPanel04.Hide()
-        GetPanel012.Hide()
+        Panel01.Show()
+        Panel022.Show()
+        Panel04.Hide()
+        Panel012.Hide()
         ' Panel03 is hidden by both links, and only the home link shows it again.
-        GetPanel03.Hide()
+        Panel03.Hide()
         ' LinkLabel01 is shown in both views. LinkLabel02 and LinkLabel03 swap, so only the link
         ' to the view not on screen is visible.
         LinkLabel01.Show()
@@ -142,11 +142,11 @@ Partial Public Class Form4
     End Sub
 
     Private Sub OpenSecondPanel(ByVal e As System.Object, ByVal [as] As LinkLabelLinkClickedEventArgs)
-        GetPanel04.Show()
-        GetPanel012.Show()
-        GetPanel01.Hide()
-        GetPanel022.Hide()
-        GetPanel03.Hide()
+        Panel04.Show()
+        Panel012.Show()
+        Panel01.Hide()
+        Panel022.Hide()
+        Panel03.Hide()
         LinkLabel01.Show()
         LinkLabel03.Show()
         LinkLabel02.Hide()
@@ -156,7 +156,7 @@ Partial Public Class Form4
         CurrentValue = StringLookup.GetString(-351160370)
         ' This reads the text box at click time, so the message reflects whatever the learner has
         ' typed so far. An empty box simply drops that part.
-        MsgBox(StringLookup.GetString(-351160521) & GetTextBox01.Text & BaseValue & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        MsgBox(StringLookup.GetString(-351160521) & TextBox01.Text & BaseValue & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
     End Sub
 
     Private Sub ShowNameExtendedMessage(ByVal e As System.Object, ByVal [as] As System.EventArgs)
@@ -164,7 +164,7 @@ Partial Public Class Form4
         SecondaryValue = StringLookup.GetString(-351160568)
         ' Here SecondaryValue comes after CurrentValue, unlike the Extended handlers. The same
         ' order holds in ShowPrefixExtended and ShowPrefixWarning.
-        MsgBox(StringLookup.GetString(-351160460) & GetTextBox01.Text & BaseValue & Category & CurrentValue & SecondaryValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        MsgBox(StringLookup.GetString(-351160460) & TextBox01.Text & BaseValue & Category & CurrentValue & SecondaryValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
     End Sub
 
     Private Sub ShowPrefixMessage(ByVal e As System.Object, ByVal [as] As System.EventArgs)
@@ -208,7 +208,7 @@ Partial Public Class Form4
     Private Sub ShowPrefixConcatenated(ByVal e As System.Object, ByVal [as] As System.EventArgs)
         ' CurrentValue and SecondaryValue are neither set nor read here. The message ends with
         ' whatever is in the third text box.
-        MsgBox(StringLookup.GetString(-351160877) & HeaderText & Title & GetTextBox03.Text, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        MsgBox(StringLookup.GetString(-351160877) & HeaderText & Title & TextBox03.Text, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
     End Sub
 
     Private Sub ShowSuffixMessage(ByVal e As System.Object, ByVal [as] As System.EventArgs)
@@ -251,76 +251,76 @@ Partial Public Class Form4
             CurrentValue = ""
             ' The typed text from the first box goes before _codeText, so the learner's own word
             ' forms the stem of the explanation.
-            MsgBox(StringLookup.GetString(-351159795) & GetTextBox01.Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            MsgBox(StringLookup.GetString(-351159795) & TextBox01.Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
         End If
         If CurrentPage = StringLookup.GetString(-351159730) Then
             CurrentValue = ""
             SecondaryValue = StringLookup.GetString(-351159368)
             ' On the second page, the text from the second box replaces Category and follows
             ' SecondaryValue. The message therefore depends on both boxes.
-            MsgBox(StringLookup.GetString(-351159388) & GetTextBox01.Text & _codeText & SecondaryValue & GetTextBox02.Text & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            MsgBox(StringLookup.GetString(-351159388) & TextBox01.Text & _codeText & SecondaryValue & TextBox02.Text & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
         End If
     End Sub
 
     Private Sub ShowModeNotice(ByVal e As System.Object, ByVal [as] As System.EventArgs)
         If CurrentPage = StringLookup.GetString(-351159805) Then
             CurrentValue = StringLookup.GetString(-351159317)
-            MsgBox(StringLookup.GetString(-351159340) & GetTextBox01.Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            MsgBox(StringLookup.GetString(-351159340) & TextBox01.Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
         End If
         If CurrentPage = StringLookup.GetString(-351159730) Then
             CurrentValue = ""
             SecondaryValue = StringLookup.GetString(-351159529)
-            MsgBox(StringLookup.GetString(-351159547) & GetTextBox01.Text & _codeText & SecondaryValue & GetTextBox02.Text & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            MsgBox(StringLookup.GetString(-351159547) & TextBox01.Text & _codeText & SecondaryValue & TextBox02.Text & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
         End If
     End Sub
 
     Private Sub ShowModeAlert(ByVal e As System.Object, ByVal [as] As System.EventArgs)
         If CurrentPage = StringLookup.GetString(-351159805) Then
             CurrentValue = StringLookup.GetString(-351159474)
-            MsgBox(StringLookup.GetString(-351160137) & GetTextBox01.Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            MsgBox(StringLookup.GetString(-351160137) & TextBox01.Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
         End If
         If CurrentPage = StringLookup.GetString(-351159730) Then
             CurrentValue = StringLookup.GetString(-351160068)
             SecondaryValue = StringLookup.GetString(-351160084)
             ' From this handler on, the second-page branch uses Detail rather than the second text
             ' box, so it no longer depends on what was typed there.
-            MsgBox(StringLookup.GetString(-351160102) & GetTextBox01.Text & _codeText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            MsgBox(StringLookup.GetString(-351160102) & TextBox01.Text & _codeText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
         End If
     End Sub
 
     Private Sub ShowModeWarning(ByVal e As System.Object, ByVal [as] As System.EventArgs)
         If CurrentPage = StringLookup.GetString(-351159805) Then
             CurrentValue = StringLookup.GetString(-351160317)
-            MsgBox(StringLookup.GetString(-351160306) & GetTextBox01.Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            MsgBox(StringLookup.GetString(-351160306) & TextBox01.Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
         End If
         If CurrentPage = StringLookup.GetString(-351159730) Then
             CurrentValue = StringLookup.GetString(-351160068)
             SecondaryValue = StringLookup.GetString(-351159883)
-            MsgBox(StringLookup.GetString(-351159899) & GetTextBox01.Text & _codeText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            MsgBox(StringLookup.GetString(-351159899) & TextBox01.Text & _codeText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
         End If
     End Sub
 
     Private Sub ShowModeInfo(ByVal e As System.Object, ByVal [as] As System.EventArgs)
         If CurrentPage = StringLookup.GetString(-351159805) Then
             CurrentValue = StringLookup.GetString(-351159474)
-            MsgBox(StringLookup.GetString(-351159856) & GetTextBox01.Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            MsgBox(StringLookup.GetString(-351159856) & TextBox01.Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
         End If
         If CurrentPage = StringLookup.GetString(-351159730) Then
             CurrentValue = StringLookup.GetString(-351160068)
             SecondaryValue = StringLookup.GetString(-351160084)
-            MsgBox(StringLookup.GetString(-351160064) & GetTextBox01.Text & _codeText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            MsgBox(StringLookup.GetString(-351160064) & TextBox01.Text & _codeText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
         End If
     End Sub
 
     Private Sub ShowModeStatus(ByVal e As System.Object, ByVal [as] As System.EventArgs)
         If CurrentPage = StringLookup.GetString(-351159805) Then
             CurrentValue = StringLookup.GetString(-351181763)
-            MsgBox(StringLookup.GetString(-351158594) & GetTextBox01.Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            MsgBox(StringLookup.GetString(-351158594) & TextBox01.Text & _codeText & Category & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
         End If
         If CurrentPage = StringLookup.GetString(-351159730) Then
             CurrentValue = StringLookup.GetString(-351160068)
             SecondaryValue = StringLookup.GetString(-351158558)
-            MsgBox(StringLookup.GetString(-351158575) & GetTextBox01.Text & _codeText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+            MsgBox(StringLookup.GetString(-351158575) & TextBox01.Text & _codeText & SecondaryValue & Detail & CurrentValue, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
         End If
     End Sub
 

@@ -74,7 +74,7 @@ Partial Public Class Form4
     ''' Hiding, disabling or moving a Panel or GroupBox also hides, disables or moves every control
     ''' it contains.
     ''' </summary>
-    Friend WithEvents GetPanel022 As System.Windows.Forms.Panel
+    Friend WithEvents Panel022 As System.Windows.Forms.Panel
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents Label19 As System.Windows.Forms.Label
@@ -96,16 +96,16 @@ Partial Public Class Form4
     ''' Unlike the labels, text boxes take typed input. Any code reading their Text has to cope with
     ''' whatever the user entered, including a blank box or text that is not a number.
     ''' </summary>
-    Friend WithEvents GetTextBox05 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox05 As System.Windows.Forms.TextBox
     Friend WithEvents Button89 As System.Windows.Forms.Button
-    Friend WithEvents GetTextBox02 As System.Windows.Forms.TextBox
-    Friend WithEvents GetTextBox04 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox02 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox04 As System.Windows.Forms.TextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label83 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents GetTextBox01 As System.Windows.Forms.TextBox
-    Friend WithEvents GetTextBox03 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox01 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox03 As System.Windows.Forms.TextBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
@@ -116,7 +116,7 @@ Partial Public Class Form4
     Friend WithEvents Label82 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents GetPanel04 As System.Windows.Forms.Panel
+    Friend WithEvents Panel04 As System.Windows.Forms.Panel
     Friend WithEvents Button65 As System.Windows.Forms.Button
     Friend WithEvents Button57 As System.Windows.Forms.Button
     Friend WithEvents Label60 As System.Windows.Forms.Label
@@ -132,7 +132,7 @@ Partial Public Class Form4
     Friend WithEvents Label58 As System.Windows.Forms.Label
     Friend WithEvents Label57 As System.Windows.Forms.Label
     Friend WithEvents Button61 As System.Windows.Forms.Button
-    Friend WithEvents GetPanel01 As System.Windows.Forms.Panel
+    Friend WithEvents Panel01 As System.Windows.Forms.Panel
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Button91 As System.Windows.Forms.Button
     ''' <summary>
@@ -184,7 +184,7 @@ Partial Public Class Form4
     Friend WithEvents LinkLabel01 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel02 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel03 As System.Windows.Forms.LinkLabel
-    Friend WithEvents GetPanel03 As System.Windows.Forms.Panel
+    Friend WithEvents Panel03 As System.Windows.Forms.Panel
     Friend WithEvents Button228 As System.Windows.Forms.Button
     Friend WithEvents Button230 As System.Windows.Forms.Button
     Friend WithEvents Button231 As System.Windows.Forms.Button
@@ -262,8 +262,8 @@ Partial Public Class Form4
     Friend WithEvents Button128 As System.Windows.Forms.Button
     Friend WithEvents Button126 As System.Windows.Forms.Button
     Friend WithEvents Label259 As System.Windows.Forms.Label
-    Friend WithEvents GetLinkLabel012 As System.Windows.Forms.LinkLabel
-    Friend WithEvents GetLinkLabel02 As System.Windows.Forms.LinkLabel
+    Friend WithEvents FirstPageLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents AltPageLink As System.Windows.Forms.LinkLabel
 
     ''' <summary>
     ''' These fields are instance members, not Shared. Each Form4 that is created starts with its

@@ -201,7 +201,7 @@ Partial Class Form6
         Me.button156 = New System.Windows.Forms.Button
         Me.button157 = New System.Windows.Forms.Button
         Me.button158 = New System.Windows.Forms.Button
-        Me.GetPanel02 = New System.Windows.Forms.Panel
+        Me.Panel012 = New System.Windows.Forms.Panel
         Me.button159 = New System.Windows.Forms.Button
         Me.button160 = New System.Windows.Forms.Button
         Me.button161 = New System.Windows.Forms.Button
@@ -229,8 +229,8 @@ Partial Class Form6
         Me.button183 = New System.Windows.Forms.Button
         Me.Button184 = New System.Windows.Forms.Button
         Me.button185 = New System.Windows.Forms.Button
-        Me.ComboBox5 = New System.Windows.Forms.LinkLabel
-        Me.ComboBox6 = New System.Windows.Forms.LinkLabel
+        Me.PageTwoLink = New System.Windows.Forms.LinkLabel
+        Me.PageOneLink = New System.Windows.Forms.LinkLabel
         Me.ContentPanel = New System.Windows.Forms.Panel
         Me.Button186 = New System.Windows.Forms.Button
         Me.button187 = New System.Windows.Forms.Button
@@ -239,7 +239,7 @@ Partial Class Form6
         Me.Panel01.SuspendLayout()
         Me.Panel02.SuspendLayout()
         Me.Panel03.SuspendLayout()
-        Me.GetPanel02.SuspendLayout()
+        Me.Panel012.SuspendLayout()
         Me.ContentPanel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -1593,41 +1593,41 @@ Partial Class Form6
         Me.button158.Text = StringLookup.GetString(-351160425)
         Me.button158.UseVisualStyleBackColor = True
         '
-        'GetPanel02
+        'Panel012
         '
-        Me.GetPanel02.Controls.Add(Me.button159)
-        Me.GetPanel02.Controls.Add(Me.button160)
-        Me.GetPanel02.Controls.Add(Me.button161)
-        Me.GetPanel02.Controls.Add(Me.button162)
-        Me.GetPanel02.Controls.Add(Me.button163)
-        Me.GetPanel02.Controls.Add(Me.button164)
-        Me.GetPanel02.Controls.Add(Me.button165)
-        Me.GetPanel02.Controls.Add(Me.button166)
-        Me.GetPanel02.Controls.Add(Me.button167)
-        Me.GetPanel02.Controls.Add(Me.button168)
-        Me.GetPanel02.Controls.Add(Me.button169)
-        Me.GetPanel02.Controls.Add(Me.button170)
-        Me.GetPanel02.Controls.Add(Me.button171)
-        Me.GetPanel02.Controls.Add(Me.button172)
-        Me.GetPanel02.Controls.Add(Me.button173)
-        Me.GetPanel02.Controls.Add(Me.button174)
-        Me.GetPanel02.Controls.Add(Me.button175)
-        Me.GetPanel02.Controls.Add(Me.button176)
-        Me.GetPanel02.Controls.Add(Me.button177)
-        Me.GetPanel02.Controls.Add(Me.button178)
-        Me.GetPanel02.Controls.Add(Me.button179)
-        Me.GetPanel02.Controls.Add(Me.button180)
-        Me.GetPanel02.Controls.Add(Me.button181)
-        Me.GetPanel02.Controls.Add(Me.button182)
-        Me.GetPanel02.Controls.Add(Me.button183)
-        Me.GetPanel02.Controls.Add(Me.Button184)
-        Me.GetPanel02.Controls.Add(Me.button185)
-        Me.GetPanel02.Controls.Add(Me.ComboBox5)
-        Me.GetPanel02.Controls.Add(Me.ComboBox6)
-        Me.GetPanel02.Location = New System.Drawing.Point(140, 137)
-        Me.GetPanel02.Name = "GetPanel02"
-        Me.GetPanel02.Size = New System.Drawing.Size(759, 170)
-        Me.GetPanel02.TabIndex = 18
+        Me.Panel012.Controls.Add(Me.button159)
+        Me.Panel012.Controls.Add(Me.button160)
+        Me.Panel012.Controls.Add(Me.button161)
+        Me.Panel012.Controls.Add(Me.button162)
+        Me.Panel012.Controls.Add(Me.button163)
+        Me.Panel012.Controls.Add(Me.button164)
+        Me.Panel012.Controls.Add(Me.button165)
+        Me.Panel012.Controls.Add(Me.button166)
+        Me.Panel012.Controls.Add(Me.button167)
+        Me.Panel012.Controls.Add(Me.button168)
+        Me.Panel012.Controls.Add(Me.button169)
+        Me.Panel012.Controls.Add(Me.button170)
+        Me.Panel012.Controls.Add(Me.button171)
+        Me.Panel012.Controls.Add(Me.button172)
+        Me.Panel012.Controls.Add(Me.button173)
+        Me.Panel012.Controls.Add(Me.button174)
+        Me.Panel012.Controls.Add(Me.button175)
+        Me.Panel012.Controls.Add(Me.button176)
+        Me.Panel012.Controls.Add(Me.button177)
+        Me.Panel012.Controls.Add(Me.button178)
+        Me.Panel012.Controls.Add(Me.button179)
+        Me.Panel012.Controls.Add(Me.button180)
+        Me.Panel012.Controls.Add(Me.button181)
+        Me.Panel012.Controls.Add(Me.button182)
+        Me.Panel012.Controls.Add(Me.button183)
+        Me.Panel012.Controls.Add(Me.Button184)
+        Me.Panel012.Controls.Add(Me.button185)
+        Me.Panel012.Controls.Add(Me.PageTwoLink)
+        Me.Panel012.Controls.Add(Me.PageOneLink)
+        Me.Panel012.Location = New System.Drawing.Point(140, 137)
+        Me.Panel012.Name = "Panel012"
+        Me.Panel012.Size = New System.Drawing.Size(759, 170)
+        Me.Panel012.TabIndex = 18
         '
         'button159
         '
@@ -1872,25 +1872,25 @@ Partial Class Form6
         Me.button185.Text = "Οἴς"
         Me.button185.UseVisualStyleBackColor = True
         '
-        'ComboBox5
+        'PageTwoLink
         '
-        Me.ComboBox5.AutoSize = True
-        Me.ComboBox5.Location = New System.Drawing.Point(3, 151)
-        Me.ComboBox5.Name = "ComboBox5"
-        Me.ComboBox5.Size = New System.Drawing.Size(63, 13)
-        Me.ComboBox5.TabIndex = 27
-        Me.ComboBox5.TabStop = True
-        Me.ComboBox5.Text = "ComboBox5"
+        Me.PageTwoLink.AutoSize = True
+        Me.PageTwoLink.Location = New System.Drawing.Point(3, 151)
+        Me.PageTwoLink.Name = "PageTwoLink"
+        Me.PageTwoLink.Size = New System.Drawing.Size(63, 13)
+        Me.PageTwoLink.TabIndex = 27
+        Me.PageTwoLink.TabStop = True
+        Me.PageTwoLink.Text = "PageTwoLink"
         '
-        'ComboBox6
+        'PageOneLink
         '
-        Me.ComboBox6.AutoSize = True
-        Me.ComboBox6.Location = New System.Drawing.Point(129, 151)
-        Me.ComboBox6.Name = "ComboBox6"
-        Me.ComboBox6.Size = New System.Drawing.Size(63, 13)
-        Me.ComboBox6.TabIndex = 28
-        Me.ComboBox6.TabStop = True
-        Me.ComboBox6.Text = "ComboBox6"
+        Me.PageOneLink.AutoSize = True
+        Me.PageOneLink.Location = New System.Drawing.Point(129, 151)
+        Me.PageOneLink.Name = "PageOneLink"
+        Me.PageOneLink.Size = New System.Drawing.Size(63, 13)
+        Me.PageOneLink.TabIndex = 28
+        Me.PageOneLink.TabStop = True
+        Me.PageOneLink.Text = "PageOneLink"
         '
         'ContentPanel
         '
@@ -1962,7 +1962,7 @@ Partial Class Form6
         Me.Controls.Add(Me.Panel01)
         Me.Controls.Add(Me.Panel02)
         Me.Controls.Add(Me.Panel03)
-        Me.Controls.Add(Me.GetPanel02)
+        Me.Controls.Add(Me.Panel012)
         Me.Controls.Add(Me.ContentPanel)
         Me.KeyPreview = True
         Me.Name = "Form6"
@@ -1973,8 +1973,8 @@ Partial Class Form6
         Me.Panel02.PerformLayout()
         Me.Panel03.ResumeLayout(False)
         Me.Panel03.PerformLayout()
-        Me.GetPanel02.ResumeLayout(False)
-        Me.GetPanel02.PerformLayout()
+        Me.Panel012.ResumeLayout(False)
+        Me.Panel012.PerformLayout()
         Me.ContentPanel.ResumeLayout(False)
         Me.ContentPanel.PerformLayout()
         Me.ResumeLayout(False)
@@ -2142,7 +2142,7 @@ Partial Class Form6
         AddHandler Me.button187.Click, AddressOf Me.ShowDetailMessage
         AddHandler Me.Button188.Click, AddressOf Me.ShowBriefMessage
         AddHandler Me.button189.Click, AddressOf Me.ShowInfoMessage
-        AddHandler Me.ComboBox5.LinkClicked, AddressOf Me.ShowPageTwo
-        AddHandler Me.ComboBox6.LinkClicked, AddressOf Me.ShowPageOne
+        AddHandler Me.PageTwoLink.LinkClicked, AddressOf Me.ShowPageTwo
+        AddHandler Me.PageOneLink.LinkClicked, AddressOf Me.ShowPageOne
     End Sub
 End Class

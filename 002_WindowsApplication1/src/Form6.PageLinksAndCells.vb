@@ -26,7 +26,7 @@ Partial Public Class Form6
         Panel01.Hide()
         Panel02.Hide()
         Panel03.Hide()
-        GetPanel02.Hide()
+        Panel012.Hide()
         LinkLabel012.Hide()
         LinkLabel03.Show()
         LinkLabel02.Show()
@@ -56,17 +56,17 @@ Partial Public Class Form6
     End Sub
 
     Private Sub ShowPageTwo(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        ' The active sample verb decides which combo box is visible, and only one of the two is
+        ' The active sample verb decides which page link is visible, and only one of the two is
         ' shown at a time.
         Me.ActivePage = StringLookup.ac(-351159805)
-        ComboBox5.Hide()
-        ComboBox6.Show()
+        PageTwoLink.Hide()
+        PageOneLink.Show()
     End Sub
 
     Private Sub ShowPageOne(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Me.ActivePage = StringLookup.ac(-351159730)
-        ComboBox6.Hide()
-        ComboBox5.Show()
+        PageOneLink.Hide()
+        PageTwoLink.Show()
     End Sub
 
 End Class

@@ -263,7 +263,7 @@ Partial Public Class Form6
         Panel01.Hide()
         Panel02.Hide()
         Panel03.Hide()
-        GetPanel02.Hide()
+        Panel012.Hide()
         ContentPanel.Hide()
         LinkLabel03.Hide()
         LinkLabel02.Hide()

@@ -140,7 +140,7 @@ Partial Public Class Form6
         Panel01.Show()
         Panel02.Show()
         Panel03.Hide()
-        GetPanel02.Hide()
+        Panel012.Hide()
         ContentPanel.Hide()
         LinkLabel012.Show()
         ' LinkLabel03 and LinkLabel02 are toggled opposite each other, so each view shows one and
@@ -155,7 +155,7 @@ Partial Public Class Form6
     ''' </summary>
     Private Sub ShowAlternatePanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Panel03.Show()
-        GetPanel02.Show()
+        Panel012.Show()
         Panel01.Hide()
         Panel02.Hide()
         ContentPanel.Hide()

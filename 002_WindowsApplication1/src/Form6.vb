@@ -90,7 +90,7 @@ Partial Public Class Form6
     ''' </summary>
     Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel2 As System.Windows.Forms.LinkLabel
-    Friend WithEvents GetPanel02 As System.Windows.Forms.Panel
+    Friend WithEvents Panel012 As System.Windows.Forms.Panel
     Friend WithEvents Button113 As System.Windows.Forms.Button
     Friend WithEvents Button115 As System.Windows.Forms.Button
     Friend WithEvents Button117 As System.Windows.Forms.Button
@@ -192,8 +192,8 @@ Partial Public Class Form6
     Friend WithEvents Label239 As System.Windows.Forms.Label
     Friend WithEvents Label240 As System.Windows.Forms.Label
     Friend WithEvents Button219 As System.Windows.Forms.Button
-    Friend WithEvents ComboBox6 As System.Windows.Forms.LinkLabel
-    Friend WithEvents ComboBox5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents PageOneLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents PageTwoLink As System.Windows.Forms.LinkLabel
     Friend WithEvents LinkLabel3 As System.Windows.Forms.LinkLabel
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
     Friend WithEvents Button228 As System.Windows.Forms.Button

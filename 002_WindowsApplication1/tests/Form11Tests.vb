@@ -78,7 +78,7 @@ Public Class Form11Tests
         Assert.Equal("ContentPanel02", panels())
         ClickLink(tenses.LinkLabel4)
         Assert.Equal("ContentPanel01", panels())
-        ClickLink(tenses.GetLinkLabel01)
+        ClickLink(tenses.LinkLabel01)
         Assert.Equal("Panel1", panels())
     End Sub
 

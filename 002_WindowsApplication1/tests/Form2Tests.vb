@@ -21,7 +21,7 @@ Public Class Form2Tests
         Dim f = OpenForm2()
         Assert.True(f.Visible)
         Assert.False(Program.Forms.Form5.Visible)
-        For Each c As Control In New Control() {f.GetPanel3, f.GetPanel2, f.ContentPanel, f.LinkLabel01, f.LinkLabel02, f.LinkLabel03}
+        For Each c As Control In New Control() {f.Panel3, f.Panel2, f.ContentPanel, f.LinkLabel01, f.LinkLabel02, f.LinkLabel03}
             Assert.False(c.Visible, c.Name)
         Next
     End Sub
@@ -32,7 +32,7 @@ Public Class Form2Tests
         Fill(f, "amo", "amare", "amavisse", "amatus", "amabam")
         Dim shown = Messages(Sub() ClickLink(f.LinkLabel1))
         Assert.Equal({Id(-351164816)}, shown)
-        For Each c As Control In New Control() {f.GetPanel3, f.GetPanel2, f.LinkLabel01, f.LinkLabel02, f.LinkLabel03}
+        For Each c As Control In New Control() {f.Panel3, f.Panel2, f.LinkLabel01, f.LinkLabel02, f.LinkLabel03}
             Assert.True(c.Visible, c.Name)
         Next
         Assert.False(f.ContentPanel.Visible)
@@ -42,7 +42,7 @@ Public Class Form2Tests
     Public Sub F5NamesEachEmptyBoxAndKeepsPanelsHidden()
         Dim f = OpenForm2()
         Assert.Equal({Id(-351150716), Id(-351150639), Id(-351150786), Id(-351150837), Id(-351150760)}, Messages(Sub() Press(f, Keys.F5)))
-        Assert.False(f.GetPanel3.Visible)
+        Assert.False(f.Panel3.Visible)
     End Sub
 
     ' Each cell's message is its prefix (the button's text), the stems the validate step cut and
@@ -69,7 +69,7 @@ Public Class Form2Tests
         Assert.Equal("puto" & "amo" & folder & "amab" & "o" & "itur", said(f.Button62))
         Assert.Equal("puto" & "amo" & code & "amab" & "um", said(f.Button63))
         Assert.Equal("puto" & "amo" & folder & "amavi" & "um", said(f.Button64))
-        Dim cells = f.GetPanel3.Controls.OfType(Of Button)().Concat(f.GetPanel2.Controls.OfType(Of Button)()).Concat(f.ContentPanel.Controls.OfType(Of Button)()).ToList()
+        Dim cells = f.Panel3.Controls.OfType(Of Button)().Concat(f.Panel2.Controls.OfType(Of Button)()).Concat(f.ContentPanel.Controls.OfType(Of Button)()).ToList()
         Assert.Equal(64, cells.Count)
         For Each b In cells
             b.Parent.Show()
@@ -84,18 +84,18 @@ Public Class Form2Tests
         Messages(Sub() Press(f, Keys.F5))
         ClickLink(f.LinkLabel01)
         Assert.True(f.ContentPanel.Visible)
-        Assert.False(f.GetPanel3.Visible)
-        Assert.False(f.GetPanel2.Visible)
+        Assert.False(f.Panel3.Visible)
+        Assert.False(f.Panel2.Visible)
         Assert.False(f.LinkLabel01.Visible)
         Assert.True(f.LinkLabel02.Visible)
         Assert.True(f.LinkLabel03.Visible)
-        Assert.True(f.GetLinkLabel6.Visible)
+        Assert.True(f.LinkLabel6.Visible)
         Assert.False(f.StatusLink.Visible)
-        ClickLink(f.GetLinkLabel6)
-        Assert.False(f.GetLinkLabel6.Visible)
+        ClickLink(f.LinkLabel6)
+        Assert.False(f.LinkLabel6.Visible)
         Assert.True(f.StatusLink.Visible)
         ClickLink(f.StatusLink)
-        Assert.True(f.GetLinkLabel6.Visible)
+        Assert.True(f.LinkLabel6.Visible)
         Assert.False(f.StatusLink.Visible)
     End Sub
 
@@ -107,12 +107,12 @@ Public Class Form2Tests
         Messages(Sub() Press(f, Keys.F5))
         ClickLink(f.LinkLabel01)
         ClickLink(f.LinkLabel03)
-        Assert.True(f.GetPanel3.Visible AndAlso f.GetPanel2.Visible AndAlso f.LinkLabel01.Visible AndAlso f.LinkLabel02.Visible)
-        Assert.False(f.ContentPanel.Visible OrElse f.GetMainPanel.Visible OrElse f.LinkLabel03.Visible)
+        Assert.True(f.Panel3.Visible AndAlso f.Panel2.Visible AndAlso f.LinkLabel01.Visible AndAlso f.LinkLabel02.Visible)
+        Assert.False(f.ContentPanel.Visible OrElse f.MainPanel.Visible OrElse f.LinkLabel03.Visible)
         Assert.Equal(Id(-351156425) & "amo" & Id(-351150657) & "amare", Messages(Sub() f.Button1.PerformClick()).Single())
         ClickLink(f.LinkLabel02)
-        Assert.True(f.GetMainPanel.Visible AndAlso f.GetPanel02.Visible AndAlso f.LinkLabel03.Visible)
-        Assert.False(f.GetPanel3.Visible OrElse f.GetPanel2.Visible OrElse f.ContentPanel.Visible OrElse f.LinkLabel02.Visible)
+        Assert.True(f.MainPanel.Visible AndAlso f.Panel02.Visible AndAlso f.LinkLabel03.Visible)
+        Assert.False(f.Panel3.Visible OrElse f.Panel2.Visible OrElse f.ContentPanel.Visible OrElse f.LinkLabel02.Visible)
     End Sub
 
     <Fact>

@@ -9,11 +9,11 @@ Public Class Form3Tests
 
     ' The five entries in the order the validate step checks them.
     Private Shared Sub Fill(ByVal f As Form3, ByVal box04 As String, ByVal box02 As String, ByVal box05 As String, ByVal box03 As String, ByVal box01 As String)
-        f.GetTextBox04.Text = box04
-        f.GetTextBox02.Text = box02
-        f.GetTextBox05.Text = box05
-        f.GetTextBox03.Text = box03
-        f.GetTextBox01.Text = box01
+        f.TextBox04.Text = box04
+        f.TextBox02.Text = box02
+        f.TextBox05.Text = box05
+        f.TextBox03.Text = box03
+        f.TextBox01.Text = box01
     End Sub
 
     Private Shared Function OpenFilledAndValidated() As Form3
@@ -32,8 +32,8 @@ Public Class Form3Tests
     End Function
 
     Private Shared Sub AssertFirstViewShown(ByVal f As Form3)
-        Assert.True(f.GetPanel01.Visible And f.GetPanel02.Visible)
-        Assert.False(f.GetPanel12.Visible Or f.GetPanel2.Visible Or f.GetPanel1.Visible)
+        Assert.True(f.Panel01.Visible And f.Panel02.Visible)
+        Assert.False(f.Panel12.Visible Or f.Panel2.Visible Or f.Panel1.Visible)
     End Sub
 
     <Fact>
@@ -41,7 +41,7 @@ Public Class Form3Tests
         Dim f = OpenForm3()
         Assert.True(f.Visible)
         Assert.False(IsOpen(Program.Forms.Form5))
-        For Each c As Control In New Control() {f.GetPanel01, f.GetPanel02, f.GetPanel12, f.GetPanel2, f.GetPanel1, f.GetLinkLabel1, f.GetLinkLabel2, f.GetLinkLabel3}
+        For Each c As Control In New Control() {f.Panel01, f.Panel02, f.Panel12, f.Panel2, f.Panel1, f.LinkLabel1, f.LinkLabel2, f.LinkLabel3}
             Assert.False(c.Visible, c.Name)
         Next
     End Sub
@@ -52,7 +52,7 @@ Public Class Form3Tests
         Fill(f, "amo", "amare", "amavi", "amatum", "ama")
         Assert.Equal({Id(-351164816)}, Click(f.Button1))
         AssertFirstViewShown(f)
-        Assert.True(f.GetLinkLabel1.Visible And f.GetLinkLabel2.Visible And f.GetLinkLabel3.Visible)
+        Assert.True(f.LinkLabel1.Visible And f.LinkLabel2.Visible And f.LinkLabel3.Visible)
     End Sub
 
     <Theory>
@@ -67,7 +67,7 @@ Public Class Form3Tests
         entries(empty) = ""
         Fill(f, entries(0), entries(1), entries(2), entries(3), entries(4))
         Assert.Equal({Id(message)}, Click(f.Button1))
-        Assert.False(f.GetPanel01.Visible Or f.GetLinkLabel1.Visible)
+        Assert.False(f.Panel01.Visible Or f.LinkLabel1.Visible)
     End Sub
 
     ' Special first parts, alone or paired with a second part, are hidden ids: the stand-in's token
@@ -99,14 +99,14 @@ Public Class Form3Tests
         Assert.Equal({Id(-351152979) & "ama" & detail & "amat" & Id(-351152988) & Id(-351152967)}, Click(f.Button7))
         Assert.Equal({Id(-351163808) & "ama" & piece & "amav" & Id(-351163787)}, Click(f.Button37))
         Assert.Equal({Id(-351153436) & "ama" & detail & "amo" & Id(-351153412)}, Click(f.Button57))
-        ClickLink(f.GetLinkLabel2)
+        ClickLink(f.LinkLabel2)
         Assert.Equal({Id(-351162761) & "ama" & piece & "am" & Id(-351181047)}, Click(f.Button118))
         Assert.Equal({Id(-351156845) & "ama" & piece & "am" & Id(-351181219)}, Click(f.Button148))
         Assert.Equal({Id(-351163434) & "ama" & piece & "amav" & Id(-351155114)}, Click(f.Button72))
-        ClickLink(f.GetLinkLabel1)
+        ClickLink(f.LinkLabel1)
         Assert.Equal({"Conjugation: ama" & piece & "amat" & "ending"}, Click(f.button189))
         ' Box 2 shorter than its cut, box 3 of one letter: no stem is left, none kept from before.
-        f.GetTextBox02.Text = "ab" : f.GetTextBox03.Text = "a"
+        f.TextBox02.Text = "ab" : f.TextBox03.Text = "a"
         Click(f.Button1)
         Assert.Equal({Id(-351165339) & "ama" & piece & Id(-351165317)}, Click(f.Button31))
         Assert.Equal({Id(-351152979) & "ama" & detail & Id(-351152988) & Id(-351152967)}, Click(f.Button7))
@@ -116,14 +116,14 @@ Public Class Form3Tests
     Public Sub ModeCellsFollowTheModeLinks()
         Dim f = OpenFilledAndValidated()
         Dim price = Id(-351150704)
-        ClickLink(f.GetLinkLabel1)
+        ClickLink(f.LinkLabel1)
         Assert.Empty(Click(f.button176))
-        ClickLink(f.GetSecondLinkLabel)
-        Assert.False(f.GetSecondLinkLabel.Visible)
+        ClickLink(f.ModeALink)
+        Assert.False(f.ModeALink.Visible)
         Assert.Equal({Id(-351159795) & "ama" & price & "am" & Id(-351151015)}, Click(f.button176))
         Assert.Equal({"Conjugation: ama" & price & "am" & "root"}, Click(f.button181))
-        ClickLink(f.GetStatusLinkLabel64)
-        Assert.True(f.GetSecondLinkLabel.Visible And Not f.GetStatusLinkLabel64.Visible)
+        ClickLink(f.ModeBLink)
+        Assert.True(f.ModeALink.Visible And Not f.ModeBLink.Visible)
         Assert.Equal({Id(-351159388) & "ama" & price & Id(-351159368) & "amare"}, Click(f.button176))
         Assert.Equal({"Conjugation: ama" & price & "person" & "amat" & "tense"}, Click(f.button181))
     End Sub
@@ -136,22 +136,22 @@ Public Class Form3Tests
         Dim f = OpenForm3()
         Fill(f, "amo", second, "amavi", "amatum", "ama")
         Click(f.Button1)
-        ClickLink(f.GetLinkLabel2)
+        ClickLink(f.LinkLabel2)
         Assert.Equal({Id(-351156360) & "ama" & Id(-351150657) & stem & Id(ending)}, Click(f.Button143))
     End Sub
 
     <Fact>
     Public Sub ViewLinksSwitchTheResultPanels()
         Dim f = OpenFilledAndValidated()
-        ClickLink(f.GetLinkLabel1)
-        Assert.True(f.GetPanel1.Visible)
-        Assert.False(f.GetPanel01.Visible Or f.GetPanel02.Visible Or f.GetPanel12.Visible Or f.GetPanel2.Visible Or f.GetLinkLabel1.Visible)
-        ClickLink(f.GetLinkLabel2)
-        Assert.True(f.GetPanel12.Visible And f.GetPanel2.Visible And f.GetLinkLabel1.Visible And f.GetLinkLabel3.Visible)
-        Assert.False(f.GetPanel01.Visible Or f.GetPanel02.Visible Or f.GetPanel1.Visible Or f.GetLinkLabel2.Visible)
-        ClickLink(f.GetLinkLabel3)
+        ClickLink(f.LinkLabel1)
+        Assert.True(f.Panel1.Visible)
+        Assert.False(f.Panel01.Visible Or f.Panel02.Visible Or f.Panel12.Visible Or f.Panel2.Visible Or f.LinkLabel1.Visible)
+        ClickLink(f.LinkLabel2)
+        Assert.True(f.Panel12.Visible And f.Panel2.Visible And f.LinkLabel1.Visible And f.LinkLabel3.Visible)
+        Assert.False(f.Panel01.Visible Or f.Panel02.Visible Or f.Panel1.Visible Or f.LinkLabel2.Visible)
+        ClickLink(f.LinkLabel3)
         AssertFirstViewShown(f)
-        Assert.False(f.GetLinkLabel3.Visible)
+        Assert.False(f.LinkLabel3.Visible)
     End Sub
 
     <Fact>
@@ -189,7 +189,7 @@ Public Class Form3Tests
     Public Sub F8ToF12FocusTheEntries()
         Dim f = OpenForm3()
         Dim fkeys = New Keys() {Keys.F8, Keys.F9, Keys.F10, Keys.F11, Keys.F12}
-        Dim boxes = New TextBox() {f.GetTextBox01, f.GetTextBox04, f.GetTextBox02, f.GetTextBox05, f.GetTextBox03}
+        Dim boxes = New TextBox() {f.TextBox01, f.TextBox04, f.TextBox02, f.TextBox05, f.TextBox03}
         For i = 0 To 4
             Press(f, fkeys(i))
             Assert.Same(boxes(i), f.ActiveControl)

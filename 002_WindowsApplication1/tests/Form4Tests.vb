@@ -9,11 +9,11 @@ Public Class Form4Tests
 
     ' Boxes in the order the validate step checks them: 04, 02, 05, 03, 01.
     Private Shared Sub Fill(ByVal f As Form4, ByVal b4 As String, ByVal b2 As String, ByVal b5 As String, ByVal b3 As String, ByVal b1 As String)
-        f.GetTextBox04.Text = b4
-        f.GetTextBox02.Text = b2
-        f.GetTextBox05.Text = b5
-        f.GetTextBox03.Text = b3
-        f.GetTextBox01.Text = b1
+        f.TextBox04.Text = b4
+        f.TextBox02.Text = b2
+        f.TextBox05.Text = b5
+        f.TextBox03.Text = b3
+        f.TextBox01.Text = b1
     End Sub
 
     Private Shared Function Validate(ByVal f As Form4) As List(Of String)
@@ -38,7 +38,7 @@ Public Class Form4Tests
 
     Private Shared Function Shown(ByVal f As Form4) As String
         Dim names As New List(Of String)
-        For Each c As Control In New Control() {f.GetPanel01, f.GetPanel022, f.GetPanel04, f.GetPanel012, f.GetPanel03, f.LinkLabel01, f.LinkLabel02, f.LinkLabel03}
+        For Each c As Control In New Control() {f.Panel01, f.Panel022, f.Panel04, f.Panel012, f.Panel03, f.LinkLabel01, f.LinkLabel02, f.LinkLabel03}
             If c.Visible Then names.Add(c.Name)
         Next
         Return String.Join(" ", names)
@@ -72,7 +72,7 @@ Public Class Form4Tests
         Dim f = OpenForm4()
         Fill(f, "amo", "amare", "amavi", "amatum", "ama")
         Assert.Equal({Id(-351164816)}, Validate(f))
-        Assert.Equal("GetPanel01 GetPanel022 LinkLabel01 LinkLabel02 LinkLabel03", Shown(f))
+        Assert.Equal("Panel01 Panel022 LinkLabel01 LinkLabel02 LinkLabel03", Shown(f))
         Assert.False(f.IsDisposed)
     End Sub
 
@@ -80,11 +80,11 @@ Public Class Form4Tests
     Public Sub ViewLinksSwitchPanels()
         Dim f = Filled()
         ClickLink(f.LinkLabel02)
-        Assert.Equal("GetPanel04 GetPanel012 LinkLabel01 LinkLabel03", Shown(f))
+        Assert.Equal("Panel04 Panel012 LinkLabel01 LinkLabel03", Shown(f))
         ClickLink(f.LinkLabel01)
-        Assert.Equal("GetPanel03 LinkLabel02 LinkLabel03", Shown(f))
+        Assert.Equal("Panel03 LinkLabel02 LinkLabel03", Shown(f))
         ClickLink(f.LinkLabel03)
-        Assert.Equal("GetPanel01 GetPanel022 LinkLabel01 LinkLabel02", Shown(f))
+        Assert.Equal("Panel01 Panel022 LinkLabel01 LinkLabel02", Shown(f))
     End Sub
 
     <Fact>
@@ -93,12 +93,12 @@ Public Class Form4Tests
         ClickLink(f.LinkLabel01)
         ' No page chosen yet: ShowModeMessage shows nothing.
         Assert.Empty(ClickCell(f, -351159795))
-        ClickLink(f.GetLinkLabel02)
-        Assert.False(f.GetLinkLabel02.Visible)
+        ClickLink(f.AltPageLink)
+        Assert.False(f.AltPageLink.Visible)
         Assert.Equal({Id(-351159795) & "ama" & Id(-351150704) & "ama"}, ClickCell(f, -351159795))
-        ClickLink(f.GetLinkLabel012)
-        Assert.True(f.GetLinkLabel02.Visible)
-        Assert.False(f.GetLinkLabel012.Visible)
+        ClickLink(f.FirstPageLink)
+        Assert.True(f.AltPageLink.Visible)
+        Assert.False(f.FirstPageLink.Visible)
         Assert.Equal({Id(-351159388) & "ama" & Id(-351150704) & Id(-351159368) & "amare"}, ClickCell(f, -351159795))
     End Sub
 
@@ -109,7 +109,7 @@ Public Class Form4Tests
         Assert.Equal({Id(-351156661)}, Messages(Sub() Press(f, Keys.F6)))
         Assert.Equal({Id(-351156239)}, Messages(Sub() Press(f, Keys.F7)))
         f.Activate()
-        Dim order = {f.GetTextBox01, f.GetTextBox04, f.GetTextBox02, f.GetTextBox05, f.GetTextBox03}
+        Dim order = {f.TextBox01, f.TextBox04, f.TextBox02, f.TextBox05, f.TextBox03}
         Dim fkeys = {Keys.F8, Keys.F9, Keys.F10, Keys.F11, Keys.F12}
         For i = 0 To 4
             Press(f, fkeys(i))
@@ -156,7 +156,7 @@ Public Class Form4Tests
         ' Detail: box 03 less 2 (ShowFirstSummary).
         Assert.Equal({Id(-351151616) & "mone" & Id(-351150667) & "monit" & Id(-351152988) & Id(-351151596)}, ClickCell(f, -351151616))
         ' HeaderText follows box 01 as it is typed, without validating again (ShowPrefixConcatenated).
-        f.GetTextBox01.Text = "mon"
+        f.TextBox01.Text = "mon"
         Assert.Equal({Id(-351160877) & "mon" & Id(-351150667) & "monitum"}, ClickCell(f, -351160877))
     End Sub
 
@@ -165,7 +165,7 @@ Public Class Form4Tests
         Dim f = OpenForm4()
         Fill(f, "x", "a", "b", "c", "y")
         Assert.Equal({Id(-351164816)}, Validate(f))
-        Assert.True(f.GetPanel01.Visible)
+        Assert.True(f.Panel01.Visible)
         Assert.Equal({Id(-351156360) & "y" & Id(-351150657) & Id(-351156368)}, ClickCell(f, -351156360))
     End Sub
 

@@ -46,7 +46,7 @@ Public Class Form6Tests
         Assert.Single(shown)
         Assert.StartsWith("Verb editing is done inside the parentheses", shown(0))
         Assert.True(f.Panel01.Visible And f.Panel02.Visible And f.LinkLabel03.Visible And f.LinkLabel02.Visible And f.LinkLabel012.Visible)
-        Assert.False(f.Panel03.Visible Or f.GetPanel02.Visible Or f.ContentPanel.Visible)
+        Assert.False(f.Panel03.Visible Or f.Panel012.Visible Or f.ContentPanel.Visible)
     End Sub
 
     <Theory>
@@ -70,7 +70,7 @@ Public Class Form6Tests
         Dim cells As New List(Of Control)
         Dim clickAll = Sub(panel As Panel)
                            For Each c As Control In panel.Controls
-                               If c Is f.ComboBox5 Or c Is f.ComboBox6 Then Continue For
+                               If c Is f.PageTwoLink Or c Is f.PageOneLink Then Continue For
                                Dim shown = Messages(Sub()
                                                         If TypeOf c Is LinkLabel Then ClickLink(CType(c, LinkLabel)) Else CType(c, Button).PerformClick()
                                                     End Sub)
@@ -81,9 +81,9 @@ Public Class Form6Tests
         clickAll(f.Panel01)
         clickAll(f.Panel02)
         ClickLink(f.LinkLabel02)
-        ClickLink(f.ComboBox5)
+        ClickLink(f.PageTwoLink)
         clickAll(f.Panel03)
-        clickAll(f.GetPanel02)
+        clickAll(f.Panel012)
         ClickLink(f.LinkLabel012)
         clickAll(f.ContentPanel)
         Assert.Equal(151, cells.Count)
@@ -93,14 +93,14 @@ Public Class Form6Tests
     Public Sub ViewLinksSwitchThePanels()
         Dim f = Validated()
         ClickLink(f.LinkLabel02)
-        Assert.True(f.Panel03.Visible And f.GetPanel02.Visible And f.LinkLabel03.Visible And f.LinkLabel012.Visible)
+        Assert.True(f.Panel03.Visible And f.Panel012.Visible And f.LinkLabel03.Visible And f.LinkLabel012.Visible)
         Assert.False(f.Panel01.Visible Or f.Panel02.Visible Or f.ContentPanel.Visible Or f.LinkLabel02.Visible)
         ClickLink(f.LinkLabel012)
         Assert.True(f.ContentPanel.Visible And f.LinkLabel03.Visible And f.LinkLabel02.Visible)
-        Assert.False(f.Panel01.Visible Or f.Panel02.Visible Or f.Panel03.Visible Or f.GetPanel02.Visible Or f.LinkLabel012.Visible)
+        Assert.False(f.Panel01.Visible Or f.Panel02.Visible Or f.Panel03.Visible Or f.Panel012.Visible Or f.LinkLabel012.Visible)
         ClickLink(f.LinkLabel03)
         Assert.True(f.Panel01.Visible And f.Panel02.Visible And f.LinkLabel02.Visible And f.LinkLabel012.Visible)
-        Assert.False(f.Panel03.Visible Or f.GetPanel02.Visible Or f.ContentPanel.Visible Or f.LinkLabel03.Visible)
+        Assert.False(f.Panel03.Visible Or f.Panel012.Visible Or f.ContentPanel.Visible Or f.LinkLabel03.Visible)
     End Sub
 
     <Fact>
@@ -109,14 +109,14 @@ Public Class Form6Tests
         ClickLink(f.LinkLabel02)
         ' ShowChoiceOneMessage and ShowCurrentResult show nothing until a page is chosen.
         Assert.Empty(Messages(Sub() f.button175.PerformClick()))
-        ClickLink(f.ComboBox5)
-        Assert.False(f.ComboBox5.Visible)
-        Assert.True(f.ComboBox6.Visible)
+        ClickLink(f.PageTwoLink)
+        Assert.False(f.PageTwoLink.Visible)
+        Assert.True(f.PageOneLink.Visible)
         Assert.Equal({StringLookup.GetString(-351159795) & "p1" & "Φ" & "laud" & StringLookup.GetString(-351151015)}, Messages(Sub() f.button175.PerformClick()))
         Assert.Equal({"Οἴς" & "p1" & "Ζ" & "laud" & "-t"}, Messages(Sub() f.button185.PerformClick()))
-        ClickLink(f.ComboBox6)
-        Assert.True(f.ComboBox5.Visible)
-        Assert.False(f.ComboBox6.Visible)
+        ClickLink(f.PageOneLink)
+        Assert.True(f.PageTwoLink.Visible)
+        Assert.False(f.PageOneLink.Visible)
         Assert.Equal({StringLookup.GetString(-351159388) & "p1" & "Φ" & StringLookup.GetString(-351159368) & "laudare"}, Messages(Sub() f.button175.PerformClick()))
         Assert.Equal({"Or to be" & "p1" & "Ζ" & "-eris" & "laud" & "-ō"}, Messages(Sub() f.button185.PerformClick()))
     End Sub
