@@ -477,7 +477,7 @@ Partial Class Form5
         '
         'LogoPictureBox
         '
-        Me.LogoPictureBox.Image = Global.WindowsApplication1.ResourceStrings.WindowsApplication1
+        Me.LogoPictureBox.Image = Global.WindowsApplication1.My.Resources.Resources.WindowsApplication1
         Me.LogoPictureBox.Location = New System.Drawing.Point(676, 19)
         Me.LogoPictureBox.Name = "LogoPictureBox"
         Me.LogoPictureBox.Size = New System.Drawing.Size(138, 106)
