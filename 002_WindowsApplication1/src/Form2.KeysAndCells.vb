@@ -422,9 +422,9 @@ Partial Public Class Form2
     ''' </summary>
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.EventArgs)
         On Error Resume Next
-        _number1 = Len(TextBox1.Text)
+        _textBox1Length = Len(TextBox1.Text)
         If Strings.Right(TextBox1.Text, 1) = StringLookup.GetString(-351151015) Then
-            _ownerValue = Strings.Left(TextBox1.Text, _number1 - 1)
+            _ownerValue = Strings.Left(TextBox1.Text, _textBox1Length - 1)
         Else : _ownerValue = TextBox1.Text
         End If
         _codeValue = StringLookup.GetString(-351151030)
@@ -438,20 +438,20 @@ Partial Public Class Form2
         If TextBox2.Text = String.Empty Then
             MsgBox(StringLookup.GetString(-351150639), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))
         Else
-            _number2 = Len(TextBox2.Text)
-            _closing = Strings.Left(TextBox2.Text, Math.Max(_number2 - 3, 0))
+            _textBox2Length = Len(TextBox2.Text)
+            _closing = Strings.Left(TextBox2.Text, Math.Max(_textBox2Length - 3, 0))
         End If
         If TextBox4.Text = String.Empty Then
             MsgBox(StringLookup.GetString(-351150786), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))
         Else
-            _number3 = Len(TextBox4.Text)
-            _path = Strings.Left(TextBox4.Text, _number3 - 1)
+            _textBox4Length = Len(TextBox4.Text)
+            _path = Strings.Left(TextBox4.Text, _textBox4Length - 1)
         End If
         If TextBox3.Text = String.Empty Then
             MsgBox(StringLookup.GetString(-351150837), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))
         Else
-            _number4 = Len(TextBox3.Text)
-            _dateValue = Strings.Left(TextBox3.Text, Math.Max(_number4 - 2, 0))
+            _textBox3Length = Len(TextBox3.Text)
+            _dateValue = Strings.Left(TextBox3.Text, Math.Max(_textBox3Length - 2, 0))
         End If
         If TextBox1.Text = String.Empty Then
             MsgBox(StringLookup.GetString(-351150760), MsgBoxStyle.Critical, StringLookup.GetString(-351156700))

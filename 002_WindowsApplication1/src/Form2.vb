@@ -1344,10 +1344,10 @@ Partial Public Class Form2
     ''' 2.5 becomes 2 and 7 / 2 = 3.5 becomes 4. The \ operator truncates instead, so 5 \ 2 = 2 and
     ''' 7 \ 2 = 3.
     ''' </summary>
-    Dim _number1 As Integer
-    Dim _number2 As Integer
-    Dim _number3 As Integer
-    Dim _number4 As Integer
+    Dim _textBox1Length As Integer
+    Dim _textBox2Length As Integer
+    Dim _textBox4Length As Integer
+    Dim _textBox3Length As Integer
     ''' <summary>
     ''' The page is tracked as a free String, so a misspelled page name still compiles and simply
     ''' matches nothing in a comparison or a Select Case. The field starts as Nothing. The =

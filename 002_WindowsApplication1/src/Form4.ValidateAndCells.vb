@@ -114,15 +114,15 @@ Partial Public Class Form4
         Else
             ' Category drops the last two characters: a 6-character entry keeps its first 4. A
             ' 1-character entry leaves nothing.
-            _number2 = Len(TextBox02.Text)
-            Category = Strings.Left(TextBox02.Text, Math.Max(_number2 - 2, 0))
+            _textBox02Length = Len(TextBox02.Text)
+            Category = Strings.Left(TextBox02.Text, Math.Max(_textBox02Length - 2, 0))
         End If
         If TextBox05.Text = "" Then
             MsgBox(StringLookup.ac(-351150786), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
-            _number3 = Len(TextBox05.Text)
+            _textBox05Length = Len(TextBox05.Text)
             ' FieldLabelA drops only the last character: 5 characters keep 4.
-            FieldLabelA = Strings.Left(TextBox05.Text, _number3 - 1)
+            FieldLabelA = Strings.Left(TextBox05.Text, _textBox05Length - 1)
         End If
         If TextBox03.Text = "" Then
             MsgBox(StringLookup.ac(-351150837), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
@@ -195,9 +195,9 @@ Partial Public Class Form4
         If Strings.Right(TextBox03.Text, 2) = StringLookup.ac(-351164740) Then
             MsgBox(StringLookup.ac(-351164763), , StringLookup.ac(-351156700))
         End If
-        ' _number2 is the second entry's length from this call, or from an earlier call if that
+        ' _textBox02Length is the second entry's length from this call, or from an earlier call if that
         ' entry is now empty. A length under 3 leaves nothing.
-        _secondBase = Strings.Left(TextBox02.Text, Math.Max(_number2 - 3, 0))
+        _secondBase = Strings.Left(TextBox02.Text, Math.Max(_textBox02Length - 3, 0))
         ' Whitespace counts as filled; only an exactly empty entry blocks the reveal.
         If Not (TextBox04.Text = "") And Not (TextBox02.Text = "") And Not (TextBox05.Text = "") And Not (TextBox03.Text = "") And Not (TextBox01.Text = "") Then
             MsgBox(StringLookup.ac(-351164816), , StringLookup.ac(-351156700))

@@ -304,8 +304,8 @@ Partial Public Class Form4
     ''' Integer.MaxValue (2147483647) raises OverflowException instead of wrapping around to a
     ''' negative number.
     ''' </summary>
-    Private _number2 As Integer
-    Private _number3 As Integer
+    Private _textBox02Length As Integer
+    Private _textBox05Length As Integer
     Private _fourthLength As Integer
     ''' <summary>
     ''' CurrentPage is a String, not a number. Comparing it with &lt; or &gt; compares text, so "10"

@@ -126,18 +126,18 @@ Partial Public Class Form6
         If Me.TextBox02.Text = String.Empty Then
             MsgBox("Insert your verb's īnfīnītīvus (Pres. Act. Inf.)!", MsgBoxStyle.Critical, "Imperator")
         Else
-            _numberValue2 = Len(Me.TextBox02.Text)
+            _textBox02Length = Len(Me.TextBox02.Text)
             ' Drops the last three characters of the infinitive: "amāre" (5) keeps 2 characters,
             ' "am". Text of one or two characters leaves nothing.
-            FooterText = Microsoft.VisualBasic.Left(Me.TextBox02.Text, Math.Max(_numberValue2 - 3, 0))
+            FooterText = Microsoft.VisualBasic.Left(Me.TextBox02.Text, Math.Max(_textBox02Length - 3, 0))
         End If
         If Me.TextBox04.Text = String.Empty Then
             MsgBox("Insert your verb's sīgmātic stem (Aor. Stem)!", MsgBoxStyle.Critical, "Imperator")
         Else
-            _numberValue3 = Len(Me.TextBox04.Text)
+            _textBox04Length = Len(Me.TextBox04.Text)
             ' Drops the final character of the stem, so a five-character stem keeps its first
             ' four. A one-character stem leaves an empty string.
-            _headerText = Microsoft.VisualBasic.Left(Me.TextBox04.Text, _numberValue3 - 1)
+            _headerText = Microsoft.VisualBasic.Left(Me.TextBox04.Text, _textBox04Length - 1)
         End If
         If Me.TextBox03.Text = String.Empty Then
             MsgBox("Insert your verb's perfect īnfīnītīvus (Perf. Act. Inf.)!", MsgBoxStyle.Critical, "Imperator")
@@ -222,10 +222,10 @@ Partial Public Class Form6
             MsgBox("Please use suppleted perfects for verbs like ""ferō"" (I bring (Pres. Act. Ind.) to I brought (Perf. Act. Ind.)), ""eō"" ("".", MsgBoxStyle.OkOnly, "Imperator")
         End If
 
-        ' This is the same cut as FooterText, but _numberValue2 is refreshed only when the
+        ' This is the same cut as FooterText, but _textBox02Length is refreshed only when the
         ' infinitive box is filled. With that box empty, the old length is applied to an empty
         ' string, so DetailText becomes empty.
-        DetailText = Microsoft.VisualBasic.Left(Me.TextBox02.Text, Math.Max(_numberValue2 - 3, 0))
+        DetailText = Microsoft.VisualBasic.Left(Me.TextBox02.Text, Math.Max(_textBox02Length - 3, 0))
 
         ' Result panels and links appear only when all five boxes hold text. The missing-entry
         ' messages and warnings above do not stop this check from running.

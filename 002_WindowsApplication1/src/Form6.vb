@@ -324,11 +324,11 @@ Partial Public Class Form6
     ''' </summary>
     Dim _inputLength As Integer
     ''' <summary>
-    ''' _numberValue2 and _numberValue3 read 0 until something assigns them. Code cannot tell that
+    ''' _textBox02Length and _textBox04Length read 0 until something assigns them. Code cannot tell that
     ''' state apart from a stored 0.
     ''' </summary>
-    Dim _numberValue2 As Integer
-    Dim _numberValue3 As Integer
+    Dim _textBox02Length As Integer
+    Dim _textBox04Length As Integer
     ''' <summary>
     ''' _fourthLength follows the same rule: a value of 0 can mean either an assigned zero or no
     ''' assignment yet.
