@@ -90,10 +90,10 @@ Public Class Form5
 
         ' Matching is exact and case-sensitive against the first box only. "Sum" or " sum" is not
         ' caught here.
-        Dim array As String() = New String() {"estis", "es", "est", "sum", "sumus", "sunt", "ens", "fui", "fuisti", "fuit", "fuimus", "fuitis", "fuerunt", "eo", "este", "sunto", "fuisses", "fuisset", "fuissemus", "fuissetes", "fuissent", "sim", "sis", "sit", "sitis", "sint", "essem", "esses", "esset", "essemus", "essent"}
-        Dim asdas As String() = New String() {"ens", "impero", "imperes", "imperet", "imperemus", "imperetis", "imperent"}
+        Dim specialVerbs As String() = New String() {"estis", "es", "est", "sum", "sumus", "sunt", "ens", "fui", "fuisti", "fuit", "fuimus", "fuitis", "fuerunt", "eo", "este", "sunto", "fuisses", "fuisset", "fuissemus", "fuissetes", "fuissent", "sim", "sis", "sit", "sitis", "sint", "essem", "esses", "esset", "essemus", "essent"}
+        Dim secondVerbs As String() = New String() {"ens", "impero", "imperes", "imperet", "imperemus", "imperetis", "imperent"}
 
-        If array.Contains(FirstTextBox.Text) = True Then
+        If specialVerbs.Contains(FirstTextBox.Text) = True Then
             MsgBox("You can not put that into TextBox1")
             Form7.Show()
             Me.Close()
@@ -119,7 +119,7 @@ Public Class Form5
             Exit Sub
         End If
         ' This list is checked against the second box, not the first.
-        If asdas.Contains(SecondTextBox.Text) = True Then
+        If secondVerbs.Contains(SecondTextBox.Text) = True Then
             MsgBox("You can not put that into TextBox2", , "Information")
             Form6.Show()
             Me.Close()
