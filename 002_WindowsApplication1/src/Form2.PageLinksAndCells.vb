@@ -48,13 +48,13 @@ Partial Public Class Form2
     Private Sub ShowSummaryDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
         _detail = "o"
         _note = "um"
-        MsgBox("puto" + _ownerValue + _folder + _dateValue + _detail + _note, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        MsgBox("puto" + _stem1 + _folder + _stem3 + _detail + _note, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
     End Sub
 
     Private Sub ShowDetailsDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
         _detail = "o"
         _note = "itur"
-        MsgBox("puto" + _ownerValue + _folder + _dateValue + _detail + _note, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        MsgBox("puto" + _stem1 + _folder + _stem3 + _detail + _note, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
     End Sub
 
 
@@ -66,16 +66,16 @@ Partial Public Class Form2
     ''' </summary>
     Private Sub ShowReportDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
         _detail = "um"
-        MsgBox("puto" + _ownerValue + _codeValue + _dateValue + _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        MsgBox("puto" + _stem1 + _codeValue + _stem3 + _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
     End Sub
 
 
     ''' <summary>
-    ''' Uses _closing in place of _dateValue.
+    ''' Uses _stem2 in place of _stem3.
     ''' </summary>
     Private Sub ShowConfirmDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
         _detail = "um"
-        MsgBox("puto" + _ownerValue + _folder + _closing + _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        MsgBox("puto" + _stem1 + _folder + _stem2 + _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
     End Sub
 
 

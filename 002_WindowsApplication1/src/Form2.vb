@@ -1317,14 +1317,12 @@ Partial Public Class Form2
     ''' Nothing as empty. Calling a member such as Length, Trim or Substring on one of them throws
     ''' NullReferenceException until something has assigned it.
     ''' </summary>
-    Dim _closing As String
-    Dim _path As String
+    Dim _stem2 As String
+    Dim _stem4 As String
     ''' <summary>
-    ''' This value is held as a String. Comparing or sorting two such values compares their
-    ''' characters, not the dates they describe. Turning one back into a date depends on the culture
-    ''' the text was written in.
+    ''' The stem cut from TextBox3: its text less the last two characters.
     ''' </summary>
-    Dim _dateValue As String
+    Dim _stem3 As String
     Dim _text5 As String
     Dim _detail As String
     Dim _note As String
@@ -1334,7 +1332,7 @@ Partial Public Class Form2
     Dim _caption As String
     Dim _text12 As String
     Dim _text13 As String
-    Dim _ownerValue As String
+    Dim _stem1 As String
     Dim _text15 As String
     ''' <summary>
     ''' These Integer fields start at 0 and are 32-bit signed, from Integer.MinValue to
