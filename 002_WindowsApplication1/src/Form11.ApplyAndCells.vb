@@ -4,10 +4,10 @@ Partial Public Class Form11
     ''' <summary>
     ''' Builds one form and shows it. Each matching block writes Detail and Heading, and the message
     ''' is prefix &amp; Heading &amp; Description &amp; Detail. For example, BaseValue "X" and
-    ''' suffix "Y" give Detail "XY". ShowPriceB to ShowPriceL repeat this pattern with their own
-    ''' suffix keys and message prefix.
+    ''' suffix "Y" give Detail "XY". The eleven Click handlers after it repeat this pattern with
+    ''' their own suffix keys and message prefix.
     ''' </summary>
-    Private Sub ShowPriceA(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If Category = StringLookup.ac(-351173416) Then
             Detail = BaseValue & StringLookup.ac(-351171075)
             Heading = StringLookup.ac(-351171033)
@@ -49,14 +49,14 @@ Partial Public Class Form11
     End Sub
 
     ''' <summary>
-    ''' Same pattern as ShowPriceA. Only the suffix keys and the message prefix differ.
+    ''' Same pattern as Button5_Click. Only the suffix keys and the message prefix differ.
     ''' </summary>
-    Private Sub ShowPriceB(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ActionButton17_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If Category = StringLookup.ac(-351173416) Then
             Detail = BaseValue & StringLookup.ac(-351171323)
             Heading = StringLookup.ac(-351171033)
         End If
-        ' Replaces the Detail from the first block when both match, as in ShowPriceA.
+        ' Replaces the Detail from the first block when both match, as in Button5_Click.
         If SelectedSubcategory = StringLookup.ac(-351173437) Then
             Detail = StringLookup.ac(-351171214)
             Heading = StringLookup.ac(-351171033)
@@ -85,7 +85,7 @@ Partial Public Class Form11
         MsgBox(StringLookup.ac(-351154677) & Heading & Description & Detail, vbOKOnly, StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowPriceC(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CellButton25_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If Category = StringLookup.ac(-351173416) Then
             Detail = BaseValue & StringLookup.ac(-351169875)
             Heading = StringLookup.ac(-351171033)
@@ -117,7 +117,7 @@ Partial Public Class Form11
         MsgBox(StringLookup.ac(-351154248) & Heading & Description & Detail, vbOKOnly, StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowPriceD(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CellButton27_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If Category = StringLookup.ac(-351173416) Then
             Detail = BaseValue & StringLookup.ac(-351169995)
             Heading = StringLookup.ac(-351171033)
@@ -149,7 +149,7 @@ Partial Public Class Form11
         MsgBox(StringLookup.ac(-351154222) & Heading & Description & Detail, vbOKOnly, StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowPriceE(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ActionButton13_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If Category = StringLookup.ac(-351173416) Then
             Detail = BaseValue & StringLookup.ac(-351169973)
             Heading = StringLookup.ac(-351171033)
@@ -181,7 +181,7 @@ Partial Public Class Form11
         MsgBox(StringLookup.ac(-351154402) & Heading & Description & Detail, vbOKOnly, StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowPriceF(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CellButton23_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If Category = StringLookup.ac(-351173416) Then
             Detail = BaseValue & StringLookup.ac(-351169599)
             Heading = StringLookup.ac(-351171033)
@@ -213,7 +213,7 @@ Partial Public Class Form11
         MsgBox(StringLookup.ac(-351154358) & Heading & Description & Detail, vbOKOnly, StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowPriceG(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CellButton28_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If Category = StringLookup.ac(-351173416) Then
             Detail = BaseValue & StringLookup.ac(-351169712)
             Heading = StringLookup.ac(-351171033)
@@ -245,7 +245,7 @@ Partial Public Class Form11
         MsgBox(StringLookup.ac(-351154955) & Heading & Description & Detail, vbOKOnly, StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowPriceH(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ActionButton14_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If Category = StringLookup.ac(-351173416) Then
             Detail = BaseValue & StringLookup.ac(-351170319)
             Heading = StringLookup.ac(-351171033)
@@ -277,7 +277,7 @@ Partial Public Class Form11
         MsgBox(StringLookup.ac(-351155158) & Heading & Description & Detail, vbOKOnly, StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowPriceI(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ActionButton18_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If Category = StringLookup.ac(-351173416) Then
             Detail = BaseValue & StringLookup.ac(-351170535)
             Heading = StringLookup.ac(-351171033)
@@ -309,7 +309,7 @@ Partial Public Class Form11
         MsgBox(StringLookup.ac(-351155135) & Heading & Description & Detail, vbOKOnly, StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowPriceJ(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If Category = StringLookup.ac(-351173416) Then
             Detail = BaseValue & StringLookup.ac(-351170143)
             Heading = StringLookup.ac(-351171033)
@@ -341,7 +341,7 @@ Partial Public Class Form11
         MsgBox(StringLookup.ac(-351154715) & Heading & Description & Detail, vbOKOnly, StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowPriceK(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ActionButton12_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If Category = StringLookup.ac(-351173416) Then
             Detail = BaseValue & StringLookup.ac(-351170249)
             Heading = StringLookup.ac(-351171033)
@@ -373,7 +373,7 @@ Partial Public Class Form11
         MsgBox(StringLookup.ac(-351154917) & Heading & Description & Detail, vbOKOnly, StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowPriceL(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ActionButton16_Click(ByVal sender As Object, ByVal e As System.EventArgs)
         If Category = StringLookup.ac(-351173416) Then
             Detail = BaseValue & StringLookup.ac(-351170227)
             Heading = StringLookup.ac(-351171033)
@@ -428,8 +428,8 @@ Partial Public Class Form11
     End Sub
 
     ''' <summary>
-    ''' Sets BaseValue and Description from Category and the checked option. The ShowPrice handlers
-    ''' read these values afterwards. This is an ElseIf chain, so only the first true branch runs.
+    ''' Sets BaseValue and Description from Category and the checked option. The Click handlers at the
+    ''' top of this file read these values afterwards. This is an ElseIf chain, so only the first true branch runs.
     ''' "And" evaluates both sides every time, which only reads Checked and has no side effect.
     ''' </summary>
     Private Sub ApplySelection(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -525,7 +525,7 @@ Partial Public Class Form11
 
         Else
             ' Every Category other than the two handled above lands here, including the ones the
-            ' ShowPrice handlers test. BaseValue is then empty, so their Detail becomes the suffix
+            ' Click handlers above test. BaseValue is then empty, so their Detail becomes the suffix
             ' alone.
             BaseValue = ""
             Description = StringLookup.ac(-351150657)

@@ -2581,18 +2581,18 @@ Partial Class Form11
         AddHandler Me.Button4.Click, AddressOf Me.ShowSummaryFive
         AddHandler Me.ActionButton15.Click, AddressOf Me.ShowSummarySix
         AddHandler Me.CellButton29.Click, AddressOf Me.ShowSummarySeven
-        AddHandler Me.Button5.Click, AddressOf Me.ShowPriceA
-        AddHandler Me.ActionButton17.Click, AddressOf Me.ShowPriceB
-        AddHandler Me.CellButton25.Click, AddressOf Me.ShowPriceC
-        AddHandler Me.CellButton27.Click, AddressOf Me.ShowPriceD
-        AddHandler Me.ActionButton13.Click, AddressOf Me.ShowPriceE
-        AddHandler Me.CellButton23.Click, AddressOf Me.ShowPriceF
-        AddHandler Me.CellButton28.Click, AddressOf Me.ShowPriceG
-        AddHandler Me.ActionButton14.Click, AddressOf Me.ShowPriceH
-        AddHandler Me.ActionButton18.Click, AddressOf Me.ShowPriceI
-        AddHandler Me.Button1.Click, AddressOf Me.ShowPriceJ
-        AddHandler Me.ActionButton12.Click, AddressOf Me.ShowPriceK
-        AddHandler Me.ActionButton16.Click, AddressOf Me.ShowPriceL
+        AddHandler Me.Button5.Click, AddressOf Me.Button5_Click
+        AddHandler Me.ActionButton17.Click, AddressOf Me.ActionButton17_Click
+        AddHandler Me.CellButton25.Click, AddressOf Me.CellButton25_Click
+        AddHandler Me.CellButton27.Click, AddressOf Me.CellButton27_Click
+        AddHandler Me.ActionButton13.Click, AddressOf Me.ActionButton13_Click
+        AddHandler Me.CellButton23.Click, AddressOf Me.CellButton23_Click
+        AddHandler Me.CellButton28.Click, AddressOf Me.CellButton28_Click
+        AddHandler Me.ActionButton14.Click, AddressOf Me.ActionButton14_Click
+        AddHandler Me.ActionButton18.Click, AddressOf Me.ActionButton18_Click
+        AddHandler Me.Button1.Click, AddressOf Me.Button1_Click
+        AddHandler Me.ActionButton12.Click, AddressOf Me.ActionButton12_Click
+        AddHandler Me.ActionButton16.Click, AddressOf Me.ActionButton16_Click
         AddHandler Me.ActionButton11.Click, AddressOf Me.ShowSummaryEight
         AddHandler Me.ActionButton10.Click, AddressOf Me.ShowSummaryNine
         AddHandler Me.ActionButton09.Click, AddressOf Me.ShowSummaryTen
