@@ -458,7 +458,7 @@ Partial Public Class Form11
         ElseIf Category = StringLookup.ac(-351173416) And OptionRadio6.Checked = True Then
             BaseValue = StringLookup.ac(-351168579)
             Description = StringLookup.ac(-351168600)
-        ElseIf Category = StringLookup.ac(-351173416) And ExtraLargeSizeRadio.Checked = True Then
+        ElseIf Category = StringLookup.ac(-351173416) And ElesRadio.Checked = True Then
             BaseValue = StringLookup.ac(-351168615)
             Description = StringLookup.ac(-351168637)
         ElseIf Category = StringLookup.ac(-351173416) And OptionRadio13.Checked = True Then
@@ -491,7 +491,7 @@ Partial Public Class Form11
         ElseIf Category = StringLookup.ac(-351166302) And OptionRadio6.Checked = True Then
             BaseValue = StringLookup.ac(-351168579)
             Description = StringLookup.ac(-351168688)
-        ElseIf Category = StringLookup.ac(-351166302) And ExtraLargeSizeRadio.Checked = True Then
+        ElseIf Category = StringLookup.ac(-351166302) And ElesRadio.Checked = True Then
             BaseValue = StringLookup.ac(-351168615)
             Description = StringLookup.ac(-351168673)
         ElseIf Category = StringLookup.ac(-351166302) And OptionRadio13.Checked = True Then

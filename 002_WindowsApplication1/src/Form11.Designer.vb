@@ -217,20 +217,20 @@ Partial Class Form11
         Me.OptionRadio15 = New System.Windows.Forms.RadioButton
         Me.OptionRadio6 = New System.Windows.Forms.RadioButton
         Me.OptionRadio14 = New System.Windows.Forms.RadioButton
-        Me.ExtraLargeSizeRadio = New System.Windows.Forms.RadioButton
+        Me.ElesRadio = New System.Windows.Forms.RadioButton
         Me.OptionRadio13 = New System.Windows.Forms.RadioButton
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
         Me.StatusLabel = New System.Windows.Forms.Label
-        Me.ShippingGroup = New System.Windows.Forms.GroupBox
+        Me.TenseGroup = New System.Windows.Forms.GroupBox
         Me.OptionRadio24 = New System.Windows.Forms.RadioButton
         Me.OptionRadio25 = New System.Windows.Forms.RadioButton
         Me.OptionRadio26 = New System.Windows.Forms.RadioButton
-        Me.ExpressRadio = New System.Windows.Forms.RadioButton
-        Me.StandardRadio = New System.Windows.Forms.RadioButton
-        Me.PickupRadio = New System.Windows.Forms.RadioButton
-        Me.SmallSizeRadio = New System.Windows.Forms.RadioButton
-        Me.MediumSizeRadio = New System.Windows.Forms.RadioButton
-        Me.LargeSizeRadio = New System.Windows.Forms.RadioButton
+        Me.YetAlreadyRadio = New System.Windows.Forms.RadioButton
+        Me.NotAnyMoreRadio2 = New System.Windows.Forms.RadioButton
+        Me.NotAnyMoreRadio = New System.Windows.Forms.RadioButton
+        Me.EverRadio = New System.Windows.Forms.RadioButton
+        Me.AnyRadio = New System.Windows.Forms.RadioButton
+        Me.NoEverRadio = New System.Windows.Forms.RadioButton
         Me.ResultLabel1 = New System.Windows.Forms.Label
         Me.HelpLink = New System.Windows.Forms.LinkLabel
         Me.ResultLabel2 = New System.Windows.Forms.Label
@@ -240,7 +240,7 @@ Partial Class Form11
         Me.MainPanel.SuspendLayout()
         Me.OptionGroup.SuspendLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.ShippingGroup.SuspendLayout()
+        Me.TenseGroup.SuspendLayout()
         Me.SuspendLayout()
         '
         'InfoLabel01
@@ -2077,7 +2077,7 @@ Partial Class Form11
         Me.MainPanel.Controls.Add(Me.Button21)
         Me.MainPanel.Controls.Add(Me.PictureBox1)
         Me.MainPanel.Controls.Add(Me.StatusLabel)
-        Me.MainPanel.Controls.Add(Me.ShippingGroup)
+        Me.MainPanel.Controls.Add(Me.TenseGroup)
         Me.MainPanel.Location = New System.Drawing.Point(-4, 1)
         Me.MainPanel.Name = "MainPanel"
         Me.MainPanel.Size = New System.Drawing.Size(131, 570)
@@ -2102,7 +2102,7 @@ Partial Class Form11
         Me.OptionGroup.Controls.Add(Me.OptionRadio15)
         Me.OptionGroup.Controls.Add(Me.OptionRadio6)
         Me.OptionGroup.Controls.Add(Me.OptionRadio14)
-        Me.OptionGroup.Controls.Add(Me.ExtraLargeSizeRadio)
+        Me.OptionGroup.Controls.Add(Me.ElesRadio)
         Me.OptionGroup.Controls.Add(Me.OptionRadio13)
         Me.OptionGroup.Location = New System.Drawing.Point(1, 290)
         Me.OptionGroup.Name = "OptionGroup"
@@ -2297,16 +2297,16 @@ Partial Class Form11
         Me.OptionRadio14.Text = "eles "
         Me.OptionRadio14.UseVisualStyleBackColor = True
         '
-        'ExtraLargeSizeRadio
+        'ElesRadio
         '
-        Me.ExtraLargeSizeRadio.AutoSize = True
-        Me.ExtraLargeSizeRadio.Location = New System.Drawing.Point(22, 80)
-        Me.ExtraLargeSizeRadio.Name = "ExtraLargeSizeRadio"
-        Me.ExtraLargeSizeRadio.Size = New System.Drawing.Size(41, 17)
-        Me.ExtraLargeSizeRadio.TabIndex = 57
-        Me.ExtraLargeSizeRadio.TabStop = True
-        Me.ExtraLargeSizeRadio.Text = "eles"
-        Me.ExtraLargeSizeRadio.UseVisualStyleBackColor = True
+        Me.ElesRadio.AutoSize = True
+        Me.ElesRadio.Location = New System.Drawing.Point(22, 80)
+        Me.ElesRadio.Name = "ElesRadio"
+        Me.ElesRadio.Size = New System.Drawing.Size(41, 17)
+        Me.ElesRadio.TabIndex = 57
+        Me.ElesRadio.TabStop = True
+        Me.ElesRadio.Text = "eles"
+        Me.ElesRadio.UseVisualStyleBackColor = True
         '
         'OptionRadio13
         '
@@ -2339,22 +2339,22 @@ Partial Class Form11
         Me.StatusLabel.TabIndex = 5
         Me.StatusLabel.Text = "INDIRECT CONSONANT"
         '
-        'ShippingGroup
+        'TenseGroup
         '
-        Me.ShippingGroup.Controls.Add(Me.OptionRadio24)
-        Me.ShippingGroup.Controls.Add(Me.OptionRadio25)
-        Me.ShippingGroup.Controls.Add(Me.OptionRadio26)
-        Me.ShippingGroup.Controls.Add(Me.ExpressRadio)
-        Me.ShippingGroup.Controls.Add(Me.StandardRadio)
-        Me.ShippingGroup.Controls.Add(Me.PickupRadio)
-        Me.ShippingGroup.Controls.Add(Me.SmallSizeRadio)
-        Me.ShippingGroup.Controls.Add(Me.MediumSizeRadio)
-        Me.ShippingGroup.Controls.Add(Me.LargeSizeRadio)
-        Me.ShippingGroup.Location = New System.Drawing.Point(0, 125)
-        Me.ShippingGroup.Name = "ShippingGroup"
-        Me.ShippingGroup.Size = New System.Drawing.Size(132, 163)
-        Me.ShippingGroup.TabIndex = 36
-        Me.ShippingGroup.TabStop = False
+        Me.TenseGroup.Controls.Add(Me.OptionRadio24)
+        Me.TenseGroup.Controls.Add(Me.OptionRadio25)
+        Me.TenseGroup.Controls.Add(Me.OptionRadio26)
+        Me.TenseGroup.Controls.Add(Me.YetAlreadyRadio)
+        Me.TenseGroup.Controls.Add(Me.NotAnyMoreRadio2)
+        Me.TenseGroup.Controls.Add(Me.NotAnyMoreRadio)
+        Me.TenseGroup.Controls.Add(Me.EverRadio)
+        Me.TenseGroup.Controls.Add(Me.AnyRadio)
+        Me.TenseGroup.Controls.Add(Me.NoEverRadio)
+        Me.TenseGroup.Location = New System.Drawing.Point(0, 125)
+        Me.TenseGroup.Name = "TenseGroup"
+        Me.TenseGroup.Size = New System.Drawing.Size(132, 163)
+        Me.TenseGroup.TabIndex = 36
+        Me.TenseGroup.TabStop = False
         '
         'OptionRadio24
         '
@@ -2389,71 +2389,71 @@ Partial Class Form11
         Me.OptionRadio26.Text = "also - neither"
         Me.OptionRadio26.UseVisualStyleBackColor = True
         '
-        'ExpressRadio
+        'YetAlreadyRadio
         '
-        Me.ExpressRadio.AutoSize = True
-        Me.ExpressRadio.Location = New System.Drawing.Point(8, 121)
-        Me.ExpressRadio.Name = "ExpressRadio"
-        Me.ExpressRadio.Size = New System.Drawing.Size(74, 17)
-        Me.ExpressRadio.TabIndex = 5
-        Me.ExpressRadio.TabStop = True
-        Me.ExpressRadio.Text = "yet - already"
-        Me.ExpressRadio.UseVisualStyleBackColor = True
+        Me.YetAlreadyRadio.AutoSize = True
+        Me.YetAlreadyRadio.Location = New System.Drawing.Point(8, 121)
+        Me.YetAlreadyRadio.Name = "YetAlreadyRadio"
+        Me.YetAlreadyRadio.Size = New System.Drawing.Size(74, 17)
+        Me.YetAlreadyRadio.TabIndex = 5
+        Me.YetAlreadyRadio.TabStop = True
+        Me.YetAlreadyRadio.Text = "yet - already"
+        Me.YetAlreadyRadio.UseVisualStyleBackColor = True
         '
-        'StandardRadio
+        'NotAnyMoreRadio2
         '
-        Me.StandardRadio.AutoSize = True
-        Me.StandardRadio.Location = New System.Drawing.Point(8, 100)
-        Me.StandardRadio.Name = "StandardRadio"
-        Me.StandardRadio.Size = New System.Drawing.Size(78, 17)
-        Me.StandardRadio.TabIndex = 4
-        Me.StandardRadio.TabStop = True
-        Me.StandardRadio.Text = "not any more"
-        Me.StandardRadio.UseVisualStyleBackColor = True
+        Me.NotAnyMoreRadio2.AutoSize = True
+        Me.NotAnyMoreRadio2.Location = New System.Drawing.Point(8, 100)
+        Me.NotAnyMoreRadio2.Name = "NotAnyMoreRadio2"
+        Me.NotAnyMoreRadio2.Size = New System.Drawing.Size(78, 17)
+        Me.NotAnyMoreRadio2.TabIndex = 4
+        Me.NotAnyMoreRadio2.TabStop = True
+        Me.NotAnyMoreRadio2.Text = "not any more"
+        Me.NotAnyMoreRadio2.UseVisualStyleBackColor = True
         '
-        'PickupRadio
+        'NotAnyMoreRadio
         '
-        Me.PickupRadio.AutoSize = True
-        Me.PickupRadio.Location = New System.Drawing.Point(8, 98)
-        Me.PickupRadio.Name = "PickupRadio"
-        Me.PickupRadio.Size = New System.Drawing.Size(78, 17)
-        Me.PickupRadio.TabIndex = 3
-        Me.PickupRadio.TabStop = True
-        Me.PickupRadio.Text = "not any more"
-        Me.PickupRadio.UseVisualStyleBackColor = True
+        Me.NotAnyMoreRadio.AutoSize = True
+        Me.NotAnyMoreRadio.Location = New System.Drawing.Point(8, 98)
+        Me.NotAnyMoreRadio.Name = "NotAnyMoreRadio"
+        Me.NotAnyMoreRadio.Size = New System.Drawing.Size(78, 17)
+        Me.NotAnyMoreRadio.TabIndex = 3
+        Me.NotAnyMoreRadio.TabStop = True
+        Me.NotAnyMoreRadio.Text = "not any more"
+        Me.NotAnyMoreRadio.UseVisualStyleBackColor = True
         '
-        'SmallSizeRadio
+        'EverRadio
         '
-        Me.SmallSizeRadio.AutoSize = True
-        Me.SmallSizeRadio.Location = New System.Drawing.Point(8, 79)
-        Me.SmallSizeRadio.Name = "SmallSizeRadio"
-        Me.SmallSizeRadio.Size = New System.Drawing.Size(55, 17)
-        Me.SmallSizeRadio.TabIndex = 2
-        Me.SmallSizeRadio.TabStop = True
-        Me.SmallSizeRadio.Text = "ever? "
-        Me.SmallSizeRadio.UseVisualStyleBackColor = True
+        Me.EverRadio.AutoSize = True
+        Me.EverRadio.Location = New System.Drawing.Point(8, 79)
+        Me.EverRadio.Name = "EverRadio"
+        Me.EverRadio.Size = New System.Drawing.Size(55, 17)
+        Me.EverRadio.TabIndex = 2
+        Me.EverRadio.TabStop = True
+        Me.EverRadio.Text = "ever? "
+        Me.EverRadio.UseVisualStyleBackColor = True
         '
-        'MediumSizeRadio
+        'AnyRadio
         '
-        Me.MediumSizeRadio.AutoSize = True
-        Me.MediumSizeRadio.Location = New System.Drawing.Point(8, 58)
-        Me.MediumSizeRadio.Name = "MediumSizeRadio"
-        Me.MediumSizeRadio.Size = New System.Drawing.Size(61, 17)
-        Me.MediumSizeRadio.TabIndex = 1
-        Me.MediumSizeRadio.TabStop = True
-        Me.MediumSizeRadio.Text = "any? - "
-        Me.MediumSizeRadio.UseVisualStyleBackColor = True
+        Me.AnyRadio.AutoSize = True
+        Me.AnyRadio.Location = New System.Drawing.Point(8, 58)
+        Me.AnyRadio.Name = "AnyRadio"
+        Me.AnyRadio.Size = New System.Drawing.Size(61, 17)
+        Me.AnyRadio.TabIndex = 1
+        Me.AnyRadio.TabStop = True
+        Me.AnyRadio.Text = "any? - "
+        Me.AnyRadio.UseVisualStyleBackColor = True
         '
-        'LargeSizeRadio
+        'NoEverRadio
         '
-        Me.LargeSizeRadio.AutoSize = True
-        Me.LargeSizeRadio.Location = New System.Drawing.Point(8, 17)
-        Me.LargeSizeRadio.Name = "LargeSizeRadio"
-        Me.LargeSizeRadio.Size = New System.Drawing.Size(74, 17)
-        Me.LargeSizeRadio.TabIndex = 0
-        Me.LargeSizeRadio.TabStop = True
-        Me.LargeSizeRadio.Text = "no... ever"
-        Me.LargeSizeRadio.UseVisualStyleBackColor = True
+        Me.NoEverRadio.AutoSize = True
+        Me.NoEverRadio.Location = New System.Drawing.Point(8, 17)
+        Me.NoEverRadio.Name = "NoEverRadio"
+        Me.NoEverRadio.Size = New System.Drawing.Size(74, 17)
+        Me.NoEverRadio.TabIndex = 0
+        Me.NoEverRadio.TabStop = True
+        Me.NoEverRadio.Text = "no... ever"
+        Me.NoEverRadio.UseVisualStyleBackColor = True
         '
         'ResultLabel1
         '
@@ -2516,18 +2516,18 @@ Partial Class Form11
         Me.OptionGroup.ResumeLayout(False)
         Me.OptionGroup.PerformLayout()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ShippingGroup.ResumeLayout(False)
-        Me.ShippingGroup.PerformLayout()
+        Me.TenseGroup.ResumeLayout(False)
+        Me.TenseGroup.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
-        AddHandler Me.LargeSizeRadio.Click, AddressOf Me.ShowOptionsForCategoryA
+        AddHandler Me.NoEverRadio.Click, AddressOf Me.ShowOptionsForCategoryA
         AddHandler Me.OptionRadio24.Click, AddressOf Me.ResetOptionsForSubcategoryA
-        AddHandler Me.MediumSizeRadio.Click, AddressOf Me.ResetOptionsForCategoryA
-        AddHandler Me.SmallSizeRadio.Click, AddressOf Me.ShowOptionsForCategoryB
-        AddHandler Me.PickupRadio.Click, AddressOf Me.ResetOptionsForCategoryC
-        AddHandler Me.StandardRadio.Click, AddressOf Me.ResetOptionsForCategoryC
+        AddHandler Me.AnyRadio.Click, AddressOf Me.ResetOptionsForCategoryA
+        AddHandler Me.EverRadio.Click, AddressOf Me.ShowOptionsForCategoryB
+        AddHandler Me.NotAnyMoreRadio.Click, AddressOf Me.ResetOptionsForCategoryC
+        AddHandler Me.NotAnyMoreRadio2.Click, AddressOf Me.ResetOptionsForCategoryC
         AddHandler Me.OptionRadio26.Click, AddressOf Me.ResetOptionsForCategoryD
-        AddHandler Me.ExpressRadio.Click, AddressOf Me.ResetOptionsForCategoryE
+        AddHandler Me.YetAlreadyRadio.Click, AddressOf Me.ResetOptionsForCategoryE
         AddHandler Me.OptionRadio25.Click, AddressOf Me.ResetOptionsForCategoryE
         AddHandler Me.OptionRadio10.Click, AddressOf Me.ApplySelection
         AddHandler Me.OptionRadio12.Click, AddressOf Me.ApplySelection
@@ -2536,7 +2536,7 @@ Partial Class Form11
         AddHandler Me.OptionRadio8.Click, AddressOf Me.ApplySelection
         AddHandler Me.OptionRadio7.Click, AddressOf Me.ApplySelection
         AddHandler Me.OptionRadio6.Click, AddressOf Me.ApplySelection
-        AddHandler Me.ExtraLargeSizeRadio.Click, AddressOf Me.ApplySelection
+        AddHandler Me.ElesRadio.Click, AddressOf Me.ApplySelection
         AddHandler Me.OptionRadio13.Click, AddressOf Me.ApplySelection
         AddHandler Me.OptionRadio14.Click, AddressOf Me.ApplySelection
         AddHandler Me.OptionRadio15.Click, AddressOf Me.ApplySelection
@@ -2821,7 +2821,7 @@ Partial Class Form11
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents MainPanel As System.Windows.Forms.Panel
     Friend WithEvents OptionGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents ShippingGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents TenseGroup As System.Windows.Forms.GroupBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents OptionRadio6 As System.Windows.Forms.RadioButton
     Friend WithEvents OptionRadio7 As System.Windows.Forms.RadioButton
@@ -2844,11 +2844,11 @@ Partial Class Form11
     Friend WithEvents OptionRadio24 As System.Windows.Forms.RadioButton
     Friend WithEvents OptionRadio25 As System.Windows.Forms.RadioButton
     Friend WithEvents OptionRadio26 As System.Windows.Forms.RadioButton
-    Friend WithEvents ExtraLargeSizeRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents ExpressRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents StandardRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents PickupRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents SmallSizeRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents MediumSizeRadio As System.Windows.Forms.RadioButton
-    Friend WithEvents LargeSizeRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents ElesRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents YetAlreadyRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents NotAnyMoreRadio2 As System.Windows.Forms.RadioButton
+    Friend WithEvents NotAnyMoreRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents EverRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents AnyRadio As System.Windows.Forms.RadioButton
+    Friend WithEvents NoEverRadio As System.Windows.Forms.RadioButton
 End Class

@@ -20,7 +20,7 @@ Partial Public Class Form11
         OptionRadio8.Hide()
         OptionRadio7.Hide()
         OptionRadio6.Hide()
-        ExtraLargeSizeRadio.Hide()
+        ElesRadio.Hide()
         OptionRadio13.Hide()
         OptionRadio14.Hide()
         OptionRadio15.Hide()

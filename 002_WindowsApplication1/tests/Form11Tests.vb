@@ -16,7 +16,7 @@ Public Class Form11Tests
         Dim tenses = OpenTenses()
         Assert.True(tenses.Visible)
         Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is Form5)
-        Assert.True(tenses.LargeSizeRadio.Visible)
+        Assert.True(tenses.NoEverRadio.Visible)
         Assert.False(tenses.OptionRadio10.Visible)
         Assert.False(tenses.Panel1.Visible)
     End Sub
@@ -24,9 +24,9 @@ Public Class Form11Tests
     ' The first tense shows radio 14 and hides 15 to 22; the fourth does the reverse; the
     ' others show only radio 23.
     <Theory>
-    <InlineData("LargeSizeRadio", "OptionRadio14", "OptionRadio15")>
-    <InlineData("SmallSizeRadio", "OptionRadio15", "OptionRadio14")>
-    <InlineData("MediumSizeRadio", "OptionRadio23", "OptionRadio10")>
+    <InlineData("NoEverRadio", "OptionRadio14", "OptionRadio15")>
+    <InlineData("EverRadio", "OptionRadio15", "OptionRadio14")>
+    <InlineData("AnyRadio", "OptionRadio23", "OptionRadio10")>
     Public Sub EachTenseShowsItsOwnOptions(ByVal verb As String, ByVal shownRadio As String, ByVal hiddenRadio As String)
         Dim tenses = OpenTenses()
         ClickRadio(tenses, verb)
@@ -38,9 +38,9 @@ Public Class Form11Tests
     ' option set for the tense: the first tense's subcategory swaps in its own stem, and the fourth
     ' tense has its own options.
     <Theory>
-    <InlineData("LargeSizeRadio", "OptionRadio10", -351172500, -351168827, -351168804, -351169525)>
+    <InlineData("NoEverRadio", "OptionRadio10", -351172500, -351168827, -351168804, -351169525)>
     <InlineData("OptionRadio24", "OptionRadio23", -351172500, -351168972, -351159805, -351169525)>
-    <InlineData("SmallSizeRadio", "OptionRadio15", -351172166, -351169362, -351169372, -351169419)>
+    <InlineData("EverRadio", "OptionRadio15", -351172166, -351169362, -351169372, -351169419)>
     Public Sub PickingVerbAndTenseThenACellShowsTheFormBuiltFromTheChoice(ByVal verb As String, ByVal opt As String, ByVal heading As Integer, ByVal description As Integer, ByVal stem As Integer, ByVal ending As Integer)
         Dim tenses = OpenTenses()
         ClickRadio(tenses, verb)
@@ -52,13 +52,13 @@ Public Class Form11Tests
 
     ' Each verb row sets the tense that the result button tests, in the same order.
     <Theory>
-    <InlineData("LargeSizeRadio", "you were ", -351150657, "bam")>
+    <InlineData("NoEverRadio", "you were ", -351150657, "bam")>
     <InlineData("OptionRadio24", "you were ", -351168972, "ero")>
-    <InlineData("MediumSizeRadio", "you will have been ", -351150657, "fu")>
-    <InlineData("SmallSizeRadio", "you had been ", -351150657, "fueram")>
-    <InlineData("StandardRadio", "you will have been ", -351150657, "fu")>
+    <InlineData("AnyRadio", "you will have been ", -351150657, "fu")>
+    <InlineData("EverRadio", "you had been ", -351150657, "fueram")>
+    <InlineData("NotAnyMoreRadio2", "you will have been ", -351150657, "fu")>
     <InlineData("OptionRadio26", "[translation] ", -351150657, "[form]")>
-    <InlineData("ExpressRadio", "you will have been ", -351150657, "fu")>
+    <InlineData("YetAlreadyRadio", "you will have been ", -351150657, "fu")>
     Public Sub TheResultButtonFollowsEachVerbRow(ByVal verb As String, ByVal heading As String, ByVal description As Integer, ByVal detail As String)
         Dim tenses = OpenTenses()
         ClickRadio(tenses, verb)
@@ -71,7 +71,7 @@ Public Class Form11Tests
     <Fact>
     Public Sub TheThreeViewLinksSwitchPanels()
         Dim tenses = OpenTenses()
-        tenses.LargeSizeRadio.PerformClick()
+        tenses.NoEverRadio.PerformClick()
         Messages(Sub() tenses.OptionRadio10.PerformClick())
         Dim panels = Function() String.Join(",", {tenses.Panel1, tenses.ContentPanel01, tenses.ContentPanel02}.Where(Function(p) p.Visible).Select(Function(p) p.Name))
         ClickLink(tenses.LinkLabel3)
