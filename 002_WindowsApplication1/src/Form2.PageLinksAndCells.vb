@@ -46,27 +46,27 @@ Partial Public Class Form2
     ''' and adds no text.
     ''' </summary>
     Private Sub ShowSummaryDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        _detail = "o"
-        _note = "um"
-        MsgBox("puto" + _stem1 + _folder + _stem3 + _detail + _note, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        _ending = "o"
+        _extraEnding = "um"
+        MsgBox("puto" + _stem1 + _afterStem1 + _stem3 + _ending + _extraEnding, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
     End Sub
 
     Private Sub ShowDetailsDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        _detail = "o"
-        _note = "itur"
-        MsgBox("puto" + _stem1 + _folder + _stem3 + _detail + _note, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        _ending = "o"
+        _extraEnding = "itur"
+        MsgBox("puto" + _stem1 + _afterStem1 + _stem3 + _ending + _extraEnding, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
     End Sub
 
 
 
 
     ''' <summary>
-    ''' Omits _note, so an ending left there by another cell is not appended; _codeValue replaces
-    ''' _folder.
+    ''' Omits _extraEnding, so an ending left there by another cell is not appended; _afterStem1Alt replaces
+    ''' _afterStem1.
     ''' </summary>
     Private Sub ShowReportDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        _detail = "um"
-        MsgBox("puto" + _stem1 + _codeValue + _stem3 + _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        _ending = "um"
+        MsgBox("puto" + _stem1 + _afterStem1Alt + _stem3 + _ending, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
     End Sub
 
 
@@ -74,8 +74,8 @@ Partial Public Class Form2
     ''' Uses _stem2 in place of _stem3.
     ''' </summary>
     Private Sub ShowConfirmDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        _detail = "um"
-        MsgBox("puto" + _stem1 + _folder + _stem2 + _detail, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
+        _ending = "um"
+        MsgBox("puto" + _stem1 + _afterStem1 + _stem2 + _ending, MsgBoxStyle.OkOnly, StringLookup.GetString(-351156700))
     End Sub
 
 

@@ -1324,12 +1324,12 @@ Partial Public Class Form2
     ''' </summary>
     Dim _stem3 As String
     Dim _text5 As String
-    Dim _detail As String
-    Dim _note As String
-    Dim _codeValue As String
-    Dim _folder As String
-    Dim _label As String
-    Dim _caption As String
+    Dim _ending As String
+    Dim _extraEnding As String
+    Dim _afterStem1Alt As String
+    Dim _afterStem1 As String
+    Dim _afterBox1 As String
+    Dim _afterBox1Alt As String
     Dim _text12 As String
     Dim _text13 As String
     Dim _stem1 As String
