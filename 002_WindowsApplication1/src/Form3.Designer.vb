@@ -1987,40 +1987,40 @@ Partial Class Form3
         AddHandler Me.Button69.Click, AddressOf Me.ShowSectionMessageThirtyTwo
         AddHandler Me.Button70.Click, AddressOf Me.ShowSectionMessageThirtyThree
         AddHandler Me.Button71.Click, AddressOf Me.ShowSectionMessageThirtyFour
-        AddHandler Me.Button72.Click, AddressOf Me.ShowStandardReceipt
-        AddHandler Me.Button89.Click, AddressOf Me.ShowDiscountReceipt
-        AddHandler Me.Button90.Click, AddressOf Me.ShowBulkReceipt
-        AddHandler Me.Button91.Click, AddressOf Me.ShowExpressReceipt
-        AddHandler Me.Button112.Click, AddressOf Me.ShowGiftReceipt
-        AddHandler Me.Button113.Click, AddressOf Me.ShowRefundReceipt
-        AddHandler Me.Button114.Click, AddressOf Me.ShowExchangeReceipt
-        AddHandler Me.Button115.Click, AddressOf Me.ShowWarrantyReceipt
-        AddHandler Me.Button116.Click, AddressOf Me.ShowServiceReceipt
-        AddHandler Me.Button117.Click, AddressOf Me.ShowRepairReceipt
-        AddHandler Me.Button118.Click, AddressOf Me.ShowDeliveryNoticeA
-        AddHandler Me.Button119.Click, AddressOf Me.ShowDeliveryNoticeB
-        AddHandler Me.Button120.Click, AddressOf Me.ShowDeliveryNoticeC
-        AddHandler Me.Button121.Click, AddressOf Me.ShowDeliveryNoticeD
-        AddHandler Me.Button122.Click, AddressOf Me.ShowDeliveryNoticeE
-        AddHandler Me.Button123.Click, AddressOf Me.ShowDeliveryNoticeF
-        AddHandler Me.Button124.Click, AddressOf Me.ShowInvoiceA
-        AddHandler Me.Button125.Click, AddressOf Me.ShowInvoiceB
-        AddHandler Me.Button126.Click, AddressOf Me.ShowInvoiceC
-        AddHandler Me.Button127.Click, AddressOf Me.ShowInvoiceD
-        AddHandler Me.Button128.Click, AddressOf Me.ShowInvoiceE
-        AddHandler Me.Button129.Click, AddressOf Me.ShowInvoiceF
-        AddHandler Me.Button130.Click, AddressOf Me.ShowTaxStatementA
-        AddHandler Me.Button131.Click, AddressOf Me.ShowTaxStatementB
-        AddHandler Me.Button132.Click, AddressOf Me.ShowTaxStatementC
-        AddHandler Me.Button133.Click, AddressOf Me.ShowTaxStatementD
-        AddHandler Me.Button134.Click, AddressOf Me.ShowTaxStatementE
-        AddHandler Me.Button135.Click, AddressOf Me.ShowTaxStatementF
-        AddHandler Me.Button136.Click, AddressOf Me.ShowTaxStatementG
-        AddHandler Me.Button137.Click, AddressOf Me.ShowTaxStatementH
-        AddHandler Me.Button138.Click, AddressOf Me.ShowTaxStatementI
-        AddHandler Me.Button139.Click, AddressOf Me.ShowTaxStatementJ
-        AddHandler Me.Button140.Click, AddressOf Me.ShowTaxStatementK
-        AddHandler Me.Button141.Click, AddressOf Me.ShowTaxStatementL
+        AddHandler Me.Button72.Click, AddressOf Me.Button72_Click
+        AddHandler Me.Button89.Click, AddressOf Me.Button89_Click
+        AddHandler Me.Button90.Click, AddressOf Me.Button90_Click
+        AddHandler Me.Button91.Click, AddressOf Me.Button91_Click
+        AddHandler Me.Button112.Click, AddressOf Me.Button112_Click
+        AddHandler Me.Button113.Click, AddressOf Me.Button113_Click
+        AddHandler Me.Button114.Click, AddressOf Me.Button114_Click
+        AddHandler Me.Button115.Click, AddressOf Me.Button115_Click
+        AddHandler Me.Button116.Click, AddressOf Me.Button116_Click
+        AddHandler Me.Button117.Click, AddressOf Me.Button117_Click
+        AddHandler Me.Button118.Click, AddressOf Me.Button118_Click
+        AddHandler Me.Button119.Click, AddressOf Me.Button119_Click
+        AddHandler Me.Button120.Click, AddressOf Me.Button120_Click
+        AddHandler Me.Button121.Click, AddressOf Me.Button121_Click
+        AddHandler Me.Button122.Click, AddressOf Me.Button122_Click
+        AddHandler Me.Button123.Click, AddressOf Me.Button123_Click
+        AddHandler Me.Button124.Click, AddressOf Me.Button124_Click
+        AddHandler Me.Button125.Click, AddressOf Me.Button125_Click
+        AddHandler Me.Button126.Click, AddressOf Me.Button126_Click
+        AddHandler Me.Button127.Click, AddressOf Me.Button127_Click
+        AddHandler Me.Button128.Click, AddressOf Me.Button128_Click
+        AddHandler Me.Button129.Click, AddressOf Me.Button129_Click
+        AddHandler Me.Button130.Click, AddressOf Me.Button130_Click
+        AddHandler Me.Button131.Click, AddressOf Me.Button131_Click
+        AddHandler Me.Button132.Click, AddressOf Me.Button132_Click
+        AddHandler Me.Button133.Click, AddressOf Me.Button133_Click
+        AddHandler Me.Button134.Click, AddressOf Me.Button134_Click
+        AddHandler Me.Button135.Click, AddressOf Me.Button135_Click
+        AddHandler Me.Button136.Click, AddressOf Me.Button136_Click
+        AddHandler Me.Button137.Click, AddressOf Me.Button137_Click
+        AddHandler Me.Button138.Click, AddressOf Me.Button138_Click
+        AddHandler Me.Button139.Click, AddressOf Me.Button139_Click
+        AddHandler Me.Button140.Click, AddressOf Me.Button140_Click
+        AddHandler Me.Button141.Click, AddressOf Me.Button141_Click
         AddHandler Me.Button142.Click, AddressOf Me.ShowModeMessage
         AddHandler Me.Button143.Click, AddressOf Me.ShowChoiceMessageOne
         AddHandler Me.Button144.Click, AddressOf Me.ShowChoiceMessageTwo
@@ -2039,22 +2039,22 @@ Partial Class Form3
         AddHandler Me.button157.Click, AddressOf Me.ShowTextMessageFour
         AddHandler Me.button158.Click, AddressOf Me.ShowTextMessageFive
         AddHandler Me.button159.Click, AddressOf Me.ShowTextMessageSix
-        AddHandler Me.button160.Click, AddressOf Me.ShowCustomerDetails
-        AddHandler Me.button161.Click, AddressOf Me.ShowCustomerTotals
-        AddHandler Me.button162.Click, AddressOf Me.ShowRegionReceipt
-        AddHandler Me.button163.Click, AddressOf Me.ShowRegionSummary
-        AddHandler Me.button164.Click, AddressOf Me.ShowRegionTotals
-        AddHandler Me.button165.Click, AddressOf Me.ShowRegionBalance
+        AddHandler Me.button160.Click, AddressOf Me.button160_Click
+        AddHandler Me.button161.Click, AddressOf Me.button161_Click
+        AddHandler Me.button162.Click, AddressOf Me.button162_Click
+        AddHandler Me.button163.Click, AddressOf Me.button163_Click
+        AddHandler Me.button164.Click, AddressOf Me.button164_Click
+        AddHandler Me.button165.Click, AddressOf Me.button165_Click
         AddHandler Me.button166.Click, AddressOf Me.ShowSelectionDetails
-        AddHandler Me.button167.Click, AddressOf Me.ShowQuantityDetails
-        AddHandler Me.button168.Click, AddressOf Me.ShowSelectionRegion
-        AddHandler Me.button169.Click, AddressOf Me.ShowCustomerRegionText
+        AddHandler Me.button167.Click, AddressOf Me.button167_Click
+        AddHandler Me.button168.Click, AddressOf Me.button168_Click
+        AddHandler Me.button169.Click, AddressOf Me.button169_Click
         AddHandler Me.button170.Click, AddressOf Me.ShowSelectionSummary
-        AddHandler Me.button171.Click, AddressOf Me.ShowSelectionPrice
-        AddHandler Me.button172.Click, AddressOf Me.ShowSelectionUnit
-        AddHandler Me.button173.Click, AddressOf Me.ShowSelectionCategory
-        AddHandler Me.button174.Click, AddressOf Me.ShowQuantityCategory
-        AddHandler Me.button175.Click, AddressOf Me.ShowQuantityPrice
+        AddHandler Me.button171.Click, AddressOf Me.button171_Click
+        AddHandler Me.button172.Click, AddressOf Me.button172_Click
+        AddHandler Me.button173.Click, AddressOf Me.button173_Click
+        AddHandler Me.button174.Click, AddressOf Me.button174_Click
+        AddHandler Me.button175.Click, AddressOf Me.button175_Click
         AddHandler Me.ModeALink.LinkClicked, AddressOf Me.ShowModeAPanel
         AddHandler Me.ModeBLink.LinkClicked, AddressOf Me.ShowModeBPanel
         AddHandler Me.button176.Click, AddressOf Me.ShowModeOneStatus
@@ -2062,16 +2062,16 @@ Partial Class Form3
         AddHandler Me.button178.Click, AddressOf Me.ShowModeThreeStatus
         AddHandler Me.button179.Click, AddressOf Me.ShowModeFourStatus
         AddHandler Me.button180.Click, AddressOf Me.ShowModeFiveStatus
-        AddHandler Me.button181.Click, AddressOf Me.ShowPriceMessage
+        AddHandler Me.button181.Click, AddressOf Me.button181_Click
         AddHandler Me.button182.Click, AddressOf Me.ShowCodeMessage
-        AddHandler Me.button183.Click, AddressOf Me.ShowNameMessage
-        AddHandler Me.Button184.Click, AddressOf Me.ShowOrderMessage
-        AddHandler Me.button185.Click, AddressOf Me.ShowSizeMessage
-        AddHandler Me.Button186.Click, AddressOf Me.ShowSizeTotalMessage
-        AddHandler Me.button187.Click, AddressOf Me.ShowQuantityMessage
+        AddHandler Me.button183.Click, AddressOf Me.button183_Click
+        AddHandler Me.Button184.Click, AddressOf Me.Button184_Click
+        AddHandler Me.button185.Click, AddressOf Me.button185_Click
+        AddHandler Me.Button186.Click, AddressOf Me.Button186_Click
+        AddHandler Me.button187.Click, AddressOf Me.button187_Click
         AddHandler Me.Button188.Click, AddressOf Me.ShowDetailMessage
-        AddHandler Me.button189.Click, AddressOf Me.ShowCategoryMessage
-        AddHandler Me.Button190.Click, AddressOf Me.ShowSizeDetailMessage
+        AddHandler Me.button189.Click, AddressOf Me.button189_Click
+        AddHandler Me.Button190.Click, AddressOf Me.Button190_Click
 
     End Sub
 

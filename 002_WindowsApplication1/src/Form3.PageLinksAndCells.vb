@@ -11,7 +11,7 @@ Partial Public Class Form3
     ''' Until a mode link has set Mode, neither branch matches and this button shows no message at
     ''' all.
     ''' </summary>
-    Private Sub ShowPriceMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub button181_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         ' Result and ExtraSuffix are shared by all handlers, so each handler assigns them just
         ' before concatenating rather than relying on a value left by an earlier click.
         If Mode = StringLookup.ac(-351159805) Then Result = "root"
@@ -31,7 +31,7 @@ Partial Public Class Form3
         If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub ShowNameMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub button183_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         If Mode = StringLookup.ac(-351159805) Then Result = "stem"
         If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = "ending"
@@ -39,7 +39,7 @@ Partial Public Class Form3
         If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub ShowOrderMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub Button184_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         If Mode = StringLookup.ac(-351159805) Then Result = "root"
         If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = "ending"
@@ -47,7 +47,7 @@ Partial Public Class Form3
         If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub ShowSizeMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub button185_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         If Mode = StringLookup.ac(-351159805) Then Result = ""
         If Mode = StringLookup.ac(-351159805) Then MsgBox("" + Branch + CodeText + Selection + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = ""
@@ -55,7 +55,7 @@ Partial Public Class Form3
         If Mode = StringLookup.ac(-351159730) Then MsgBox("" + Branch + CodeText + ExtraSuffix + Selection + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub ShowSizeTotalMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub Button186_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         If Mode = StringLookup.ac(-351159805) Then Result = ""
         If Mode = StringLookup.ac(-351159805) Then MsgBox("" + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = ""
@@ -78,7 +78,7 @@ Partial Public Class Form3
         LinkLabel2.Show()
     End Sub
 
-    Private Sub ShowQuantityMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub button187_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         ' Mode is not checked here, so this message appears even before either mode link has been
         ' clicked.
         Result = "ending"
@@ -92,12 +92,12 @@ Partial Public Class Form3
         MsgBox("Conjugation: " + Branch + DetailText + Quantity + Result + ExtraSuffix, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub ShowCategoryMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub button189_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         Result = "ending"
         MsgBox("Conjugation: " + Branch + Stem + Quantity + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub ShowSizeDetailMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub Button190_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         Result = "stem"
         MsgBox("Conjugation: " + Branch + DetailText + Selection + Result, , Title:="Brivelia Latin Conjugator")
     End Sub

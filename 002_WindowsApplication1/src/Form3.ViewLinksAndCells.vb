@@ -8,7 +8,7 @@ Partial Public Class Form3
     ''' join the pieces with no separators. With Branch "x", Stem "y", Amount "z" and Result "w",
     ''' the body is the prefix followed by "xyzw". Any spacing must already be in the stored pieces.
     ''' </summary>
-    Private Sub ShowStandardReceipt(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button72_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         ' Result is one field shared by all handlers, so it has to be assigned before the MsgBox
         ' line. Otherwise the ending left by the previous click would be shown.
@@ -20,63 +20,63 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowDiscountReceipt(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button89_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351154696)
         MsgBox(StringLookup.ac(-351163636) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowBulkReceipt(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button90_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351154898)
         MsgBox(StringLookup.ac(-351164235) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowExpressReceipt(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button91_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351154875)
         MsgBox(StringLookup.ac(-351164161) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowGiftReceipt(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button112_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351164374)
         MsgBox(StringLookup.ac(-351164394) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowRefundReceipt(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button113_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351164350)
         MsgBox(StringLookup.ac(-351164338) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowExchangeReceipt(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button114_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351163908)
         MsgBox(StringLookup.ac(-351163928) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowWarrantyReceipt(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button115_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351164159)
         MsgBox(StringLookup.ac(-351164145) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowServiceReceipt(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button116_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351162694)
         MsgBox(StringLookup.ac(-351162712) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowRepairReceipt(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button117_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351162668)
         MsgBox(StringLookup.ac(-351162687) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
@@ -84,45 +84,45 @@ Partial Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' These six handlers use ItemName where the receipt handlers use Amount. The rest of the join
+    ''' These six handlers use ItemName where the ten handlers above use Amount. The rest of the join
     ''' is the same, and only the prefix and Result lookups vary.
     ''' </summary>
-    Private Sub ShowDeliveryNoticeA(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button118_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181047)
         MsgBox(StringLookup.ac(-351162761) & Branch & Stem & ItemName & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowDeliveryNoticeB(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button119_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181572)
         MsgBox(StringLookup.ac(-351162439) & Branch & Stem & ItemName & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowDeliveryNoticeC(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button120_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181593)
         MsgBox(StringLookup.ac(-351162392) & Branch & Stem & ItemName & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowDeliveryNoticeD(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button121_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181614)
         MsgBox(StringLookup.ac(-351162622) & Branch & Stem & ItemName & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowDeliveryNoticeE(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button122_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181603)
         MsgBox(StringLookup.ac(-351162545) & Branch & Stem & ItemName & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowDeliveryNoticeF(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button123_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181623)
         MsgBox(StringLookup.ac(-351163139) & Branch & Stem & ItemName & Result, , StringLookup.ac(-351156700))
@@ -130,52 +130,52 @@ Partial Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' These six handlers use Selection in the third position. Otherwise they match the receipt
-    ''' pattern.
+    ''' These six handlers use Selection in the third position. Otherwise they match the
+    ''' handlers above.
     ''' </summary>
-    Private Sub ShowInvoiceA(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button124_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351163360)
         MsgBox(StringLookup.ac(-351163350) & Branch & Stem & Selection & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowInvoiceB(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button125_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351163302)
         MsgBox(StringLookup.ac(-351163322) & Branch & Stem & Selection & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowInvoiceC(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button126_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351162887)
         MsgBox(StringLookup.ac(-351162907) & Branch & Stem & Selection & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowInvoiceD(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button127_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351163134)
         MsgBox(StringLookup.ac(-351163122) & Branch & Stem & Selection & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowInvoiceE(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button128_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351161666)
         MsgBox(StringLookup.ac(-351161685) & Branch & Stem & Selection & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowInvoiceF(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button129_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351161636)
         MsgBox(StringLookup.ac(-351161655) & Branch & Stem & Selection & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowTaxStatementA(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button130_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351161733)
         ' ExtraSuffix is shared like Result, so every handler that appends it assigns it first.
@@ -184,7 +184,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowTaxStatementB(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button131_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351161446)
         ExtraSuffix = StringLookup.ac(-351152988)
@@ -192,7 +192,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowTaxStatementC(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button132_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351161541)
         ExtraSuffix = StringLookup.ac(-351152988)
@@ -200,7 +200,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowTaxStatementD(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button133_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351161530)
         ExtraSuffix = StringLookup.ac(-351156204)
@@ -208,7 +208,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowTaxStatementE(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button134_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351162138)
         ExtraSuffix = StringLookup.ac(-351156204)
@@ -216,7 +216,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowTaxStatementF(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button135_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351162361)
         ExtraSuffix = StringLookup.ac(-351156204)
@@ -224,7 +224,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowTaxStatementG(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button136_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351161944)
         ExtraSuffix = StringLookup.ac(-351152988)
@@ -232,7 +232,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowTaxStatementH(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button137_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351161909)
         ExtraSuffix = StringLookup.ac(-351152988)
@@ -240,7 +240,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowTaxStatementI(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button138_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351162032)
         ExtraSuffix = StringLookup.ac(-351152988)
@@ -248,7 +248,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowTaxStatementJ(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button139_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351160608)
         ExtraSuffix = StringLookup.ac(-351156204)
@@ -256,7 +256,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowTaxStatementK(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button140_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351160828)
         ExtraSuffix = StringLookup.ac(-351156204)
@@ -264,7 +264,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowTaxStatementL(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button141_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351160407)
         ExtraSuffix = StringLookup.ac(-351156204)
@@ -304,40 +304,40 @@ Partial Public Class Form3
     ''' The text box is read at click time, so the message reflects whatever is typed then. An empty
     ''' box contributes nothing between the prefix and Customer.
     ''' </summary>
-    Private Sub ShowCustomerDetails(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button160_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351160370)
         MsgBox(StringLookup.ac(-351160521) & TextBox01.Text & Customer & Selection & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowCustomerTotals(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button161_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351158964)
         ExtraSuffix = StringLookup.ac(-351160568)
-        ' Here Result comes before ExtraSuffix, the reverse of the tax statement handlers.
+        ' Here Result comes before ExtraSuffix, the reverse of handlers Button130 to Button141.
         ' Swapping them changes the shown form.
         MsgBox(StringLookup.ac(-351160460) & TextBox01.Text & Customer & Quantity & Result & ExtraSuffix, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowRegionReceipt(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button162_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351160482)
         MsgBox(StringLookup.ac(-351160503) & Branch & DetailText & Amount & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowRegionSummary(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button163_Click(ByVal sender As Object, ByVal e As EventArgs)
 
-        ' This lookup also serves as ExtraSuffix in tax statements D–F and J–L, but here it is the
-        ' final ending.
+        ' This lookup also serves as ExtraSuffix in handlers Button133–135 and Button139–141,
+        ' but here it is the final ending.
         Result = StringLookup.ac(-351156204)
         MsgBox(StringLookup.ac(-351161188) & Branch & DetailText & ItemName & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowRegionTotals(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button164_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351164740)
         ExtraSuffix = StringLookup.ac(-351161105)
@@ -345,10 +345,10 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowRegionBalance(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button165_Click(ByVal sender As Object, ByVal e As EventArgs)
 
-        ' This lookup also serves as ExtraSuffix in tax statements A–C and G–I, while ExtraSuffix
-        ' here reuses the value from ShowCustomerTotals.
+        ' This lookup also serves as ExtraSuffix in handlers Button130–132 and Button136–138,
+        ' while ExtraSuffix here reuses the value from button161_Click.
         Result = StringLookup.ac(-351152988)
         ExtraSuffix = StringLookup.ac(-351160568)
         MsgBox(StringLookup.ac(-351161326) & Branch & DetailText & Quantity & Result & ExtraSuffix, , StringLookup.ac(-351156700))
@@ -362,21 +362,21 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowQuantityDetails(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button167_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351158964)
         MsgBox(StringLookup.ac(-351161267) & Branch & Stem & Quantity & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowSelectionRegion(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button168_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351160934)
         MsgBox(StringLookup.ac(-351160955) & Branch & DetailText & Selection & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowCustomerRegionText(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button169_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         ' This handler neither reads nor changes Result or ExtraSuffix. The message ends with the
         ' third text box's text as typed.
@@ -391,37 +391,37 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub ShowSelectionPrice(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button171_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351161081)
         MsgBox(StringLookup.ac(-351160975) & Branch & Stem & Selection & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowSelectionUnit(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button172_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351161007)
         MsgBox(StringLookup.ac(-351160996) & Branch & Stem & Selection & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowSelectionCategory(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button173_Click(ByVal sender As Object, ByVal e As EventArgs)
 
-        ' Same Result lookup as ShowSelectionPrice, so the two messages differ only in their
+        ' Same Result lookup as button171_Click, so the two messages differ only in their
         ' prefix.
         Result = StringLookup.ac(-351161081)
         MsgBox(StringLookup.ac(-351159646) & Branch & Stem & Selection & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowQuantityCategory(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button174_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351164740)
         MsgBox(StringLookup.ac(-351159668) & Branch & Stem & Quantity & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
-    Private Sub ShowQuantityPrice(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button175_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181771)
         MsgBox(StringLookup.ac(-351159606) & Branch & Stem & Quantity & Result, , StringLookup.ac(-351156700))
