@@ -231,109 +231,109 @@ Partial Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Section messages one to eighteen join Branch, DetailText and Amount. Nineteen uses
-    ''' FirstInputText instead of Amount, and twenty to thirty-four use Selection. Moving a method
+    ''' Section messages one to eighteen join Branch, DetailText and TextBox05Stem. Nineteen uses
+    ''' FirstInputText instead of TextBox05Stem, and twenty to thirty-four use Selection. Moving a method
     ''' between these groups changes which field feeds its middle part.
     ''' </summary>
     Private Sub ShowSectionMessageOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351156204)
-        MsgBox(StringLookup.GetString(-351156196) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351156196) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351156134)
-        MsgBox(StringLookup.GetString(-351156155) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351156155) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' This ending id is also used by ShowChoiceMessageTwo's active branch, so changing the
         ' lookup text changes both messages.
         Result = StringLookup.GetString(-351155835)
-        MsgBox(StringLookup.GetString(-351155826) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155826) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageFour(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' This ending id is shared with ShowChoiceMessageThree, so both show the same closing
         ' text.
         Result = StringLookup.GetString(-351155912)
-        MsgBox(StringLookup.GetString(-351155933) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155933) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageFive(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351155872)
-        MsgBox(StringLookup.GetString(-351155860) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155860) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageSix(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351154518)
-        MsgBox(StringLookup.GetString(-351154538) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351154538) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageSeven(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351154475)
-        MsgBox(StringLookup.GetString(-351154496) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351154496) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageEight(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351154688)
-        MsgBox(StringLookup.GetString(-351154677) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351154677) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageNine(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351154611)
-        MsgBox(StringLookup.GetString(-351154248) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351154248) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageTen(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351154203)
-        MsgBox(StringLookup.GetString(-351154222) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351154222) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageEleven(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351154415)
-        MsgBox(StringLookup.GetString(-351154402) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351154402) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageTwelve(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351154338)
-        MsgBox(StringLookup.GetString(-351154358) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351154358) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageThirteen(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351155061)
-        MsgBox(StringLookup.GetString(-351154955) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351154955) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageFourteen(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' This ending id is also used by ShowSectionMessageTwenty and ShowSectionMessageThirtyTwo.
         ' One lookup entry changes all three.
         Result = StringLookup.GetString(-351155137)
-        MsgBox(StringLookup.GetString(-351155158) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155158) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageFifteen(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351155114)
-        MsgBox(StringLookup.GetString(-351155135) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155135) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageSixteen(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351154696)
-        MsgBox(StringLookup.GetString(-351154715) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351154715) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageSeventeen(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351154898)
-        MsgBox(StringLookup.GetString(-351154917) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351154917) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageEighteen(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351154875)
-        MsgBox(StringLookup.GetString(-351153487) & Branch & DetailText & Amount & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351153487) & Branch & DetailText & TextBox05Stem & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowSectionMessageNineteen(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351153412)
-        ' This is the only section message that uses FirstInputText in place of Amount or
+        ' This is the only section message that uses FirstInputText in place of TextBox05Stem or
         ' Selection. If FirstInputText was never assigned, that part is empty.
         MsgBox(StringLookup.GetString(-351153436) & Branch & DetailText & FirstInputText & Result, , "Brivelia")
     End Sub

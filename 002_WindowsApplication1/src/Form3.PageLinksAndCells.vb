@@ -15,36 +15,36 @@ Partial Public Class Form3
         ' Result and ExtraSuffix are shared by all handlers, so each handler assigns them just
         ' before concatenating rather than relying on a value left by an earlier click.
         If Mode = StringLookup.ac(-351159805) Then Result = "root"
-        ' Example: with box text "am", PriceText "o" and ItemName still Nothing, the box reads
+        ' Example: with box text "am", PriceText "o" and TextBox02Stem still Nothing, the box reads
         ' "Conjugation: amoroot".
-        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + TextBox01.Text + PriceText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + TextBox01.Text + PriceText + TextBox02Stem + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = "tense"
         If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = "person"
-        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + TextBox01.Text + PriceText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + TextBox01.Text + PriceText + ExtraSuffix + TextBox03Stem + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub ShowCodeMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         If Mode = StringLookup.ac(-351159805) Then Result = "stem"
-        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + TextBox02Stem + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = "ending"
         If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = "mood"
-        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + TextBox03Stem + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub button183_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         If Mode = StringLookup.ac(-351159805) Then Result = "stem"
-        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + TextBox02Stem + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = "ending"
         If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = "mood"
-        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + TextBox03Stem + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub Button184_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         If Mode = StringLookup.ac(-351159805) Then Result = "root"
-        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + TextBox02Stem + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = "ending"
         If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = "mood"
-        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + TextBox03Stem + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub button185_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
@@ -57,7 +57,7 @@ Partial Public Class Form3
 
     Private Sub Button186_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         If Mode = StringLookup.ac(-351159805) Then Result = ""
-        If Mode = StringLookup.ac(-351159805) Then MsgBox("" + Branch + CodeText + ItemName + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("" + Branch + CodeText + TextBox02Stem + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = ""
         If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = ""
         If Mode = StringLookup.ac(-351159730) Then MsgBox("" + Branch + CodeText + ExtraSuffix + Selection + Result, , Title:="Brivelia Latin Conjugator")
@@ -83,18 +83,18 @@ Partial Public Class Form3
         ' clicked.
         Result = "ending"
         ExtraSuffix = "stem"
-        MsgBox("Conjugation: " + Branch + DetailText + Quantity + Result + ExtraSuffix, , Title:="Brivelia Latin Conjugator")
+        MsgBox("Conjugation: " + Branch + DetailText + TextBox03Stem + Result + ExtraSuffix, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub ShowDetailMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         Result = "root"
         ExtraSuffix = "stem"
-        MsgBox("Conjugation: " + Branch + DetailText + Quantity + Result + ExtraSuffix, , Title:="Brivelia Latin Conjugator")
+        MsgBox("Conjugation: " + Branch + DetailText + TextBox03Stem + Result + ExtraSuffix, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub button189_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         Result = "ending"
-        MsgBox("Conjugation: " + Branch + Stem + Quantity + Result, , Title:="Brivelia Latin Conjugator")
+        MsgBox("Conjugation: " + Branch + Stem + TextBox03Stem + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub Button190_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)

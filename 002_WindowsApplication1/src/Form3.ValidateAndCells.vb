@@ -9,7 +9,7 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub ShowResultMessage01(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351162557)
-        ' Handlers 01 and 02 join Selection; handlers 03 to 20 join Quantity followed by one of
+        ' Handlers 01 and 02 join Selection; handlers 03 to 20 join TextBox03Stem followed by one of
         ' two ExtraSuffix values.
         MsgBox(StringLookup.ac(-351152183) & Branch & DetailText & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
@@ -22,92 +22,92 @@ Partial Public Class Form3
         ' ExtraSuffix takes one of two lookup values across handlers 03 to 20; which one each
         ' handler uses is fixed per handler.
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351152979) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351152979) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage04(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351152943)
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351152933) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351152933) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage05(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351153151)
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351153140) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351153140) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage06(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351152708)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351152727) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351152727) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage07(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351152660)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351152679) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351152679) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage08(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351152867)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351152887) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351152887) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage09(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351152818)
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351151430) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151430) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage10(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351151392)
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351151380) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151380) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage11(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351151596)
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351151616) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151616) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage12(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351151181)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351151199) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151199) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage13(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351151130)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351151148) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151148) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage14(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351151334)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351151353) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151353) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage15(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351151282)
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351151943) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151943) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage16(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351151895)
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351151915) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151915) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage17(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351152121)
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351152013) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351152013) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage18(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351151728)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351151714) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151714) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage19(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351151667)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351151813) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151813) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowResultMessage20(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351151765)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351151784) & Branch & DetailText & Quantity & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151784) & Branch & DetailText & TextBox03Stem & ExtraSuffix & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCriticalNotice(ByVal e As Object, ByVal [as] As System.EventArgs)
         MsgBox(StringLookup.ac(-351150455), MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
@@ -152,11 +152,11 @@ Partial Public Class Form3
         If TextBox02.Text = String.Empty Then
             MsgBox(StringLookup.ac(-351150639), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
-            NameLength = Len(TextBox02.Text)
-            ItemName = Strings.Left(TextBox02.Text, Math.Max(NameLength - 3, 0))
+            TextBox02Length = Len(TextBox02.Text)
+            TextBox02Stem = Strings.Left(TextBox02.Text, Math.Max(TextBox02Length - 3, 0))
             ' Selection drops the last three characters, so a 7-character entry gives its first 4.
             ' A shorter entry leaves nothing.
-            Selection = Strings.Left(TextBox02.Text, Math.Max(NameLength - 3, 0))
+            Selection = Strings.Left(TextBox02.Text, Math.Max(TextBox02Length - 3, 0))
             Category = StringLookup.ac(-351181205)
             ' These seven values are exactly the ones compared in the If chain below. Keep both
             ' lists in step, or Category and the Selection override will disagree.
@@ -168,44 +168,44 @@ Partial Public Class Form3
             If stemEndings.Contains(TextBox02.Text) Then
                 Category = StringLookup.ac(-351151023)
             End If
-            ' For the seven listed entries, the trimmed Selection is replaced, and ItemName always
+            ' For the seven listed entries, the trimmed Selection is replaced, and TextBox02Stem always
             ' gets the same value as Selection.
             If TextBox02.Text = StringLookup.ac(-351166256) Then
                 Selection = StringLookup.ac(-351180942)
-                ItemName = StringLookup.ac(-351180942)
+                TextBox02Stem = StringLookup.ac(-351180942)
             ElseIf TextBox02.Text = StringLookup.ac(-351166244) Then
                 Selection = StringLookup.ac(-351180932)
-                ItemName = StringLookup.ac(-351180932)
+                TextBox02Stem = StringLookup.ac(-351180932)
             ElseIf TextBox02.Text = StringLookup.ac(-351166261) Then
                 Selection = StringLookup.ac(-351180951)
-                ItemName = StringLookup.ac(-351180951)
+                TextBox02Stem = StringLookup.ac(-351180951)
             ElseIf TextBox02.Text = StringLookup.ac(-351166425) Then
                 Selection = StringLookup.ac(-351180971)
-                ItemName = StringLookup.ac(-351180971)
+                TextBox02Stem = StringLookup.ac(-351180971)
             ElseIf TextBox02.Text = StringLookup.ac(-351166441) Then
                 Selection = StringLookup.ac(-351180989)
-                ItemName = StringLookup.ac(-351180989)
+                TextBox02Stem = StringLookup.ac(-351180989)
             ElseIf TextBox02.Text = StringLookup.ac(-351166407) Then
                 Selection = StringLookup.ac(-351180977)
-                ItemName = StringLookup.ac(-351180977)
+                TextBox02Stem = StringLookup.ac(-351180977)
             ElseIf TextBox02.Text = StringLookup.ac(-351166459) Then
                 Selection = StringLookup.ac(-351181637)
-                ItemName = StringLookup.ac(-351181637)
+                TextBox02Stem = StringLookup.ac(-351181637)
             End If
         End If
         If TextBox05.Text = String.Empty Then
             MsgBox(StringLookup.ac(-351150786), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
-            CodeLength = Len(TextBox05.Text)
-            ' Amount drops one trailing character, so a 5-character entry gives its first 4.
-            Amount = Strings.Left(TextBox05.Text, CodeLength - 1)
+            TextBox05Length = Len(TextBox05.Text)
+            ' TextBox05Stem drops one trailing character, so a 5-character entry gives its first 4.
+            TextBox05Stem = Strings.Left(TextBox05.Text, TextBox05Length - 1)
         End If
         If TextBox03.Text = String.Empty Then
             MsgBox(StringLookup.ac(-351150837), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
-            TagLength = Len(TextBox03.Text)
-            ' Quantity drops two trailing characters. A 1-character entry leaves nothing.
-            Quantity = Strings.Left(TextBox03.Text, Math.Max(TagLength - 2, 0))
+            TextBox03Length = Len(TextBox03.Text)
+            ' TextBox03Stem drops two trailing characters. A 1-character entry leaves nothing.
+            TextBox03Stem = Strings.Left(TextBox03.Text, Math.Max(TextBox03Length - 2, 0))
         End If
         If TextBox01.Text = String.Empty Then
             MsgBox(StringLookup.ac(-351150760), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
@@ -321,32 +321,32 @@ Partial Public Class Form3
         Result = StringLookup.ac(-351180924)
         ' These handlers join the raw text of box 01, not Branch, so a trailing character that
         ' ReadInputFields strips stays in this message.
-        MsgBox(StringLookup.ac(-351164506) & TextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164506) & TextBox01.Text & Customer & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage02(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181654)
-        MsgBox(StringLookup.ac(-351164435) & TextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164435) & TextBox01.Text & Customer & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage03(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181677)
-        MsgBox(StringLookup.ac(-351164650) & TextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164650) & TextBox01.Text & Customer & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage04(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181668)
-        MsgBox(StringLookup.ac(-351164596) & TextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164596) & TextBox01.Text & Customer & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage05(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181689)
-        MsgBox(StringLookup.ac(-351165196) & TextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165196) & TextBox01.Text & Customer & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage06(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181582)
-        MsgBox(StringLookup.ac(-351165380) & TextBox01.Text & Customer & ItemName & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165380) & TextBox01.Text & Customer & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteMessage01(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351165317)
         ' These handlers join Branch and Stem from ReadInputFields; 01 to 06 add Selection,
-        ' while 07 and 08 add Amount instead.
+        ' while 07 and 08 add TextBox05Stem instead.
         MsgBox(StringLookup.ac(-351165339) & Branch & Stem & Selection & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteMessage02(ByVal e As Object, ByVal [as] As System.EventArgs)
@@ -371,12 +371,12 @@ Partial Public Class Form3
     End Sub
     Private Sub ShowNoteMessage07(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351163787)
-        ' Amount is only set when box 05 held text at validation time; otherwise the earlier
+        ' TextBox05Stem is only set when box 05 held text at validation time; otherwise the earlier
         ' value, or Nothing, is joined.
-        MsgBox(StringLookup.ac(-351163808) & Branch & Stem & Amount & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163808) & Branch & Stem & TextBox05Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteMessage08(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351155137)
-        MsgBox(StringLookup.ac(-351163478) & Branch & Stem & Amount & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163478) & Branch & Stem & TextBox05Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
 End Class

@@ -5,7 +5,7 @@ Partial Public Class Form3
 
     ''' <summary>
     ''' Every show handler follows the same pattern: assign Result, and sometimes ExtraSuffix, then
-    ''' join the pieces with no separators. With Branch "x", Stem "y", Amount "z" and Result "w",
+    ''' join the pieces with no separators. With Branch "x", Stem "y", TextBox05Stem "z" and Result "w",
     ''' the body is the prefix followed by "xyzw". Any spacing must already be in the stored pieces.
     ''' </summary>
     Private Sub Button72_Click(ByVal sender As Object, ByVal e As EventArgs)
@@ -16,116 +16,116 @@ Partial Public Class Form3
         ' Leaving out the buttons argument gives the default box with only an OK button. Every
         ' handler passes the same title lookup, so changing it here alone would make this box
         ' differ from the rest.
-        MsgBox(StringLookup.ac(-351163434) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163434) & Branch & Stem & TextBox05Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button89_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351154696)
-        MsgBox(StringLookup.ac(-351163636) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163636) & Branch & Stem & TextBox05Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button90_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351154898)
-        MsgBox(StringLookup.ac(-351164235) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164235) & Branch & Stem & TextBox05Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button91_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351154875)
-        MsgBox(StringLookup.ac(-351164161) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164161) & Branch & Stem & TextBox05Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button112_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351164374)
-        MsgBox(StringLookup.ac(-351164394) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164394) & Branch & Stem & TextBox05Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button113_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351164350)
-        MsgBox(StringLookup.ac(-351164338) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164338) & Branch & Stem & TextBox05Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button114_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351163908)
-        MsgBox(StringLookup.ac(-351163928) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163928) & Branch & Stem & TextBox05Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button115_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351164159)
-        MsgBox(StringLookup.ac(-351164145) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164145) & Branch & Stem & TextBox05Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button116_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351162694)
-        MsgBox(StringLookup.ac(-351162712) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162712) & Branch & Stem & TextBox05Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button117_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351162668)
-        MsgBox(StringLookup.ac(-351162687) & Branch & Stem & Amount & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162687) & Branch & Stem & TextBox05Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     ''' <summary>
-    ''' These six handlers use ItemName where the ten handlers above use Amount. The rest of the join
+    ''' These six handlers use TextBox02Stem where the ten handlers above use TextBox05Stem. The rest of the join
     ''' is the same, and only the prefix and Result lookups vary.
     ''' </summary>
     Private Sub Button118_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181047)
-        MsgBox(StringLookup.ac(-351162761) & Branch & Stem & ItemName & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162761) & Branch & Stem & TextBox02Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button119_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181572)
-        MsgBox(StringLookup.ac(-351162439) & Branch & Stem & ItemName & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162439) & Branch & Stem & TextBox02Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button120_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181593)
-        MsgBox(StringLookup.ac(-351162392) & Branch & Stem & ItemName & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162392) & Branch & Stem & TextBox02Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button121_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181614)
-        MsgBox(StringLookup.ac(-351162622) & Branch & Stem & ItemName & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162622) & Branch & Stem & TextBox02Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button122_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181603)
-        MsgBox(StringLookup.ac(-351162545) & Branch & Stem & ItemName & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162545) & Branch & Stem & TextBox02Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub Button123_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181623)
-        MsgBox(StringLookup.ac(-351163139) & Branch & Stem & ItemName & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163139) & Branch & Stem & TextBox02Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -180,7 +180,7 @@ Partial Public Class Form3
         Result = StringLookup.ac(-351161733)
         ' ExtraSuffix is shared like Result, so every handler that appends it assigns it first.
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351161754) & Branch & Stem & Quantity & ExtraSuffix & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351161754) & Branch & Stem & TextBox03Stem & ExtraSuffix & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -188,7 +188,7 @@ Partial Public Class Form3
 
         Result = StringLookup.ac(-351161446)
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351161467) & Branch & Stem & Quantity & ExtraSuffix & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351161467) & Branch & Stem & TextBox03Stem & ExtraSuffix & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -196,7 +196,7 @@ Partial Public Class Form3
 
         Result = StringLookup.ac(-351161541)
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351161562) & Branch & Stem & Quantity & ExtraSuffix & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351161562) & Branch & Stem & TextBox03Stem & ExtraSuffix & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -204,7 +204,7 @@ Partial Public Class Form3
 
         Result = StringLookup.ac(-351161530)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351162189) & Branch & Stem & Quantity & ExtraSuffix & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162189) & Branch & Stem & TextBox03Stem & ExtraSuffix & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -212,7 +212,7 @@ Partial Public Class Form3
 
         Result = StringLookup.ac(-351162138)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351162157) & Branch & Stem & Quantity & ExtraSuffix & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162157) & Branch & Stem & TextBox03Stem & ExtraSuffix & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -220,7 +220,7 @@ Partial Public Class Form3
 
         Result = StringLookup.ac(-351162361)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351162253) & Branch & Stem & Quantity & ExtraSuffix & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162253) & Branch & Stem & TextBox03Stem & ExtraSuffix & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -228,7 +228,7 @@ Partial Public Class Form3
 
         Result = StringLookup.ac(-351161944)
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351161963) & Branch & Stem & Quantity & ExtraSuffix & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351161963) & Branch & Stem & TextBox03Stem & ExtraSuffix & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -236,7 +236,7 @@ Partial Public Class Form3
 
         Result = StringLookup.ac(-351161909)
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351162056) & Branch & Stem & Quantity & ExtraSuffix & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162056) & Branch & Stem & TextBox03Stem & ExtraSuffix & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -244,7 +244,7 @@ Partial Public Class Form3
 
         Result = StringLookup.ac(-351162032)
         ExtraSuffix = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351162019) & Branch & Stem & Quantity & ExtraSuffix & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162019) & Branch & Stem & TextBox03Stem & ExtraSuffix & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -252,7 +252,7 @@ Partial Public Class Form3
 
         Result = StringLookup.ac(-351160608)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351160593) & Branch & Stem & Quantity & ExtraSuffix & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351160593) & Branch & Stem & TextBox03Stem & ExtraSuffix & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -260,7 +260,7 @@ Partial Public Class Form3
 
         Result = StringLookup.ac(-351160828)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351160717) & Branch & Stem & Quantity & ExtraSuffix & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351160717) & Branch & Stem & TextBox03Stem & ExtraSuffix & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -268,7 +268,7 @@ Partial Public Class Form3
 
         Result = StringLookup.ac(-351160407)
         ExtraSuffix = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351160425) & Branch & Stem & Quantity & ExtraSuffix & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351160425) & Branch & Stem & TextBox03Stem & ExtraSuffix & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -317,14 +317,14 @@ Partial Public Class Form3
         ExtraSuffix = StringLookup.ac(-351160568)
         ' Here Result comes before ExtraSuffix, the reverse of handlers Button130 to Button141.
         ' Swapping them changes the shown form.
-        MsgBox(StringLookup.ac(-351160460) & TextBox01.Text & Customer & Quantity & Result & ExtraSuffix, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351160460) & TextBox01.Text & Customer & TextBox03Stem & Result & ExtraSuffix, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub button162_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351160482)
-        MsgBox(StringLookup.ac(-351160503) & Branch & DetailText & Amount & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351160503) & Branch & DetailText & TextBox05Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -333,7 +333,7 @@ Partial Public Class Form3
         ' This lookup also serves as ExtraSuffix in handlers Button133–135 and Button139–141,
         ' but here it is the final ending.
         Result = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351161188) & Branch & DetailText & ItemName & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351161188) & Branch & DetailText & TextBox02Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -341,7 +341,7 @@ Partial Public Class Form3
 
         Result = StringLookup.ac(-351164740)
         ExtraSuffix = StringLookup.ac(-351161105)
-        MsgBox(StringLookup.ac(-351161126) & Branch & DetailText & Quantity & Result & ExtraSuffix, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351161126) & Branch & DetailText & TextBox03Stem & Result & ExtraSuffix, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -351,7 +351,7 @@ Partial Public Class Form3
         ' while ExtraSuffix here reuses the value from button161_Click.
         Result = StringLookup.ac(-351152988)
         ExtraSuffix = StringLookup.ac(-351160568)
-        MsgBox(StringLookup.ac(-351161326) & Branch & DetailText & Quantity & Result & ExtraSuffix, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351161326) & Branch & DetailText & TextBox03Stem & Result & ExtraSuffix, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -365,7 +365,7 @@ Partial Public Class Form3
     Private Sub button167_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351158964)
-        MsgBox(StringLookup.ac(-351161267) & Branch & Stem & Quantity & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351161267) & Branch & Stem & TextBox03Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -417,14 +417,14 @@ Partial Public Class Form3
     Private Sub button174_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351164740)
-        MsgBox(StringLookup.ac(-351159668) & Branch & Stem & Quantity & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351159668) & Branch & Stem & TextBox03Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
     Private Sub button175_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351181771)
-        MsgBox(StringLookup.ac(-351159606) & Branch & Stem & Quantity & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351159606) & Branch & Stem & TextBox03Stem & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -434,7 +434,7 @@ Partial Public Class Form3
         ' appears and Result and ExtraSuffix keep their previous contents.
         If Mode = StringLookup.ac(-351159805) Then
             Result = StringLookup.ac(-351151015)
-            MsgBox(StringLookup.ac(-351159795) & TextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159795) & TextBox01.Text & PriceText & TextBox02Stem & Result, , StringLookup.ac(-351156700))
         End If
         If Mode = StringLookup.ac(-351159730) Then
             ' Result is cleared so no earlier ending is appended. In this branch the form ends
@@ -449,7 +449,7 @@ Partial Public Class Form3
 
         If Mode = StringLookup.ac(-351159805) Then
             Result = StringLookup.ac(-351182201)
-            MsgBox(StringLookup.ac(-351159340) & TextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159340) & TextBox01.Text & PriceText & TextBox02Stem & Result, , StringLookup.ac(-351156700))
         End If
         If Mode = StringLookup.ac(-351159730) Then
             ' Cleared for the same reason as in ShowModeOneStatus. This branch differs from it
@@ -464,15 +464,15 @@ Partial Public Class Form3
 
         If Mode = StringLookup.ac(-351159805) Then
             Result = StringLookup.ac(-351182316)
-            MsgBox(StringLookup.ac(-351160137) & TextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351160137) & TextBox01.Text & PriceText & TextBox02Stem & Result, , StringLookup.ac(-351156700))
         End If
-        ' In this branch the form ends with Quantity rather than the second text box. Handlers
+        ' In this branch the form ends with TextBox03Stem rather than the second text box. Handlers
         ' three to five share this Result lookup, and three and five also share the ExtraSuffix
         ' lookup.
         If Mode = StringLookup.ac(-351159730) Then
             Result = StringLookup.ac(-351160068)
             ExtraSuffix = StringLookup.ac(-351160084)
-            MsgBox(StringLookup.ac(-351160102) & TextBox01.Text & PriceText & ExtraSuffix & Quantity & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351160102) & TextBox01.Text & PriceText & ExtraSuffix & TextBox03Stem & Result, , StringLookup.ac(-351156700))
         End If
     End Sub
 
@@ -480,12 +480,12 @@ Partial Public Class Form3
 
         If Mode = StringLookup.ac(-351159805) Then
             Result = StringLookup.ac(-351181913)
-            MsgBox(StringLookup.ac(-351160306) & TextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351160306) & TextBox01.Text & PriceText & TextBox02Stem & Result, , StringLookup.ac(-351156700))
         End If
         If Mode = StringLookup.ac(-351159730) Then
             Result = StringLookup.ac(-351160068)
             ExtraSuffix = StringLookup.ac(-351159883)
-            MsgBox(StringLookup.ac(-351159899) & TextBox01.Text & PriceText & ExtraSuffix & Quantity & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159899) & TextBox01.Text & PriceText & ExtraSuffix & TextBox03Stem & Result, , StringLookup.ac(-351156700))
         End If
     End Sub
 
@@ -495,12 +495,12 @@ Partial Public Class Form3
             ' Same Result lookup as the first branch of ShowModeThreeStatus, so only the prefix
             ' tells the two messages apart.
             Result = StringLookup.ac(-351182316)
-            MsgBox(StringLookup.ac(-351159856) & TextBox01.Text & PriceText & ItemName & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159856) & TextBox01.Text & PriceText & TextBox02Stem & Result, , StringLookup.ac(-351156700))
         End If
         If Mode = StringLookup.ac(-351159730) Then
             Result = StringLookup.ac(-351160068)
             ExtraSuffix = StringLookup.ac(-351160084)
-            MsgBox(StringLookup.ac(-351160064) & TextBox01.Text & PriceText & ExtraSuffix & Quantity & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351160064) & TextBox01.Text & PriceText & ExtraSuffix & TextBox03Stem & Result, , StringLookup.ac(-351156700))
         End If
     End Sub
 

@@ -234,12 +234,12 @@ Partial Public Class Form3
     ''' In VB.NET, a single Dim with several names and one As clause gives every name that type, so
     ''' all fifteen of these are String.
     ''' </summary>
-    Dim FirstInputText, Selection, Amount, Quantity, ItemName, Result, ExtraSuffix, BaseText, DetailText, Customer, Kind, PriceText, CodeText, Branch, LastChar As String
+    Dim FirstInputText, Selection, TextBox05Stem, TextBox03Stem, TextBox02Stem, Result, ExtraSuffix, BaseText, DetailText, Customer, Kind, PriceText, CodeText, Branch, LastChar As String
     ''' <summary>
     ''' Integer fields start at 0 and keep their last value across events. A length computed for one
     ''' input is still present when the next input is handled unless it is recomputed.
     ''' </summary>
-    Dim InputLength, NameLength, CodeLength, TagLength As Integer
+    Dim InputLength, TextBox02Length, TextBox05Length, TextBox03Length As Integer
     ''' <summary>
     ''' Mode and Category are declared separately but are ordinary private String fields like those
     ''' above, also starting as Nothing.

@@ -90,7 +90,7 @@ Public Class Form3Tests
 
     ' Cells in each of the four handler files join their prefix, box 1 as the validate step leaves
     ' it, the stem piece and their ending. Box 2 loses three letters, box 5 one, box 3 two; box 4
-    ' is kept whole. ItemName is right on the first validation.
+    ' is kept whole. TextBox02Stem is right on the first validation.
     <Fact>
     Public Sub CellsJoinPrefixEntryStemPieceAndEnding()
         Dim f = OpenFilledAndValidated()
