@@ -97,15 +97,15 @@ Partial Public Class Form3
         If Category = StringLookup.GetString(-351181205) Then
             ' TextBox01.Text is read when the message is built, so it reflects the box as it is
             ' now rather than a copy taken during validation.
-            MsgBox(StringLookup.GetString(-351156425) & TextBox01.Text & Customer & FirstInputText, , "Brivelia")
+            MsgBox(StringLookup.GetString(-351156425) & TextBox01.Text & PieceAfterTextBox01 & FirstInputText, , "Brivelia")
         ElseIf Category = StringLookup.GetString(-351151023) Then
-            MsgBox(StringLookup.GetString(-351156425) & TextBox01.Text & Customer & FirstInputText, , "Brivelia")
+            MsgBox(StringLookup.GetString(-351156425) & TextBox01.Text & PieceAfterTextBox01 & FirstInputText, , "Brivelia")
         End If
     End Sub
 
     ''' <summary>
-    ''' The choice messages share one pattern: a lead text, the live contents of TextBox01, a
-    ''' person field, Selection, and an ending that depends on Category. Without a matching Category
+    ''' The choice messages share one pattern: a lead text, the live contents of TextBox01,
+    ''' PieceAfterTextBox01, Selection, and an ending that depends on Category. Without a matching Category
     ''' nothing is shown.
     ''' </summary>
     Private Sub ShowChoiceMessageOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -114,9 +114,9 @@ Partial Public Class Form3
             ' Only the active branch stores its ending in Result. The passive branch passes its
             ' ending inline, so after a passive call Result still holds whatever an earlier
             ' message left there.
-            MsgBox(StringLookup.GetString(-351156360) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
+            MsgBox(StringLookup.GetString(-351156360) & TextBox01.Text & PieceAfterTextBox01 & Selection & Result, , "Brivelia")
         ElseIf Category = StringLookup.GetString(-351151023) Then
-            MsgBox(StringLookup.GetString(-351156360) & TextBox01.Text & Customer & Selection & StringLookup.GetString(-351156368), , "Brivelia")
+            MsgBox(StringLookup.GetString(-351156360) & TextBox01.Text & PieceAfterTextBox01 & Selection & StringLookup.GetString(-351156368), , "Brivelia")
         End If
     End Sub
 
@@ -124,41 +124,41 @@ Partial Public Class Form3
         If Category = StringLookup.GetString(-351181205) Then
             Result = StringLookup.GetString(-351155835)
             ' This active branch joins Kind, where the passive branch and the other choice
-            ' messages join Customer. A change to either field therefore affects only one category
+            ' messages join PieceAfterTextBox01. A change to either field therefore affects only one category
             ' here.
             MsgBox(StringLookup.GetString(-351157061) & TextBox01.Text & Kind & Selection & Result, , "Brivelia")
         ElseIf Category = StringLookup.GetString(-351151023) Then
-            MsgBox(StringLookup.GetString(-351157061) & TextBox01.Text & Customer & Selection & StringLookup.GetString(-351157069), , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157061) & TextBox01.Text & PieceAfterTextBox01 & Selection & StringLookup.GetString(-351157069), , "Brivelia")
         End If
     End Sub
 
     Private Sub ShowChoiceMessageThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Category = StringLookup.GetString(-351181205) Then
             Result = StringLookup.GetString(-351155912)
-            MsgBox(StringLookup.GetString(-351157013) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157013) & TextBox01.Text & PieceAfterTextBox01 & Selection & Result, , "Brivelia")
         ElseIf Category = StringLookup.GetString(-351151023) Then
             ' Both categories use the same lookup id for the ending, so active and passive show
             ' the same closing text. The active branch also leaves it in Result.
-            MsgBox(StringLookup.GetString(-351157013) & TextBox01.Text & Customer & Selection & StringLookup.GetString(-351155912), , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157013) & TextBox01.Text & PieceAfterTextBox01 & Selection & StringLookup.GetString(-351155912), , "Brivelia")
         End If
     End Sub
 
     Private Sub ShowChoiceMessageFour(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Category = StringLookup.GetString(-351181205) Then
             Result = StringLookup.GetString(-351171841)
-            MsgBox(StringLookup.GetString(-351157203) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157203) & TextBox01.Text & PieceAfterTextBox01 & Selection & Result, , "Brivelia")
         ElseIf Category = StringLookup.GetString(-351151023) Then
-            MsgBox(StringLookup.GetString(-351157203) & TextBox01.Text & Customer & Selection & StringLookup.GetString(-351157213), , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157203) & TextBox01.Text & PieceAfterTextBox01 & Selection & StringLookup.GetString(-351157213), , "Brivelia")
         End If
     End Sub
 
     Private Sub ShowChoiceMessageFive(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Category = StringLookup.GetString(-351181205) Then
             Result = StringLookup.GetString(-351181229)
-            MsgBox(StringLookup.GetString(-351157137) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157137) & TextBox01.Text & PieceAfterTextBox01 & Selection & Result, , "Brivelia")
         ElseIf Category = StringLookup.GetString(-351151023) Then
             ' As in ShowChoiceMessageThree, one lookup id serves both categories here.
-            MsgBox(StringLookup.GetString(-351157137) & TextBox01.Text & Customer & Selection & StringLookup.GetString(-351181229), , "Brivelia")
+            MsgBox(StringLookup.GetString(-351157137) & TextBox01.Text & PieceAfterTextBox01 & Selection & StringLookup.GetString(-351181229), , "Brivelia")
         End If
     End Sub
 
@@ -197,37 +197,37 @@ Partial Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' The text messages take the live TextBox01 contents plus Customer and Selection, unlike
+    ''' The text messages take the live TextBox01 contents plus PieceAfterTextBox01 and Selection, unlike
     ''' the status messages, which use Branch and Stem. These run regardless of Category.
     ''' </summary>
     Private Sub ShowTextMessageOne(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351180924)
-        MsgBox(StringLookup.GetString(-351155648) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155648) & TextBox01.Text & PieceAfterTextBox01 & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowTextMessageTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351164444)
-        MsgBox(StringLookup.GetString(-351155321) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155321) & TextBox01.Text & PieceAfterTextBox01 & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowTextMessageThree(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351164627)
-        MsgBox(StringLookup.GetString(-351155408) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155408) & TextBox01.Text & PieceAfterTextBox01 & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowTextMessageFour(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351164607)
-        MsgBox(StringLookup.GetString(-351155354) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351155354) & TextBox01.Text & PieceAfterTextBox01 & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowTextMessageFive(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351165303)
-        MsgBox(StringLookup.GetString(-351156050) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351156050) & TextBox01.Text & PieceAfterTextBox01 & Selection & Result, , "Brivelia")
     End Sub
 
     Private Sub ShowTextMessageSix(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = StringLookup.GetString(-351165390)
-        MsgBox(StringLookup.GetString(-351156010) & TextBox01.Text & Customer & Selection & Result, , "Brivelia")
+        MsgBox(StringLookup.GetString(-351156010) & TextBox01.Text & PieceAfterTextBox01 & Selection & Result, , "Brivelia")
     End Sub
 
     ''' <summary>

@@ -15,12 +15,12 @@ Partial Public Class Form3
         ' Result and ExtraSuffix are shared by all handlers, so each handler assigns them just
         ' before concatenating rather than relying on a value left by an earlier click.
         If Mode = StringLookup.ac(-351159805) Then Result = "root"
-        ' Example: with box text "am", PriceText "o" and TextBox02Stem still Nothing, the box reads
+        ' Example: with box text "am", ModePieceAfterTextBox01 "o" and TextBox02Stem still Nothing, the box reads
         ' "Conjugation: amoroot".
-        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + TextBox01.Text + PriceText + TextBox02Stem + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + TextBox01.Text + ModePieceAfterTextBox01 + TextBox02Stem + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = "tense"
         If Mode = StringLookup.ac(-351159730) Then ExtraSuffix = "person"
-        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + TextBox01.Text + PriceText + ExtraSuffix + TextBox03Stem + Result, , Title:="Brivelia Latin Conjugator")
+        If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + TextBox01.Text + ModePieceAfterTextBox01 + ExtraSuffix + TextBox03Stem + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
     Private Sub ShowCodeMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)

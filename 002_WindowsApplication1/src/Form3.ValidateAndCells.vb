@@ -134,9 +134,9 @@ Partial Public Class Form3
         End If
         Stem = StringLookup.ac(-351151030)
         DetailText = StringLookup.ac(-351150667)
-        Customer = StringLookup.ac(-351150657)
+        PieceAfterTextBox01 = StringLookup.ac(-351150657)
         Kind = StringLookup.ac(-351150681)
-        PriceText = StringLookup.ac(-351150704)
+        ModePieceAfterTextBox01 = StringLookup.ac(-351150704)
         CodeText = StringLookup.ac(-351150695)
     End Sub
     Private Sub ValidateAndProceed(ByVal e As Object, ByVal [as] As System.EventArgs)
@@ -321,27 +321,27 @@ Partial Public Class Form3
         Result = StringLookup.ac(-351180924)
         ' These handlers join the raw text of box 01, not Branch, so a trailing character that
         ' ReadInputFields strips stays in this message.
-        MsgBox(StringLookup.ac(-351164506) & TextBox01.Text & Customer & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164506) & TextBox01.Text & PieceAfterTextBox01 & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage02(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181654)
-        MsgBox(StringLookup.ac(-351164435) & TextBox01.Text & Customer & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164435) & TextBox01.Text & PieceAfterTextBox01 & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage03(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181677)
-        MsgBox(StringLookup.ac(-351164650) & TextBox01.Text & Customer & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164650) & TextBox01.Text & PieceAfterTextBox01 & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage04(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181668)
-        MsgBox(StringLookup.ac(-351164596) & TextBox01.Text & Customer & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164596) & TextBox01.Text & PieceAfterTextBox01 & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage05(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181689)
-        MsgBox(StringLookup.ac(-351165196) & TextBox01.Text & Customer & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165196) & TextBox01.Text & PieceAfterTextBox01 & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowAltMessage06(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351181582)
-        MsgBox(StringLookup.ac(-351165380) & TextBox01.Text & Customer & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165380) & TextBox01.Text & PieceAfterTextBox01 & TextBox02Stem & Result, MsgBoxStyle.OkOnly, StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteMessage01(ByVal e As Object, ByVal [as] As System.EventArgs)
         Result = StringLookup.ac(-351165317)

@@ -302,12 +302,12 @@ Partial Public Class Form3
 
     ''' <summary>
     ''' The text box is read at click time, so the message reflects whatever is typed then. An empty
-    ''' box contributes nothing between the prefix and Customer.
+    ''' box contributes nothing between the prefix and PieceAfterTextBox01.
     ''' </summary>
     Private Sub button160_Click(ByVal sender As Object, ByVal e As EventArgs)
 
         Result = StringLookup.ac(-351160370)
-        MsgBox(StringLookup.ac(-351160521) & TextBox01.Text & Customer & Selection & Result, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351160521) & TextBox01.Text & PieceAfterTextBox01 & Selection & Result, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -317,7 +317,7 @@ Partial Public Class Form3
         ExtraSuffix = StringLookup.ac(-351160568)
         ' Here Result comes before ExtraSuffix, the reverse of handlers Button130 to Button141.
         ' Swapping them changes the shown form.
-        MsgBox(StringLookup.ac(-351160460) & TextBox01.Text & Customer & TextBox03Stem & Result & ExtraSuffix, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351160460) & TextBox01.Text & PieceAfterTextBox01 & TextBox03Stem & Result & ExtraSuffix, , StringLookup.ac(-351156700))
 
     End Sub
 
@@ -434,14 +434,14 @@ Partial Public Class Form3
         ' appears and Result and ExtraSuffix keep their previous contents.
         If Mode = StringLookup.ac(-351159805) Then
             Result = StringLookup.ac(-351151015)
-            MsgBox(StringLookup.ac(-351159795) & TextBox01.Text & PriceText & TextBox02Stem & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159795) & TextBox01.Text & ModePieceAfterTextBox01 & TextBox02Stem & Result, , StringLookup.ac(-351156700))
         End If
         If Mode = StringLookup.ac(-351159730) Then
             ' Result is cleared so no earlier ending is appended. In this branch the form ends
             ' with the second text box's text instead.
             Result = ""
             ExtraSuffix = StringLookup.ac(-351159368)
-            MsgBox(StringLookup.ac(-351159388) & TextBox01.Text & PriceText & ExtraSuffix & TextBox02.Text & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159388) & TextBox01.Text & ModePieceAfterTextBox01 & ExtraSuffix & TextBox02.Text & Result, , StringLookup.ac(-351156700))
         End If
     End Sub
 
@@ -449,14 +449,14 @@ Partial Public Class Form3
 
         If Mode = StringLookup.ac(-351159805) Then
             Result = StringLookup.ac(-351182201)
-            MsgBox(StringLookup.ac(-351159340) & TextBox01.Text & PriceText & TextBox02Stem & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159340) & TextBox01.Text & ModePieceAfterTextBox01 & TextBox02Stem & Result, , StringLookup.ac(-351156700))
         End If
         If Mode = StringLookup.ac(-351159730) Then
             ' Cleared for the same reason as in ShowModeOneStatus. This branch differs from it
             ' only in the ExtraSuffix and prefix lookups.
             Result = ""
             ExtraSuffix = StringLookup.ac(-351159529)
-            MsgBox(StringLookup.ac(-351159547) & TextBox01.Text & PriceText & ExtraSuffix & TextBox02.Text & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159547) & TextBox01.Text & ModePieceAfterTextBox01 & ExtraSuffix & TextBox02.Text & Result, , StringLookup.ac(-351156700))
         End If
     End Sub
 
@@ -464,7 +464,7 @@ Partial Public Class Form3
 
         If Mode = StringLookup.ac(-351159805) Then
             Result = StringLookup.ac(-351182316)
-            MsgBox(StringLookup.ac(-351160137) & TextBox01.Text & PriceText & TextBox02Stem & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351160137) & TextBox01.Text & ModePieceAfterTextBox01 & TextBox02Stem & Result, , StringLookup.ac(-351156700))
         End If
         ' In this branch the form ends with TextBox03Stem rather than the second text box. Handlers
         ' three to five share this Result lookup, and three and five also share the ExtraSuffix
@@ -472,7 +472,7 @@ Partial Public Class Form3
         If Mode = StringLookup.ac(-351159730) Then
             Result = StringLookup.ac(-351160068)
             ExtraSuffix = StringLookup.ac(-351160084)
-            MsgBox(StringLookup.ac(-351160102) & TextBox01.Text & PriceText & ExtraSuffix & TextBox03Stem & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351160102) & TextBox01.Text & ModePieceAfterTextBox01 & ExtraSuffix & TextBox03Stem & Result, , StringLookup.ac(-351156700))
         End If
     End Sub
 
@@ -480,12 +480,12 @@ Partial Public Class Form3
 
         If Mode = StringLookup.ac(-351159805) Then
             Result = StringLookup.ac(-351181913)
-            MsgBox(StringLookup.ac(-351160306) & TextBox01.Text & PriceText & TextBox02Stem & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351160306) & TextBox01.Text & ModePieceAfterTextBox01 & TextBox02Stem & Result, , StringLookup.ac(-351156700))
         End If
         If Mode = StringLookup.ac(-351159730) Then
             Result = StringLookup.ac(-351160068)
             ExtraSuffix = StringLookup.ac(-351159883)
-            MsgBox(StringLookup.ac(-351159899) & TextBox01.Text & PriceText & ExtraSuffix & TextBox03Stem & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159899) & TextBox01.Text & ModePieceAfterTextBox01 & ExtraSuffix & TextBox03Stem & Result, , StringLookup.ac(-351156700))
         End If
     End Sub
 
@@ -495,12 +495,12 @@ Partial Public Class Form3
             ' Same Result lookup as the first branch of ShowModeThreeStatus, so only the prefix
             ' tells the two messages apart.
             Result = StringLookup.ac(-351182316)
-            MsgBox(StringLookup.ac(-351159856) & TextBox01.Text & PriceText & TextBox02Stem & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351159856) & TextBox01.Text & ModePieceAfterTextBox01 & TextBox02Stem & Result, , StringLookup.ac(-351156700))
         End If
         If Mode = StringLookup.ac(-351159730) Then
             Result = StringLookup.ac(-351160068)
             ExtraSuffix = StringLookup.ac(-351160084)
-            MsgBox(StringLookup.ac(-351160064) & TextBox01.Text & PriceText & ExtraSuffix & TextBox03Stem & Result, , StringLookup.ac(-351156700))
+            MsgBox(StringLookup.ac(-351160064) & TextBox01.Text & ModePieceAfterTextBox01 & ExtraSuffix & TextBox03Stem & Result, , StringLookup.ac(-351156700))
         End If
     End Sub
 

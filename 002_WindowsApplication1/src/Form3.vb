@@ -234,7 +234,7 @@ Partial Public Class Form3
     ''' In VB.NET, a single Dim with several names and one As clause gives every name that type, so
     ''' all fifteen of these are String.
     ''' </summary>
-    Dim FirstInputText, Selection, TextBox05Stem, TextBox03Stem, TextBox02Stem, Result, ExtraSuffix, BaseText, DetailText, Customer, Kind, PriceText, CodeText, Branch, LastChar As String
+    Dim FirstInputText, Selection, TextBox05Stem, TextBox03Stem, TextBox02Stem, Result, ExtraSuffix, BaseText, DetailText, PieceAfterTextBox01, Kind, ModePieceAfterTextBox01, CodeText, Branch, LastChar As String
     ''' <summary>
     ''' Integer fields start at 0 and keep their last value across events. A length computed for one
     ''' input is still present when the next input is handled unless it is recomputed.
