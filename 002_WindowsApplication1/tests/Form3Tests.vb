@@ -115,17 +115,17 @@ Public Class Form3Tests
     <Fact>
     Public Sub ModeCellsFollowTheModeLinks()
         Dim f = OpenFilledAndValidated()
-        Dim price = Id(-351150704)
+        Dim modePiece = Id(-351150704)
         ClickLink(f.LinkLabel1)
         Assert.Empty(Click(f.button176))
         ClickLink(f.ModeALink)
         Assert.False(f.ModeALink.Visible)
-        Assert.Equal({Id(-351159795) & "ama" & price & "am" & Id(-351151015)}, Click(f.button176))
-        Assert.Equal({"Conjugation: ama" & price & "am" & "root"}, Click(f.button181))
+        Assert.Equal({Id(-351159795) & "ama" & modePiece & "am" & Id(-351151015)}, Click(f.button176))
+        Assert.Equal({"Conjugation: ama" & modePiece & "am" & "root"}, Click(f.button181))
         ClickLink(f.ModeBLink)
         Assert.True(f.ModeALink.Visible And Not f.ModeBLink.Visible)
-        Assert.Equal({Id(-351159388) & "ama" & price & Id(-351159368) & "amare"}, Click(f.button176))
-        Assert.Equal({"Conjugation: ama" & price & "person" & "amat" & "tense"}, Click(f.button181))
+        Assert.Equal({Id(-351159388) & "ama" & modePiece & Id(-351159368) & "amare"}, Click(f.button176))
+        Assert.Equal({"Conjugation: ama" & modePiece & "person" & "amat" & "tense"}, Click(f.button181))
     End Sub
 
     ' A second part in the seven-entry list gives the passive category and its own stem.
