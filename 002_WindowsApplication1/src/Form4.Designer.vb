@@ -1990,12 +1990,12 @@ Partial Class Form4
         AddHandler Me.Button90.Click, AddressOf Me.ShowEighthSummary
         AddHandler Me.Button91.Click, AddressOf Me.ShowNinthSummary
         AddHandler Me.Button112.Click, AddressOf Me.ShowTenthSummary
-        AddHandler Me.Button113.Click, AddressOf Me.ShowOwnerDetails
-        AddHandler Me.Button114.Click, AddressOf Me.ShowAddressDetails
-        AddHandler Me.Button115.Click, AddressOf Me.ShowPhoneDetails
-        AddHandler Me.Button116.Click, AddressOf Me.ShowEmailDetails
+        AddHandler Me.Button113.Click, AddressOf Me.Button113_Click
+        AddHandler Me.Button114.Click, AddressOf Me.Button114_Click
+        AddHandler Me.Button115.Click, AddressOf Me.Button115_Click
+        AddHandler Me.Button116.Click, AddressOf Me.Button116_Click
         AddHandler Me.Button117.Click, AddressOf Me.ShowNoteDetails
-        AddHandler Me.Button118.Click, AddressOf Me.ShowDateDetails
+        AddHandler Me.Button118.Click, AddressOf Me.Button118_Click
         AddHandler Me.Button119.Click, AddressOf Me.ShowCodeReport01
         AddHandler Me.Button120.Click, AddressOf Me.ShowCodeReport02
         AddHandler Me.Button121.Click, AddressOf Me.ShowCodeReport03

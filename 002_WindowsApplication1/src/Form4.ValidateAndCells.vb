@@ -238,19 +238,19 @@ Partial Public Class Form4
     ''' These handlers use the first entry exactly as typed, not the trimmed HeaderText, followed by
     ''' BaseValue and Category. BaseValue is empty until RefreshInputState has run.
     ''' </summary>
-    Private Sub ShowOwnerDetails(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button113_Click(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351180924)
         MsgBox(StringLookup.ac(-351164506) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
-    Private Sub ShowAddressDetails(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button114_Click(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181654)
         MsgBox(StringLookup.ac(-351164435) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
-    Private Sub ShowPhoneDetails(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button115_Click(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181677)
         MsgBox(StringLookup.ac(-351164650) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
-    Private Sub ShowEmailDetails(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button116_Click(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181668)
         MsgBox(StringLookup.ac(-351164596) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
@@ -258,7 +258,7 @@ Partial Public Class Form4
         CurrentValue = StringLookup.ac(-351181689)
         MsgBox(StringLookup.ac(-351165196) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
-    Private Sub ShowDateDetails(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button118_Click(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181582)
         MsgBox(StringLookup.ac(-351165380) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
