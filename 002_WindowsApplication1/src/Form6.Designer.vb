@@ -2087,45 +2087,45 @@ Partial Class Form6
         AddHandler Me.Button135.Click, AddressOf Me.ShowDetailE01
         AddHandler Me.Button136.Click, AddressOf Me.ShowDetailE02
         AddHandler Me.Button137.Click, AddressOf Me.ShowDetailE03
-        AddHandler Me.Button138.Click, AddressOf Me.ShowCustomerSummary
-        AddHandler Me.Button139.Click, AddressOf Me.ShowOrderSummary
-        AddHandler Me.Button140.Click, AddressOf Me.ShowInvoiceSummary
-        AddHandler Me.Button141.Click, AddressOf Me.ShowShippingSummary
-        AddHandler Me.Button142.Click, AddressOf Me.ShowBillingSummary
-        AddHandler Me.Button143.Click, AddressOf Me.ShowReturnsSummary
-        AddHandler Me.Button144.Click, AddressOf Me.ShowWarrantySummary
-        AddHandler Me.Button145.Click, AddressOf Me.ShowRefundSummary
-        AddHandler Me.Button146.Click, AddressOf Me.ShowExchangeSummary
-        AddHandler Me.Button147.Click, AddressOf Me.ShowCustomerDetails
-        AddHandler Me.Button148.Click, AddressOf Me.ShowOrderDetails
-        AddHandler Me.Button149.Click, AddressOf Me.ShowInvoiceDetails
-        AddHandler Me.Button150.Click, AddressOf Me.ShowShippingDetails
-        AddHandler Me.Button151.Click, AddressOf Me.ShowBillingDetails
-        AddHandler Me.Button152.Click, AddressOf Me.ShowReturnDetails
-        AddHandler Me.button153.Click, AddressOf Me.ShowWarrantyDetails
-        AddHandler Me.button154.Click, AddressOf Me.ShowRefundDetails
-        AddHandler Me.button155.Click, AddressOf Me.ShowExchangeDetails
-        AddHandler Me.button156.Click, AddressOf Me.ShowAccountNotes
-        AddHandler Me.button157.Click, AddressOf Me.ShowAccountHistory
-        AddHandler Me.button158.Click, AddressOf Me.ShowAccountAlerts
+        AddHandler Me.Button138.Click, AddressOf Me.Button138_Click
+        AddHandler Me.Button139.Click, AddressOf Me.Button139_Click
+        AddHandler Me.Button140.Click, AddressOf Me.Button140_Click
+        AddHandler Me.Button141.Click, AddressOf Me.Button141_Click
+        AddHandler Me.Button142.Click, AddressOf Me.Button142_Click
+        AddHandler Me.Button143.Click, AddressOf Me.Button143_Click
+        AddHandler Me.Button144.Click, AddressOf Me.Button144_Click
+        AddHandler Me.Button145.Click, AddressOf Me.Button145_Click
+        AddHandler Me.Button146.Click, AddressOf Me.Button146_Click
+        AddHandler Me.Button147.Click, AddressOf Me.Button147_Click
+        AddHandler Me.Button148.Click, AddressOf Me.Button148_Click
+        AddHandler Me.Button149.Click, AddressOf Me.Button149_Click
+        AddHandler Me.Button150.Click, AddressOf Me.Button150_Click
+        AddHandler Me.Button151.Click, AddressOf Me.Button151_Click
+        AddHandler Me.Button152.Click, AddressOf Me.Button152_Click
+        AddHandler Me.button153.Click, AddressOf Me.button153_Click
+        AddHandler Me.button154.Click, AddressOf Me.button154_Click
+        AddHandler Me.button155.Click, AddressOf Me.button155_Click
+        AddHandler Me.button156.Click, AddressOf Me.button156_Click
+        AddHandler Me.button157.Click, AddressOf Me.button157_Click
+        AddHandler Me.button158.Click, AddressOf Me.button158_Click
         AddHandler Me.LinkLabel03.LinkClicked, AddressOf Me.ShowMainPanel
         AddHandler Me.LinkLabel02.LinkClicked, AddressOf Me.ShowAlternatePanel
-        AddHandler Me.button159.Click, AddressOf Me.ShowSelectedCustomer
-        AddHandler Me.button160.Click, AddressOf Me.ShowSelectedCustomerTotals
-        AddHandler Me.button161.Click, AddressOf Me.ShowFollowUpSummary
-        AddHandler Me.button162.Click, AddressOf Me.ShowFollowUpDetails
-        AddHandler Me.button163.Click, AddressOf Me.ShowFollowUpNotes
-        AddHandler Me.button164.Click, AddressOf Me.ShowFollowUpAlerts
-        AddHandler Me.button165.Click, AddressOf Me.ShowPaymentSummary
-        AddHandler Me.button166.Click, AddressOf Me.ShowPaymentDetails
-        AddHandler Me.button167.Click, AddressOf Me.ShowPaymentNotes
+        AddHandler Me.button159.Click, AddressOf Me.button159_Click
+        AddHandler Me.button160.Click, AddressOf Me.button160_Click
+        AddHandler Me.button161.Click, AddressOf Me.button161_Click
+        AddHandler Me.button162.Click, AddressOf Me.button162_Click
+        AddHandler Me.button163.Click, AddressOf Me.button163_Click
+        AddHandler Me.button164.Click, AddressOf Me.button164_Click
+        AddHandler Me.button165.Click, AddressOf Me.button165_Click
+        AddHandler Me.button166.Click, AddressOf Me.button166_Click
+        AddHandler Me.button167.Click, AddressOf Me.button167_Click
         AddHandler Me.button168.Click, AddressOf Me.ShowEnteredText
-        AddHandler Me.button169.Click, AddressOf Me.ShowContactSummary
-        AddHandler Me.button170.Click, AddressOf Me.ShowContactDetails
-        AddHandler Me.button171.Click, AddressOf Me.ShowContactNotes
-        AddHandler Me.button172.Click, AddressOf Me.ShowContactHistory
-        AddHandler Me.button173.Click, AddressOf Me.ShowAddressSummary
-        AddHandler Me.button174.Click, AddressOf Me.ShowAddressDetails
+        AddHandler Me.button169.Click, AddressOf Me.button169_Click
+        AddHandler Me.button170.Click, AddressOf Me.button170_Click
+        AddHandler Me.button171.Click, AddressOf Me.button171_Click
+        AddHandler Me.button172.Click, AddressOf Me.button172_Click
+        AddHandler Me.button173.Click, AddressOf Me.button173_Click
+        AddHandler Me.button174.Click, AddressOf Me.button174_Click
         AddHandler Me.button175.Click, AddressOf Me.ShowChoiceOneMessage
         AddHandler Me.button176.Click, AddressOf Me.ShowChoiceTwoMessage
         AddHandler Me.button177.Click, AddressOf Me.ShowChoiceThreeMessage

@@ -2,130 +2,130 @@ Partial Public Class Form6
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Each Summary and Details handler follows the same pattern. It sets the trailing piece, then
+    ''' Each handler from here to button158_Click follows the same pattern. It sets the trailing piece, then
     ''' shows one modal box whose parts appear in the order they are joined. All boxes share one
     ''' caption lookup.
     ''' </summary>
-    Private Sub ShowCustomerSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Set before the MsgBox call because the message reads the shared field, not a local
         ' value.
         StatusText = StringLookup.ac(-351176707)
         MsgBox(StringLookup.ac(-351162622) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowOrderSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button139_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351176727)
         MsgBox(StringLookup.ac(-351162545) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowInvoiceSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351176746)
         MsgBox(StringLookup.ac(-351163139) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowShippingSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351163360)
-        ' From here to ShowExchangeSummary the message ends with FooterText where the earlier
+        ' From here to Button146_Click the message ends with FooterText where the earlier
         ' summaries use DetailText.
         MsgBox(StringLookup.ac(-351163350) & HeaderText & RecordText & FooterText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowBillingSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351163302)
         MsgBox(StringLookup.ac(-351163322) & HeaderText & RecordText & FooterText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowReturnsSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351162887)
         MsgBox(StringLookup.ac(-351162907) & HeaderText & RecordText & FooterText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowWarrantySummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button144_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351163134)
         MsgBox(StringLookup.ac(-351163122) & HeaderText & RecordText & FooterText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowRefundSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button145_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351161666)
         MsgBox(StringLookup.ac(-351161685) & HeaderText & RecordText & FooterText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowExchangeSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button146_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351161636)
         MsgBox(StringLookup.ac(-351161655) & HeaderText & RecordText & FooterText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
     ''' <summary>
-    ''' Details handlers also set NoteText, which sits between NameText and StatusText in the
+    ''' Button147_Click to button158_Click also set NoteText, which sits between NameText and StatusText in the
     ''' message.
     ''' </summary>
-    Private Sub ShowCustomerDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button147_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351161733)
         NoteText = StringLookup.ac(-351152988)
         MsgBox(StringLookup.ac(-351161754) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowOrderDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button148_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351161446)
         NoteText = StringLookup.ac(-351152988)
         MsgBox(StringLookup.ac(-351161467) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowInvoiceDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button149_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351161541)
         NoteText = StringLookup.ac(-351152988)
         MsgBox(StringLookup.ac(-351161562) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowShippingDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button150_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351161530)
         NoteText = StringLookup.ac(-351156204)
         MsgBox(StringLookup.ac(-351162189) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowBillingDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button151_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351162138)
         NoteText = StringLookup.ac(-351156204)
         MsgBox(StringLookup.ac(-351162157) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowReturnDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button152_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351162361)
         NoteText = StringLookup.ac(-351156204)
         MsgBox(StringLookup.ac(-351162253) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowWarrantyDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button153_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351161944)
         NoteText = StringLookup.ac(-351152988)
         MsgBox(StringLookup.ac(-351161963) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowRefundDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button154_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351161909)
         NoteText = StringLookup.ac(-351152988)
         MsgBox(StringLookup.ac(-351162056) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowExchangeDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button155_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351162032)
         NoteText = StringLookup.ac(-351152988)
         MsgBox(StringLookup.ac(-351162019) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowAccountNotes(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button156_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351160608)
         NoteText = StringLookup.ac(-351156204)
         MsgBox(StringLookup.ac(-351160593) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowAccountHistory(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button157_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351160828)
         NoteText = StringLookup.ac(-351156204)
         MsgBox(StringLookup.ac(-351160717) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowAccountAlerts(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button158_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351160407)
         NoteText = StringLookup.ac(-351156204)
         MsgBox(StringLookup.ac(-351160425) & HeaderText & RecordText & NameText & NoteText & StatusText, , StringLookup.ac(-351156700))
@@ -168,55 +168,55 @@ Partial Public Class Form6
     ''' TextBox01.Text is read at click time, so the message reflects what is typed now. An empty
     ''' box just drops that part.
     ''' </summary>
-    Private Sub ShowSelectedCustomer(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button159_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351160370)
         MsgBox(StringLookup.ac(-351160521) & TextBox01.Text & _sourceName & FooterText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowSelectedCustomerTotals(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button160_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351160548)
         NoteText = StringLookup.ac(-351160568)
-        ' NoteText comes after StatusText here, unlike in the details handlers. The same two
+        ' NoteText comes after StatusText here, unlike in Button147_Click to button158_Click. The same two
         ' pieces therefore appear in a different order between messages.
         MsgBox(StringLookup.ac(-351160460) & TextBox01.Text & _sourceName & DetailText & StatusText & NoteText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowFollowUpSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button161_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351160482)
         MsgBox(StringLookup.ac(-351160503) & HeaderText & ValueText & _headerText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowFollowUpDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button162_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351161197)
         MsgBox(StringLookup.ac(-351161188) & HeaderText & ValueText & FooterText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowFollowUpNotes(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button163_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351164740)
         NoteText = StringLookup.ac(-351161105)
-        ' Uses the same order as ShowSelectedCustomerTotals, with StatusText before NoteText.
+        ' Uses the same order as button160_Click, with StatusText before NoteText.
         MsgBox(StringLookup.ac(-351161126) & HeaderText & ValueText & NameText & StatusText & NoteText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowFollowUpAlerts(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' StatusText takes the lookup that several details handlers use as NoteText. Only its
+    Private Sub button164_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' StatusText takes the lookup that several of Button147_Click to button158_Click use as NoteText. Only its
         ' position in the message differs.
         StatusText = StringLookup.ac(-351152988)
         NoteText = StringLookup.ac(-351160568)
         MsgBox(StringLookup.ac(-351161326) & HeaderText & ValueText & NameText & StatusText & NoteText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowPaymentSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button165_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351167063)
         MsgBox(StringLookup.ac(-351161237) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowPaymentDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button166_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351158964)
         MsgBox(StringLookup.ac(-351161267) & HeaderText & RecordText & NameText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowPaymentNotes(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button167_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351181431)
         MsgBox(StringLookup.ac(-351160955) & HeaderText & ValueText & DetailText & StatusText, , StringLookup.ac(-351156700))
     End Sub
@@ -228,32 +228,32 @@ Partial Public Class Form6
         MsgBox(StringLookup.ac(-351160877) & HeaderText & ValueText & TextBox03.Text, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowContactSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button169_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351176765)
         MsgBox(StringLookup.ac(-351161044) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowContactDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button170_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351176753)
         MsgBox(StringLookup.ac(-351160975) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowContactNotes(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button171_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351176901)
         MsgBox(StringLookup.ac(-351160996) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowContactHistory(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button172_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351176753)
         MsgBox(StringLookup.ac(-351159646) & HeaderText & RecordText & DetailText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowAddressSummary(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button173_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351164740)
         MsgBox(StringLookup.ac(-351159668) & HeaderText & RecordText & NameText & StatusText, , StringLookup.ac(-351156700))
     End Sub
 
-    Private Sub ShowAddressDetails(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub button174_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = StringLookup.ac(-351181771)
         MsgBox(StringLookup.ac(-351159606) & HeaderText & RecordText & NameText & StatusText, , StringLookup.ac(-351156700))
     End Sub
