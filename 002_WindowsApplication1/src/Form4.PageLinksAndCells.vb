@@ -27,23 +27,23 @@ Partial Public Class Form4
         SecondaryValue = StringLookup.ac(-351173961)
         ' Leaving out the buttons argument gives a plain OK box. All four messages use the same
         ' caption.
-        MsgBox(StringLookup.ac(-351173979) + HeaderText + Title + Detail + CurrentValue + SecondaryValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351173979) + _stem1 + Title + _stem3 + CurrentValue + SecondaryValue, , StringLookup.ac(-351156700))
     End Sub
 
     Private Sub ShowDetailMessage(ByVal e As Object, ByVal [as] As EventArgs)
         CurrentValue = StringLookup.ac(-351164740)
         SecondaryValue = StringLookup.ac(-351173893)
-        MsgBox(StringLookup.ac(-351173908) + HeaderText + Title + Detail + CurrentValue + SecondaryValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351173908) + _stem1 + Title + _stem3 + CurrentValue + SecondaryValue, , StringLookup.ac(-351156700))
     End Sub
 
     Private Sub ShowCodeMessage(ByVal e As Object, ByVal [as] As EventArgs)
         CurrentValue = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351174104) + HeaderText + Code + Detail + CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351174104) + _stem1 + Code + _stem3 + CurrentValue, , StringLookup.ac(-351156700))
     End Sub
 
     Private Sub ShowCategoryMessage(ByVal e As Object, ByVal [as] As EventArgs)
         CurrentValue = StringLookup.ac(-351181431)
-        MsgBox(StringLookup.ac(-351174025) + HeaderText + Title + Category + CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351174025) + _stem1 + Title + _stem2 + CurrentValue, , StringLookup.ac(-351156700))
     End Sub
 
     ''' <summary>

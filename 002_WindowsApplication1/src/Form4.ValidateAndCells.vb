@@ -2,8 +2,8 @@ Partial Public Class Form4
     Inherits Form
 
     ''' <summary>
-    ''' Each summary handler joins a prefix, the stem in HeaderText, Title, Detail and two endings.
-    ''' HeaderText and Title are set by RefreshInputState and Detail by ValidateAndProceed. Until
+    ''' Each summary handler joins a prefix, the stem in _stem1, Title, _stem3 and two endings.
+    ''' _stem1 and Title are set by RefreshInputState and _stem3 by ValidateAndProceed. Until
     ''' those run, the fields are Nothing, which VB's &amp; operator treats as an empty string.
     ''' </summary>
     Private Sub ShowFirstSummary(ByVal sender As Object, ByVal e As EventArgs)
@@ -11,52 +11,52 @@ Partial Public Class Form4
         ' use, so no value carries over between clicks.
         CurrentValue = StringLookup.ac(-351151596)
         SecondaryValue = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351151616) & HeaderText & Title & Detail & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151616) & _stem1 & Title & _stem3 & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowSecondSummary(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351151181)
         SecondaryValue = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351151199) & HeaderText & Title & Detail & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151199) & _stem1 & Title & _stem3 & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowThirdSummary(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351151130)
         SecondaryValue = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351151148) & HeaderText & Title & Detail & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151148) & _stem1 & Title & _stem3 & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowFourthSummary(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351151334)
         SecondaryValue = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351151353) & HeaderText & Title & Detail & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151353) & _stem1 & Title & _stem3 & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowFifthSummary(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351151282)
         SecondaryValue = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351151943) & HeaderText & Title & Detail & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151943) & _stem1 & Title & _stem3 & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowSixthSummary(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351151895)
         SecondaryValue = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351151915) & HeaderText & Title & Detail & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151915) & _stem1 & Title & _stem3 & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowSeventhSummary(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351152121)
         SecondaryValue = StringLookup.ac(-351152988)
-        MsgBox(StringLookup.ac(-351152013) & HeaderText & Title & Detail & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351152013) & _stem1 & Title & _stem3 & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowEighthSummary(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351151728)
         SecondaryValue = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351151714) & HeaderText & Title & Detail & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151714) & _stem1 & Title & _stem3 & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNinthSummary(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351151667)
         SecondaryValue = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351151813) & HeaderText & Title & Detail & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151813) & _stem1 & Title & _stem3 & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowTenthSummary(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351151765)
         SecondaryValue = StringLookup.ac(-351156204)
-        MsgBox(StringLookup.ac(-351151784) & HeaderText & Title & Detail & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351151784) & _stem1 & Title & _stem3 & SecondaryValue & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowInfoMessage(ByVal sender As Object, ByVal e As EventArgs)
         MsgBox(StringLookup.ac(-351150455), , StringLookup.ac(-351156700))
@@ -72,7 +72,7 @@ Partial Public Class Form4
         MsgBox(StringLookup.ac(-351150223), , StringLookup.ac(-351156700))
     End Sub
     ''' <summary>
-    ''' Runs on each call. It recomputes HeaderText from the first entry and resets the fixed pieces
+    ''' Runs on each call. It recomputes _stem1 from the first entry and resets the fixed pieces
     ''' the summary and report handlers append.
     ''' </summary>
     Private Sub RefreshInputState(ByVal sender As Object, ByVal e As EventArgs)
@@ -81,11 +81,11 @@ Partial Public Class Form4
         _lastChar = Strings.Right(TextBox01.Text, 1)
         _firstLength = Len(TextBox01.Text)
         ' Only one matching trailing character is removed: a 5-character entry ending in it yields
-        ' a 4-character HeaderText.
+        ' a 4-character _stem1.
         If _lastChar = StringLookup.ac(-351151015) Then
-            HeaderText = Strings.Left(TextBox01.Text, _firstLength - 1)
+            _stem1 = Strings.Left(TextBox01.Text, _firstLength - 1)
         Else
-            HeaderText = TextBox01.Text
+            _stem1 = TextBox01.Text
         End If
         Code = StringLookup.ac(-351151030)
         Title = StringLookup.ac(-351150667)
@@ -107,29 +107,29 @@ Partial Public Class Form4
         If TextBox04.Text = "" Then
             MsgBox(StringLookup.ac(-351150716), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
-            FooterText = TextBox04.Text
+            _firstInput = TextBox04.Text
         End If
         If TextBox02.Text = "" Then
             MsgBox(StringLookup.ac(-351150639), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
-            ' Category drops the last two characters: a 6-character entry keeps its first 4. A
+            ' _stem2 drops the last two characters: a 6-character entry keeps its first 4. A
             ' 1-character entry leaves nothing.
             _textBox02Length = Len(TextBox02.Text)
-            Category = Strings.Left(TextBox02.Text, Math.Max(_textBox02Length - 2, 0))
+            _stem2 = Strings.Left(TextBox02.Text, Math.Max(_textBox02Length - 2, 0))
         End If
         If TextBox05.Text = "" Then
             MsgBox(StringLookup.ac(-351150786), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
             _textBox05Length = Len(TextBox05.Text)
-            ' FieldLabelA drops only the last character: 5 characters keep 4.
-            FieldLabelA = Strings.Left(TextBox05.Text, _textBox05Length - 1)
+            ' _stem5 drops only the last character: 5 characters keep 4.
+            _stem5 = Strings.Left(TextBox05.Text, _textBox05Length - 1)
         End If
         If TextBox03.Text = "" Then
             MsgBox(StringLookup.ac(-351150837), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
         Else
             _fourthLength = Len(TextBox03.Text)
-            ' Detail drops the last two characters, the same way Category does.
-            Detail = Strings.Left(TextBox03.Text, Math.Max(_fourthLength - 2, 0))
+            ' _stem3 drops the last two characters, the same way _stem2 does.
+            _stem3 = Strings.Left(TextBox03.Text, Math.Max(_fourthLength - 2, 0))
         End If
         If TextBox01.Text = "" Then
             MsgBox(StringLookup.ac(-351150760), MsgBoxStyle.Critical, StringLookup.ac(-351156700))
@@ -235,127 +235,127 @@ Partial Public Class Form4
         LinkLabel01.Hide()
     End Sub
     ''' <summary>
-    ''' These handlers use the first entry exactly as typed, not the trimmed HeaderText, followed by
-    ''' BaseValue and Category. BaseValue is empty until RefreshInputState has run.
+    ''' These handlers use the first entry exactly as typed, not the trimmed _stem1, followed by
+    ''' BaseValue and _stem2. BaseValue is empty until RefreshInputState has run.
     ''' </summary>
     Private Sub Button113_Click(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351180924)
-        MsgBox(StringLookup.ac(-351164506) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164506) & TextBox01.Text & BaseValue & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub Button114_Click(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181654)
-        MsgBox(StringLookup.ac(-351164435) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164435) & TextBox01.Text & BaseValue & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub Button115_Click(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181677)
-        MsgBox(StringLookup.ac(-351164650) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164650) & TextBox01.Text & BaseValue & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub Button116_Click(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181668)
-        MsgBox(StringLookup.ac(-351164596) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164596) & TextBox01.Text & BaseValue & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowNoteDetails(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181689)
-        MsgBox(StringLookup.ac(-351165196) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165196) & TextBox01.Text & BaseValue & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub Button118_Click(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181582)
-        MsgBox(StringLookup.ac(-351165380) & TextBox01.Text & BaseValue & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165380) & TextBox01.Text & BaseValue & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     ''' <summary>
-    ''' Reports 01–06 and 19–23 end with Category; 07–18 end with FieldLabelA. Both are set in
+    ''' Reports 01–06 and 19–23 end with _stem2; 07–18 end with _stem5. Both are set in
     ''' ValidateAndProceed, so they stay empty until it runs with those entries filled.
     ''' </summary>
     Private Sub ShowCodeReport01(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351165317)
-        MsgBox(StringLookup.ac(-351165339) & HeaderText & Code & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165339) & _stem1 & Code & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport02(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351165012)
-        MsgBox(StringLookup.ac(-351165034) & HeaderText & Code & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165034) & _stem1 & Code & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport03(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351164961)
-        MsgBox(StringLookup.ac(-351164983) & HeaderText & Code & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164983) & _stem1 & Code & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport04(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351165059)
-        MsgBox(StringLookup.ac(-351165079) & HeaderText & Code & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351165079) & _stem1 & Code & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport05(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351163729)
-        MsgBox(StringLookup.ac(-351163749) & HeaderText & Code & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163749) & _stem1 & Code & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport06(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351163710)
-        MsgBox(StringLookup.ac(-351163699) & HeaderText & Code & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163699) & _stem1 & Code & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport07(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351163787)
-        MsgBox(StringLookup.ac(-351163808) & HeaderText & Code & FieldLabelA & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163808) & _stem1 & Code & _stem5 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport08(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351155137)
-        MsgBox(StringLookup.ac(-351163478) & HeaderText & Code & FieldLabelA & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163478) & _stem1 & Code & _stem5 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport09(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351155114)
-        MsgBox(StringLookup.ac(-351163434) & HeaderText & Code & FieldLabelA & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163434) & _stem1 & Code & _stem5 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport10(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351154696)
-        MsgBox(StringLookup.ac(-351163636) & HeaderText & Code & FieldLabelA & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163636) & _stem1 & Code & _stem5 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport11(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351154898)
-        MsgBox(StringLookup.ac(-351164235) & HeaderText & Code & FieldLabelA & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164235) & _stem1 & Code & _stem5 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport12(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351154875)
-        MsgBox(StringLookup.ac(-351164161) & HeaderText & Code & FieldLabelA & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164161) & _stem1 & Code & _stem5 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport13(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351164374)
-        MsgBox(StringLookup.ac(-351164394) & HeaderText & Code & FieldLabelA & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164394) & _stem1 & Code & _stem5 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport14(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351164350)
-        MsgBox(StringLookup.ac(-351164338) & HeaderText & Code & FieldLabelA & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164338) & _stem1 & Code & _stem5 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport15(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351163908)
-        MsgBox(StringLookup.ac(-351163928) & HeaderText & Code & FieldLabelA & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351163928) & _stem1 & Code & _stem5 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport16(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351164159)
-        MsgBox(StringLookup.ac(-351164145) & HeaderText & Code & FieldLabelA & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351164145) & _stem1 & Code & _stem5 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport17(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351162694)
-        MsgBox(StringLookup.ac(-351162712) & HeaderText & Code & FieldLabelA & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162712) & _stem1 & Code & _stem5 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport18(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351162668)
-        MsgBox(StringLookup.ac(-351162687) & HeaderText & Code & FieldLabelA & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162687) & _stem1 & Code & _stem5 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport19(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181047)
-        MsgBox(StringLookup.ac(-351162761) & HeaderText & Code & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162761) & _stem1 & Code & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport20(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181572)
-        MsgBox(StringLookup.ac(-351162439) & HeaderText & Code & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162439) & _stem1 & Code & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport21(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181593)
-        MsgBox(StringLookup.ac(-351162392) & HeaderText & Code & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162392) & _stem1 & Code & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport22(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181614)
-        MsgBox(StringLookup.ac(-351162622) & HeaderText & Code & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162622) & _stem1 & Code & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
     Private Sub ShowCodeReport23(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181603)
-        MsgBox(StringLookup.ac(-351162545) & HeaderText & Code & Category & CurrentValue, , StringLookup.ac(-351156700))
+        MsgBox(StringLookup.ac(-351162545) & _stem1 & Code & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
 End Class

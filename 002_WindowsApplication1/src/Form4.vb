@@ -269,15 +269,15 @@ Partial Public Class Form4
     ''' These fields are instance members, not Shared. Each Form4 that is created starts with its
     ''' own copy, and values set on one open form are not visible from another.
     ''' </summary>
-    Private FooterText As String
+    Private _firstInput As String
     ''' <summary>
     ''' Until it is assigned, every String field here is Nothing. Joining Nothing with &amp; gives
     ''' the other operand unchanged, and Len(Nothing) returns 0. Calling .Length or any other member
     ''' on a field that is still Nothing throws NullReferenceException.
     ''' </summary>
-    Private Category As String
-    Private FieldLabelA As String
-    Private Detail As String
+    Private _stem2 As String
+    Private _stem5 As String
+    Private _stem3 As String
     Private _secondBase As String
     Private CurrentValue As String
     Private SecondaryValue As String
@@ -287,7 +287,7 @@ Partial Public Class Form4
     Private AltBaseValue As String
     Private _codeText As String
     Private _suffixText As String
-    Private HeaderText As String
+    Private _stem1 As String
     ''' <summary>
     ''' _lastChar is declared as a String, not a Char. It can be Nothing or hold text of any length,
     ''' so code that expects exactly one character cannot take that from the type.

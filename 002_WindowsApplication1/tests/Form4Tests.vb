@@ -144,18 +144,18 @@ Public Class Form4Tests
         Dim f = OpenForm4()
         Fill(f, "moneo", "monere", "monui", "monitum", "mone")
         Validate(f)
-        ' FooterText: box 04 whole (ShowReport36).
+        ' _firstInput: box 04 whole (ShowReport36).
         Assert.Equal({Id(-351153436) & "mone" & Id(-351150667) & "moneo" & Id(-351153412)}, ClickCell(f, -351153436))
-        ' FieldLabelA: box 05 less 1 (ShowReport18).
+        ' _stem5: box 05 less 1 (ShowReport18).
         Assert.Equal({Id(-351156196) & "mone" & Id(-351150667) & "monu" & Id(-351156204)}, ClickCell(f, -351156196))
-        ' A cell joins its prefix, box 01 as typed, BaseValue, Category (box 02 less 2) and its ending (ShowReport01).
+        ' A cell joins its prefix, box 01 as typed, BaseValue, _stem2 (box 02 less 2) and its ending (ShowReport01).
         Assert.Equal({Id(-351156360) & "mone" & Id(-351150657) & "mone" & Id(-351156368)}, ClickCell(f, -351156360))
         ClickLink(f.LinkLabel02)
-        ' Category: box 02 less 2; Code and HeaderText from box 01 (ShowCodeReport01).
+        ' _stem2: box 02 less 2; Code and _stem1 from box 01 (ShowCodeReport01).
         Assert.Equal({Id(-351165339) & "mone" & Id(-351151030) & "mone" & Id(-351165317)}, ClickCell(f, -351165339))
-        ' Detail: box 03 less 2 (ShowFirstSummary).
+        ' _stem3: box 03 less 2 (ShowFirstSummary).
         Assert.Equal({Id(-351151616) & "mone" & Id(-351150667) & "monit" & Id(-351152988) & Id(-351151596)}, ClickCell(f, -351151616))
-        ' HeaderText follows box 01 as it is typed, without validating again (ShowPrefixConcatenated).
+        ' _stem1 follows box 01 as it is typed, without validating again (ShowPrefixConcatenated).
         f.TextBox01.Text = "mon"
         Assert.Equal({Id(-351160877) & "mon" & Id(-351150667) & "monitum"}, ClickCell(f, -351160877))
     End Sub
