@@ -7,14 +7,14 @@ Partial Public Class Form6
             ' Each message handler assigns the suffix fields it uses right before building its
             ' text, so a value left over from an earlier message never leaks in.
             Me.StatusText = "-t"
-            MsgBox("Οἴς" & Me.HeaderText & Me.SubjectText & Me.DetailText & Me.StatusText, MsgBoxStyle.OkOnly, "Imperative singular active present system")
+            MsgBox("Οἴς" & Me._stem1 & Me.SubjectText & Me._secondBase & Me.StatusText, MsgBoxStyle.OkOnly, "Imperative singular active present system")
         End If
         If ActivePage = StringLookup.ac(-351159730) Then
             ' NoteText keeps this value after the call, but every other handler that reads
             ' NoteText assigns it first.
             Me.StatusText = "-ō"
             Me.NoteText = "-eris"
-            MsgBox("Or to be" & Me.HeaderText & Me.SubjectText & Me.NoteText & Me.FooterText & Me.StatusText, MsgBoxStyle.OkOnly, "Imperative singular active present system")
+            MsgBox("Or to be" & Me._stem1 & Me.SubjectText & Me.NoteText & Me._stem2 & Me.StatusText, MsgBoxStyle.OkOnly, "Imperative singular active present system")
 
         End If
     End Sub
@@ -36,23 +36,23 @@ Partial Public Class Form6
     Private Sub ShowSummaryMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.StatusText = "-erim"
         Me.NoteText = "-eitis"
-        MsgBox("If you" & Me.HeaderText & Me.ValueText & Me.NameText & Me.StatusText & Me.NoteText, MsgBoxStyle.OkOnly, "Imperative singular active present system")
+        MsgBox("If you" & Me._stem1 & Me.ValueText & Me._stem3 & Me.StatusText & Me.NoteText, MsgBoxStyle.OkOnly, "Imperative singular active present system")
     End Sub
 
     Private Sub ShowDetailMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.StatusText = "-erem"
         Me.NoteText = "-eitis"
-        MsgBox("If you" & Me.HeaderText & Me.ValueText & Me.NameText & Me.StatusText & Me.NoteText, MsgBoxStyle.OkOnly, "Imperative singular active present system")
+        MsgBox("If you" & Me._stem1 & Me.ValueText & Me._stem3 & Me.StatusText & Me.NoteText, MsgBoxStyle.OkOnly, "Imperative singular active present system")
     End Sub
 
     Private Sub ShowBriefMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.StatusText = "-em"
-        MsgBox("If you" & Me.HeaderText & Me.RecordText & Me.NameText & Me.StatusText, MsgBoxStyle.OkOnly, "Imperative singular active present system")
+        MsgBox("If you" & Me._stem1 & Me.RecordText & Me._stem3 & Me.StatusText, MsgBoxStyle.OkOnly, "Imperative singular active present system")
     End Sub
 
     Private Sub ShowInfoMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.StatusText = "-eam"
-        MsgBox("If you" & Me.HeaderText & Me.ValueText & Me.FooterText & Me.StatusText, MsgBoxStyle.OkOnly, "Imperative singular active present system")
+        MsgBox("If you" & Me._stem1 & Me.ValueText & Me._stem2 & Me.StatusText, MsgBoxStyle.OkOnly, "Imperative singular active present system")
     End Sub
 
     Private Sub ShowPageTwo(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)

@@ -2,7 +2,7 @@ Partial Public Class Form6
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Builds the form from HeaderText and ValueText, set by LoadInputText, and NameText, set by
+    ''' Builds the form from _stem1 and ValueText, set by LoadInputText, and _stem3, set by
     ''' ValidateAndRoute. A field never set counts as an empty string in these + joins.
     ''' </summary>
     Private Sub ShowNoticeA01(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -10,73 +10,73 @@ Partial Public Class Form6
         ' pair before building its message.
         StatusText = "다현"
         NoteText = "다"
-        MsgBox("Present: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Present: " + _stem1 + ValueText + _stem3 + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowNoticeA02(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다윤"
         NoteText = "다"
-        MsgBox("Imperfect: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Imperfect: " + _stem1 + ValueText + _stem3 + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowNoticeA03(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다온"
         NoteText = "다"
-        MsgBox("Perfect: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Perfect: " + _stem1 + ValueText + _stem3 + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowNoticeA04(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "얀"
         NoteText = "엘"
-        MsgBox("Future: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Future: " + _stem1 + ValueText + _stem3 + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowNoticeA05(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "얀"
         NoteText = "엘"
-        MsgBox("Future Perfect: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Future Perfect: " + _stem1 + ValueText + _stem3 + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowNoticeA06(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "얀"
         NoteText = "엘"
-        MsgBox("Past Perfect: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Past Perfect: " + _stem1 + ValueText + _stem3 + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowNoticeA07(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다현"
         NoteText = "다"
-        MsgBox("Better Be Present: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Better Be Present: " + _stem1 + ValueText + _stem3 + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowNoticeA08(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다현"
         NoteText = "다"
-        MsgBox("Better Be Past: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Better Be Past: " + _stem1 + ValueText + _stem3 + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowNoticeA09(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다현"
         NoteText = "다"
-        MsgBox("Hopeless Past: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Hopeless Past: " + _stem1 + ValueText + _stem3 + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowNoticeA10(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "안"
         NoteText = "엘"
-        MsgBox("Decided Future: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Decided Future: " + _stem1 + ValueText + _stem3 + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowNoticeA11(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "안"
         NoteText = "엘"
-        MsgBox("Before The Decision: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Before The Decision: " + _stem1 + ValueText + _stem3 + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowNoticeA12(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "안"
         NoteText = "엘"
-        MsgBox("After The Decision: " + HeaderText + ValueText + NameText + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("After The Decision: " + _stem1 + ValueText + _stem3 + NoteText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowWarningNotice(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -96,11 +96,11 @@ Partial Public Class Form6
         _lastCharacter = Microsoft.VisualBasic.Right(Me.TextBox01.Text, 1)
         _inputLength = Len(Me.TextBox01.Text)
         ' A trailing marker (id -351151015) is stripped from the paradigm code, so a four-character
-        ' code ending in it keeps its first three. An empty box gives an empty HeaderText.
+        ' code ending in it keeps its first three. An empty box gives an empty _stem1.
         If _lastCharacter = StringLookup.ac(-351151015) Then
-            HeaderText = Microsoft.VisualBasic.Left(Me.TextBox01.Text, _inputLength - 1)
+            _stem1 = Microsoft.VisualBasic.Left(Me.TextBox01.Text, _inputLength - 1)
         Else
-            HeaderText = Me.TextBox01.Text
+            _stem1 = Me.TextBox01.Text
         End If
         ' These fixed pieces are joined into the displayed forms. They are set only here, so the
         ' result buttons include them only after this handler has run.
@@ -129,7 +129,7 @@ Partial Public Class Form6
             _textBox02Length = Len(Me.TextBox02.Text)
             ' Drops the last three characters of the infinitive: "amāre" (5) keeps 2 characters,
             ' "am". Text of one or two characters leaves nothing.
-            FooterText = Microsoft.VisualBasic.Left(Me.TextBox02.Text, Math.Max(_textBox02Length - 3, 0))
+            _stem2 = Microsoft.VisualBasic.Left(Me.TextBox02.Text, Math.Max(_textBox02Length - 3, 0))
         End If
         If Me.TextBox04.Text = String.Empty Then
             MsgBox("Insert your verb's sīgmātic stem (Aor. Stem)!", MsgBoxStyle.Critical, "Imperator")
@@ -137,7 +137,7 @@ Partial Public Class Form6
             _textBox04Length = Len(Me.TextBox04.Text)
             ' Drops the final character of the stem, so a five-character stem keeps its first
             ' four. A one-character stem leaves an empty string.
-            _headerText = Microsoft.VisualBasic.Left(Me.TextBox04.Text, _textBox04Length - 1)
+            _stem4 = Microsoft.VisualBasic.Left(Me.TextBox04.Text, _textBox04Length - 1)
         End If
         If Me.TextBox03.Text = String.Empty Then
             MsgBox("Insert your verb's perfect īnfīnītīvus (Perf. Act. Inf.)!", MsgBoxStyle.Critical, "Imperator")
@@ -145,7 +145,7 @@ Partial Public Class Form6
             _fourthLength = Len(Me.TextBox03.Text)
             ' Drops the last two characters of the perfect infinitive: "amāvisse" (8) keeps
             ' "amāvis" (6).
-            NameText = Microsoft.VisualBasic.Left(Me.TextBox03.Text, Math.Max(_fourthLength - 2, 0))
+            _stem3 = Microsoft.VisualBasic.Left(Me.TextBox03.Text, Math.Max(_fourthLength - 2, 0))
         End If
         If Me.TextBox01.Text = String.Empty Then
             MsgBox("Insert your verb's paradigm (e.g. frʋ*1)!", MsgBoxStyle.Critical, "Imperator")
@@ -222,10 +222,10 @@ Partial Public Class Form6
             MsgBox("Please use suppleted perfects for verbs like ""ferō"" (I bring (Pres. Act. Ind.) to I brought (Perf. Act. Ind.)), ""eō"" ("".", MsgBoxStyle.OkOnly, "Imperator")
         End If
 
-        ' This is the same cut as FooterText, but _textBox02Length is refreshed only when the
+        ' This is the same cut as _stem2, but _textBox02Length is refreshed only when the
         ' infinitive box is filled. With that box empty, the old length is applied to an empty
-        ' string, so DetailText becomes empty.
-        DetailText = Microsoft.VisualBasic.Left(Me.TextBox02.Text, Math.Max(_textBox02Length - 3, 0))
+        ' string, so _secondBase becomes empty.
+        _secondBase = Microsoft.VisualBasic.Left(Me.TextBox02.Text, Math.Max(_textBox02Length - 3, 0))
 
         ' Result panels and links appear only when all five boxes hold text. The missing-entry
         ' messages and warnings above do not stop this check from running.
@@ -276,147 +276,147 @@ Partial Public Class Form6
     ''' </summary>
     Private Sub ShowSummaryB01(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다현"
-        MsgBox("Present: " + Me.TextBox01.Text + _sourceName + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Present: " + Me.TextBox01.Text + _sourceName + _secondBase + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowSummaryB02(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다윤"
-        MsgBox("Imperfect: " + Me.TextBox01.Text + _sourceName + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Imperfect: " + Me.TextBox01.Text + _sourceName + _secondBase + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowSummaryB03(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "엘"
-        MsgBox("Past: " + Me.TextBox01.Text + _sourceName + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Past: " + Me.TextBox01.Text + _sourceName + _secondBase + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowSummaryB04(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "엘"
-        MsgBox("Later Past: " + Me.TextBox01.Text + _sourceName + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Later Past: " + Me.TextBox01.Text + _sourceName + _secondBase + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowSummaryB05(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다온"
-        MsgBox("Aorist: " + Me.TextBox01.Text + _sourceName + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Aorist: " + Me.TextBox01.Text + _sourceName + _secondBase + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowSummaryB06(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "아"
-        MsgBox("Perfect: " + Me.TextBox01.Text + _sourceName + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Perfect: " + Me.TextBox01.Text + _sourceName + _secondBase + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     ''' <summary>
-    ''' This group uses FooterText, the infinitive without its last three characters.
+    ''' This group uses _stem2, the infinitive without its last three characters.
     ''' </summary>
     Private Sub ShowDetailC01(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다현"
-        MsgBox("Present: " + HeaderText + RecordText + FooterText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Present: " + _stem1 + RecordText + _stem2 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailC02(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다윤"
-        MsgBox("Imperfect: " + HeaderText + RecordText + FooterText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Imperfect: " + _stem1 + RecordText + _stem2 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailC03(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다온"
-        MsgBox("Aorist: " + HeaderText + RecordText + FooterText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Aorist: " + _stem1 + RecordText + _stem2 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailC04(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "아"
-        MsgBox("Perfect: " + HeaderText + RecordText + FooterText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Perfect: " + _stem1 + RecordText + _stem2 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailC05(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "엘"
-        MsgBox("Past: " + HeaderText + RecordText + FooterText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Past: " + _stem1 + RecordText + _stem2 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailC06(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "엘"
-        MsgBox("Later Past: " + HeaderText + RecordText + FooterText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Later Past: " + _stem1 + RecordText + _stem2 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     ''' <summary>
-    ''' This group uses _headerText, the stem without its last character.
+    ''' This group uses _stem4, the stem without its last character.
     ''' </summary>
     Private Sub ShowDetailD01(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다윤"
-        MsgBox("Present: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Present: " + _stem1 + RecordText + _stem4 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailD02(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다현"
-        MsgBox("Imperfect: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Imperfect: " + _stem1 + RecordText + _stem4 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailD03(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다온"
-        MsgBox("Aorist: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Aorist: " + _stem1 + RecordText + _stem4 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailD04(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다*3"
-        MsgBox("Perfect: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Perfect: " + _stem1 + RecordText + _stem4 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailD05(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다온"
-        MsgBox("Past: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Past: " + _stem1 + RecordText + _stem4 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailD06(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다윤"
-        MsgBox("Later Past: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Later Past: " + _stem1 + RecordText + _stem4 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailD07(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다윤"
-        MsgBox("Future: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Future: " + _stem1 + RecordText + _stem4 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailD08(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다"
-        MsgBox("Future Perfect: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Future Perfect: " + _stem1 + RecordText + _stem4 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailD09(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다"
-        MsgBox("Past Perfect: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Past Perfect: " + _stem1 + RecordText + _stem4 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailD10(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다온"
-        MsgBox("Past Better Be: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Past Better Be: " + _stem1 + RecordText + _stem4 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailD11(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다현"
-        MsgBox("Present Better Be: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Present Better Be: " + _stem1 + RecordText + _stem4 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailD12(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다"
-        MsgBox("Hopeless Past: " + HeaderText + RecordText + _headerText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Hopeless Past: " + _stem1 + RecordText + _stem4 + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     ''' <summary>
-    ''' This group uses DetailText, which is computed at the end of ValidateAndRoute from the
+    ''' This group uses _secondBase, which is computed at the end of ValidateAndRoute from the
     ''' infinitive.
     ''' </summary>
     Private Sub ShowDetailE01(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다현"
-        MsgBox("Present: " + HeaderText + RecordText + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Present: " + _stem1 + RecordText + _secondBase + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailE02(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다윤"
-        MsgBox("Imperfect: " + HeaderText + RecordText + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Imperfect: " + _stem1 + RecordText + _secondBase + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
     Private Sub ShowDetailE03(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StatusText = "다온"
-        MsgBox("Past: " + HeaderText + RecordText + DetailText + StatusText, MsgBoxStyle.OkOnly, "Imperator")
+        MsgBox("Past: " + _stem1 + RecordText + _secondBase + StatusText, MsgBoxStyle.OkOnly, "Imperator")
     End Sub
 
 End Class

@@ -286,15 +286,15 @@ Partial Public Class Form6
     ''' but calling .Length or another instance member on Nothing throws NullReferenceException.
     ''' </summary>
     Dim _firstInput As String
-    Dim FooterText As String
+    Dim _stem2 As String
     ''' <summary>
-    ''' _headerText and HeaderText further down are two separate fields, because the underscore
-    ''' makes the names differ. Storing into one leaves the other unchanged, so each read must use
+    ''' _stem4 and _stem1 further down are two separate fields, cut from TextBox04 and TextBox01
+    ''' respectively. Storing into one leaves the other unchanged, so each read must use
     ''' the field that was actually written.
     ''' </summary>
-    Dim _headerText As String
-    Dim NameText As String
-    Dim DetailText As String
+    Dim _stem4 As String
+    Dim _stem3 As String
+    Dim _secondBase As String
     Dim StatusText As String
     Dim NoteText As String
     Dim RecordText As String
@@ -308,10 +308,10 @@ Partial Public Class Form6
     Dim _codeBeta As String
     Dim SubjectText As String
     ''' <summary>
-    ''' HeaderText is a different field from _headerText above. Dropping the underscore from
-    ''' _headerText would make the two names clash and stop the class compiling.
+    ''' _stem1 is a different field from _stem4 above. It holds TextBox01 as typed, less a
+    ''' trailing marker.
     ''' </summary>
-    Dim HeaderText As String
+    Dim _stem1 As String
     ''' <summary>
     ''' _lastCharacter is a String, not a Char. It can hold Nothing, an empty string or more than
     ''' one character, so a comparison against a single letter is false in each of those cases.

@@ -159,7 +159,7 @@ Public Class Form6Tests
     <Fact>
     Public Sub EachStemIsCutFromItsBox()
         Dim f = Validated()
-        ' infinitive less 3 (FooterText and DetailText), stem less 1, perfect less 2, nominative whole, paradigm as typed
+        ' infinitive less 3 (_stem2 and _secondBase), stem less 1, perfect less 2, nominative whole, paradigm as typed
         Assert.Equal({"Present: p1Λlaud다현"}, Messages(Sub() f.Button117.PerformClick()))
         Assert.Equal({"Present: p1Λlaud다현"}, Messages(Sub() f.Button135.PerformClick()))
         Assert.Equal({"Present: p1Λscrip다윤"}, Messages(Sub() f.Button123.PerformClick()))
