@@ -95,7 +95,7 @@ Partial Public Class Form6
     ''' This is the only handler that reads _codeAlpha; the other link handlers use _sourceName in
     ''' that place.
     ''' </summary>
-    Private Sub ShowManualLinkClick(sender As System.Object, e As System.EventArgs) Handles LinkLabel6.LinkClicked
+    Private Sub LinkLabel6_LinkClicked(sender As System.Object, e As System.EventArgs) Handles LinkLabel6.LinkClicked
         ' -351155835 is also the StatusText of ShowReportItem15, so editing that text changes both
         ' messages.
         StatusText = StringLookup.GetText(-351155835)
