@@ -1994,7 +1994,7 @@ Partial Class Form4
         AddHandler Me.Button114.Click, AddressOf Me.Button114_Click
         AddHandler Me.Button115.Click, AddressOf Me.Button115_Click
         AddHandler Me.Button116.Click, AddressOf Me.Button116_Click
-        AddHandler Me.Button117.Click, AddressOf Me.ShowNoteDetails
+        AddHandler Me.Button117.Click, AddressOf Me.Button117_Click
         AddHandler Me.Button118.Click, AddressOf Me.Button118_Click
         AddHandler Me.Button119.Click, AddressOf Me.ShowCodeReport01
         AddHandler Me.Button120.Click, AddressOf Me.ShowCodeReport02

@@ -254,7 +254,7 @@ Partial Public Class Form4
         CurrentValue = StringLookup.ac(-351181668)
         MsgBox(StringLookup.ac(-351164596) & TextBox01.Text & BaseValue & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
-    Private Sub ShowNoteDetails(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Button117_Click(ByVal sender As Object, ByVal e As EventArgs)
         CurrentValue = StringLookup.ac(-351181689)
         MsgBox(StringLookup.ac(-351165196) & TextBox01.Text & BaseValue & _stem2 & CurrentValue, , StringLookup.ac(-351156700))
     End Sub
