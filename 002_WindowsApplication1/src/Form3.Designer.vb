@@ -2055,8 +2055,8 @@ Partial Class Form3
         AddHandler Me.button173.Click, AddressOf Me.button173_Click
         AddHandler Me.button174.Click, AddressOf Me.button174_Click
         AddHandler Me.button175.Click, AddressOf Me.button175_Click
-        AddHandler Me.ModeALink.LinkClicked, AddressOf Me.ShowModeAPanel
-        AddHandler Me.ModeBLink.LinkClicked, AddressOf Me.ShowModeBPanel
+        AddHandler Me.ModeALink.LinkClicked, AddressOf Me.SwitchToModeA
+        AddHandler Me.ModeBLink.LinkClicked, AddressOf Me.SwitchToModeB
         AddHandler Me.button176.Click, AddressOf Me.ShowModeOneStatus
         AddHandler Me.button177.Click, AddressOf Me.ShowModeTwoStatus
         AddHandler Me.button178.Click, AddressOf Me.ShowModeThreeStatus

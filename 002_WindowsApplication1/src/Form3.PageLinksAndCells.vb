@@ -11,7 +11,7 @@ Partial Public Class Form3
     ''' Until a mode link has set Mode, neither branch matches and this button shows no message at
     ''' all.
     ''' </summary>
-    Private Sub button181_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub button181_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Result and ExtraSuffix are shared by all handlers, so each handler assigns them just
         ' before concatenating rather than relying on a value left by an earlier click.
         If Mode = StringLookup.ac(-351159805) Then Result = "root"
@@ -23,7 +23,7 @@ Partial Public Class Form3
         If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + TextBox01.Text + ModePieceAfterTextBox01 + ExtraSuffix + TextBox03Stem + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub ShowCodeMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ShowCodeMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Mode = StringLookup.ac(-351159805) Then Result = "stem"
         If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + TextBox02Stem + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = "ending"
@@ -31,7 +31,7 @@ Partial Public Class Form3
         If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + TextBox03Stem + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub button183_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub button183_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Mode = StringLookup.ac(-351159805) Then Result = "stem"
         If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + TextBox02Stem + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = "ending"
@@ -39,7 +39,7 @@ Partial Public Class Form3
         If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + TextBox03Stem + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub Button184_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub Button184_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Mode = StringLookup.ac(-351159805) Then Result = "root"
         If Mode = StringLookup.ac(-351159805) Then MsgBox("Conjugation: " + Branch + CodeText + TextBox02Stem + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = "ending"
@@ -47,7 +47,7 @@ Partial Public Class Form3
         If Mode = StringLookup.ac(-351159730) Then MsgBox("Conjugation: " + Branch + CodeText + ExtraSuffix + TextBox03Stem + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub button185_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub button185_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Mode = StringLookup.ac(-351159805) Then Result = ""
         If Mode = StringLookup.ac(-351159805) Then MsgBox("" + Branch + CodeText + Selection + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = ""
@@ -55,7 +55,7 @@ Partial Public Class Form3
         If Mode = StringLookup.ac(-351159730) Then MsgBox("" + Branch + CodeText + ExtraSuffix + Selection + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub Button186_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub Button186_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If Mode = StringLookup.ac(-351159805) Then Result = ""
         If Mode = StringLookup.ac(-351159805) Then MsgBox("" + Branch + CodeText + TextBox02Stem + Result, , Title:="Brivelia Latin Conjugator")
         If Mode = StringLookup.ac(-351159730) Then Result = ""
@@ -67,7 +67,7 @@ Partial Public Class Form3
     ''' Mode is left unchanged, so the mode chosen earlier still applies after switching to the main
     ''' panel.
     ''' </summary>
-    Private Sub OpenMainPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub OpenMainPanel(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Panel1.Show()
         Panel01.Hide()
         Panel02.Hide()
@@ -78,7 +78,7 @@ Partial Public Class Form3
         LinkLabel2.Show()
     End Sub
 
-    Private Sub button187_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub button187_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Mode is not checked here, so this message appears even before either mode link has been
         ' clicked.
         Result = "ending"
@@ -86,31 +86,31 @@ Partial Public Class Form3
         MsgBox("Conjugation: " + Branch + DetailText + TextBox03Stem + Result + ExtraSuffix, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub ShowDetailMessage(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ShowDetailMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = "root"
         ExtraSuffix = "stem"
         MsgBox("Conjugation: " + Branch + DetailText + TextBox03Stem + Result + ExtraSuffix, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub button189_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub button189_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = "ending"
         MsgBox("Conjugation: " + Branch + Stem + TextBox03Stem + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub Button190_Click(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub Button190_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Result = "stem"
         MsgBox("Conjugation: " + Branch + DetailText + Selection + Result, , Title:="Brivelia Latin Conjugator")
     End Sub
 
-    Private Sub ShowModeAPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        ' This hides ModeALink and shows ModeBLink, and ShowModeBPanel does the
+    Private Sub SwitchToModeA(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        ' This hides ModeALink and shows ModeBLink, and SwitchToModeB does the
         ' reverse, so after either click only one of the two is visible.
         Mode = StringLookup.ac(-351159805)
         ModeALink.Hide()
         ModeBLink.Show()
     End Sub
 
-    Private Sub ShowModeBPanel(ByVal e As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub SwitchToModeB(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         Mode = StringLookup.ac(-351159730)
         ModeBLink.Hide()
         ModeALink.Show()
